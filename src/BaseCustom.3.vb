@@ -1,0 +1,269 @@
+Imports System.Text
+
+
+Partial Public Class BaseCustom
+	Inherits TD.SandDock.UserTabbedDocument
+
+#Region "Fields (2)"
+
+	Private m_iEtoMsgCount As Integer
+	Private m_iProcessedCount As Integer
+
+#End Region
+
+
+#Region "Methods (8)"
+
+
+	' Public Methods (2) 
+
+    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' Restarts one-line mode at the first template line.
+        m_iProcessedCount = 0
+        btnStop.Enabled = True
+        btnStart.Enabled = False
+
+        If cboSource.Text = "" Then
+            ToolTip1.ToolTipTitle = ""
+            ToolTip1.Show("", cboSource, 5000)
+            btnStop.Enabled = False
+            btnStart.Enabled = True
+            cboSource.Focus()
+            ToolTip1.ToolTipTitle = ""
+        Else
+            My.Forms.frmMain.tsslStatus.Text = "" & cboSource.Text & ""
+            ' Lets the status text repaint before the port is opened.
+            Application.DoEvents()
+
+            If cboSource.Text = "" Then
+                m_iEtoMsgCount = 9999
+            Else
+                ' If the port fails to open, the method returns before the timer starts.
+                If OpenPort(m_iEtoMsgCount, Talker) = False Then
+                    Exit Sub
+                End If
+            End If
+
+            My.Forms.frmMain.tsslStatus.Text = ""
+
+            If nudInterval.Value > 0.0 Then
+                ' Seconds to milliseconds, for example 0.5 becomes 500.
+                tmrSend.Interval = CInt(nudInterval.Value * 1000)
+                tmrSend.Start()
+            Else
+                ' With a zero interval the template is sent once, without the timer.
+                tmrSend_Tick(Nothing, Nothing)
+            End If
+
+            cboSource.Enabled = False
+        End If
+
+        grpOptions.Enabled = False
+
+    End Sub
+
+    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        tmrSend.Stop()
+        btnStop.Enabled = False
+        btnStart.Enabled = True
+        grpOptions.Enabled = True
+
+    End Sub
+
+	' Private Methods (6) 
+
+    Private Sub nudInterval_ValueChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+
+        If nudInterval.Value > 0.0 Then
+            tmrSend.Interval = CInt(nudInterval.Value * 1000)
+        Else
+            ' A zero interval stops repeated sending.
+            tmrSend.Stop()
+        End If
+
+    End Sub
+
+    Private Sub mnuActivate_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Me.Open(TD.SandDock.WindowOpenMethod.OnScreenActivate)
+    End Sub
+
+    Private Sub tmrSend_Tick(ByVal e As System.Object, ByVal o As System.EventArgs)
+
+        Dim lLineCount As Long, lLen As Long
+        Dim sLine As String, sNew As String
+        Dim lStart As Long, lEnd As Long, lPos As Long
+        Dim sTag As String
+
+        lStart = 1
+
+        ' Scanning stops at 32767 characters, so text beyond that is never sent.
+        If Len(tbTemplate.Text) >= 32768 Then
+            lLen = 32767
+        Else
+            lLen = Len(tbTemplate.Text)
+        End If
+
+        If lLen < 2 Then
+            Exit Sub
+        End If
+
+        'the template must end with a line break
+        If Mid(tbTemplate.Text, CInt(lLen - 1), 2) <> vbCrLf Then
+            tbTemplate.Text = tbTemplate.Text & vbCrLf
+        End If
+
+        Do
+
+            lEnd = InStr(CInt(lStart), tbTemplate.Text, "")
+
+            If lEnd = 0 Then
+                sLine = Mid(tbTemplate.Text, CInt(lStart), Len(tbTemplate.Text) - 2)
+            Else
+                sLine = Mid(tbTemplate.Text, CInt(lStart), CInt(lEnd - lStart))
+            End If
+
+            ' An empty line ends the scan, so template lines after a blank line are never sent.
+            If Len(sLine) = 0 Then
+                Exit Do
+            End If
+
+            'replacing the tokens of the line
+            Do
+                ' Each pass searches from the start of the line again, so a field value that
+                ' contains a semicolon is also read as a tag.
+                lPos = InStr(1, sLine, ";")
+
+                If lPos <> 0 Then
+
+                    ' Tags are five characters including the semicolon, and UCase makes them
+                    ' case-insensitive.
+                    sTag = UCase(Mid(sLine, CInt(lPos), 5))
+
+                    Select Case sTag
+
+                        Case ""
+                            sNew = Mid(sLine, 1, CInt(lPos - 1))
+                            sNew = sNew & tbValue1.Text
+                            sNew = sNew & Mid(sLine, CInt(lPos + 5))
+                            sLine = sNew
+
+                        Case ""
+                            sNew = Mid(sLine, 1, CInt(lPos - 1))
+                            sNew = sNew & tbValue2.Text
+                            sNew = sNew & Mid(sLine, CInt(lPos + 5))
+                            sLine = sNew
+
+                        Case ""
+                            sNew = Mid(sLine, 1, CInt(lPos - 1))
+                            sNew = sNew & tbValue3.Text
+                            sNew = sNew & Mid(sLine, CInt(lPos + 5))
+                            sLine = sNew
+
+                        Case ""
+                            sNew = Mid(sLine, 1, CInt(lPos - 1))
+                            ' Line breaks are stripped from the formatted time so the sentence
+                            ' stays on one line.
+                            sNew = sNew & Replace(Format(Now, ""), vbCrLf, "")
+                            sNew = sNew & Mid(sLine, CInt(lPos + 5))
+                            sLine = sNew
+
+                        Case ""
+                            sNew = Mid(sLine, 1, CInt(lPos - 1))
+                            sNew = sNew & tbValue4.Text
+                            sNew = sNew & Mid(sLine, CInt(lPos + 5))
+                            sLine = sNew
+
+                        Case Else
+                            ' An unrecognised semicolon is overwritten so the next search moves
+                            ' past it; otherwise this loop would never end.
+                            Mid(sLine, CInt(lPos), 1) = "\r"
+
+                    End Select
+
+                End If
+
+            Loop While lPos <> 0
+
+            sLine = Replace(sLine, "\r", ";")
+
+            If chkSendAll.Checked Then
+                Talker.SendSentence(m_iEtoMsgCount, sLine, chkChecksum.Checked)
+            Else
+                If lLineCount = m_iProcessedCount Then
+                    Talker.SendSentence(m_iEtoMsgCount, sLine, chkChecksum.Checked)
+                End If
+
+                lLineCount = lLineCount + 1
+            End If
+
+            ' Skips the two-character line break.
+            lStart = lEnd + 2
+
+        Loop While lStart <= lLen
+
+        'one line per tick: moving to the next line
+        If Not chkSendAll.Checked Then
+            m_iProcessedCount = m_iProcessedCount + 1
+
+            ' Wraps back to the first line once every line has been sent once.
+            If lLineCount = m_iProcessedCount Then
+                lLineCount = 0
+                m_iProcessedCount = 0
+            End If
+        End If
+
+    End Sub
+
+    Private Sub mnuRefresh_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+        RefreshSources()
+    End Sub
+
+    Private Sub mnuWindow_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+        OpenWinWindowForm()
+    End Sub
+
+    Private Sub cboSource_SelectedIndexChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+
+        Dim sbSettings As StringBuilder
+        Dim rowUDP As dsSettings.dtUDPsettingsRow
+        Dim sbInfo As StringBuilder
+
+        If cboSource.Text = "" Then
+
+            rowUDP = CType(modGlobals.gData.dtUDPsettings.Rows(0), dsSettings.dtUDPsettingsRow)
+
+            sbSettings = New StringBuilder()
+            sbSettings.Append(rowUDP.RemoteIP)
+            sbSettings.Append(vbCrLf)
+            sbSettings.Append(rowUDP.RemotePort)
+            sbSettings.Append(vbCrLf)
+            sbSettings.Append(rowUDP.LocalPort)
+
+            lblInfo.Text = sbSettings.ToString()
+
+        Else
+
+            ' The port index comes from e.Tag and is used both for this display and for OpenPort.
+            m_iEtoMsgCount = CInt(e.Tag)
+
+            sbInfo = New StringBuilder()
+            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).PortName.ToString())
+            sbInfo.Append(vbCrLf)
+            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).BaudRate.ToString())
+            sbInfo.Append(vbCrLf)
+            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).DataBits.ToString())
+            sbInfo.Append(vbCrLf)
+            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).Parity.ToString())
+
+            lblInfo.Text = sbInfo.ToString()
+
+        End If
+
+    End Sub
+
+#End Region
+
+
+End Class

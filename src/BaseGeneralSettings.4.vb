@@ -1,0 +1,79 @@
+Partial Public Class BaseGeneralSettings
+    Inherits TD.SandDock.UserTabbedDocument
+
+#Region "Variables"
+    Private resetSettings As Boolean
+#End Region
+
+#Region "Methods"
+    ''' <summary>
+    ''' Runs after the latitude box loses focus. While running, unless settings are being reset, the
+    ''' text is left as typed and focus returns to the box; otherwise the box is rewritten as the
+    ''' parsed decimal.
+    ''' </summary>
+    Private Sub tbInitLatPosValidated(ByVal e As Object, ByVal o As System.EventArgs)
+        Dim dLatPos As Decimal
+        Dim sLatPos As String
+        sLatPos = Replace(Me.tbInitLatPos.Text, "", "")
+        Mid(sLatPos, 4, 1) = ""
+        Mid(sLatPos, 14, 1) = ""
+        ' CDec parses using the current culture and throws if the text is not a number.
+        dLatPos = CDec(sLatPos)
+        If modGlobals.bRunning And Not Me.resetSettings Then
+            Me.ToolTip1.ToolTipTitle = ""
+            Me.ToolTip1.Show("", Me.tbInitLatPos, 5000)
+            Me.tbInitLatPos.Focus()
+            Me.ToolTip1.ToolTipTitle = ""
+        Else
+            Me.tbInitLatPos.Text = CStr(dLatPos)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same rules as the latitude handler, applied to the longitude box.
+    ''' </summary>
+    Private Sub tbInitLonPosValidated(ByVal e As Object, ByVal o As System.EventArgs)
+        Dim dLonPos As Decimal
+        Dim sLonPos As String
+        sLonPos = Replace(Me.tbInitLonPos.Text, "", "")
+        Mid(sLonPos, 5, 1) = ""
+        Mid(sLonPos, 15, 1) = ""
+        dLonPos = CDec(sLonPos)
+        If modGlobals.bRunning And Not Me.resetSettings Then
+            Me.ToolTip1.ToolTipTitle = ""
+            Me.ToolTip1.Show("", Me.tbInitLonPos, 5000)
+            Me.tbInitLonPos.Focus()
+            Me.ToolTip1.ToolTipTitle = ""
+        Else
+            Me.tbInitLonPos.Text = CStr(dLonPos)
+        End If
+    End Sub
+
+    Private Sub udNoOfDecimalsValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    End Sub
+
+    Private Sub udCCMaxRudderValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    End Sub
+
+    Private Sub udCCMaxVelocityValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    End Sub
+
+    Private Sub udCCMaxAltitudeValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    End Sub
+
+    Private Sub OnBrowseLogFilePath(ByVal e As Object, ByVal o As System.EventArgs)
+        Dim sFileName As String
+        Me.ofd.Filter = "All Files|*.*"
+        ' Opens the dialog on the current log path; a path with invalid characters makes these
+        ' calls throw.
+        Me.ofd.InitialDirectory = System.IO.Path.GetDirectoryName(Me.tbLogFilePath.Text)
+        Me.ofd.FileName = System.IO.Path.GetFileName(Me.tbLogFilePath.Text)
+        ' Only OK changes the path; cancelling keeps the old one.
+        If Me.ofd.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            sFileName = Me.ofd.FileName
+            Me.tbLogFilePath.Text = sFileName
+        End If
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,8 @@
+Partial Class BaseRadar
+    Inherits TD.SandDock.UserTabbedDocument
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class

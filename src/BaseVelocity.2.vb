@@ -1,0 +1,4 @@
+Partial Public Class BaseVelocity
+    Inherits TD.SandDock.UserTabbedDocument
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class dsInstruments
+    Partial Class dtWeatherDataTable
+    End Class
+End Class

@@ -1,0 +1,154 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+ Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class dsInstruments
+    Inherits Global.System.Data.DataSet
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class dtCustomRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property tbVelocity() As String
+            Get
+                If Me.IstbVelocityNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tabledtCustom.tbVelocityColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.tbVelocityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property tbRudder() As String
+            Get
+                If Me.IstbRudderNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.tbRudderColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.tbRudderColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsIDNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.IDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetIDNull()
+            Me(Me.tabledtCustom.IDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IstbTagNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.tbTagColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SettbTagNull()
+            Me(Me.tabledtCustom.tbTagColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IschkBurstModeNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.chkBurstModeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetchkBurstModeNull()
+            Me(Me.tabledtCustom.chkBurstModeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IstbIntervalNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.tbIntervalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SettbIntervalNull()
+            Me(Me.tabledtCustom.tbIntervalColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IscmbSelectedPortNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.cmbSelectedPortColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetcmbSelectedPortNull()
+            Me(Me.tabledtCustom.cmbSelectedPortColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IschkCheckSumNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.chkCheckSumColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetchkCheckSumNull()
+            Me(Me.tabledtCustom.chkCheckSumColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IstbAltNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.tbAltColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SettbAltNull()
+            Me(Me.tabledtCustom.tbAltColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IstbCourseNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.tbCourseColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SettbCourseNull()
+            Me(Me.tabledtCustom.tbCourseColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IstbVelocityNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.tbVelocityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SettbVelocityNull()
+            Me(Me.tabledtCustom.tbVelocityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IstbRudderNull() As Boolean
+            Return Me.IsNull(Me.tabledtCustom.tbRudderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SettbRudderNull()
+            Me(Me.tabledtCustom.tbRudderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+End Class

@@ -1,0 +1,479 @@
+Option Explicit On 
+
+Imports GalriRo
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Object
+Imports System.Collections
+Imports System.Data
+Imports System.Windows.Forms
+Imports Microsoft.VisualBasic.CompilerServices
+
+Namespace Global.eU3mJmDIOjkJ7KSDjm
+    Partial Module FwREUtTVsZbfTKCdyF
+        ''' <summary>
+        ''' Creates the send worker and attaches its DoWork, ProgressChanged and RunWorkerCompleted
+        ''' handlers. This must run before the worker is started or used.
+        ''' </summary>
+        Public Sub BoiIKLxuI5()
+            udWsdXqDxmX4xWhdLOa(New System.ComponentModel.BackgroundWorker)
+            HwMDCNqUqIObxNXUPD5(IyFMxPbD1sl3n3dPgnL(), True)
+            vdU2sqqLGuJE11RHw2K(IyFMxPbD1sl3n3dPgnL(), New System.ComponentModel.DoWorkEventHandler(AddressOf SendWorker_DoWork))
+            a3rSLbqCsifnmAO8Dhy(IyFMxPbD1sl3n3dPgnL(), New System.ComponentModel.ProgressChangedEventHandler(AddressOf SendWorker_ProgressChanged))
+            OXQ5KLqITGYfRS4xJc5(IyFMxPbD1sl3n3dPgnL(), New System.ComponentModel.RunWorkerCompletedEventHandler(AddressOf SendWorker_RunWorkerCompleted))
+            DZ9cahbLiIfvPZvg5Rb(IyFMxPbD1sl3n3dPgnL(), True)
+        End Sub
+
+
+        Private Sub SendWorker_DoWork(ByVal sender As Object, ByVal e As Object)
+
+            Dim port As IO.Ports.SerialPort
+            Dim sentence As String = ""
+
+            Dim item As New RiMBVEWEERhco96wrD
+
+            KPkt2Iq68dZWZEVd2nn(e, True)
+
+            ' The head item stays in the list while it is being written and is removed only after
+            ' the Try block, so the loop ends when the list is empty.
+            Do While DirectCast(I9jIUcjvvf, ArrayList).Count > 0
+                item = CType(DirectCast(I9jIUcjvvf, ArrayList).Item(0), RiMBVEWEERhco96wrD)
+                sentence = item.BTnIyO5aax
+                port = item.HXCIubNye6
+
+                Try
+                    ' WriteTimeout is in milliseconds, so a write stalled for more than one second
+                    ' raises an exception instead of blocking the worker indefinitely.
+                    port.WriteTimeout = 1000
+                    TN5Mw2qZtDVu50cRGcx(port, sentence)
+
+                    ' The character total is reduced only after a successful write. For example,
+                    ' 60 pending characters minus a 20-character sentence leaves 40.
+                    sobIGEqHUF -= sentence.Length
+                    ' The count passed here still includes the sentence just written, because it
+                    ' is removed from the list only after this block.
+                    WUDSZ0qgtIXs4XP4vFf(IyFMxPbD1sl3n3dPgnL(), DirectCast(I9jIUcjvvf, ArrayList).Count)
+
+                Catch exc As Exception
+                    ' On any failure the whole queue is dropped rather than retried, so the loop
+                    ' exits after this pass.
+                    DirectCast(I9jIUcjvvf, ArrayList).Clear()
+
+                    ' Discarding the output buffer can itself throw, for example when the port is
+                    ' closed. That error is ignored so the user still sees the original message.
+                    Try
+                        port.DiscardOutBuffer()
+
+                    Catch
+                    End Try
+
+                    sentence = exc.Message & EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4586)
+
+                    MessageBox.Show(sentence)
+                End Try
+
+                ' This guard is needed because the error path may already have emptied the list.
+                If DirectCast(I9jIUcjvvf, ArrayList).Count > 0 Then
+                    nBMJgJqQEJxDnXyb8ip(I9jIUcjvvf, 0)
+                End If
+            Loop
+
+            ' A final report of zero follows once the queue is drained or cleared.
+            WUDSZ0qgtIXs4XP4vFf(IyFMxPbD1sl3n3dPgnL(), 0)
+
+        End Sub
+
+        Private Sub SendWorker_ProgressChanged(ByVal sender As Object, ByVal e As Object)
+
+            Dim progress As Integer = tyix9aqHigEF0jCWiZH(e)
+
+            ' Both status items are updated on each report. The second one shows the characters
+            ' still to send, not the argument.
+            UePahBbZbcMRtcgSQBo(ogOC4Wq8NIvlFmXiCoI(KDUlZWbIKAMwPg13Mjv(RbfZcwbCZFrkcf91Gax())), pMg8Rh5FWiUNGwsVkD3(progress))
+
+            UePahBbZbcMRtcgSQBo(yZnyGWqSUGfqYiXq0rR(KDUlZWbIKAMwPg13Mjv(RbfZcwbCZFrkcf91Gax())), cjr3W4qhdKvvgWaEgNi(sobIGEqHUF))
+
+        End Sub
+
+        Private Sub SendWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As Object)
+
+        End Sub
+
+        ''' <summary>
+        ''' Any exception from the call is caught and reported through two fixed messages instead of
+        ''' propagating to the caller.
+        ''' </summary>
+        Public Sub X2dII0t9K6()
+
+            Try
+                fxSk4oqiAhhmct4XIAK(IyFMxPbD1sl3n3dPgnL())
+            Catch ex As System.Exception
+
+                FhoLCmqAwGHeuEx9FvF(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23128), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23212))
+
+            End Try
+
+        End Sub
+
+        Friend Sub GurvBalhwoNtfXga9kN()
+            dhWWyrGr0LwcpOfs3m.pYpEdK4JbO6YmryV6C.ybPqHhxzoyHQe()
+        End Sub
+
+        Friend Function HLNqb9likoleO53ZRnn(ByVal e As Object) As Object
+            Return DirectCast(e, GalriRo.dsSettings).Tables
+        End Function
+
+        Friend Function HNTs7XlA7IQlXUMcLhf(ByVal e As Object, ByVal o As Object) As Object
+            Return DirectCast(e, System.Data.DataTableCollection).Item(DirectCast(o, String))
+        End Function
+
+        Friend Function TTuNvyldO7yRROyQET1(ByVal e As Object) As Object
+            Return DirectCast(e, GalriRo.dsInstruments).Tables
+        End Function
+
+        Friend Function T9KetHlOM9i1YBnZcJS(ByVal e As System.Environment.SpecialFolder) As Object
+            Return Environment.GetFolderPath(e)
+        End Function
+
+        Friend Function NNHfbml8pefG6FEECMN() As Boolean
+            Return True
+        End Function
+
+        Friend Function M2CQxDlSKTR1i3Sr539() As Boolean
+            Return False
+        End Function
+
+        Friend Sub AEWPrvlM7hayNCkuXr6(ByVal e As Object, ByVal o As Object)
+            RemoveHandler DirectCast(e, IO.Ports.SerialPort).DataReceived, DirectCast(o, IO.Ports.SerialDataReceivedEventHandler)
+        End Sub
+
+        Friend Sub UoNpaMlGCj0YWZSjqZD(ByVal e As Object, ByVal o As Object)
+            RemoveHandler DirectCast(e, IO.Ports.SerialPort).ErrorReceived, DirectCast(o, IO.Ports.SerialErrorReceivedEventHandler)
+        End Sub
+
+        Friend Sub M6LM35ljuJvW8WU66oj(ByVal e As Object, ByVal o As Object)
+            AddHandler DirectCast(e, IO.Ports.SerialPort).DataReceived, DirectCast(o, IO.Ports.SerialDataReceivedEventHandler)
+        End Sub
+
+        Friend Sub qdyUObl3ev42i521QN6(ByVal e As Object, ByVal o As Object)
+            AddHandler DirectCast(e, IO.Ports.SerialPort).ErrorReceived, DirectCast(o, IO.Ports.SerialErrorReceivedEventHandler)
+        End Sub
+
+        Friend Sub E2sCdZl0S6gu9AGH2X9()
+            Application.DoEvents()
+        End Sub
+
+        Friend Sub Cs5UIElpGnqMmhAAasY(ByVal e As Object)
+            DirectCast(e, ArrayList).Clear()
+        End Sub
+
+        Friend Sub yhsCPUlu8Mee2SCe5Hv(ByVal e As Object)
+            DirectCast(e, Hashtable).Clear()
+        End Sub
+
+        Friend Function j3ffIGloWKwU3uGD8AN() As Object
+            ' The returned array can be empty when no ports exist, and its order is not
+            ' guaranteed.
+            Return IO.Ports.SerialPort.GetPortNames
+        End Function
+
+        Friend Sub yJMh1Rl1JJLI09bdU23(ByVal e As Object)
+            qQkIRxZVuY(e)
+        End Sub
+
+        Friend Function UvNMXvlcvZ4XBUWEg0x() As Object
+            Return QmAICP2okM()
+        End Function
+
+        Friend Sub u637sTlRetrYQSyc0dv(ByVal e As Object, ByVal o As Integer)
+            ' ReadTimeout is in milliseconds.
+            DirectCast(e, IO.Ports.SerialPort).ReadTimeout = o
+        End Sub
+
+        Friend Function ScpVMBlBDANOrVXSyu8(ByVal e As Object, ByVal o As Object) As Integer
+            ' ArrayList.Add returns the index at which the item was placed.
+            Return DirectCast(e, ArrayList).Add(o)
+        End Function
+
+        Friend Function aJKFuulw6LA7NQ9VIyo(ByVal e As Object) As Object
+            Return DirectCast(e, IO.Ports.SerialPort).PortName
+        End Function
+
+        Friend Sub BnWQd1lF6dLFo3cX6jw(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+            ' Hashtable.Add throws on a duplicate key. The Item setter below overwrites instead.
+            DirectCast(e, Hashtable).Add(o, t)
+        End Sub
+
+        Friend Function d3L6fKly0ORLsi6Gp4J(ByVal e As Object) As System.IO.Ports.SerialError
+            Return DirectCast(e, IO.Ports.SerialErrorReceivedEventArgs).EventType
+        End Function
+
+        Friend Function zJrvullxu6ljPw1q2Fl(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Boolean
+            ' When t is True, strings are compared as text, ignoring case. A Nothing operand
+            ' compares as the empty or default value.
+            Return Operators.ConditionalCompareObjectEqual(e, o, t)
+        End Function
+
+        Friend Function xigZiql7MpkbUJ9cBb6(ByVal e As Object) As Object
+            Return DirectCast(e, ArrayList).GetEnumerator
+        End Function
+
+        Friend Function rSDaIilVSZprMR77i2E(ByVal e As Object) As Object
+            Return DirectCast(e, IEnumerator).Current
+        End Function
+
+        Friend Function DabcvYlPrfHxbSb2fRw(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Integer
+            ' The result is zero when the strings are equal. Passing t as True makes the
+            ' comparison case-insensitive.
+            Return Operators.CompareString(DirectCast(e, String), DirectCast(o, String), t)
+        End Function
+
+        Friend Function X5W4EcllQ2OfUG3hN9Y(ByVal e As Object) As Object
+            ' ReadLine blocks until the port's NewLine sequence arrives or ReadTimeout expires,
+            ' which raises a TimeoutException.
+            Return DirectCast(e, IO.Ports.SerialPort).ReadLine
+        End Function
+
+        Friend Function H6RcHcl9WQp4SaHs20m(ByVal e As Object) As Integer
+            Return DirectCast(e, String).Length
+        End Function
+
+        Friend Function cYGLXZl5uVi00n89GsA(ByVal e As Object, ByVal o As Object, ByVal t As Object) As Object
+            Return DirectCast(e, String) & DirectCast(o, String) & DirectCast(t, String)
+        End Function
+
+        Friend Function iZNFjElbct3reUySZTW() As Object
+            Return KTnkdSwR5ECjU0mscD.eyyHUyd5D8jbAb2Md7.sWxZg0kxD
+        End Function
+
+        Friend Function DmE3xPlqvrAnIgmjHBv(ByVal e As Object) As Object
+            Return DirectCast(e, Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).OpenForms
+        End Function
+
+        Friend Function Pwjd6WlsuKilQ7pnjFF(ByVal e As Object, ByVal o As Object) As Object
+            ' The result is Nothing when no open form has that name.
+            Return DirectCast(e, FormCollection).Item(DirectCast(o, String))
+        End Function
+
+        Friend Function SnU67MlEwVc1xp9m4jS() As System.Drawing.Color
+            Return Drawing.Color.Red
+        End Function
+
+        Friend Function dDW3gllv6h1xGoOFeXF(ByVal e As Object, ByVal o As Object, ByVal t As Object) As Object
+            ' Invoke runs the delegate on the control's thread and waits for it to finish. It
+            ' throws if the control's handle has not been created.
+            Return DirectCast(e, Control).Invoke(DirectCast(o, [Delegate]), DirectCast(t, Object()))
+        End Function
+
+        Friend Function x25bddlNi2TKdrYv17f(ByVal e As Object) As Object
+            Return DirectCast(e, GalriRo.frmMain).LogFileToolStripButton
+        End Function
+
+        Friend Function wcdbuml2wBxIJKb2Cp3(ByVal e As Object) As Boolean
+            Return DirectCast(e, ToolStripButton).Checked
+        End Function
+
+        Friend Sub COftjklWV6R9BFS90Qk(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+            nu8NyDo823(e, o, t)
+        End Sub
+
+        Friend Function AwsP4ulzhBLD4q8C9fb(ByVal e As Object) As Boolean
+            Return DirectCast(e, IEnumerator).MoveNext
+        End Function
+
+        Friend Sub T8bMSy9XKJsv60bXApV(ByVal e As Object)
+            DirectCast(e, IDisposable).Dispose()
+        End Sub
+
+        Friend Sub Yc60SN94kEbloQqXe56(ByVal e As Object)
+            ' The exception is recorded as the current Err value for VB error handling.
+            ProjectData.SetProjectError(DirectCast(e, Exception))
+        End Sub
+
+        Friend Function fyd5Pk9K4kuCXoSuqet(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Object
+            Return Operators.CompareObjectEqual(e, o, t)
+        End Function
+
+        Friend Function iZNbT79eJdDrnaQyKlf(ByVal e As Object) As Object
+            ' This Not is late-bound: it is logical for Boolean values and bitwise for integer
+            ' values.
+            Return Not e
+        End Function
+
+        Friend Function NCLiQO9TORO181bmK8i(ByVal e As Object) As Boolean
+            Return CBool(e)
+        End Function
+
+        Friend Function gGB5nS9mOedtvZnCtsX(ByVal e As Object) As Object
+            Return DirectCast(e, Exception).Message
+        End Function
+
+        Friend Function NnOcV09r3dwf0Nchtn9() As System.Drawing.Color
+            Return Drawing.Color.Blue
+        End Function
+
+        Friend Sub iUhHEr9Yqsu2qi6pRei()
+            ProjectData.ClearProjectError()
+        End Sub
+
+        Friend Function fYpJoO9JYLKC70C0Ok9(ByVal e As Object) As Object
+            Return DirectCast(e, DataTable).Rows
+        End Function
+
+        Friend Function jfjJhE9fsWZgcgTdSfY(ByVal e As Object) As Object
+            Return DirectCast(e, DataRowCollection).GetEnumerator
+        End Function
+
+        Friend Function mYUwPj9nSfjaSPopXwo(ByVal e As Object, ByVal o As Object) As Object
+            Return DirectCast(e, DataRow).Item(DirectCast(o, String))
+        End Function
+
+        Friend Function ggn7il9aMJ3CpKEvmFw(ByVal e As Object) As Object
+            Return e
+        End Function
+
+        Friend Sub EGZgiN9tbEEAICyiffu(ByVal e As Object)
+            DirectCast(e, DataRowCollection).Clear()
+        End Sub
+
+        Friend Function epwpQ09kLHPlI5MGfrD(ByVal e As Object, ByVal o As Object) As Boolean
+            ' Only keys are checked, not values.
+            Return DirectCast(e, Hashtable).Contains(o)
+        End Function
+
+        Friend Function LeYogp9DrF8b7GJrSBt(ByVal e As Object, ByVal o As Object) As Object
+            ' A missing key returns Nothing rather than throwing.
+            Return DirectCast(e, Hashtable).Item(o)
+        End Function
+
+        Friend Function wgRFft9U9I5Njjs1Xli(ByVal e As Object) As Object
+            Return CStr(e)
+        End Function
+
+        Friend Function AVaotw9L56yvd5vtFim(ByVal e As Object) As Integer
+            Return DirectCast(e, IO.Ports.SerialPort).BaudRate
+        End Function
+
+        Friend Function saIAZJ9CiYe7NbeCJdY(ByVal e As Object) As Integer
+            Return DirectCast(e, IO.Ports.SerialPort).DataBits
+        End Function
+
+        Friend Function adcuTh9IDqwNiSKr5hO(ByVal e As Object) As System.IO.Ports.Parity
+            Return DirectCast(e, IO.Ports.SerialPort).Parity
+        End Function
+
+        Friend Function kFwIXH96eBcdmPmFYep(ByVal e As Object) As System.IO.Ports.StopBits
+            Return DirectCast(e, IO.Ports.SerialPort).StopBits
+        End Function
+
+        Friend Function JQBI439ZwNlbMLGJKRQ(ByVal e As Object, ByVal o As Object) As Object
+            Return DirectCast(e, DataRowCollection).Add(DirectCast(o, Object()))
+        End Function
+
+        Friend Function tqroGF9gP1VA4w2cIWZ(ByVal e As Object) As System.Windows.Forms.DialogResult
+            Return MessageBox.Show(DirectCast(e, String))
+        End Function
+
+        Friend Sub kjqAUk9QXoE8HV19AI9()
+            X2dII0t9K6()
+        End Sub
+
+        Friend Function jIvWA99HLqWmXOSABT1(ByVal e As Object) As Boolean
+            Return DirectCast(e, IO.Ports.SerialPort).IsOpen
+        End Function
+
+        Friend Sub jKe1HW98pWjPO4eyq5g(ByVal e As Object, ByVal o As Integer)
+            DirectCast(e, IO.Ports.SerialPort).WriteTimeout = o
+        End Sub
+
+        Friend Sub W5UK319S83dOTPMvsLK(ByVal e As Object)
+            DirectCast(e, IO.Ports.SerialPort).DiscardInBuffer()
+        End Sub
+
+        Friend Sub q7u7KV9h5HOIusutn56(ByVal e As Object)
+            DirectCast(e, IO.Ports.SerialPort).DiscardOutBuffer()
+        End Sub
+
+        Friend Sub W0LXcP9iEntLI3GC7pU(ByVal e As Object)
+            DirectCast(e, IO.Ports.SerialPort).Close()
+        End Sub
+
+        Friend Function NfbWm79ArUcNWFFHtQ1(ByVal e As Object, ByVal o As Integer) As Object
+            ' This throws ArgumentOutOfRangeException when o is negative or not below Count.
+            Return DirectCast(e, ArrayList).Item(o)
+        End Function
+
+        Friend Function i3OyDe9duFkb6E7XJFl(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Object) As Object
+            ' Members are resolved by name at run time, so a misspelled name fails only when
+            ' called.
+            Return NewLateBinding.LateGet(e, o, DirectCast(t, String), DirectCast(u, Object()), DirectCast(v, String()), DirectCast(w, System.Type()), DirectCast(x, Boolean()))
+        End Function
+
+        Friend Sub YQOBIA9Oc9CByIMUXMP(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Boolean, ByVal y As Boolean)
+            NewLateBinding.LateSetComplex(e, o, DirectCast(t, String), DirectCast(u, Object()), DirectCast(v, String()), DirectCast(w, System.Type()), x, y)
+        End Sub
+
+        Friend Function UR65Ln9MrG7E2qObIUP(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Object, ByVal y As Boolean) As Object
+            Return NewLateBinding.LateCall(e, o, DirectCast(t, String), DirectCast(u, Object()), DirectCast(v, String()), DirectCast(w, System.Type()), DirectCast(x, Boolean()), y)
+        End Function
+
+        Friend Sub qkZ5C59GMdibf50s6X2(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+            ' The setter adds the key if it is absent and replaces the value if it is present.
+            DirectCast(e, Hashtable).Item(o) = t
+        End Sub
+
+        Friend Function NLn9BB9jmwDSqBT1SCb(ByVal e As Object) As Integer
+            Return DirectCast(e, ArrayList).Count
+        End Function
+
+        Friend Sub EILuYj93OdCptTMSmGZ(ByVal e As Object, ByVal o As Object)
+            ' Only the first matching item is removed. Nothing happens when the item is absent.
+            DirectCast(e, ArrayList).Remove(o)
+        End Sub
+
+        Friend Function Xr3a2p90nxnXvwpqjge(ByVal e As Object, ByVal o As Integer) As Object
+            Return DirectCast(e, DataRowCollection).Item(o)
+        End Function
+
+        Friend Sub asRwlr9pNyK9093KLDR(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+            DirectCast(e, DataRow).Item(DirectCast(o, String)) = t
+        End Sub
+
+        Friend Function txkEOI9uHBDSMlpPchT(ByVal e As Object) As Object
+            Return DirectCast(e, FileSystemInfo).FullName
+        End Function
+
+        Friend Function Ol3q0U9otXpgLhj8piT(ByVal e As Object, ByVal o As Object) As Object
+            Return DirectCast(e, String) & DirectCast(o, String)
+        End Function
+
+        Friend Sub mF1bqR917hKMq2nHVsV(ByVal e As Object, ByVal o As Object, ByVal t As System.Data.XmlWriteMode)
+            ' The write mode decides whether the schema is written along with the data.
+            DirectCast(e, DataSet).WriteXml(DirectCast(o, String), t)
+        End Sub
+
+        Friend Function oiYMTK9chJF6NlNaiKG(ByVal e As Object, ByVal o As Object, ByVal t As System.Data.XmlReadMode) As System.Data.XmlReadMode
+            Return DirectCast(e, DataSet).ReadXml(DirectCast(o, String), t)
+        End Function
+
+        Friend Function COTkNN9RK7YiWRVxZGA(ByVal e As Object) As Object
+            Return DirectCast(e, GalriRo.dsInstruments.dtGPSRow).ID
+        End Function
+
+#Region "--- Declarations ---"
+
+        ''' <summary>
+        ''' This holds the send queue as an ArrayList of items, each pairing a sentence with its
+        ''' port. The worker reads from it on a background thread.
+        ''' </summary>
+        Public I9jIUcjvvf As Object
+        ''' <summary>
+        ''' This is the number of characters still queued for sending. It is lowered after each
+        ''' successful write.
+        ''' </summary>
+        Public sobIGEqHUF As Long
+
+#End Region
+
+    End Module
+End Namespace

@@ -1,0 +1,430 @@
+Imports TD.SandDock
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+#Region " Methods "
+
+#Region " (Public) Event handlers "
+
+    ''' <summary>
+    ''' Shows the single "Base Velocity" tab, reusing an open one found by its window text rather
+    ''' than creating a second.
+    ''' </summary>
+    Private Sub miwBaseVelocity_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        Dim txtBaseVelocity As String
+        Dim bvlBaseVelocity As BaseVelocity
+        ' Every control in the Document situation is cast to TabbedDocument, so a document of any
+        ' other type makes the cast throw.
+        Dim dtoDocTab As TD.SandDock.TabbedDocument
+        Dim intCopy As Integer
+        Dim dcoSituation As DockControl()
+        Dim colPackets As ArrayList
+
+        ' Create the packet list.
+        colPackets = New ArrayList()
+
+        ' Detect how many tabs there are in this window.
+        dcoSituation = Me.dockingManager.GetDockControls(DockSituation.Document)
+
+        ' Look and search for the tab called "Base Velocity".
+        For intCopy = 0 To (dcoSituation.Length - 1) Step 1
+
+            ' Grab the tabbed document pointer.
+            dtoDocTab = CType(dcoSituation(intCopy), TabbedDocument)
+
+            ' Has this tab got "Base Velocity" as a Window Text?
+            If dtoDocTab.Text = "Base Velocity" Then
+
+                ' Yep, bring this tab to the front.
+                dtoDocTab.Open()
+                ' Returning on the first match means no new tab is created when one already
+                ' exists.
+                Exit Sub
+
+            End If
+
+        Next
+
+        ' Tab window.
+        txtBaseVelocity = "Base Velocity"
+
+        ' Create the base velocity packet window.
+        bvlBaseVelocity = New BaseVelocity()
+
+        ' Add the base velocity tab to the document view.
+        bvlBaseVelocity.Manager = Me.dockingManager
+        ' This text is the key the search loop above matches on, so it must stay equal to "Base
+        ' Velocity" or duplicate tabs will open.
+        bvlBaseVelocity.Text = txtBaseVelocity
+        ' The tab caption is taken from the window text so the visible name and the lookup key
+        ' never differ.
+        bvlBaseVelocity.TabText = bvlBaseVelocity.Text
+
+        ' Emphasise that the tab has been selected.
+        bvlBaseVelocity.Open()
+
+    End Sub
+
+    ''' <summary>
+    ''' Shows the single "Base Custom" tab, reusing an open one found by its window text rather than
+    ''' creating a second.
+    ''' </summary>
+    Private Sub miwBaseCustom_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        Dim txtBaseCustom As String
+        Dim bcmBaseCustom As BaseCustom
+        Dim colPackets As ArrayList
+        Dim dtoDocTab As TD.SandDock.TabbedDocument
+        Dim intCopy As Integer
+        Dim dcoSituation As DockControl()
+
+        ' Create the packet list.
+        colPackets = New ArrayList()
+
+        ' Detect how many tabs there are in this window.
+        dcoSituation = Me.dockingManager.GetDockControls(DockSituation.Document)
+
+        ' Look and search for the tab called "Base Custom".
+        For intCopy = 0 To (dcoSituation.Length - 1) Step 1
+
+            ' Grab the tabbed document pointer.
+            dtoDocTab = CType(dcoSituation(intCopy), TabbedDocument)
+
+            ' Has this tab got "Base Custom" as a Window Text?
+            If dtoDocTab.Text = "Base Custom" Then
+
+                ' Yep, bring this tab to the front.
+                dtoDocTab.Open()
+                ' Returning on the first match means no new tab is created when one already
+                ' exists.
+                Exit Sub
+
+            End If
+
+        Next
+
+        ' Tab window.
+        txtBaseCustom = "Base Custom"
+
+        ' Create the Base Custom packet window.
+        bcmBaseCustom = New BaseCustom()
+
+        ' Add the base custom tab to the document view.
+        bcmBaseCustom.Manager = Me.dockingManager
+        ' This text is the key the search loop above matches on, so it must stay equal to "Base
+        ' Custom" or duplicate tabs will open.
+        bcmBaseCustom.Text = txtBaseCustom
+        ' The tab caption is taken from the window text so the visible name and the lookup key
+        ' never differ.
+        bcmBaseCustom.TabText = bcmBaseCustom.Text
+
+        ' Emphasise that the tab has been selected.
+        bcmBaseCustom.Open()
+
+    End Sub
+
+    ''' <summary>
+    ''' The menu item and toolbar button do the same two steps, so any change here must be made in
+    ''' both.
+    ''' </summary>
+    Private Sub miwSettings_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Disable the settings commands while the tab is shown.
+        Me.miwSettings.Enabled = False
+        ' OpenCommSettings does no search for an existing tab, so disabling both commands is what
+        ' keeps this code from opening a second settings tab.
+        Me.btnSettings.Enabled = False
+
+        ' Open the communication settings tab.
+        Me.OpenCommSettings()
+
+    End Sub
+
+    Private Sub btnSettings_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Disable the settings commands while the tab is shown.
+        Me.miwSettings.Enabled = False
+        ' OpenCommSettings does no search for an existing tab, so disabling both commands is what
+        ' keeps this code from opening a second settings tab.
+        Me.btnSettings.Enabled = False
+
+        ' Open the communication settings tab.
+        Me.OpenCommSettings()
+
+    End Sub
+
+    ''' <summary>
+    ''' Always creates a new settings tab, with no lookup of an open one.
+    ''' </summary>
+    Private Sub OpenCommSettings()
+
+        Dim stgPortCommunication As BaseCommSettings
+
+        ' Let the user know something is happening.
+        Me.lblStatus.Text = "Please wait..."
+
+        ' Create a new Port Communication Settings tab.
+        stgPortCommunication = New BaseCommSettings()
+
+        ' Add the settings tab to the document view.
+        stgPortCommunication.Manager = Me.dockingManager
+        ' No search loop in this class matches this text, so an open settings tab is never brought
+        ' forward by name.
+        stgPortCommunication.Text = "Transmit Base Packet"
+        stgPortCommunication.TabText = stgPortCommunication.Text
+
+        ' Emphasise that the tab has been selected.
+        stgPortCommunication.Open()
+
+        ' Clear the status.
+        Me.lblStatus.Text = ""
+
+    End Sub
+
+    Private Sub miwLogging_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open logging window.
+        Me.frmLogging.Show()
+
+    End Sub
+
+    Private Sub miwManual_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open manual window.
+        Me.frmManual.Show()
+
+    End Sub
+
+    Private Sub miwAbout_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open about window.
+        Me.frmAbout.Show()
+
+    End Sub
+
+    Private Sub miwCode_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open code window.
+        Me.OpenCode()
+
+    End Sub
+
+    Private Sub miwNumeric_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open numerical expression window.
+        Me.OpenNumeric()
+
+    End Sub
+
+    Private Sub miwTest_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open test window.
+        Me.OpenTest()
+
+    End Sub
+
+    Private Sub miwFunction_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open function window.
+        Me.OpenRange()
+
+    End Sub
+
+    Private Sub miwScript_Click(ByVal sender As Object, ByVal e As EventArgs)
+
+        ' Used to open script window.
+        Me.OpenScript()
+
+    End Sub
+
+#End Region
+
+#Region " (Public) Routines or Procedures "
+    ' <summary>
+    ' Undoes the last edit in the active text control of the
+    ' active tab.
+    ' </summary>
+    Friend Sub ctlUndoText()
+
+        ' Works on the active control of the active tabbed document, so a tabbed document is
+        ' assumed to be active. RichTextBox, TextBox and MaskedTextBox are sibling types, so at
+        ' most one branch runs. Any other control is left unchanged.
+        Dim objRichTextBox As RichTextBox
+        Dim objTextBox As TextBox
+        Dim objMaskedTextBox As MaskedTextBox
+
+        ' Is the active control a rich text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+
+            objRichTextBox = New RichTextBox()
+            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox.Undo()
+
+        End If
+
+        ' Is the active control a text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+
+            objTextBox = New TextBox()
+            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox.Undo()
+
+        End If
+
+        ' Is the active control a masked text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+
+            objMaskedTextBox = New MaskedTextBox()
+            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox.Undo()
+
+        End If
+
+    End Sub
+    ' <summary>
+    ' Cuts the selection of the active text control of the
+    ' active tab.
+    ' </summary>
+    Friend Sub ctlCutText()
+
+        ' Works on the active control of the active tabbed document, so a tabbed document is
+        ' assumed to be active. At most one branch runs, and any other control type is left
+        ' unchanged.
+        Dim objRichTextBox As RichTextBox
+        Dim objTextBox As TextBox
+        Dim objMaskedTextBox As MaskedTextBox
+
+        ' Is the active control a rich text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+
+            objRichTextBox = New RichTextBox()
+            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox.Cut()
+
+        End If
+
+        ' Is the active control a text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+
+            objTextBox = New TextBox()
+            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox.Cut()
+
+        End If
+
+        ' Is the active control a masked text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+
+            objMaskedTextBox = New MaskedTextBox()
+            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox.Cut()
+
+        End If
+
+    End Sub
+    ' <summary>
+    ' Copies the selection of the active text control of the
+    ' active tab.
+    ' </summary>
+    Friend Sub ctlCopyText()
+
+        ' Works on the active control of the active tabbed document, so a tabbed document is
+        ' assumed to be active. Controls other than the three text types are ignored.
+        Dim objRichTextBox As RichTextBox
+        Dim objSecondRichTextBox As RichTextBox
+        Dim objTextBox As TextBox
+        Dim objMaskedTextBox As MaskedTextBox
+
+        ' Is the active control a rich text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+
+            objRichTextBox = New RichTextBox()
+            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox.Copy()
+
+        End If
+
+        ' Is the active control a rich text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+
+            objSecondRichTextBox = New RichTextBox()
+            objSecondRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objSecondRichTextBox.Copy()
+
+        End If
+
+        ' Is the active control a text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+
+            objTextBox = New TextBox()
+            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox.Copy()
+
+        End If
+
+        ' Is the active control a masked text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+
+            objMaskedTextBox = New MaskedTextBox()
+            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox.Copy()
+
+        End If
+
+    End Sub
+    ' <summary>
+    ' Blanks the active text control of the active tab.
+    ' </summary>
+    Friend Sub ctlClearText()
+
+        ' Works on the active control of the active tabbed document, so a tabbed document is
+        ' assumed to be active. Controls other than the three text types are ignored.
+        Dim objRichTextBox As RichTextBox
+        Dim objSecondRichTextBox As RichTextBox
+        Dim objTextBox As TextBox
+        Dim objMaskedTextBox As MaskedTextBox
+
+        ' Is the active control a rich text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+
+            objRichTextBox = New RichTextBox()
+            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox.Clear()
+
+        End If
+
+        ' Is the active control a rich text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+
+            objSecondRichTextBox = New RichTextBox()
+            objSecondRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objSecondRichTextBox.Clear()
+
+        End If
+
+        ' Is the active control a text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+
+            objTextBox = New TextBox()
+            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox.Clear()
+
+        End If
+
+        ' Is the active control a masked text box?
+        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+
+            objMaskedTextBox = New MaskedTextBox()
+            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox.Clear()
+
+        End If
+
+    End Sub
+#End Region
+
+#End Region
+
+End Class

@@ -1,0 +1,178 @@
+Imports TD.SandDock
+
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Private _dtdIp As DockControl
+
+    Friend Sub _FakeFindComponentsEtc()
+        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+            Dim rtb As New RichTextBox
+            rtb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb.Cut()
+        End If
+        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+            Dim rtb As New RichTextBox
+            rtb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb.Cut()
+        End If
+        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+            Dim tb As New TextBox
+            tb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            tb.Cut()
+        End If
+        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+            Dim mtb As New MaskedTextBox
+            mtb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            mtb.Cut()
+        End If
+    End Sub
+
+
+    Private Sub _mnuBrackets_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The clipboard is cleared before the cut.
+        Clipboard.Clear()
+        _mwRTB.Cut()
+    End Sub
+
+    Private Sub _mnuLink1Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Clipboard.Clear()
+        _mwRTB.Copy()
+    End Sub
+
+    Private Sub _mnuLink2Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        _mwRTB.Paste()
+    End Sub
+
+    Private Sub _mnuLink3Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        _mwRTB.Undo()
+    End Sub
+
+    Private Sub _mnuL4Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        _mwRTB.SelectAll()
+    End Sub
+
+    Private Sub _PanelEvFilter_ShowControlContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs)
+        _mnuScm.Show(e.DockControl, e.Position)
+    End Sub
+
+    Private Sub tsbConnect_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me._dtdIp.Focus()
+    End Sub
+
+    Private Sub _tsbNewScmWin_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' Tabbed documents are opened with OnScreenActivate and the method returns; other dock
+            ' controls use the plain Open. Errors are ignored.
+            If TypeOf _dtdIp Is UserTabbedDocument Then
+                _dtdIp.Open(WindowOpenMethod.OnScreenActivate)
+                Exit Sub
+            End If
+            _dtdIp.Open()
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+
+            If TypeOf _dtdIp Is UserTabbedDocument Then
+                _dtdIp.Open(WindowOpenMethod.OnScreenActivate)
+                Exit Sub
+            End If
+            ' Toggles the active state of a pane that is not a tabbed document.
+            _dtdIp.IsActive = Not (_dtdIp.IsActive)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub tsbDistributionModeState_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        _dtdIp.Close()
+    End Sub
+
+    Private Sub _mnuModeSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If Not _mnuModeSettings.Checked Then
+            _mnuModeSettings.Text = ""
+            tsbModeSettings.Text = ""
+        Else
+            _mnuModeSettings.Text = ""
+            tsbModeSettings.Text = ""
+        End If
+    End Sub
+
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+        Dim fnamesSC() As String
+        Dim fnamesWork As String
+        Dim tmpSB As System.Text.StringBuilder
+
+        Dim setx As dsSettings.dtStateSettingsRow
+        Dim acs As BaseCommSettings
+
+        Dim _tabCounter As TabbedDocument
+        Dim ddcAry() As DockControl
+        Dim strCount As Integer                 'start the counter for strings/filenames
+        Dim scCount As Integer
+
+        ' Set before anything else, so that code run by the DoEvents calls below already sees that
+        ' the form is exiting.
+        bExitRequested = True
+        mySubs._PutBackEsc()
+        Application.DoEvents()
+
+        ' One failing port ends the loop for the remaining ports, and the error is swallowed so
+        ' that closing still goes on.
+        Try
+            For Each comPort As System.IO.Ports.SerialPort In SerialPorts
+                If comPort.IsOpen Then
+                    ' RTS and DTR are lowered and both buffers are discarded before Close, so
+                    ' pending bytes are dropped rather than sent during shutdown.
+                    comPort.RtsEnable = 0
+                    comPort.DtrEnable = 0
+                    comPort.DiscardInBuffer()
+                    comPort.DiscardOutBuffer()
+                    comPort.Close()
+                End If
+            Next
+            Exit Try
+        Catch ex As System.Exception
+        End Try
+
+        ReDim fnamesSC(100)
+        ' Starts at -1, so with no documents the join loop below runs zero times.
+        strCount = -1
+
+        ddcAry = MyDockingManager.GetDockControls(DockSituation.Document)
+        For Each _tabCounter In ddcAry
+            strCount = strCount + 1
+            ' Only the first 100 document tags are kept, but strCount still counts every document.
+            If strCount < 100 Then
+                ' The Tag has to be read before Close, which comes on the next line.
+                fnamesSC(strCount) = CStr(_tabCounter.Tag)              'fill the array with the names
+            End If
+            _tabCounter.Close()
+        Next
+
+        Application.DoEvents()
+        acs = New BaseCommSettings
+        acs.Save()
+
+        tmpSB = New System.Text.StringBuilder
+        For scCount = 0 To strCount
+            tmpSB.Append(fnamesSC(scCount))
+            If scCount < strCount Then
+                tmpSB.Append("")
+            End If
+        Next
+
+        fnamesWork = tmpSB.ToString
+        ' Cleared first, so the saved settings hold just this one state row with the joined
+        ' document names.
+        cfg.Clear()
+        setx = Config.NewStateSettingsRow(cfg)
+        setx.strStateSettingsMisc = fnamesWork
+        cfg.dtStateSettings.AdddtStateSettingsRow(setx)
+        SaveSettings()
+    End Sub
+
+End Class
