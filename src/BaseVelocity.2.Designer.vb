@@ -2,6 +2,7 @@ Partial Class BaseVelocity
     Inherits TD.SandDock.UserTabbedDocument
 
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
         Me.chkVBW = New System.Windows.Forms.CheckBox

@@ -11,21 +11,21 @@ Partial Public Class BaseVelocity
     ''' <summary>
     ''' Starts sending the input
     ''' </summary>
-    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 
         btnStop.Enabled = True
         btnStart.Enabled = False
 
         'Log the time the sending started
-        m_dteLastModified = Date.Now()
+        dHiLMOKcK9 = Date.Now()
 
-        If txtInput.Text <> "" Then
-            My.Forms.frmMain.lblStatus.Text = "STRING_4546" & txtInput.Text & "STRING_4576"
+        If cmbSelectedPort.Text <> "" Then
+            My.Forms.frmMain.ssStatus.Text = "STRING_4546" & cmbSelectedPort.Text & "STRING_4576"
             ' Repaints the status text before the port is opened.
             Application.DoEvents()
 
-            If txtInput.Text <> "STRING_1924" Then
-                If OpenPort(m_intEventCount, BasePort) = False Then
+            If cmbSelectedPort.Text <> "STRING_1924" Then
+                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_intEventCount, Me.Text) = False Then
                     Return
                 End If
             Else
@@ -33,26 +33,26 @@ Partial Public Class BaseVelocity
                 m_intEventCount = 9999
             End If
 
-            My.Forms.frmMain.lblStatus.Text = ""
+            My.Forms.frmMain.ssStatus.Text = ""
 
-            If CDbl(nupMin.Value) > 0 Then
+            If CDbl(tbInterval.Value) > 0 Then
                 ' The spinner is in seconds and Interval in milliseconds, so 2.5 becomes 2500.
-                tmrSpeedCheck.Interval = CInt(nupMin.Value * 1000)
-                tmrSpeedCheck.Start()
-                txtInput.Enabled = False
+                timerVelocity.Interval = CInt(tbInterval.Value * 1000)
+                timerVelocity.Start()
+                cmbSelectedPort.Enabled = False
             Else
                 ' A zero interval sends once, straight away, and leaves the timer stopped.
-                tmrSpeedCheck_Tick(Nothing, Nothing)
-                txtInput.Enabled = False
+                OnTimerTick(Nothing, Nothing)
+                cmbSelectedPort.Enabled = False
             End If
         Else
-            ToolTip1.ToolTipTitle = "STRING_4442"
-            ToolTip1.Show("STRING_4484", txtInput, 5000)
+            ToolTip.ToolTipTitle = "STRING_4442"
+            ToolTip.Show("STRING_4484", cmbSelectedPort, 5000)
             ' Nothing was started, so the buttons go back to their idle state.
             btnStop.Enabled = False
             btnStart.Enabled = True
-            txtInput.Focus()
-            ToolTip1.ToolTipTitle = ""
+            cmbSelectedPort.Focus()
+            ToolTip.ToolTipTitle = ""
         End If
 
     End Sub
@@ -61,10 +61,12 @@ Partial Public Class BaseVelocity
     ''' Stops sending the input
     ''' </summary>
     ''' 
-    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
         'Stop the timer
-        tmrSpeedCheck.Stop()
+        timerVelocity.Stop()
+        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intEventCount, Me.Text)
+        cmbSelectedPort.Enabled = True
 
         btnStop.Enabled = False
         btnStart.Enabled = True
@@ -75,17 +77,18 @@ Partial Public Class BaseVelocity
 
 #Region "Numeric textbox events"
 
-    Private Sub nupMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub nupMin_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbInterval.ValueChanged
 
         ' A timer interval must be positive, so zero stops the timer instead.
-        If CDbl(nupMin.Value) > 0 Then
-            tmrSpeedCheck.Interval = CInt(nupMin.Value * 1000)
+        If CDbl(tbInterval.Value) > 0 Then
+            timerVelocity.Interval = CInt(tbInterval.Value * 1000)
         Else
-            tmrSpeedCheck.Stop()
+            timerVelocity.Stop()
         End If
 
     End Sub
 
+#If False Then ' other version: its controls are not in this document
     Private Sub nupBase_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Setting total raises its ValueChanged, which sets base back to total minus offset, the
         ' same value; ValueChanged fires only on a change, so the chain ends there. Example: base
@@ -110,10 +113,13 @@ Partial Public Class BaseVelocity
         rvdExtra.Value = 0
     End Sub
 
-    Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Call ResetTicket()
+#End If
+
+    Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetTrip.Click
+        udTrip.Value = 0
     End Sub
 
+#If False Then ' other version
     ''' <summary>
     ''' Opens and activates this document
     ''' </summary>
@@ -126,6 +132,7 @@ Partial Public Class BaseVelocity
     Private Sub btnWindowPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Call PrintSeating()
     End Sub
+#End If
 
 #End Region
 

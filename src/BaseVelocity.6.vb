@@ -6,18 +6,18 @@ Partial Public Class BaseVelocity
     Private dHiLMOKcK9 As Date
     ''' <summary>
     ''' Each tick derives speed and distance before building sentences. The speed and distance
-    ''' sentences read numActualSpeed.Text and the distance boxes' Text, so the control updates
+    ''' sentences read udWaterSpeedLong.Text and the distance boxes' Text, so the control updates
     ''' above must run first.
     ''' </summary>
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerVelocity.Tick
 
         Dim sentence As String
         ' Val reads only a leading number, so blank or non-numeric text gives 0 rather than an
         ' error.
-        Dim tripDistance As Double = Val(Me.numTripDistance.Text)
-        Dim totalDistance As Double = Val(Me.numTotalDistance.Text)
-        Dim speed As Double = Val(Me.numSpeed.Text)
-        Dim deviationPercent As Double = Val(Me.numDeviation.Text)
+        Dim tripDistance As Double = Val(Me.udTrip.Text)
+        Dim totalDistance As Double = Val(Me.udTotal.Text)
+        Dim speed As Double = Val(Me.udWaterSpeedLong.Text)
+        Dim deviationPercent As Double = Val(Me.udRandomVar.Text)
         ' Randomize reseeds Rnd from the system timer on every tick.
         Randomize()
         Dim deviation As Double = speed * deviationPercent / 100
@@ -27,10 +27,10 @@ Partial Public Class BaseVelocity
         speed = (speed + deviation - (speed - deviation)) * Rnd() + (speed - deviation)
         ' The offset is added after the random variation, so it shifts every value by the same
         ' amount. The plain speed stays in use for one field of the speed sentence.
-        Dim actualSpeed As Double = speed + Val(Me.numSpeedOffset.Text)
+        Dim actualSpeed As Double = speed + Val(Me.udOffset.Text)
         ' Assigning Value outside the control's Minimum/Maximum throws
         ' ArgumentOutOfRangeException.
-        Me.numActualSpeed.Value = CDec(actualSpeed)
+        Me.udWaterSpeedLong.Value = CDec(actualSpeed)
 
         ' DateDiff with seconds yields whole seconds only, so a gap under one second gives 0.
         Dim elapseTimeInSeconds As Double = DateDiff(DateInterval.Second, Me.dHiLMOKcK9, Now)
@@ -43,23 +43,23 @@ Partial Public Class BaseVelocity
             Dim distance As Double = actualSpeed / (3600 / elapseTimeInSeconds)
             totalDistance += distance
             tripDistance += distance
-            Me.numTripDistance.Value = CDec(tripDistance)
-            Me.numTotalDistance.Value = CDec(totalDistance)
+            Me.udTrip.Value = CDec(tripDistance)
+            Me.udTotal.Value = CDec(totalDistance)
         End If
 
-        If Me.chkCourse.Checked Then
-            ' Magnetic course is the heading plus the configured variation.
-            Dim courseMagnetic As Double = Val(My.Forms.MainForm.numHeading.Text) + CDbl(Options.MagneticVariation)
+        If Me.chkVHW.Checked Then
+            ' Magnetic course is the heading plus the configured variation (west positive, east negative).
+            Dim courseMagnetic As Double = Val(My.Forms.frmMain.udCourseControl.Text) + IIf(CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbMagVarEast), -1, 1) * Val(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar)
             Dim courseSb As New StringBuilder()
-            If Me.rbCustomTalker.Checked Then
-                courseSb.Append(Me.txtTalkerId.Text)
-            ElseIf Me.rbStandardTalker.Checked Then
+            If Me.optP.Checked Then
+                courseSb.Append(Me.strP.Text)
+            ElseIf Me.optII.Checked Then
                 courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19220))
             Else
                 courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13508))
             End If
             courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19230))
-            courseSb.Append(Replace(Format(My.Forms.MainForm.numHeading.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            courseSb.Append(Replace(Format(My.Forms.frmMain.udCourseControl.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
             courseSb.Append(Replace(Format(courseMagnetic, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162))
@@ -68,7 +68,7 @@ Partial Public Class BaseVelocity
             ' With knots selected, actualSpeed is taken as knots and km/h is derived (10 kn ->
             ' 18.52 km/h). Otherwise actualSpeed is taken as km/h and knots is derived. Either way
             ' the derived and entered values keep the same field order.
-            If CBool(Options.SpeedInKnots) Then
+            If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbNauticalMiles) Then
                 courseSb.Append(Replace(Format(actualSpeed, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
                 courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
                 convertedSpeed = actualSpeed * 1.852
@@ -84,33 +84,33 @@ Partial Public Class BaseVelocity
             sentence = courseSb.ToString()
             ' Each enabled sentence is sent on its own with the same first argument and checksum
             ' setting.
-            Me.Talker.Send(Me.n6WLmrMsNx, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intEventCount, sentence, Me.chkChecksum.Checked)
         End If
 
-        If Me.chkDistance.Checked Then
+        If Me.chkVLW.Checked Then
             Dim distanceSb As New StringBuilder()
-            If Me.rbCustomTalker.Checked Then
-                distanceSb.Append(Me.txtTalkerId.Text)
-            ElseIf Me.rbStandardTalker.Checked Then
+            If Me.optP.Checked Then
+                distanceSb.Append(Me.strP.Text)
+            ElseIf Me.optII.Checked Then
                 distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19220))
             Else
                 distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13508))
             End If
             distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19242))
-            distanceSb.Append(Replace(Format(Me.numTotalDistance.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            distanceSb.Append(Replace(Format(Me.udTotal.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
-            distanceSb.Append(Replace(Format(Me.numTripDistance.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            distanceSb.Append(Replace(Format(Me.udTrip.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19278))
 
             sentence = distanceSb.ToString()
-            Me.Talker.Send(Me.n6WLmrMsNx, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intEventCount, sentence, Me.chkChecksum.Checked)
         End If
 
-        If Me.chkSpeed.Checked Then
+        If Me.chkVBW.Checked Then
             Dim speedSb As New StringBuilder()
-            If Me.rbCustomTalker.Checked Then
-                speedSb.Append(Me.txtTalkerId.Text)
-            ElseIf Me.rbStandardTalker.Checked Then
+            If Me.optP.Checked Then
+                speedSb.Append(Me.strP.Text)
+            ElseIf Me.optII.Checked Then
                 ' The standard prefix here uses a different string from the course and distance
                 ' sentences.
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19286))
@@ -118,43 +118,43 @@ Partial Public Class BaseVelocity
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13508))
             End If
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19296))
-            speedSb.Append(Replace(Format(Me.numActualSpeed.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            speedSb.Append(Replace(Format(Me.udWaterSpeedLong.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            speedSb.Append(Replace(Format(Me.numValue1.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            speedSb.Append(Replace(Format(Me.udWaterSpeedTrans.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            speedSb.Append(Me.cboUnit1.Text)
+            speedSb.Append(Me.cmbWaterspeedValid.Text)
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             speedSb.Append(Replace(Format(speed, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            speedSb.Append(Replace(Format(Me.numValue2.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            speedSb.Append(Replace(Format(Me.udGroundSpeedTrans.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            speedSb.Append(Me.cboUnit2.Text)
+            speedSb.Append(Me.cmbGroundSpeedValid.Text)
             ' The third and fourth value/unit pairs are appended only when optional fields are
             ' enabled.
-            If CBool(Options.IncludeOptionalFields) Then
+            If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbVersion230) Then
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-                speedSb.Append(Replace(Format(Me.numValue3.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+                speedSb.Append(Replace(Format(Me.udSternSpeedWater.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-                speedSb.Append(Me.cboUnit3.Text)
+                speedSb.Append(Me.cmbSternSpeedWaterValid.Text)
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-                speedSb.Append(Replace(Format(Me.numValue4.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+                speedSb.Append(Replace(Format(Me.udSternSpeedGround.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-                speedSb.Append(Me.cboUnit4.Text)
+                speedSb.Append(Me.cmbSternSpeedGroundValid.Text)
             End If
 
             sentence = speedSb.ToString()
-            Me.Talker.Send(Me.n6WLmrMsNx, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intEventCount, sentence, Me.chkChecksum.Checked)
         End If
     End Sub
     ''' <summary>
     ''' The talker ID box is editable only while the custom talker option is selected.
     ''' </summary>
-    Private Sub TalkerCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TalkerCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optP.CheckedChanged
 
-        If Me.rbCustomTalker.Checked Then
-            Me.txtTalkerId.Enabled = True
+        If Me.optP.Checked Then
+            Me.strP.Enabled = True
         Else
-            Me.txtTalkerId.Enabled = False
+            Me.strP.Enabled = False
         End If
     End Sub
 End Class
