@@ -6,16 +6,18 @@ Partial Public Class BaseVelocity
     Private dHiLMOKcK9 As Date
     ''' <summary>
     ''' Each tick derives speed and distance before building sentences. The speed and distance
-    ''' sentences read udWaterSpeedLong.Text and the distance boxes' Text, so the control updates
+    ''' sentences read the speed and distance boxes' values, so the control updates
     ''' above must run first.
     ''' </summary>
     Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerVelocity.Tick
 
         Dim sentence As String
+        ' The distances are read from Value: their Text is rounded to the shown decimals and has
+        ' thousands separators, so small steps would be lost and Val would stop at the comma.
+        Dim tripDistance As Double = Me.udTrip.Value
+        Dim totalDistance As Double = Me.udTotal.Value
         ' Val reads only a leading number, so blank or non-numeric text gives 0 rather than an
         ' error.
-        Dim tripDistance As Double = Val(Me.udTrip.Text)
-        Dim totalDistance As Double = Val(Me.udTotal.Text)
         Dim speed As Double = Val(Me.udWaterSpeedLong.Text)
         Dim deviationPercent As Double = Val(Me.udRandomVar.Text)
         ' Randomize reseeds Rnd from the system timer on every tick.
@@ -59,7 +61,7 @@ Partial Public Class BaseVelocity
                 courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13508))
             End If
             courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19230))
-            courseSb.Append(Replace(Format(My.Forms.frmMain.udCourseControl.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            courseSb.Append(Replace(Format(My.Forms.frmMain.udCourseControl.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
             courseSb.Append(Replace(Format(courseMagnetic, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             courseSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162))
@@ -97,9 +99,9 @@ Partial Public Class BaseVelocity
                 distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13508))
             End If
             distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19242))
-            distanceSb.Append(Replace(Format(Me.udTotal.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            distanceSb.Append(Replace(Format(Me.udTotal.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
-            distanceSb.Append(Replace(Format(Me.udTrip.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            distanceSb.Append(Replace(Format(Me.udTrip.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19254)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19278))
 
             sentence = distanceSb.ToString()
@@ -118,26 +120,26 @@ Partial Public Class BaseVelocity
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13508))
             End If
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19296))
-            speedSb.Append(Replace(Format(Me.udWaterSpeedLong.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            speedSb.Append(Replace(Format(Me.udWaterSpeedLong.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            speedSb.Append(Replace(Format(Me.udWaterSpeedTrans.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            speedSb.Append(Replace(Format(Me.udWaterSpeedTrans.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             speedSb.Append(Me.cmbWaterspeedValid.Text)
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             speedSb.Append(Replace(Format(speed, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            speedSb.Append(Replace(Format(Me.udGroundSpeedTrans.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+            speedSb.Append(Replace(Format(Me.udGroundSpeedTrans.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
             speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             speedSb.Append(Me.cmbGroundSpeedValid.Text)
             ' The third and fourth value/unit pairs are appended only when optional fields are
             ' enabled.
             If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbVersion230) Then
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-                speedSb.Append(Replace(Format(Me.udSternSpeedWater.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+                speedSb.Append(Replace(Format(Me.udSternSpeedWater.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
                 speedSb.Append(Me.cmbSternSpeedWaterValid.Text)
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-                speedSb.Append(Replace(Format(Me.udSternSpeedGround.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
+                speedSb.Append(Replace(Format(Me.udSternSpeedGround.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(15160)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684)))
                 speedSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
                 speedSb.Append(Me.cmbSternSpeedGroundValid.Text)
             End If
