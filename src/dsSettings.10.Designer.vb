@@ -4,13 +4,6 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsSettings"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
 Partial Public Class dsSettings
     Inherits Global.System.Data.DataSet
     
@@ -22,6 +15,12 @@ Partial Public Class dsSettings
         Inherits Global.System.Data.DataRow
         
         Private tabledtCommSettings As dtCommSettingsDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabledtCommSettings = CType(Me.Table,dtCommSettingsDataTable)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property PortName() As String
@@ -200,6 +199,12 @@ Partial Public Class dsSettings
         Inherits Global.System.Data.DataRow
         
         Private tabledtGeneralSettings As dtGeneralSettingsDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabledtGeneralSettings = CType(Me.Table,dtGeneralSettingsDataTable)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property tbMagVar() As String
@@ -1083,6 +1088,12 @@ Partial Public Class dsSettings
         Inherits Global.System.Data.DataRow
         
         Private tabledtUDPsettings As dtUDPsettingsDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabledtUDPsettings = CType(Me.Table,dtUDPsettingsDataTable)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property tbIPaddress() As String
@@ -1165,6 +1176,12 @@ Partial Public Class dsSettings
         Inherits Global.System.Data.DataRow
         
         Private tabledtStateSettings As dtStateSettingsDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabledtStateSettings = CType(Me.Table,dtStateSettingsDataTable)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property strAppsToRestore() As String

@@ -1,14 +1,6 @@
 Partial Public Class dsSettings
     Inherits Global.System.Data.DataSet
     
-    Private AxoYu51XmH As dtCommSettingsDataTable
-    
-    Private aqFYyD7kNN As dtGeneralSettingsDataTable
-    
-    Private EEmYzquiML As dtUDPsettingsDataTable
-    
-    Private WmCUpnQguB As dtStateSettingsDataTable
-    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
         Me.DataSetName = "dsSettings"
@@ -16,14 +8,14 @@ Partial Public Class dsSettings
         Me.Namespace = "http://www.tempuri.org/dsSettings.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.AxoYu51XmH = New dtCommSettingsDataTable()
-        MyBase.Tables.Add(Me.AxoYu51XmH)
-        Me.aqFYyD7kNN = New dtGeneralSettingsDataTable()
-        MyBase.Tables.Add(Me.aqFYyD7kNN)
-        Me.EEmYzquiML = New dtUDPsettingsDataTable()
-        MyBase.Tables.Add(Me.EEmYzquiML)
-        Me.WmCUpnQguB = New dtStateSettingsDataTable()
-        MyBase.Tables.Add(Me.WmCUpnQguB)
+        Me._dtCommSettings = New dtCommSettingsDataTable()
+        MyBase.Tables.Add(Me._dtCommSettings)
+        Me._dtGeneralSettings = New dtGeneralSettingsDataTable()
+        MyBase.Tables.Add(Me._dtGeneralSettings)
+        Me._dtUDPsettings = New dtUDPsettingsDataTable()
+        MyBase.Tables.Add(Me._dtUDPsettings)
+        Me._dtStateSettings = New dtStateSettingsDataTable()
+        MyBase.Tables.Add(Me._dtStateSettings)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

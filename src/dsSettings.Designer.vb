@@ -46,17 +46,17 @@ Partial Public Class dsSettings
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("commSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtCommSettingsDataTable(ds.Tables("commSettings")))
+            If (Not (ds.Tables("dtCommSettings")) Is Nothing) Then
+                Me.Tables.Add(New dtCommSettingsDataTable(ds.Tables("dtCommSettings")))
             End If
-            If (Not (ds.Tables("generalSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtGeneralSettingsDataTable(ds.Tables("generalSettings")))
+            If (Not (ds.Tables("dtGeneralSettings")) Is Nothing) Then
+                Me.Tables.Add(New dtGeneralSettingsDataTable(ds.Tables("dtGeneralSettings")))
             End If
-            If (Not (ds.Tables("UDPsettings")) Is Nothing) Then
-                Me.Tables.Add(New dtUDPsettingsDataTable(ds.Tables("UDPsettings")))
+            If (Not (ds.Tables("dtUDPsettings")) Is Nothing) Then
+                Me.Tables.Add(New dtUDPsettingsDataTable(ds.Tables("dtUDPsettings")))
             End If
-            If (Not (ds.Tables("stateSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables("stateSettings")))
+            If (Not (ds.Tables("dtStateSettings")) Is Nothing) Then
+                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables("dtStateSettings")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -170,17 +170,17 @@ Partial Public Class dsSettings
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
-            If (Not (ds.Tables("commSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtCommSettingsDataTable(ds.Tables("commSettings")))
+            If (Not (ds.Tables("dtCommSettings")) Is Nothing) Then
+                Me.Tables.Add(New dtCommSettingsDataTable(ds.Tables("dtCommSettings")))
             End If
-            If (Not (ds.Tables("generalSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtGeneralSettingsDataTable(ds.Tables("generalSettings")))
+            If (Not (ds.Tables("dtGeneralSettings")) Is Nothing) Then
+                Me.Tables.Add(New dtGeneralSettingsDataTable(ds.Tables("dtGeneralSettings")))
             End If
-            If (Not (ds.Tables("UDPsettings")) Is Nothing) Then
-                Me.Tables.Add(New dtUDPsettingsDataTable(ds.Tables("UDPsettings")))
+            If (Not (ds.Tables("dtUDPsettings")) Is Nothing) Then
+                Me.Tables.Add(New dtUDPsettingsDataTable(ds.Tables("dtUDPsettings")))
             End If
-            If (Not (ds.Tables("stateSettings")) Is Nothing) Then
-                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables("stateSettings")))
+            If (Not (ds.Tables("dtStateSettings")) Is Nothing) Then
+                Me.Tables.Add(New dtStateSettingsDataTable(ds.Tables("dtStateSettings")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -211,25 +211,25 @@ Partial Public Class dsSettings
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me._dtCommSettings = CType(MyBase.Tables("commSettings"),dtCommSettingsDataTable)
+        Me._dtCommSettings = CType(MyBase.Tables("dtCommSettings"),dtCommSettingsDataTable)
         If (initTable = true) Then
             If (Not (Me._dtCommSettings) Is Nothing) Then
                 Me._dtCommSettings.InitVars
             End If
         End If
-        Me._dtGeneralSettings = CType(MyBase.Tables("generalSettings"),dtGeneralSettingsDataTable)
+        Me._dtGeneralSettings = CType(MyBase.Tables("dtGeneralSettings"),dtGeneralSettingsDataTable)
         If (initTable = true) Then
             If (Not (Me._dtGeneralSettings) Is Nothing) Then
                 Me._dtGeneralSettings.InitVars
             End If
         End If
-        Me._dtUDPsettings = CType(MyBase.Tables("UDPsettings"),dtUDPsettingsDataTable)
+        Me._dtUDPsettings = CType(MyBase.Tables("dtUDPsettings"),dtUDPsettingsDataTable)
         If (initTable = true) Then
             If (Not (Me._dtUDPsettings) Is Nothing) Then
                 Me._dtUDPsettings.InitVars
             End If
         End If
-        Me._dtStateSettings = CType(MyBase.Tables("stateSettings"),dtStateSettingsDataTable)
+        Me._dtStateSettings = CType(MyBase.Tables("dtStateSettings"),dtStateSettingsDataTable)
         If (initTable = true) Then
             If (Not (Me._dtStateSettings) Is Nothing) Then
                 Me._dtStateSettings.InitVars
