@@ -1,22 +1,6 @@
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
-    Private tabledt_GPS As dtGPSDataTable
-    
-    Private tabledt_Target As dtTargetDataTable
-    
-    Private tabledt_Weather As dtWeatherDataTable
-    
-    Private tabledt_Sounder As dtSounderDataTable
-    
-    Private tabledt_Heading As dtHeadingDataTable
-    
-    Private tabledt_Velocity As dtVelocityDataTable
-    
-    Private tabledt_Radar As dtRadarDataTable
-    
-    Private tabledt_Custom As dtCustomDataTable
-    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
         ' The stream can carry its own schema, so that path rebuilds every table from what was
@@ -29,29 +13,29 @@ Partial Public Class dsInstruments
             ds.ReadXml(reader)
             ' A table missing from the stream is skipped, so its field stays Nothing after
             ' InitVars and callers must allow for that.
-            If (Not (ds.Tables("dt_GPS")) Is Nothing) Then
-                MyBase.Tables.Add(New dtGPSDataTable(ds.Tables("dt_GPS")))
+            If (Not (ds.Tables("dtGPS")) Is Nothing) Then
+                MyBase.Tables.Add(New dtGPSDataTable(ds.Tables("dtGPS")))
             End If
-            If (Not (ds.Tables("dt_Target")) Is Nothing) Then
-                MyBase.Tables.Add(New dtTargetDataTable(ds.Tables("dt_Target")))
+            If (Not (ds.Tables("dtTarget")) Is Nothing) Then
+                MyBase.Tables.Add(New dtTargetDataTable(ds.Tables("dtTarget")))
             End If
-            If (Not (ds.Tables("dt_Weather")) Is Nothing) Then
-                MyBase.Tables.Add(New dtWeatherDataTable(ds.Tables("dt_Weather")))
+            If (Not (ds.Tables("dtWeather")) Is Nothing) Then
+                MyBase.Tables.Add(New dtWeatherDataTable(ds.Tables("dtWeather")))
             End If
-            If (Not (ds.Tables("dt_Sounder")) Is Nothing) Then
-                MyBase.Tables.Add(New dtSounderDataTable(ds.Tables("dt_Sounder")))
+            If (Not (ds.Tables("dtSounder")) Is Nothing) Then
+                MyBase.Tables.Add(New dtSounderDataTable(ds.Tables("dtSounder")))
             End If
-            If (Not (ds.Tables("dt_Heading")) Is Nothing) Then
-                MyBase.Tables.Add(New dtHeadingDataTable(ds.Tables("dt_Heading")))
+            If (Not (ds.Tables("dtHeading")) Is Nothing) Then
+                MyBase.Tables.Add(New dtHeadingDataTable(ds.Tables("dtHeading")))
             End If
-            If (Not (ds.Tables("dt_Velocity")) Is Nothing) Then
-                MyBase.Tables.Add(New dtVelocityDataTable(ds.Tables("dt_Velocity")))
+            If (Not (ds.Tables("dtVelocity")) Is Nothing) Then
+                MyBase.Tables.Add(New dtVelocityDataTable(ds.Tables("dtVelocity")))
             End If
-            If (Not (ds.Tables("dt_Radar")) Is Nothing) Then
-                MyBase.Tables.Add(New dtRadarDataTable(ds.Tables("dt_Radar")))
+            If (Not (ds.Tables("dtRadar")) Is Nothing) Then
+                MyBase.Tables.Add(New dtRadarDataTable(ds.Tables("dtRadar")))
             End If
-            If (Not (ds.Tables("dt_Custom")) Is Nothing) Then
-                MyBase.Tables.Add(New dtCustomDataTable(ds.Tables("dt_Custom")))
+            If (Not (ds.Tables("dtCustom")) Is Nothing) Then
+                MyBase.Tables.Add(New dtCustomDataTable(ds.Tables("dtCustom")))
             End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
@@ -92,54 +76,54 @@ Partial Public Class dsInstruments
     Friend Overloads Sub InitVars(ByVal initAll As Boolean)
         ' CType throws if a table of this name exists but is not the typed class, and yields
         ' Nothing if the table is absent.
-        Me.tabledt_GPS = CType(MyBase.Tables("dt_GPS"),dtGPSDataTable)
+        Me.tabledtGPS = CType(MyBase.Tables("dtGPS"),dtGPSDataTable)
         ' With initAll False only the fields are rebound and each table's own column fields are
         ' left as they were.
         If (initAll = true) Then
-            If (Not (Me.tabledt_GPS) Is Nothing) Then
-                Me.tabledt_GPS.InitVars()
+            If (Not (Me.tabledtGPS) Is Nothing) Then
+                Me.tabledtGPS.InitVars()
             End If
         End If
-        Me.tabledt_Target = CType(MyBase.Tables("dt_Target"),dtTargetDataTable)
+        Me.tabledtTarget = CType(MyBase.Tables("dtTarget"),dtTargetDataTable)
         If (initAll = true) Then
-            If (Not (Me.tabledt_Target) Is Nothing) Then
-                Me.tabledt_Target.InitVars()
+            If (Not (Me.tabledtTarget) Is Nothing) Then
+                Me.tabledtTarget.InitVars()
             End If
         End If
-        Me.tabledt_Weather = CType(MyBase.Tables("dt_Weather"),dtWeatherDataTable)
+        Me.tabledtWeather = CType(MyBase.Tables("dtWeather"),dtWeatherDataTable)
         If (initAll = true) Then
-            If (Not (Me.tabledt_Weather) Is Nothing) Then
-                Me.tabledt_Weather.InitVars()
+            If (Not (Me.tabledtWeather) Is Nothing) Then
+                Me.tabledtWeather.InitVars()
             End If
         End If
-        Me.tabledt_Sounder = CType(MyBase.Tables("dt_Sounder"),dtSounderDataTable)
+        Me.tabledtSounder = CType(MyBase.Tables("dtSounder"),dtSounderDataTable)
         If (initAll = true) Then
-            If (Not (Me.tabledt_Sounder) Is Nothing) Then
-                Me.tabledt_Sounder.InitVars()
+            If (Not (Me.tabledtSounder) Is Nothing) Then
+                Me.tabledtSounder.InitVars()
             End If
         End If
-        Me.tabledt_Heading = CType(MyBase.Tables("dt_Heading"),dtHeadingDataTable)
+        Me.tabledtHeading = CType(MyBase.Tables("dtHeading"),dtHeadingDataTable)
         If (initAll = true) Then
-            If (Not (Me.tabledt_Heading) Is Nothing) Then
-                Me.tabledt_Heading.InitVars()
+            If (Not (Me.tabledtHeading) Is Nothing) Then
+                Me.tabledtHeading.InitVars()
             End If
         End If
-        Me.tabledt_Velocity = CType(MyBase.Tables("dt_Velocity"),dtVelocityDataTable)
+        Me.tabledtVelocity = CType(MyBase.Tables("dtVelocity"),dtVelocityDataTable)
         If (initAll = true) Then
-            If (Not (Me.tabledt_Velocity) Is Nothing) Then
-                Me.tabledt_Velocity.InitVars()
+            If (Not (Me.tabledtVelocity) Is Nothing) Then
+                Me.tabledtVelocity.InitVars()
             End If
         End If
-        Me.tabledt_Radar = CType(MyBase.Tables("dt_Radar"),dtRadarDataTable)
+        Me.tabledtRadar = CType(MyBase.Tables("dtRadar"),dtRadarDataTable)
         If (initAll = true) Then
-            If (Not (Me.tabledt_Radar) Is Nothing) Then
-                Me.tabledt_Radar.InitVars()
+            If (Not (Me.tabledtRadar) Is Nothing) Then
+                Me.tabledtRadar.InitVars()
             End If
         End If
-        Me.tabledt_Custom = CType(MyBase.Tables("dt_Custom"),dtCustomDataTable)
+        Me.tabledtCustom = CType(MyBase.Tables("dtCustom"),dtCustomDataTable)
         If (initAll = true) Then
-            If (Not (Me.tabledt_Custom) Is Nothing) Then
-                Me.tabledt_Custom.InitVars()
+            If (Not (Me.tabledtCustom) Is Nothing) Then
+                Me.tabledtCustom.InitVars()
             End If
         End If
     End Sub
@@ -155,61 +139,61 @@ Partial Public Class dsInstruments
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         ' Each field must be set before the table is added so the field and the Tables entry are
         ' the same instance.
-        Me.tabledt_GPS = New dtGPSDataTable()
-        MyBase.Tables.Add(Me.tabledt_GPS)
-        Me.tabledt_Target = New dtTargetDataTable()
-        MyBase.Tables.Add(Me.tabledt_Target)
-        Me.tabledt_Weather = New dtWeatherDataTable()
-        MyBase.Tables.Add(Me.tabledt_Weather)
-        Me.tabledt_Sounder = New dtSounderDataTable()
-        MyBase.Tables.Add(Me.tabledt_Sounder)
-        Me.tabledt_Heading = New dtHeadingDataTable()
-        MyBase.Tables.Add(Me.tabledt_Heading)
-        Me.tabledt_Velocity = New dtVelocityDataTable()
-        MyBase.Tables.Add(Me.tabledt_Velocity)
-        Me.tabledt_Radar = New dtRadarDataTable()
-        MyBase.Tables.Add(Me.tabledt_Radar)
-        Me.tabledt_Custom = New dtCustomDataTable()
-        MyBase.Tables.Add(Me.tabledt_Custom)
+        Me.tabledtGPS = New dtGPSDataTable()
+        MyBase.Tables.Add(Me.tabledtGPS)
+        Me.tabledtTarget = New dtTargetDataTable()
+        MyBase.Tables.Add(Me.tabledtTarget)
+        Me.tabledtWeather = New dtWeatherDataTable()
+        MyBase.Tables.Add(Me.tabledtWeather)
+        Me.tabledtSounder = New dtSounderDataTable()
+        MyBase.Tables.Add(Me.tabledtSounder)
+        Me.tabledtHeading = New dtHeadingDataTable()
+        MyBase.Tables.Add(Me.tabledtHeading)
+        Me.tabledtVelocity = New dtVelocityDataTable()
+        MyBase.Tables.Add(Me.tabledtVelocity)
+        Me.tabledtRadar = New dtRadarDataTable()
+        MyBase.Tables.Add(Me.tabledtRadar)
+        Me.tabledtCustom = New dtCustomDataTable()
+        MyBase.Tables.Add(Me.tabledtCustom)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_GPS() As Boolean
+    Private Function ShouldSerializedtGPS() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_Target() As Boolean
+    Private Function ShouldSerializedtTarget() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_Weather() As Boolean
+    Private Function ShouldSerializedtWeather() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_Sounder() As Boolean
+    Private Function ShouldSerializedtSounder() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_Heading() As Boolean
+    Private Function ShouldSerializedtHeading() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_Velocity() As Boolean
+    Private Function ShouldSerializedtVelocity() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_Radar() As Boolean
+    Private Function ShouldSerializedtRadar() As Boolean
         Return false
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Private Function ShouldSerializedt_Custom() As Boolean
+    Private Function ShouldSerializedtCustom() As Boolean
         Return false
     End Function
     

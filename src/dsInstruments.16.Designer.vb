@@ -414,6 +414,103 @@ Partial Public Class dsInstruments
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New dtHeadingDataTable
         End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columntbTag = MyBase.Columns("tbTag")
+            Me.columnudHeading = MyBase.Columns("udHeading")
+            Me.columnudMagDev = MyBase.Columns("udMagDev")
+            Me.columnudMagVar = MyBase.Columns("udMagVar")
+            Me.columnoptEastVar = MyBase.Columns("optEastVar")
+            Me.columnoptWestVar = MyBase.Columns("optWestVar")
+            Me.columnoptEastDev = MyBase.Columns("optEastDev")
+            Me.columnoptWestDev = MyBase.Columns("optWestDev")
+            Me.columnchkCopyFromSU = MyBase.Columns("chkCopyFromSU")
+            Me.columnoptII = MyBase.Columns("optII")
+            Me.columnoptNative = MyBase.Columns("optNative")
+            Me.columnoptP = MyBase.Columns("optP")
+            Me.columnstrP = MyBase.Columns("strP")
+            Me.columnchkHDG = MyBase.Columns("chkHDG")
+            Me.columnchkHDT = MyBase.Columns("chkHDT")
+            Me.columnchkHDM = MyBase.Columns("chkHDM")
+            Me.columntbInterval = MyBase.Columns("tbInterval")
+            Me.columncmbSelectedPort = MyBase.Columns("cmbSelectedPort")
+            Me.columnchkCheckSum = MyBase.Columns("chkCheckSum")
+            Me.columnchkDynamic = MyBase.Columns("chkDynamic")
+            Me.columnchkROT = MyBase.Columns("chkROT")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columntbTag = New Global.System.Data.DataColumn("tbTag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbTag)
+            Me.columnudHeading = New Global.System.Data.DataColumn("udHeading", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnudHeading)
+            Me.columnudMagDev = New Global.System.Data.DataColumn("udMagDev", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnudMagDev)
+            Me.columnudMagVar = New Global.System.Data.DataColumn("udMagVar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnudMagVar)
+            Me.columnoptEastVar = New Global.System.Data.DataColumn("optEastVar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptEastVar)
+            Me.columnoptWestVar = New Global.System.Data.DataColumn("optWestVar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptWestVar)
+            Me.columnoptEastDev = New Global.System.Data.DataColumn("optEastDev", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptEastDev)
+            Me.columnoptWestDev = New Global.System.Data.DataColumn("optWestDev", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptWestDev)
+            Me.columnchkCopyFromSU = New Global.System.Data.DataColumn("chkCopyFromSU", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkCopyFromSU)
+            Me.columnoptII = New Global.System.Data.DataColumn("optII", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptII)
+            Me.columnoptNative = New Global.System.Data.DataColumn("optNative", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptNative)
+            Me.columnoptP = New Global.System.Data.DataColumn("optP", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptP)
+            Me.columnstrP = New Global.System.Data.DataColumn("strP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstrP)
+            Me.columnchkHDG = New Global.System.Data.DataColumn("chkHDG", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkHDG)
+            Me.columnchkHDT = New Global.System.Data.DataColumn("chkHDT", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkHDT)
+            Me.columnchkHDM = New Global.System.Data.DataColumn("chkHDM", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkHDM)
+            Me.columntbInterval = New Global.System.Data.DataColumn("tbInterval", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbInterval)
+            Me.columncmbSelectedPort = New Global.System.Data.DataColumn("cmbSelectedPort", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbSelectedPort)
+            Me.columnchkCheckSum = New Global.System.Data.DataColumn("chkCheckSum", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkCheckSum)
+            Me.columnchkDynamic = New Global.System.Data.DataColumn("chkDynamic", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkDynamic)
+            Me.columnchkROT = New Global.System.Data.DataColumn("chkROT", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkROT)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent dtHeadingRowChanging(Me, New dtHeadingRowChangeEvent(CType(e.Row,dtHeadingRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent dtHeadingRowDeleted(Me, New dtHeadingRowChangeEvent(CType(e.Row,dtHeadingRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent dtHeadingRowDeleting(Me, New dtHeadingRowChangeEvent(CType(e.Row,dtHeadingRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovedtHeadingRow(ByVal row As dtHeadingRow)
+            Me.Rows.Remove(row)
+        End Sub
         
     End Class
     

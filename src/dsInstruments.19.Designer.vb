@@ -9,7 +9,7 @@ Partial Public Class dsInstruments
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AdddtVelocityRow( _
+        Public Overloads Function AdddtVelocityRow( _
                     ByVal ID As String,  _
                     ByVal tbTag As String,  _
                     ByVal udWaterSpeedLong As String,  _

@@ -10,7 +10,16 @@ Partial Public Class dsInstruments
     Partial Public Class dtHeadingRowChangeEvent
         Inherits Global.System.EventArgs
         
+        Private eventRow As dtHeadingRow
+
         Private eventAction As Global.System.Data.DataRowAction
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As dtHeadingRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As dtHeadingRow

@@ -4,13 +4,6 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
@@ -22,13 +15,13 @@ Partial Public Class dsInstruments
         Public Property tbAltitude() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbAltitudeColumn),String)
+                    Return CType(Me(Me.tabledtTarget.tbAltitudeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbAltitude' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbAltitudeColumn) = value
+                Me(Me.tabledtTarget.tbAltitudeColumn) = value
             End Set
         End Property
         
@@ -36,13 +29,13 @@ Partial Public Class dsInstruments
         Public Property cmbNavStatus() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.cmbNavStatusColumn),String)
+                    Return CType(Me(Me.tabledtTarget.cmbNavStatusColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'cmbNavStatus' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.cmbNavStatusColumn) = value
+                Me(Me.tabledtTarget.cmbNavStatusColumn) = value
             End Set
         End Property
         
@@ -50,13 +43,13 @@ Partial Public Class dsInstruments
         Public Property chkSpecManInd() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkSpecManIndColumn),String)
+                    Return CType(Me(Me.tabledtTarget.chkSpecManIndColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkSpecManInd' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkSpecManIndColumn) = value
+                Me(Me.tabledtTarget.chkSpecManIndColumn) = value
             End Set
         End Property
         
@@ -64,13 +57,13 @@ Partial Public Class dsInstruments
         Public Property chkOwnShip() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkOwnShipColumn),String)
+                    Return CType(Me(Me.tabledtTarget.chkOwnShipColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkOwnShip' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkOwnShipColumn) = value
+                Me(Me.tabledtTarget.chkOwnShipColumn) = value
             End Set
         End Property
         
@@ -78,13 +71,13 @@ Partial Public Class dsInstruments
         Public Property cmbSelectedPort() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.cmbSelectedPortColumn),String)
+                    Return CType(Me(Me.tabledtTarget.cmbSelectedPortColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'cmbSelectedPort' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.cmbSelectedPortColumn) = value
+                Me(Me.tabledtTarget.cmbSelectedPortColumn) = value
             End Set
         End Property
         
@@ -92,13 +85,13 @@ Partial Public Class dsInstruments
         Public Property tbInterval1() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbInterval1Column),String)
+                    Return CType(Me(Me.tabledtTarget.tbInterval1Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbInterval1' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbInterval1Column) = value
+                Me(Me.tabledtTarget.tbInterval1Column) = value
             End Set
         End Property
         
@@ -106,13 +99,13 @@ Partial Public Class dsInstruments
         Public Property tbInterval2() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbInterval2Column),String)
+                    Return CType(Me(Me.tabledtTarget.tbInterval2Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbInterval2' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbInterval2Column) = value
+                Me(Me.tabledtTarget.tbInterval2Column) = value
             End Set
         End Property
         
@@ -120,13 +113,13 @@ Partial Public Class dsInstruments
         Public Property tbIntervalMessage18() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbIntervalMessage18Column),String)
+                    Return CType(Me(Me.tabledtTarget.tbIntervalMessage18Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbIntervalMessage18' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbIntervalMessage18Column) = value
+                Me(Me.tabledtTarget.tbIntervalMessage18Column) = value
             End Set
         End Property
         
@@ -134,13 +127,13 @@ Partial Public Class dsInstruments
         Public Property tbIntervalMessage19() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbIntervalMessage19Column),String)
+                    Return CType(Me(Me.tabledtTarget.tbIntervalMessage19Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbIntervalMessage19' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbIntervalMessage19Column) = value
+                Me(Me.tabledtTarget.tbIntervalMessage19Column) = value
             End Set
         End Property
         
@@ -148,13 +141,13 @@ Partial Public Class dsInstruments
         Public Property tbIntervalMessage24() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbIntervalMessage24Column),String)
+                    Return CType(Me(Me.tabledtTarget.tbIntervalMessage24Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbIntervalMessage24' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbIntervalMessage24Column) = value
+                Me(Me.tabledtTarget.tbIntervalMessage24Column) = value
             End Set
         End Property
         
@@ -162,13 +155,13 @@ Partial Public Class dsInstruments
         Public Property tbIntervalMessage14() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbIntervalMessage14Column),String)
+                    Return CType(Me(Me.tabledtTarget.tbIntervalMessage14Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbIntervalMessage14' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbIntervalMessage14Column) = value
+                Me(Me.tabledtTarget.tbIntervalMessage14Column) = value
             End Set
         End Property
         
@@ -176,13 +169,13 @@ Partial Public Class dsInstruments
         Public Property tbMsg14SafetyMessage() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbMsg14SafetyMessageColumn),String)
+                    Return CType(Me(Me.tabledtTarget.tbMsg14SafetyMessageColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbMsg14SafetyMessage' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbMsg14SafetyMessageColumn) = value
+                Me(Me.tabledtTarget.tbMsg14SafetyMessageColumn) = value
             End Set
         End Property
         
@@ -190,13 +183,13 @@ Partial Public Class dsInstruments
         Public Property tbVendorId() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.tbVendorIdColumn),String)
+                    Return CType(Me(Me.tabledtTarget.tbVendorIdColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'tbVendorId' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.tbVendorIdColumn) = value
+                Me(Me.tabledtTarget.tbVendorIdColumn) = value
             End Set
         End Property
         
@@ -204,13 +197,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg1Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg1XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg1XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg1Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg1XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg1XmitColumn) = value
             End Set
         End Property
         
@@ -218,13 +211,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg2Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg2XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg2XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg2Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg2XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg2XmitColumn) = value
             End Set
         End Property
         
@@ -232,13 +225,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg3Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg3XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg3XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg3Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg3XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg3XmitColumn) = value
             End Set
         End Property
         
@@ -246,13 +239,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg4Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg4XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg4XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg4Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg4XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg4XmitColumn) = value
             End Set
         End Property
         
@@ -260,13 +253,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg5Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg5XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg5XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg5Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg5XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg5XmitColumn) = value
             End Set
         End Property
         
@@ -274,13 +267,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg6Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg6XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg6XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg6Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg6XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg6XmitColumn) = value
             End Set
         End Property
         
@@ -288,13 +281,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg7Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg7XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg7XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg7Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg7XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg7XmitColumn) = value
             End Set
         End Property
         
@@ -302,13 +295,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg8Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg8XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg8XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg8Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg8XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg8XmitColumn) = value
             End Set
         End Property
         
@@ -316,13 +309,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg9Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg9XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg9XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg9Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg9XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg9XmitColumn) = value
             End Set
         End Property
         
@@ -330,13 +323,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg10Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg10XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg10XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg10Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg10XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg10XmitColumn) = value
             End Set
         End Property
         
@@ -344,13 +337,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg11Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg11XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg11XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg11Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg11XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg11XmitColumn) = value
             End Set
         End Property
         
@@ -358,13 +351,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg12Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg12XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg12XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg12Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg12XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg12XmitColumn) = value
             End Set
         End Property
         
@@ -372,13 +365,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg13Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg13XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg13XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg13Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg13XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg13XmitColumn) = value
             End Set
         End Property
         
@@ -386,13 +379,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg14Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg14XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg14XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg14Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg14XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg14XmitColumn) = value
             End Set
         End Property
         
@@ -400,13 +393,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg15Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg15XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg15XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("'chkMsg15Xmit' in table 'Target' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg15XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg15XmitColumn) = value
             End Set
         End Property
         

@@ -1,17 +1,9 @@
 Option Strict Off
 Option Explicit On
 
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class dtTargetRow
         Inherits Global.System.Data.DataRow
         
@@ -19,13 +11,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg16Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg16XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg16XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg16Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg16XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg16XmitColumn) = value
             End Set
         End Property
         
@@ -33,13 +25,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg17Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg17XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg17XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg17Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg17XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg17XmitColumn) = value
             End Set
         End Property
         
@@ -47,13 +39,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg18Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg18XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg18XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg18Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg18XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg18XmitColumn) = value
             End Set
         End Property
         
@@ -61,13 +53,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg19Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg19XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg19XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg19Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg19XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg19XmitColumn) = value
             End Set
         End Property
         
@@ -75,13 +67,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg20Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg20XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg20XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg20Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg20XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg20XmitColumn) = value
             End Set
         End Property
         
@@ -89,13 +81,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg21Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg21XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg21XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg21Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg21XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg21XmitColumn) = value
             End Set
         End Property
         
@@ -103,13 +95,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg22Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg22XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg22XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg22Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg22XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg22XmitColumn) = value
             End Set
         End Property
         
@@ -117,13 +109,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg23Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg23XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg23XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg23Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg23XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg23XmitColumn) = value
             End Set
         End Property
         
@@ -131,13 +123,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg24Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg24XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg24XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg24Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg24XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg24XmitColumn) = value
             End Set
         End Property
         
@@ -145,13 +137,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg25Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg25XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg25XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg25Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg25XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg25XmitColumn) = value
             End Set
         End Property
         
@@ -159,13 +151,13 @@ Partial Public Class dsInstruments
         Public Property chkMsg26Xmit() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkMsg26XmitColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkMsg26XmitColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkMsg26Xmit in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkMsg26XmitColumn) = value
+                Me(Me.tabledtTarget.chkMsg26XmitColumn) = value
             End Set
         End Property
         
@@ -173,13 +165,13 @@ Partial Public Class dsInstruments
         Public Property chkOffPositionInd() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkOffPositionIndColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkOffPositionIndColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkOffPositionInd in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkOffPositionIndColumn) = value
+                Me(Me.tabledtTarget.chkOffPositionIndColumn) = value
             End Set
         End Property
         
@@ -187,13 +179,13 @@ Partial Public Class dsInstruments
         Public Property AtoNStatus() As Byte
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.AtoNStatusColumn),Byte)
+                    Return CType(Me(Me.tabledtTarget.AtoNStatusColumn),Byte)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column AtoNStatus in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.AtoNStatusColumn) = value
+                Me(Me.tabledtTarget.AtoNStatusColumn) = value
             End Set
         End Property
         
@@ -201,13 +193,13 @@ Partial Public Class dsInstruments
         Public Property chkVirtualAtonFlag() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableTarget.chkVirtualAtonFlagColumn),Boolean)
+                    Return CType(Me(Me.tabledtTarget.chkVirtualAtonFlagColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkVirtualAtonFlag in table dtTarget is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableTarget.chkVirtualAtonFlagColumn) = value
+                Me(Me.tabledtTarget.chkVirtualAtonFlagColumn) = value
             End Set
         End Property
         
@@ -217,11 +209,11 @@ Partial Public Class dsInstruments
                 If Me.IschkLinkGPSNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableTarget.chkLinkGPSColumn),String)
+                    Return CType(Me(Me.tabledtTarget.chkLinkGPSColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableTarget.chkLinkGPSColumn) = value
+                Me(Me.tabledtTarget.chkLinkGPSColumn) = value
             End Set
         End Property
         
@@ -231,192 +223,192 @@ Partial Public Class dsInstruments
                 If Me.IscmbGPSNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableTarget.cmbGPSColumn),String)
+                    Return CType(Me(Me.tabledtTarget.cmbGPSColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableTarget.cmbGPSColumn) = value
+                Me(Me.tabledtTarget.cmbGPSColumn) = value
             End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsIDNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.IDColumn)
+            Return Me.IsNull(Me.tabledtTarget.IDColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetIDNull()
-            Me(Me.tableTarget.IDColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.IDColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsTypeNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.TypeColumn)
+            Return Me.IsNull(Me.tabledtTarget.TypeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetTypeNull()
-            Me(Me.tableTarget.TypeColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.TypeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbMMSINull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbMMSIColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbMMSIColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbMMSINull()
-            Me(Me.tableTarget.tbMMSIColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbMMSIColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbNameNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbNameColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbNameColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbNameNull()
-            Me(Me.tableTarget.tbNameColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbNameColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbCallSignNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbCallSignColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbCallSignColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbCallSignNull()
-            Me(Me.tableTarget.tbCallSignColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbCallSignColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbIMO_NoNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbIMO_NoColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbIMO_NoColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbIMO_NoNull()
-            Me(Me.tableTarget.tbIMO_NoColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbIMO_NoColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IscmbTypeOfShipNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.cmbTypeOfShipColumn)
+            Return Me.IsNull(Me.tabledtTarget.cmbTypeOfShipColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetcmbTypeOfShipNull()
-            Me(Me.tableTarget.cmbTypeOfShipColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.cmbTypeOfShipColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IscmbTypeOfCargoNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.cmbTypeOfCargoColumn)
+            Return Me.IsNull(Me.tabledtTarget.cmbTypeOfCargoColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetcmbTypeOfCargoNull()
-            Me(Me.tableTarget.cmbTypeOfCargoColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.cmbTypeOfCargoColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IscmbPositionDeviceNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.cmbPositionDeviceColumn)
+            Return Me.IsNull(Me.tabledtTarget.cmbPositionDeviceColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetcmbPositionDeviceNull()
-            Me(Me.tableTarget.cmbPositionDeviceColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.cmbPositionDeviceColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IscmbPositionAccuracyNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.cmbPositionAccuracyColumn)
+            Return Me.IsNull(Me.tabledtTarget.cmbPositionAccuracyColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetcmbPositionAccuracyNull()
-            Me(Me.tableTarget.cmbPositionAccuracyColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.cmbPositionAccuracyColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkRAIMNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkRAIMColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkRAIMColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkRAIMNull()
-            Me(Me.tableTarget.chkRAIMColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkRAIMColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbDim_ANull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbDim_AColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbDim_AColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbDim_ANull()
-            Me(Me.tableTarget.tbDim_AColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbDim_AColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbDim_BNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbDim_BColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbDim_BColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbDim_BNull()
-            Me(Me.tableTarget.tbDim_BColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbDim_BColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbDim_CNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbDim_CColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbDim_CColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbDim_CNull()
-            Me(Me.tableTarget.tbDim_CColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbDim_CColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbDim_DNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbDim_DColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbDim_DColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbDim_DNull()
-            Me(Me.tableTarget.tbDim_DColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbDim_DColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbDestinationNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbDestinationColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbDestinationColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbDestinationNull()
-            Me(Me.tableTarget.tbDestinationColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbDestinationColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsdtpETANull() As Boolean
-            Return Me.IsNull(Me.tableTarget.dtpETAColumn)
+            Return Me.IsNull(Me.tabledtTarget.dtpETAColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetdtpETANull()
-            Me(Me.tableTarget.dtpETAColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.dtpETAColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbDraughtNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbDraughtColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbDraughtColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbDraughtNull()
-            Me(Me.tableTarget.tbDraughtColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbDraughtColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
     

@@ -1,17 +1,9 @@
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
- Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class dtTargetRow
         Inherits Global.System.Data.DataRow
         
@@ -20,7 +12,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkClassB_UnitNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkClassB_UnitColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkClassB_UnitColumn)
         End Function
         
         '''<summary>
@@ -28,7 +20,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkClassB_UnitNull()
-            Me(Me.tableTarget.chkClassB_UnitColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkClassB_UnitColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -36,7 +28,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkClassB_DisplayNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkClassB_DisplayColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkClassB_DisplayColumn)
         End Function
         
         '''<summary>
@@ -44,7 +36,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkClassB_DisplayNull()
-            Me(Me.tableTarget.chkClassB_DisplayColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkClassB_DisplayColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -52,7 +44,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkClassB_DSCNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkClassB_DSCColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkClassB_DSCColumn)
         End Function
         
         '''<summary>
@@ -60,7 +52,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkClassB_DSCNull()
-            Me(Me.tableTarget.chkClassB_DSCColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkClassB_DSCColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -68,7 +60,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkClassB_BandNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkClassB_BandColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkClassB_BandColumn)
         End Function
         
         '''<summary>
@@ -76,7 +68,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkClassB_BandNull()
-            Me(Me.tableTarget.chkClassB_BandColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkClassB_BandColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -84,7 +76,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkClassB_Msg22Null() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkClassB_Msg22Column)
+            Return Me.IsNull(Me.tabledtTarget.chkClassB_Msg22Column)
         End Function
         
         '''<summary>
@@ -92,7 +84,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkClassB_Msg22Null()
-            Me(Me.tableTarget.chkClassB_Msg22Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkClassB_Msg22Column) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -100,7 +92,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkAssignedModeNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkAssignedModeColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkAssignedModeColumn)
         End Function
         
         '''<summary>
@@ -108,7 +100,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkAssignedModeNull()
-            Me(Me.tableTarget.chkAssignedModeColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkAssignedModeColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -116,7 +108,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkDTENull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkDTEColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkDTEColumn)
         End Function
         
         '''<summary>
@@ -124,7 +116,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkDTENull()
-            Me(Me.tableTarget.chkDTEColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkDTEColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -132,7 +124,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsCommStateSelFlagNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.CommStateSelFlagColumn)
+            Return Me.IsNull(Me.tabledtTarget.CommStateSelFlagColumn)
         End Function
         
         '''<summary>
@@ -140,7 +132,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetCommStateSelFlagNull()
-            Me(Me.tableTarget.CommStateSelFlagColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.CommStateSelFlagColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -148,7 +140,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsCommStateNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.CommStateColumn)
+            Return Me.IsNull(Me.tabledtTarget.CommStateColumn)
         End Function
         
         '''<summary>
@@ -156,7 +148,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetCommStateNull()
-            Me(Me.tableTarget.CommStateColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.CommStateColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -164,7 +156,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsAIS_VersionIndicatorNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.AIS_VersionIndicatorColumn)
+            Return Me.IsNull(Me.tabledtTarget.AIS_VersionIndicatorColumn)
         End Function
         
         '''<summary>
@@ -172,7 +164,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetAIS_VersionIndicatorNull()
-            Me(Me.tableTarget.AIS_VersionIndicatorColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.AIS_VersionIndicatorColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -180,7 +172,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsAltitude_SensorNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.Altitude_SensorColumn)
+            Return Me.IsNull(Me.tabledtTarget.Altitude_SensorColumn)
         End Function
         
         '''<summary>
@@ -188,7 +180,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetAltitude_SensorNull()
-            Me(Me.tableTarget.Altitude_SensorColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.Altitude_SensorColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -196,7 +188,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsSAR_FlagsNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.SAR_FlagsColumn)
+            Return Me.IsNull(Me.tabledtTarget.SAR_FlagsColumn)
         End Function
         
         '''<summary>
@@ -204,7 +196,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetSAR_FlagsNull()
-            Me(Me.tableTarget.SAR_FlagsColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.SAR_FlagsColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -212,7 +204,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsOut_of_PositionNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.Out_of_PositionColumn)
+            Return Me.IsNull(Me.tabledtTarget.Out_of_PositionColumn)
         End Function
         
         '''<summary>
@@ -220,7 +212,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetOut_of_PositionNull()
-            Me(Me.tableTarget.Out_of_PositionColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.Out_of_PositionColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -228,7 +220,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsVirtual_TransmissionNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.Virtual_TransmissionColumn)
+            Return Me.IsNull(Me.tabledtTarget.Virtual_TransmissionColumn)
         End Function
         
         '''<summary>
@@ -236,7 +228,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetVirtual_TransmissionNull()
-            Me(Me.tableTarget.Virtual_TransmissionColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.Virtual_TransmissionColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -244,7 +236,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsLatitudeNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.LatitudeColumn)
+            Return Me.IsNull(Me.tabledtTarget.LatitudeColumn)
         End Function
         
         '''<summary>
@@ -252,7 +244,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetLatitudeNull()
-            Me(Me.tableTarget.LatitudeColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.LatitudeColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -260,7 +252,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsLongitudeNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.LongitudeColumn)
+            Return Me.IsNull(Me.tabledtTarget.LongitudeColumn)
         End Function
         
         '''<summary>
@@ -268,7 +260,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetLongitudeNull()
-            Me(Me.tableTarget.LongitudeColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.LongitudeColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -276,7 +268,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbSOGNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbSOGColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbSOGColumn)
         End Function
         
         '''<summary>
@@ -284,7 +276,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbSOGNull()
-            Me(Me.tableTarget.tbSOGColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbSOGColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -292,7 +284,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbCOGNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbCOGColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbCOGColumn)
         End Function
         
         '''<summary>
@@ -300,7 +292,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbCOGNull()
-            Me(Me.tableTarget.tbCOGColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbCOGColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -308,7 +300,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbHDGNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbHDGColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbHDGColumn)
         End Function
         
         '''<summary>
@@ -316,7 +308,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbHDGNull()
-            Me(Me.tableTarget.tbHDGColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbHDGColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -324,7 +316,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbROTNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbROTColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbROTColumn)
         End Function
         
         '''<summary>
@@ -332,7 +324,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbROTNull()
-            Me(Me.tableTarget.tbROTColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbROTColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -340,7 +332,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbAltitudeNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbAltitudeColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbAltitudeColumn)
         End Function
         
         '''<summary>
@@ -348,7 +340,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbAltitudeNull()
-            Me(Me.tableTarget.tbAltitudeColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbAltitudeColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -356,7 +348,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IscmbNavStatusNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.cmbNavStatusColumn)
+            Return Me.IsNull(Me.tabledtTarget.cmbNavStatusColumn)
         End Function
         
         '''<summary>
@@ -364,7 +356,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetcmbNavStatusNull()
-            Me(Me.tableTarget.cmbNavStatusColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.cmbNavStatusColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -372,7 +364,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkSpecManIndNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkSpecManIndColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkSpecManIndColumn)
         End Function
         
         '''<summary>
@@ -380,7 +372,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkSpecManIndNull()
-            Me(Me.tableTarget.chkSpecManIndColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkSpecManIndColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -388,7 +380,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkOwnShipNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkOwnShipColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkOwnShipColumn)
         End Function
         
         '''<summary>
@@ -396,7 +388,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkOwnShipNull()
-            Me(Me.tableTarget.chkOwnShipColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkOwnShipColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -404,7 +396,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IscmbSelectedPortNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.cmbSelectedPortColumn)
+            Return Me.IsNull(Me.tabledtTarget.cmbSelectedPortColumn)
         End Function
         
         '''<summary>
@@ -412,7 +404,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetcmbSelectedPortNull()
-            Me(Me.tableTarget.cmbSelectedPortColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.cmbSelectedPortColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -420,7 +412,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbInterval1Null() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbInterval1Column)
+            Return Me.IsNull(Me.tabledtTarget.tbInterval1Column)
         End Function
         
         '''<summary>
@@ -428,7 +420,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbInterval1Null()
-            Me(Me.tableTarget.tbInterval1Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbInterval1Column) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -436,7 +428,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbInterval2Null() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbInterval2Column)
+            Return Me.IsNull(Me.tabledtTarget.tbInterval2Column)
         End Function
         
         '''<summary>
@@ -444,7 +436,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbInterval2Null()
-            Me(Me.tableTarget.tbInterval2Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbInterval2Column) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -452,7 +444,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbIntervalMessage18Null() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbIntervalMessage18Column)
+            Return Me.IsNull(Me.tabledtTarget.tbIntervalMessage18Column)
         End Function
         
         '''<summary>
@@ -460,7 +452,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbIntervalMessage18Null()
-            Me(Me.tableTarget.tbIntervalMessage18Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbIntervalMessage18Column) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -468,7 +460,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbIntervalMessage19Null() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbIntervalMessage19Column)
+            Return Me.IsNull(Me.tabledtTarget.tbIntervalMessage19Column)
         End Function
         
         '''<summary>
@@ -476,7 +468,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbIntervalMessage19Null()
-            Me(Me.tableTarget.tbIntervalMessage19Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbIntervalMessage19Column) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -484,7 +476,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbIntervalMessage24Null() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbIntervalMessage24Column)
+            Return Me.IsNull(Me.tabledtTarget.tbIntervalMessage24Column)
         End Function
         
         '''<summary>
@@ -492,7 +484,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbIntervalMessage24Null()
-            Me(Me.tableTarget.tbIntervalMessage24Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbIntervalMessage24Column) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -500,7 +492,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbIntervalMessage14Null() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbIntervalMessage14Column)
+            Return Me.IsNull(Me.tabledtTarget.tbIntervalMessage14Column)
         End Function
         
         '''<summary>
@@ -508,7 +500,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbIntervalMessage14Null()
-            Me(Me.tableTarget.tbIntervalMessage14Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbIntervalMessage14Column) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -516,7 +508,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbMsg14SafetyMessageNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbMsg14SafetyMessageColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbMsg14SafetyMessageColumn)
         End Function
         
         '''<summary>
@@ -524,7 +516,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbMsg14SafetyMessageNull()
-            Me(Me.tableTarget.tbMsg14SafetyMessageColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbMsg14SafetyMessageColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -532,7 +524,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbVendorIdNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.tbVendorIdColumn)
+            Return Me.IsNull(Me.tabledtTarget.tbVendorIdColumn)
         End Function
         
         '''<summary>
@@ -540,7 +532,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbVendorIdNull()
-            Me(Me.tableTarget.tbVendorIdColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.tbVendorIdColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -548,7 +540,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkMsg1XmitNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkMsg1XmitColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkMsg1XmitColumn)
         End Function
         
         '''<summary>
@@ -556,7 +548,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkMsg1XmitNull()
-            Me(Me.tableTarget.chkMsg1XmitColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkMsg1XmitColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -564,7 +556,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkMsg2XmitNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkMsg2XmitColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkMsg2XmitColumn)
         End Function
         
         '''<summary>
@@ -572,7 +564,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkMsg2XmitNull()
-            Me(Me.tableTarget.chkMsg2XmitColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkMsg2XmitColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -580,7 +572,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkMsg3XmitNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkMsg3XmitColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkMsg3XmitColumn)
         End Function
         
         '''<summary>
@@ -588,7 +580,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkMsg3XmitNull()
-            Me(Me.tableTarget.chkMsg3XmitColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkMsg3XmitColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -596,7 +588,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkMsg4XmitNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkMsg4XmitColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkMsg4XmitColumn)
         End Function
         
         '''<summary>
@@ -604,7 +596,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkMsg4XmitNull()
-            Me(Me.tableTarget.chkMsg4XmitColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkMsg4XmitColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -612,7 +604,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkMsg5XmitNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkMsg5XmitColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkMsg5XmitColumn)
         End Function
         
         '''<summary>
@@ -620,7 +612,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetchkMsg5XmitNull()
-            Me(Me.tableTarget.chkMsg5XmitColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtTarget.chkMsg5XmitColumn) = Global.System.Convert.DBNull
         End Sub
         
         '''<summary>
@@ -628,7 +620,7 @@ Partial Public Class dsInstruments
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IschkMsg6XmitNull() As Boolean
-            Return Me.IsNull(Me.tableTarget.chkMsg6XmitColumn)
+            Return Me.IsNull(Me.tabledtTarget.chkMsg6XmitColumn)
         End Function
         
     End Class

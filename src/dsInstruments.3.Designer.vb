@@ -517,6 +517,154 @@ Partial Public Class dsInstruments
         Public Overloads Sub AdddtGPSRow(ByVal row As dtGPSRow)
             Me.Rows.Add(row)
         End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnDegreesInputBox1 = New Global.System.Data.DataColumn("DegreesInputBox1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreesInputBox1)
+            Me.columnDegreesInputBox2 = New Global.System.Data.DataColumn("DegreesInputBox2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDegreesInputBox2)
+            Me.columntbCourse = New Global.System.Data.DataColumn("tbCourse", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbCourse)
+            Me.columntbVelocity = New Global.System.Data.DataColumn("tbVelocity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbVelocity)
+            Me.columntbAltitude = New Global.System.Data.DataColumn("tbAltitude", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbAltitude)
+            Me.columnDateTimePicker2 = New Global.System.Data.DataColumn("DateTimePicker2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateTimePicker2)
+            Me.columnDateTimePicker1 = New Global.System.Data.DataColumn("DateTimePicker1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDateTimePicker1)
+            Me.columnudUTCOffset = New Global.System.Data.DataColumn("udUTCOffset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnudUTCOffset)
+            Me.columntbMagVar = New Global.System.Data.DataColumn("tbMagVar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbMagVar)
+            Me.columnlblEW = New Global.System.Data.DataColumn("lblEW", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnlblEW)
+            Me.columntbPDOP = New Global.System.Data.DataColumn("tbPDOP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbPDOP)
+            Me.columntbHDOP = New Global.System.Data.DataColumn("tbHDOP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbHDOP)
+            Me.columntbVDOP = New Global.System.Data.DataColumn("tbVDOP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbVDOP)
+            Me.columntbHeight = New Global.System.Data.DataColumn("tbHeight", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbHeight)
+            Me.columntbSats = New Global.System.Data.DataColumn("tbSats", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbSats)
+            Me.columnoptFix0 = New Global.System.Data.DataColumn("optFix0", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptFix0)
+            Me.columnoptFix1 = New Global.System.Data.DataColumn("optFix1", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptFix1)
+            Me.columnoptFix2 = New Global.System.Data.DataColumn("optFix2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnoptFix2)
+            Me.columnrbNormal = New Global.System.Data.DataColumn("rbNormal", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrbNormal)
+            Me.columnrbAuto = New Global.System.Data.DataColumn("rbAuto", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrbAuto)
+            Me.columnrbNavigate = New Global.System.Data.DataColumn("rbNavigate", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnrbNavigate)
+            Me.columnchkGPS = New Global.System.Data.DataColumn("chkGPS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkGPS)
+            Me.columnchkWAAS = New Global.System.Data.DataColumn("chkWAAS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkWAAS)
+            Me.columntbBearing = New Global.System.Data.DataColumn("tbBearing", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbBearing)
+            Me.columntbDist = New Global.System.Data.DataColumn("tbDist", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbDist)
+            Me.columntbXTE = New Global.System.Data.DataColumn("tbXTE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbXTE)
+            Me.columntbSteer = New Global.System.Data.DataColumn("tbSteer", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbSteer)
+            Me.columncmbselectedPort = New Global.System.Data.DataColumn("cmbselectedPort", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbselectedPort)
+            Me.columntbInterval = New Global.System.Data.DataColumn("tbInterval", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntbInterval)
+            Me.columnchkGLL = New Global.System.Data.DataColumn("chkGLL", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkGLL)
+            Me.columnchkRMC = New Global.System.Data.DataColumn("chkRMC", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkRMC)
+            Me.columnchkVTG = New Global.System.Data.DataColumn("chkVTG", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkVTG)
+            Me.columnchkZDA = New Global.System.Data.DataColumn("chkZDA", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkZDA)
+            Me.columnchkGGA = New Global.System.Data.DataColumn("chkGGA", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkGGA)
+            Me.columnchkGSA = New Global.System.Data.DataColumn("chkGSA", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkGSA)
+            Me.columnchkXTE = New Global.System.Data.DataColumn("chkXTE", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkXTE)
+            Me.columnchkRMB = New Global.System.Data.DataColumn("chkRMB", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkRMB)
+            Me.columnchkDTM = New Global.System.Data.DataColumn("chkDTM", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkDTM)
+            Me.columnchkCheckSum = New Global.System.Data.DataColumn("chkCheckSum", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnchkCheckSum)
+            Me.columncmbGLLmode = New Global.System.Data.DataColumn("cmbGLLmode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbGLLmode)
+            Me.columncmbRMCmode = New Global.System.Data.DataColumn("cmbRMCmode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbRMCmode)
+            Me.columncmbVTGmode = New Global.System.Data.DataColumn("cmbVTGmode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbVTGmode)
+            Me.columncmbGGAmode = New Global.System.Data.DataColumn("cmbGGAmode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbGGAmode)
+            Me.columncmbXTEmode = New Global.System.Data.DataColumn("cmbXTEmode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbXTEmode)
+            Me.columncmbRMBmode = New Global.System.Data.DataColumn("cmbRMBmode", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbRMBmode)
+            Me.columncmbStatus = New Global.System.Data.DataColumn("cmbStatus", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncmbStatus)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+            Me.columnudPosUpdate = New Global.System.Data.DataColumn("udPosUpdate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnudPosUpdate)
+            Me.columnWPLFilePath = New Global.System.Data.DataColumn("WPLFilePath", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWPLFilePath)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewdtGPSRow() As dtGPSRow
+            Return CType(Me.NewRow,dtGPSRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New dtGPSRow(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(dtGPSRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent dtGPSRowChanged(Me, New dtGPSRowChangeEvent(CType(e.Row,dtGPSRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent dtGPSRowChanging(Me, New dtGPSRowChangeEvent(CType(e.Row,dtGPSRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent dtGPSRowDeleted(Me, New dtGPSRowChangeEvent(CType(e.Row,dtGPSRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent dtGPSRowDeleting(Me, New dtGPSRowChangeEvent(CType(e.Row,dtGPSRow), e.Action))
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovedtGPSRow(ByVal row As dtGPSRow)
+            Me.Rows.Remove(row)
+        End Sub
         
     End Class
     

@@ -4,13 +4,6 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
- Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
@@ -20,6 +13,126 @@ Partial Public Class dsInstruments
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class dtCustomRow
         Inherits Global.System.Data.DataRow
+        Private tabledtCustom As dtCustomDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabledtCustom = CType(Me.Table,dtCustomDataTable)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ID() As String
+            Get
+                If Me.IsIDNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.IDColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.IDColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property tbTag() As String
+            Get
+                If Me.IstbTagNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.tbTagColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.tbTagColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property chkBurstMode() As Boolean
+            Get
+                If Me.IschkBurstModeNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.chkBurstModeColumn),Boolean)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.chkBurstModeColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property tbInterval() As String
+            Get
+                If Me.IstbIntervalNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.tbIntervalColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.tbIntervalColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property cmbSelectedPort() As Integer
+            Get
+                If Me.IscmbSelectedPortNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.cmbSelectedPortColumn),Integer)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.cmbSelectedPortColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property chkCheckSum() As Boolean
+            Get
+                If Me.IschkCheckSumNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.chkCheckSumColumn),Boolean)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.chkCheckSumColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property tbAlt() As String
+            Get
+                If Me.IstbAltNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.tbAltColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.tbAltColumn) = value
+            End Set
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property tbCourse() As String
+            Get
+                If Me.IstbCourseNull Then
+                    Return Nothing
+                Else
+                    Return CType(Me(Me.tabledtCustom.tbCourseColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tabledtCustom.tbCourseColumn) = value
+            End Set
+        End Property
+
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property tbVelocity() As String

@@ -8,108 +8,8 @@ Partial Public Class dsInstruments
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private DyxoaTkX99 As Global.System.Data.DataColumn
-        
-        Private nyQo7yHavg As Global.System.Data.DataColumn
-        
-        Private Kf5obew8UZ As Global.System.Data.DataColumn
-        
-        Private pPFotSluOB As Global.System.Data.DataColumn
-        
-        Private kkKomOTwRV As Global.System.Data.DataColumn
-        
-        Private v9eo2I2FhF As Global.System.Data.DataColumn
-        
-        Private BLmogTWumv As Global.System.Data.DataColumn
-        
-        Private iHyoMUFy2b As Global.System.Data.DataColumn
-        
-        Private nOKoPvZnBY As Global.System.Data.DataColumn
-        
-        Private ljtovxR3QR As Global.System.Data.DataColumn
-        
-        Private wedoO10mwh As Global.System.Data.DataColumn
-        
-        Private a1joXF41AE As Global.System.Data.DataColumn
-        
-        Private axMojrAB6b As Global.System.Data.DataColumn
-        
-        Private arSoerd8G5 As Global.System.Data.DataColumn
-        
-        Private jPlohB0PXy As Global.System.Data.DataColumn
-        
-        Private hwZo4KiFrN As Global.System.Data.DataColumn
-        
-        Private m44ocvAYcX As Global.System.Data.DataColumn
-        
-        Private pFVo3KLuWp As Global.System.Data.DataColumn
-        
-        Private L8IodFFuQs As Global.System.Data.DataColumn
-        
-        Private EcNo8hRxy1 As Global.System.Data.DataColumn
-        
-        Private w8OoJOrEWf As Global.System.Data.DataColumn
-        
-        Private MeQoA6CZPX As Global.System.Data.DataColumn
-        
-        Private qPWo0TJKMg As Global.System.Data.DataColumn
-        
-        Private IyAofNbOeS As Global.System.Data.DataColumn
-        
-        Private KSMoFIUlNj As Global.System.Data.DataColumn
-        
-        Private wLhoSQ8yt8 As Global.System.Data.DataColumn
-        
-        Private vv1oqN3Eu3 As Global.System.Data.DataColumn
-        
-        Private lnVoTWVjD8 As Global.System.Data.DataColumn
-        
-        Private lleora4MhS As Global.System.Data.DataColumn
-        
-        Private S5uoVYoMZM As Global.System.Data.DataColumn
-        
-        Private Vu5owPWip7 As Global.System.Data.DataColumn
-        
-        Private Hgvo5weYSc As Global.System.Data.DataColumn
-        
-        Private OEQouM8heM As Global.System.Data.DataColumn
-        
-        Private z3WoyhDORY As Global.System.Data.DataColumn
-        
-        Private Vn7ozU3dLh As Global.System.Data.DataColumn
-        
-        Private SRA6ptqAUP As Global.System.Data.DataColumn
-        
-        Private XtJ6lw4Wb3 As Global.System.Data.DataColumn
-        
-        Private peS69Y0u5p As Global.System.Data.DataColumn
-        
-        Private RGx6EuwVRK As Global.System.Data.DataColumn
-        
-        Private NBN6xw03jM As Global.System.Data.DataColumn
-        
-        Private uZd6Zd5oi0 As Global.System.Data.DataColumn
-        
-        Private J5m61oYey4 As Global.System.Data.DataColumn
-        
-        Private Rcr6nJeORL As Global.System.Data.DataColumn
-        
-        Private Pus6DKI8Ab As Global.System.Data.DataColumn
-        
-        Private c8L6KmuHfi As Global.System.Data.DataColumn
-        
-        Private PRH6WMwbhH As Global.System.Data.DataColumn
-        
-        Private kXX6LoniBA As Global.System.Data.DataColumn
-        
-        Private Se36Nf8lfX As Global.System.Data.DataColumn
-        
-        Private d8q6IEsHvM As Global.System.Data.DataColumn
-        
-        Private amh6oqbB2p As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AdddtGPSRow(ByVal ID As String, ByVal DegreesInputBox1 As String, ByVal DegreesInputBox2 As String, ByVal tbCourse As String, ByVal tbVelocity As String, ByVal tbAltitude As String, ByVal DateTimePicker2 As String, ByVal DateTimePicker1 As String, ByVal udUTCOffset As String, ByVal tbMagVar As String, ByVal lblEW As String, ByVal tbPDOP As String, ByVal tbHDOP As String, ByVal tbVDOP As String, ByVal tbHeight As String, ByVal tbSats As String, ByVal optFix0 As Boolean, ByVal optFix1 As Boolean, ByVal optFix2 As String, ByVal rbNormal As Boolean, ByVal rbAuto As Boolean, ByVal rbNavigate As Boolean, ByVal chkGPS As String, ByVal chkWAAS As String, ByVal tbBearing As String, ByVal tbDist As String, ByVal tbXTE As String, ByVal tbSteer As String, ByVal cmbselectedPort As Integer, ByVal tbInterval As String, ByVal chkGLL As Boolean, ByVal chkRMC As Boolean, ByVal chkVTG As Boolean, ByVal chkZDA As Boolean, ByVal chkGGA As Boolean, ByVal chkGSA As Boolean, ByVal chkXTE As Boolean, ByVal chkRMB As Boolean, ByVal chkDTM As Boolean, ByVal chkCheckSum As Boolean, ByVal cmbGLLmode As Integer, ByVal cmbRMCmode As Integer, ByVal cmbVTGmode As Integer, ByVal cmbGGAmode As Integer, ByVal cmbXTEmode As Integer, ByVal cmbRMBmode As Integer, ByVal cmbStatus As Integer, ByVal Description As String, ByVal udPosUpdate As String, ByVal WPLFilePath As String) As dtGPSRow
+        Public Overloads Function AdddtGPSRow(ByVal ID As String, ByVal DegreesInputBox1 As String, ByVal DegreesInputBox2 As String, ByVal tbCourse As String, ByVal tbVelocity As String, ByVal tbAltitude As String, ByVal DateTimePicker2 As String, ByVal DateTimePicker1 As String, ByVal udUTCOffset As String, ByVal tbMagVar As String, ByVal lblEW As String, ByVal tbPDOP As String, ByVal tbHDOP As String, ByVal tbVDOP As String, ByVal tbHeight As String, ByVal tbSats As String, ByVal optFix0 As Boolean, ByVal optFix1 As Boolean, ByVal optFix2 As String, ByVal rbNormal As Boolean, ByVal rbAuto As Boolean, ByVal rbNavigate As Boolean, ByVal chkGPS As String, ByVal chkWAAS As String, ByVal tbBearing As String, ByVal tbDist As String, ByVal tbXTE As String, ByVal tbSteer As String, ByVal cmbselectedPort As Integer, ByVal tbInterval As String, ByVal chkGLL As Boolean, ByVal chkRMC As Boolean, ByVal chkVTG As Boolean, ByVal chkZDA As Boolean, ByVal chkGGA As Boolean, ByVal chkGSA As Boolean, ByVal chkXTE As Boolean, ByVal chkRMB As Boolean, ByVal chkDTM As Boolean, ByVal chkCheckSum As Boolean, ByVal cmbGLLmode As Integer, ByVal cmbRMCmode As Integer, ByVal cmbVTGmode As Integer, ByVal cmbGGAmode As Integer, ByVal cmbXTEmode As Integer, ByVal cmbRMBmode As Integer, ByVal cmbStatus As Integer, ByVal Description As String, ByVal udPosUpdate As String, ByVal WPLFilePath As String) As dtGPSRow
             Dim rowdtGPSRow As dtGPSRow = CType(Me.NewRow,dtGPSRow)
             Dim columnValuesArray() As Object = New Object() {ID, DegreesInputBox1, DegreesInputBox2, tbCourse, tbVelocity, tbAltitude, DateTimePicker2, DateTimePicker1, udUTCOffset, tbMagVar, lblEW, tbPDOP, tbHDOP, tbVDOP, tbHeight, tbSats, optFix0, optFix1, optFix2, rbNormal, rbAuto, rbNavigate, chkGPS, chkWAAS, tbBearing, tbDist, tbXTE, tbSteer, cmbselectedPort, tbInterval, chkGLL, chkRMC, chkVTG, chkZDA, chkGGA, chkGSA, chkXTE, chkRMB, chkDTM, chkCheckSum, cmbGLLmode, cmbRMCmode, cmbVTGmode, cmbGGAmode, cmbXTEmode, cmbRMBmode, cmbStatus, Description, udPosUpdate, WPLFilePath}
             rowdtGPSRow.ItemArray = columnValuesArray
@@ -136,56 +36,56 @@ Partial Public Class dsInstruments
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
-            Me.DyxoaTkX99 = MyBase.Columns("ID")
-            Me.nyQo7yHavg = MyBase.Columns("DegreesInputBox1")
-            Me.Kf5obew8UZ = MyBase.Columns("DegreesInputBox2")
-            Me.pPFotSluOB = MyBase.Columns("tbCourse")
-            Me.kkKomOTwRV = MyBase.Columns("tbVelocity")
-            Me.v9eo2I2FhF = MyBase.Columns("tbAltitude")
-            Me.BLmogTWumv = MyBase.Columns("DateTimePicker2")
-            Me.iHyoMUFy2b = MyBase.Columns("DateTimePicker1")
-            Me.nOKoPvZnBY = MyBase.Columns("udUTCOffset")
-            Me.ljtovxR3QR = MyBase.Columns("tbMagVar")
-            Me.wedoO10mwh = MyBase.Columns("lblEW")
-            Me.a1joXF41AE = MyBase.Columns("tbPDOP")
-            Me.axMojrAB6b = MyBase.Columns("tbHDOP")
-            Me.arSoerd8G5 = MyBase.Columns("tbVDOP")
-            Me.jPlohB0PXy = MyBase.Columns("tbHeight")
-            Me.hwZo4KiFrN = MyBase.Columns("tbSats")
-            Me.m44ocvAYcX = MyBase.Columns("optFix0")
-            Me.pFVo3KLuWp = MyBase.Columns("optFix1")
-            Me.L8IodFFuQs = MyBase.Columns("optFix2")
-            Me.EcNo8hRxy1 = MyBase.Columns("rbNormal")
-            Me.w8OoJOrEWf = MyBase.Columns("rbAuto")
-            Me.MeQoA6CZPX = MyBase.Columns("rbNavigate")
-            Me.qPWo0TJKMg = MyBase.Columns("chkGPS")
-            Me.IyAofNbOeS = MyBase.Columns("chkWAAS")
-            Me.KSMoFIUlNj = MyBase.Columns("tbBearing")
-            Me.wLhoSQ8yt8 = MyBase.Columns("tbDist")
-            Me.vv1oqN3Eu3 = MyBase.Columns("tbXTE")
-            Me.lnVoTWVjD8 = MyBase.Columns("tbSteer")
-            Me.lleora4MhS = MyBase.Columns("cmbselectedPort")
-            Me.S5uoVYoMZM = MyBase.Columns("tbInterval")
-            Me.Vu5owPWip7 = MyBase.Columns("chkGLL")
-            Me.Hgvo5weYSc = MyBase.Columns("chkRMC")
-            Me.OEQouM8heM = MyBase.Columns("chkVTG")
-            Me.z3WoyhDORY = MyBase.Columns("chkZDA")
-            Me.Vn7ozU3dLh = MyBase.Columns("chkGGA")
-            Me.SRA6ptqAUP = MyBase.Columns("chkGSA")
-            Me.XtJ6lw4Wb3 = MyBase.Columns("chkXTE")
-            Me.peS69Y0u5p = MyBase.Columns("chkRMB")
-            Me.RGx6EuwVRK = MyBase.Columns("chkDTM")
-            Me.NBN6xw03jM = MyBase.Columns("chkCheckSum")
-            Me.uZd6Zd5oi0 = MyBase.Columns("cmbGLLmode")
-            Me.J5m61oYey4 = MyBase.Columns("cmbRMCmode")
-            Me.Rcr6nJeORL = MyBase.Columns("cmbVTGmode")
-            Me.Pus6DKI8Ab = MyBase.Columns("cmbGGAmode")
-            Me.c8L6KmuHfi = MyBase.Columns("cmbXTEmode")
-            Me.PRH6WMwbhH = MyBase.Columns("cmbRMBmode")
-            Me.kXX6LoniBA = MyBase.Columns("cmbStatus")
-            Me.Se36Nf8lfX = MyBase.Columns("Description")
-            Me.d8q6IEsHvM = MyBase.Columns("udPosUpdate")
-            Me.amh6oqbB2p = MyBase.Columns("WPLFilePath")
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnDegreesInputBox1 = MyBase.Columns("DegreesInputBox1")
+            Me.columnDegreesInputBox2 = MyBase.Columns("DegreesInputBox2")
+            Me.columntbCourse = MyBase.Columns("tbCourse")
+            Me.columntbVelocity = MyBase.Columns("tbVelocity")
+            Me.columntbAltitude = MyBase.Columns("tbAltitude")
+            Me.columnDateTimePicker2 = MyBase.Columns("DateTimePicker2")
+            Me.columnDateTimePicker1 = MyBase.Columns("DateTimePicker1")
+            Me.columnudUTCOffset = MyBase.Columns("udUTCOffset")
+            Me.columntbMagVar = MyBase.Columns("tbMagVar")
+            Me.columnlblEW = MyBase.Columns("lblEW")
+            Me.columntbPDOP = MyBase.Columns("tbPDOP")
+            Me.columntbHDOP = MyBase.Columns("tbHDOP")
+            Me.columntbVDOP = MyBase.Columns("tbVDOP")
+            Me.columntbHeight = MyBase.Columns("tbHeight")
+            Me.columntbSats = MyBase.Columns("tbSats")
+            Me.columnoptFix0 = MyBase.Columns("optFix0")
+            Me.columnoptFix1 = MyBase.Columns("optFix1")
+            Me.columnoptFix2 = MyBase.Columns("optFix2")
+            Me.columnrbNormal = MyBase.Columns("rbNormal")
+            Me.columnrbAuto = MyBase.Columns("rbAuto")
+            Me.columnrbNavigate = MyBase.Columns("rbNavigate")
+            Me.columnchkGPS = MyBase.Columns("chkGPS")
+            Me.columnchkWAAS = MyBase.Columns("chkWAAS")
+            Me.columntbBearing = MyBase.Columns("tbBearing")
+            Me.columntbDist = MyBase.Columns("tbDist")
+            Me.columntbXTE = MyBase.Columns("tbXTE")
+            Me.columntbSteer = MyBase.Columns("tbSteer")
+            Me.columncmbselectedPort = MyBase.Columns("cmbselectedPort")
+            Me.columntbInterval = MyBase.Columns("tbInterval")
+            Me.columnchkGLL = MyBase.Columns("chkGLL")
+            Me.columnchkRMC = MyBase.Columns("chkRMC")
+            Me.columnchkVTG = MyBase.Columns("chkVTG")
+            Me.columnchkZDA = MyBase.Columns("chkZDA")
+            Me.columnchkGGA = MyBase.Columns("chkGGA")
+            Me.columnchkGSA = MyBase.Columns("chkGSA")
+            Me.columnchkXTE = MyBase.Columns("chkXTE")
+            Me.columnchkRMB = MyBase.Columns("chkRMB")
+            Me.columnchkDTM = MyBase.Columns("chkDTM")
+            Me.columnchkCheckSum = MyBase.Columns("chkCheckSum")
+            Me.columncmbGLLmode = MyBase.Columns("cmbGLLmode")
+            Me.columncmbRMCmode = MyBase.Columns("cmbRMCmode")
+            Me.columncmbVTGmode = MyBase.Columns("cmbVTGmode")
+            Me.columncmbGGAmode = MyBase.Columns("cmbGGAmode")
+            Me.columncmbXTEmode = MyBase.Columns("cmbXTEmode")
+            Me.columncmbRMBmode = MyBase.Columns("cmbRMBmode")
+            Me.columncmbStatus = MyBase.Columns("cmbStatus")
+            Me.columnDescription = MyBase.Columns("Description")
+            Me.columnudPosUpdate = MyBase.Columns("udPosUpdate")
+            Me.columnWPLFilePath = MyBase.Columns("WPLFilePath")
         End Sub
     End Class
     

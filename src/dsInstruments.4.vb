@@ -1,21 +1,21 @@
-<System.Serializable(),  _
- System.ComponentModel.DesignerCategoryAttribute("code"),  _
- System.ComponentModel.ToolboxItem(True),  _
- System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
 Partial Public Class dsInstruments
     Inherits System.Data.DataSet
     
 #Region "Typed DataTable(s)"
 #Region "Typed DataRow(s)"
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class dtGPSRow
         Inherits System.Data.DataRow
+        Private tabledtGPS As dtGPSDataTable
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabledtGPS = CType(Me.Table,dtGPSDataTable)
+        End Sub
+
         
         ''' <summary>
-        ''' Each property of this row reads or writes one column of tableGPS. ID is a String but has
+        ''' Each property of this row reads or writes one column of tabledtGPS. ID is a String but has
         ''' no null check, unlike the other text columns, so reading a DBNull ID throws instead of
         ''' returning Nothing.
         ''' </summary>
@@ -25,7 +25,7 @@ Partial Public Class dsInstruments
                 Try 
                     ' Casting DBNull to String fails with InvalidCastException, which is what
                     ' sends a missing ID into the handler below.
-                    Return CType(Me(Me.tableGPS.IDColumn),String)
+                    Return CType(Me(Me.tabledtGPS.IDColumn),String)
                 Catch e As System.InvalidCastException
                     ' The cast failure is rethrown as StrongTypingException with the original as
                     ' its inner exception. The message is fixed German text naming the column, so
@@ -34,7 +34,7 @@ Partial Public Class dsInstruments
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.IDColumn) = value
+                Me(Me.tabledtGPS.IDColumn) = value
             End Set
         End Property
         
@@ -50,13 +50,13 @@ Partial Public Class dsInstruments
                 Else
                     ' The cast is only reached once the null check has passed, so it cannot meet
                     ' DBNull here.
-                    Return CType(Me(Me.tableGPS.DegreesInputBox1Column),String)
+                    Return CType(Me(Me.tabledtGPS.DegreesInputBox1Column),String)
                 End If
             End Get
             Set
                 ' The value is written as given, with no check of format or range. Turning the
                 ' text into degrees happens outside this row.
-                Me(Me.tableGPS.DegreesInputBox1Column) = value
+                Me(Me.tabledtGPS.DegreesInputBox1Column) = value
             End Set
         End Property
         
@@ -66,11 +66,11 @@ Partial Public Class dsInstruments
                 If Me.IsDegreesInputBox2Null Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.DegreesInputBox2Column),String)
+                    Return CType(Me(Me.tabledtGPS.DegreesInputBox2Column),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.DegreesInputBox2Column) = value
+                Me(Me.tabledtGPS.DegreesInputBox2Column) = value
             End Set
         End Property
         
@@ -84,11 +84,11 @@ Partial Public Class dsInstruments
                 If Me.IstbCourseNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbCourseColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbCourseColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbCourseColumn) = value
+                Me(Me.tabledtGPS.tbCourseColumn) = value
             End Set
         End Property
         
@@ -98,11 +98,11 @@ Partial Public Class dsInstruments
                 If Me.IstbVelocityNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbVelocityColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbVelocityColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbVelocityColumn) = value
+                Me(Me.tabledtGPS.tbVelocityColumn) = value
             End Set
         End Property
         
@@ -112,11 +112,11 @@ Partial Public Class dsInstruments
                 If Me.IstbAltitudeNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbAltitudeColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbAltitudeColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbAltitudeColumn) = value
+                Me(Me.tabledtGPS.tbAltitudeColumn) = value
             End Set
         End Property
         
@@ -130,11 +130,11 @@ Partial Public Class dsInstruments
                 If Me.IsDateTimePicker2Null Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.DateTimePicker2Column),String)
+                    Return CType(Me(Me.tabledtGPS.DateTimePicker2Column),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.DateTimePicker2Column) = value
+                Me(Me.tabledtGPS.DateTimePicker2Column) = value
             End Set
         End Property
         
@@ -144,11 +144,11 @@ Partial Public Class dsInstruments
                 If Me.IsDateTimePicker1Null Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.DateTimePicker1Column),String)
+                    Return CType(Me(Me.tabledtGPS.DateTimePicker1Column),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.DateTimePicker1Column) = value
+                Me(Me.tabledtGPS.DateTimePicker1Column) = value
             End Set
         End Property
         
@@ -162,11 +162,11 @@ Partial Public Class dsInstruments
                 If Me.IsudUTCOffsetNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.udUTCOffsetColumn),String)
+                    Return CType(Me(Me.tabledtGPS.udUTCOffsetColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.udUTCOffsetColumn) = value
+                Me(Me.tabledtGPS.udUTCOffsetColumn) = value
             End Set
         End Property
         
@@ -176,11 +176,11 @@ Partial Public Class dsInstruments
                 If Me.IstbMagVarNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbMagVarColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbMagVarColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbMagVarColumn) = value
+                Me(Me.tabledtGPS.tbMagVarColumn) = value
             End Set
         End Property
         
@@ -190,11 +190,11 @@ Partial Public Class dsInstruments
                 If Me.IslblEWNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.lblEWColumn),String)
+                    Return CType(Me(Me.tabledtGPS.lblEWColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.lblEWColumn) = value
+                Me(Me.tabledtGPS.lblEWColumn) = value
             End Set
         End Property
         
@@ -208,11 +208,11 @@ Partial Public Class dsInstruments
                 If Me.IstbPDOPNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbPDOPColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbPDOPColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbPDOPColumn) = value
+                Me(Me.tabledtGPS.tbPDOPColumn) = value
             End Set
         End Property
         
@@ -222,11 +222,11 @@ Partial Public Class dsInstruments
                 If Me.IstbHDOPNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbHDOPColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbHDOPColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbHDOPColumn) = value
+                Me(Me.tabledtGPS.tbHDOPColumn) = value
             End Set
         End Property
         
@@ -236,11 +236,11 @@ Partial Public Class dsInstruments
                 If Me.IstbVDOPNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbVDOPColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbVDOPColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbVDOPColumn) = value
+                Me(Me.tabledtGPS.tbVDOPColumn) = value
             End Set
         End Property
         
@@ -250,11 +250,11 @@ Partial Public Class dsInstruments
                 If Me.IstbHeightNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbHeightColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbHeightColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbHeightColumn) = value
+                Me(Me.tabledtGPS.tbHeightColumn) = value
             End Set
         End Property
         
@@ -267,11 +267,11 @@ Partial Public Class dsInstruments
                 If Me.IstbSatsNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbSatsColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbSatsColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbSatsColumn) = value
+                Me(Me.tabledtGPS.tbSatsColumn) = value
             End Set
         End Property
         
@@ -283,13 +283,13 @@ Partial Public Class dsInstruments
         Public Property optFix0() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.optFix0Column),Boolean)
+                    Return CType(Me(Me.tabledtGPS.optFix0Column),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""optFix0""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.optFix0Column) = value
+                Me(Me.tabledtGPS.optFix0Column) = value
             End Set
         End Property
         
@@ -297,13 +297,13 @@ Partial Public Class dsInstruments
         Public Property optFix1() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.optFix1Column),Boolean)
+                    Return CType(Me(Me.tabledtGPS.optFix1Column),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""optFix1""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.optFix1Column) = value
+                Me(Me.tabledtGPS.optFix1Column) = value
             End Set
         End Property
         
@@ -317,11 +317,11 @@ Partial Public Class dsInstruments
                 If Me.IsoptFix2Null Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.optFix2Column),String)
+                    Return CType(Me(Me.tabledtGPS.optFix2Column),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.optFix2Column) = value
+                Me(Me.tabledtGPS.optFix2Column) = value
             End Set
         End Property
         
@@ -333,13 +333,13 @@ Partial Public Class dsInstruments
         Public Property rbNormal() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.rbNormalColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.rbNormalColumn),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""rbNormal""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.rbNormalColumn) = value
+                Me(Me.tabledtGPS.rbNormalColumn) = value
             End Set
         End Property
         
@@ -347,13 +347,13 @@ Partial Public Class dsInstruments
         Public Property rbAuto() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.rbAutoColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.rbAutoColumn),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""rbAuto""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.rbAutoColumn) = value
+                Me(Me.tabledtGPS.rbAutoColumn) = value
             End Set
         End Property
         
@@ -361,13 +361,13 @@ Partial Public Class dsInstruments
         Public Property rbNavigate() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.rbNavigateColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.rbNavigateColumn),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""rbNavigate""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.rbNavigateColumn) = value
+                Me(Me.tabledtGPS.rbNavigateColumn) = value
             End Set
         End Property
         
@@ -381,11 +381,11 @@ Partial Public Class dsInstruments
                 If Me.IschkGPSNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.chkGPSColumn),String)
+                    Return CType(Me(Me.tabledtGPS.chkGPSColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.chkGPSColumn) = value
+                Me(Me.tabledtGPS.chkGPSColumn) = value
             End Set
         End Property
         
@@ -395,11 +395,11 @@ Partial Public Class dsInstruments
                 If Me.IschkWAASNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.chkWAASColumn),String)
+                    Return CType(Me(Me.tabledtGPS.chkWAASColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.chkWAASColumn) = value
+                Me(Me.tabledtGPS.chkWAASColumn) = value
             End Set
         End Property
         
@@ -409,11 +409,11 @@ Partial Public Class dsInstruments
                 If Me.IstbBearingNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbBearingColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbBearingColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbBearingColumn) = value
+                Me(Me.tabledtGPS.tbBearingColumn) = value
             End Set
         End Property
         
@@ -423,11 +423,11 @@ Partial Public Class dsInstruments
                 If Me.IstbDistNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbDistColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbDistColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbDistColumn) = value
+                Me(Me.tabledtGPS.tbDistColumn) = value
             End Set
         End Property
         
@@ -437,11 +437,11 @@ Partial Public Class dsInstruments
                 If Me.IstbXTENull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbXTEColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbXTEColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbXTEColumn) = value
+                Me(Me.tabledtGPS.tbXTEColumn) = value
             End Set
         End Property
         
@@ -451,11 +451,11 @@ Partial Public Class dsInstruments
                 If Me.IstbSteerNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbSteerColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbSteerColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbSteerColumn) = value
+                Me(Me.tabledtGPS.tbSteerColumn) = value
             End Set
         End Property
         
@@ -467,13 +467,13 @@ Partial Public Class dsInstruments
         Public Property cmbselectedPort() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.cmbselectedPortColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbselectedPortColumn),Integer)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""cmbselectedPort""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.cmbselectedPortColumn) = value
+                Me(Me.tabledtGPS.cmbselectedPortColumn) = value
             End Set
         End Property
         
@@ -486,11 +486,11 @@ Partial Public Class dsInstruments
                 If Me.IstbIntervalNull Then
                     Return Nothing
                 Else
-                    Return CType(Me(Me.tableGPS.tbIntervalColumn),String)
+                    Return CType(Me(Me.tabledtGPS.tbIntervalColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableGPS.tbIntervalColumn) = value
+                Me(Me.tabledtGPS.tbIntervalColumn) = value
             End Set
         End Property
         
@@ -502,13 +502,13 @@ Partial Public Class dsInstruments
         Public Property chkGLL() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.chkGLLColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkGLLColumn),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""chkGLL""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.chkGLLColumn) = value
+                Me(Me.tabledtGPS.chkGLLColumn) = value
             End Set
         End Property
         
@@ -516,13 +516,13 @@ Partial Public Class dsInstruments
         Public Property chkRMC() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.chkRMCColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkRMCColumn),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""chkRMC""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.chkRMCColumn) = value
+                Me(Me.tabledtGPS.chkRMCColumn) = value
             End Set
         End Property
         
@@ -530,13 +530,13 @@ Partial Public Class dsInstruments
         Public Property chkVTG() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.chkVTGColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkVTGColumn),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""chkVTG""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.chkVTGColumn) = value
+                Me(Me.tabledtGPS.chkVTGColumn) = value
             End Set
         End Property
         
@@ -544,13 +544,13 @@ Partial Public Class dsInstruments
         Public Property chkZDA() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableGPS.chkZDAColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkZDAColumn),Boolean)
                 Catch e As System.InvalidCastException
                     Throw New System.Data.StrongTypingException("Der Wert für die ""chkZDA""-Spalte ist DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableGPS.chkZDAColumn) = value
+                Me(Me.tabledtGPS.chkZDAColumn) = value
             End Set
         End Property
         

@@ -4,23 +4,15 @@ Option Explicit On
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
-<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
- Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("dsInstruments"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class dsInstruments
     Inherits Global.System.Data.DataSet
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class dtGPSRow
         Inherits Global.System.Data.DataRow
         
         ''' <summary>
         ''' Each property reads and writes one DtGPS column through the row indexer, using the
-        ''' column objects held by tableDtGPS rather than column names. DebuggerNonUserCode makes
+        ''' column objects held by tabledtGPS rather than column names. DebuggerNonUserCode makes
         ''' the debugger step over these accessors.
         ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -30,7 +22,7 @@ Partial Public Class dsInstruments
                 ' rethrown, so callers get StrongTypingException and never False. Check for null
                 ' before reading a row that may be unset.
                 Try 
-                    Return CType(Me(Me.tableDtGPS.chkGGAColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkGGAColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     ' The message always names DBNull, but any failed cast ends up here. The inner
                     ' exception keeps the actual cause.
@@ -40,7 +32,7 @@ Partial Public Class dsInstruments
             Set
                 ' The write goes through DataRow, so column change events fire and the edit is
                 ' tracked like any other change to the row.
-                Me(Me.tableDtGPS.chkGGAColumn) = value
+                Me(Me.tabledtGPS.chkGGAColumn) = value
             End Set
         End Property
         
@@ -51,13 +43,13 @@ Partial Public Class dsInstruments
         Public Property chkGSA() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.chkGSAColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkGSAColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkGSA in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.chkGSAColumn) = value
+                Me(Me.tabledtGPS.chkGSAColumn) = value
             End Set
         End Property
         
@@ -65,13 +57,13 @@ Partial Public Class dsInstruments
         Public Property chkXTE() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.chkXTEColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkXTEColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkXTE in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.chkXTEColumn) = value
+                Me(Me.tabledtGPS.chkXTEColumn) = value
             End Set
         End Property
         
@@ -79,13 +71,13 @@ Partial Public Class dsInstruments
         Public Property chkRMB() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.chkRMBColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkRMBColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkRMB in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.chkRMBColumn) = value
+                Me(Me.tabledtGPS.chkRMBColumn) = value
             End Set
         End Property
         
@@ -93,13 +85,13 @@ Partial Public Class dsInstruments
         Public Property chkDTM() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.chkDTMColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkDTMColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkDTM in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.chkDTMColumn) = value
+                Me(Me.tabledtGPS.chkDTMColumn) = value
             End Set
         End Property
         
@@ -109,13 +101,13 @@ Partial Public Class dsInstruments
                 Try 
                     ' An unset checksum flag is an exception, not False. Code that reads it must
                     ' handle StrongTypingException or make sure the column was written first.
-                    Return CType(Me(Me.tableDtGPS.chkCheckSumColumn),Boolean)
+                    Return CType(Me(Me.tabledtGPS.chkCheckSumColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column chkCheckSum in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.chkCheckSumColumn) = value
+                Me(Me.tabledtGPS.chkCheckSumColumn) = value
             End Set
         End Property
         
@@ -126,13 +118,13 @@ Partial Public Class dsInstruments
                     ' VB's CType from Object converts compatible stored values, such as other
                     ' numeric types, to Integer. A value that converts but does not fit in Integer
                     ' raises OverflowException, and this Catch does not wrap that.
-                    Return CType(Me(Me.tableDtGPS.cmbGLLmodeColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbGLLmodeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column cmbGLLmode in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.cmbGLLmodeColumn) = value
+                Me(Me.tabledtGPS.cmbGLLmodeColumn) = value
             End Set
         End Property
         
@@ -142,13 +134,13 @@ Partial Public Class dsInstruments
                 Try 
                     ' Uses the same rule as cmbGLLmode: DBNull becomes StrongTypingException, and
                     ' an out-of-range value becomes OverflowException.
-                    Return CType(Me(Me.tableDtGPS.cmbRMCmodeColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbRMCmodeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column cmbRMCmode in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.cmbRMCmodeColumn) = value
+                Me(Me.tabledtGPS.cmbRMCmodeColumn) = value
             End Set
         End Property
         
@@ -156,13 +148,13 @@ Partial Public Class dsInstruments
         Public Property cmbVTGmode() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.cmbVTGmodeColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbVTGmodeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column cmbVTGmode in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.cmbVTGmodeColumn) = value
+                Me(Me.tabledtGPS.cmbVTGmodeColumn) = value
             End Set
         End Property
         
@@ -170,13 +162,13 @@ Partial Public Class dsInstruments
         Public Property cmbGGAmode() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.cmbGGAmodeColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbGGAmodeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column cmbGGAmode in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.cmbGGAmodeColumn) = value
+                Me(Me.tabledtGPS.cmbGGAmodeColumn) = value
             End Set
         End Property
         
@@ -184,13 +176,13 @@ Partial Public Class dsInstruments
         Public Property cmbXTEmode() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.cmbXTEmodeColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbXTEmodeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column cmbXTEmode in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.cmbXTEmodeColumn) = value
+                Me(Me.tabledtGPS.cmbXTEmodeColumn) = value
             End Set
         End Property
         
@@ -198,13 +190,13 @@ Partial Public Class dsInstruments
         Public Property cmbRMBmode() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableDtGPS.cmbRMBmodeColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbRMBmodeColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column cmbRMBmode in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.cmbRMBmodeColumn) = value
+                Me(Me.tabledtGPS.cmbRMBmodeColumn) = value
             End Set
         End Property
         
@@ -214,13 +206,13 @@ Partial Public Class dsInstruments
                 Try 
                     ' Status follows the mode columns: there is no default value, and an unset
                     ' value throws on read.
-                    Return CType(Me(Me.tableDtGPS.cmbStatusColumn),Integer)
+                    Return CType(Me(Me.tabledtGPS.cmbStatusColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column cmbStatus in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.cmbStatusColumn) = value
+                Me(Me.tabledtGPS.cmbStatusColumn) = value
             End Set
         End Property
         
@@ -231,13 +223,13 @@ Partial Public Class dsInstruments
                     ' Description is a String but does not tolerate null. CType of DBNull to
                     ' String fails, so an unset Description throws, while udPosUpdate and
                     ' WPLFilePath return String.Empty.
-                    Return CType(Me(Me.tableDtGPS.DescriptionColumn),String)
+                    Return CType(Me(Me.tabledtGPS.DescriptionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column Description in table DtGPS is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableDtGPS.DescriptionColumn) = value
+                Me(Me.tabledtGPS.DescriptionColumn) = value
             End Set
         End Property
         
@@ -250,13 +242,13 @@ Partial Public Class dsInstruments
                 If Me.IsudPosUpdateNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me.tableDtGPS.udPosUpdateColumn),String)
+                    Return CType(Me(Me.tabledtGPS.udPosUpdateColumn),String)
                 End If
             End Get
             Set
                 ' Assigning String.Empty stores an empty string, not DBNull. It reads back the
                 ' same as unset, but IsudPosUpdateNull then returns False.
-                Me(Me.tableDtGPS.udPosUpdateColumn) = value
+                Me(Me.tabledtGPS.udPosUpdateColumn) = value
             End Set
         End Property
         
@@ -268,11 +260,11 @@ Partial Public Class dsInstruments
                 If Me.IsWPLFilePathNull Then
                     Return String.Empty
                 Else
-                    Return CType(Me(Me.tableDtGPS.WPLFilePathColumn),String)
+                    Return CType(Me(Me.tabledtGPS.WPLFilePathColumn),String)
                 End If
             End Get
             Set
-                Me(Me.tableDtGPS.WPLFilePathColumn) = value
+                Me(Me.tabledtGPS.WPLFilePathColumn) = value
             End Set
         End Property
         
@@ -280,197 +272,197 @@ Partial Public Class dsInstruments
         Public Function IsIDNull() As Boolean
             ' IsNull is True only for DBNull in the column. An empty string or zero stored there
             ' counts as set.
-            Return Me.IsNull(Me.tableDtGPS.IDColumn)
+            Return Me.IsNull(Me.tabledtGPS.IDColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetIDNull()
             ' Clearing writes Convert.DBNull, the one value IsIDNull reports as null. If the
             ' column does not allow DBNull, this assignment throws instead of clearing.
-            Me(Me.tableDtGPS.IDColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.IDColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsDegreesInputBox1Null() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.DegreesInputBox1Column)
+            Return Me.IsNull(Me.tabledtGPS.DegreesInputBox1Column)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetDegreesInputBox1Null()
             ' The two degree boxes are separate columns. Clearing one leaves the other unchanged,
             ' so a caller resetting a position must clear both.
-            Me(Me.tableDtGPS.DegreesInputBox1Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.DegreesInputBox1Column) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsDegreesInputBox2Null() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.DegreesInputBox2Column)
+            Return Me.IsNull(Me.tabledtGPS.DegreesInputBox2Column)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetDegreesInputBox2Null()
-            Me(Me.tableDtGPS.DegreesInputBox2Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.DegreesInputBox2Column) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbCourseNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbCourseColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbCourseColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbCourseNull()
             ' Clearing the course leaves velocity and altitude untouched; each column is reset on
             ' its own.
-            Me(Me.tableDtGPS.tbCourseColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbCourseColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbVelocityNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbVelocityColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbVelocityColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbVelocityNull()
-            Me(Me.tableDtGPS.tbVelocityColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbVelocityColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbAltitudeNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbAltitudeColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbAltitudeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbAltitudeNull()
-            Me(Me.tableDtGPS.tbAltitudeColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbAltitudeColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsDateTimePicker2Null() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.DateTimePicker2Column)
+            Return Me.IsNull(Me.tabledtGPS.DateTimePicker2Column)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetDateTimePicker2Null()
             ' Store unset as DBNull rather than a placeholder date, so that IsDateTimePicker2Null
             ' stays a reliable test for a missing value.
-            Me(Me.tableDtGPS.DateTimePicker2Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.DateTimePicker2Column) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsDateTimePicker1Null() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.DateTimePicker1Column)
+            Return Me.IsNull(Me.tabledtGPS.DateTimePicker1Column)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetDateTimePicker1Null()
             ' Uses the same rule as DateTimePicker2: DBNull is the only unset marker, and any
             ' stored date counts as set.
-            Me(Me.tableDtGPS.DateTimePicker1Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.DateTimePicker1Column) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsudUTCOffsetNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.udUTCOffsetColumn)
+            Return Me.IsNull(Me.tabledtGPS.udUTCOffsetColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetudUTCOffsetNull()
             ' After this call, IsudUTCOffsetNull returns True. An offset of zero is a real value
             ' and does not read as unset.
-            Me(Me.tableDtGPS.udUTCOffsetColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.udUTCOffsetColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbMagVarNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbMagVarColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbMagVarColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbMagVarNull()
-            Me(Me.tableDtGPS.tbMagVarColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbMagVarColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IslblEWNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.lblEWColumn)
+            Return Me.IsNull(Me.tabledtGPS.lblEWColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetlblEWNull()
             ' The east/west label is cleared independently of tbMagVar, so a cleared label can sit
             ' beside a stored variation value.
-            Me(Me.tableDtGPS.lblEWColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.lblEWColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbPDOPNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbPDOPColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbPDOPColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbPDOPNull()
             ' PDOP, HDOP and VDOP are cleared one at a time. Resetting all three needs three
             ' calls.
-            Me(Me.tableDtGPS.tbPDOPColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbPDOPColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbHDOPNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbHDOPColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbHDOPColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbHDOPNull()
-            Me(Me.tableDtGPS.tbHDOPColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbHDOPColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbVDOPNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbVDOPColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbVDOPColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbVDOPNull()
-            Me(Me.tableDtGPS.tbVDOPColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbVDOPColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbHeightNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbHeightColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbHeightColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbHeightNull()
-            Me(Me.tableDtGPS.tbHeightColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbHeightColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IstbSatsNull() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.tbSatsColumn)
+            Return Me.IsNull(Me.tabledtGPS.tbSatsColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SettbSatsNull()
             ' A satellite count of zero is stored and reads as set. Only this call makes
             ' IstbSatsNull return True.
-            Me(Me.tableDtGPS.tbSatsColumn) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.tbSatsColumn) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsoptFix0Null() As Boolean
             ' optFix0 and optFix1 are separate columns. Each is tested and cleared on its own, so
             ' both, one or neither may be set at once.
-            Return Me.IsNull(Me.tableDtGPS.optFix0Column)
+            Return Me.IsNull(Me.tabledtGPS.optFix0Column)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetoptFix0Null()
-            Me(Me.tableDtGPS.optFix0Column) = Global.System.Convert.DBNull
+            Me(Me.tabledtGPS.optFix0Column) = Global.System.Convert.DBNull
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsoptFix1Null() As Boolean
-            Return Me.IsNull(Me.tableDtGPS.optFix1Column)
+            Return Me.IsNull(Me.tabledtGPS.optFix1Column)
         End Function
         
     End Class
