@@ -64,7 +64,7 @@ Public NotInheritable Class frmAbout
 
         ' Appends to the designer caption "Settings saved to:", so this must run only once per
         ' form instance.
-        lblSettingsLocation.Text &= AppSettings.SettingsFile.FullName.ToString & "."
+        lblSettingsLocation.Text &= AppDataFolder.FullName & "\appsettings.xml" & "."
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

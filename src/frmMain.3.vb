@@ -8,121 +8,19 @@ Partial Public Class frmMain
 #Region " (Public) Event handlers "
 
     ''' <summary>
-    ''' Shows the single "Base Velocity" tab, reusing an open one found by its window text rather
-    ''' than creating a second.
+    ''' Opens a chosen speed log instrument, selecting its tab when it is open already.
     ''' </summary>
-    Private Sub miwBaseVelocity_Click(ByVal sender As Object, ByVal e As EventArgs)
-
-        Dim txtBaseVelocity As String
-        Dim bvlBaseVelocity As BaseVelocity
-        ' Every control in the Document situation is cast to TabbedDocument, so a document of any
-        ' other type makes the cast throw.
-        Dim dtoDocTab As TD.SandDock.TabbedDocument
-        Dim intCopy As Integer
-        Dim dcoSituation As DockControl()
-        Dim colPackets As ArrayList
-
-        ' Create the packet list.
-        colPackets = New ArrayList()
-
-        ' Detect how many tabs there are in this window.
-        dcoSituation = Me.dockingManager.GetDockControls(DockSituation.Document)
-
-        ' Look and search for the tab called "Base Velocity".
-        For intCopy = 0 To (dcoSituation.Length - 1) Step 1
-
-            ' Grab the tabbed document pointer.
-            dtoDocTab = CType(dcoSituation(intCopy), TabbedDocument)
-
-            ' Has this tab got "Base Velocity" as a Window Text?
-            If dtoDocTab.Text = "Base Velocity" Then
-
-                ' Yep, bring this tab to the front.
-                dtoDocTab.Open()
-                ' Returning on the first match means no new tab is created when one already
-                ' exists.
-                Exit Sub
-
-            End If
-
-        Next
-
-        ' Tab window.
-        txtBaseVelocity = "Base Velocity"
-
-        ' Create the base velocity packet window.
-        bvlBaseVelocity = New BaseVelocity()
-
-        ' Add the base velocity tab to the document view.
-        bvlBaseVelocity.Manager = Me.dockingManager
-        ' This text is the key the search loop above matches on, so it must stay equal to "Base
-        ' Velocity" or duplicate tabs will open.
-        bvlBaseVelocity.Text = txtBaseVelocity
-        ' The tab caption is taken from the window text so the visible name and the lookup key
-        ' never differ.
-        bvlBaseVelocity.TabText = bvlBaseVelocity.Text
-
-        ' Emphasise that the tab has been selected.
-        bvlBaseVelocity.Open()
-
+    Private Sub miwBaseVelocity_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnVelocity.Click
+        Dim row As DataRow = ChooseInstrument("VBW", InstrumentsData.dtVelocity, GetType(BaseVelocity), "Base Velocity")
+        If row IsNot Nothing Then OpenInstrumentDocument(Of BaseVelocity)(CStr(row("ID")), InstrumentCaption(row))
     End Sub
 
     ''' <summary>
-    ''' Shows the single "Base Custom" tab, reusing an open one found by its window text rather than
-    ''' creating a second.
+    ''' Opens a chosen custom sentences instrument, selecting its tab when it is open already.
     ''' </summary>
-    Private Sub miwBaseCustom_Click(ByVal sender As Object, ByVal e As EventArgs)
-
-        Dim txtBaseCustom As String
-        Dim bcmBaseCustom As BaseCustom
-        Dim colPackets As ArrayList
-        Dim dtoDocTab As TD.SandDock.TabbedDocument
-        Dim intCopy As Integer
-        Dim dcoSituation As DockControl()
-
-        ' Create the packet list.
-        colPackets = New ArrayList()
-
-        ' Detect how many tabs there are in this window.
-        dcoSituation = Me.dockingManager.GetDockControls(DockSituation.Document)
-
-        ' Look and search for the tab called "Base Custom".
-        For intCopy = 0 To (dcoSituation.Length - 1) Step 1
-
-            ' Grab the tabbed document pointer.
-            dtoDocTab = CType(dcoSituation(intCopy), TabbedDocument)
-
-            ' Has this tab got "Base Custom" as a Window Text?
-            If dtoDocTab.Text = "Base Custom" Then
-
-                ' Yep, bring this tab to the front.
-                dtoDocTab.Open()
-                ' Returning on the first match means no new tab is created when one already
-                ' exists.
-                Exit Sub
-
-            End If
-
-        Next
-
-        ' Tab window.
-        txtBaseCustom = "Base Custom"
-
-        ' Create the Base Custom packet window.
-        bcmBaseCustom = New BaseCustom()
-
-        ' Add the base custom tab to the document view.
-        bcmBaseCustom.Manager = Me.dockingManager
-        ' This text is the key the search loop above matches on, so it must stay equal to "Base
-        ' Custom" or duplicate tabs will open.
-        bcmBaseCustom.Text = txtBaseCustom
-        ' The tab caption is taken from the window text so the visible name and the lookup key
-        ' never differ.
-        bcmBaseCustom.TabText = bcmBaseCustom.Text
-
-        ' Emphasise that the tab has been selected.
-        bcmBaseCustom.Open()
-
+    Private Sub miwBaseCustom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCustom.Click
+        Dim row As DataRow = ChooseInstrument("Custom", InstrumentsData.dtCustom, GetType(BaseCustom), "Base Custom")
+        If row IsNot Nothing Then OpenInstrumentDocument(Of BaseCustom)(CStr(row("ID")), InstrumentCaption(row))
     End Sub
 
     ''' <summary>
@@ -169,7 +67,7 @@ Partial Public Class frmMain
         stgPortCommunication = New BaseCommSettings()
 
         ' Add the settings tab to the document view.
-        stgPortCommunication.Manager = Me.dockingManager
+        stgPortCommunication.Manager = Me.SandDockManager1
         ' No search loop in this class matches this text, so an open settings tab is never brought
         ' forward by name.
         stgPortCommunication.Text = "Transmit Base Packet"
@@ -256,28 +154,28 @@ Partial Public Class frmMain
         Dim objMaskedTextBox As MaskedTextBox
 
         ' Is the active control a rich text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
 
             objRichTextBox = New RichTextBox()
-            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             objRichTextBox.Undo()
 
         End If
 
         ' Is the active control a text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
 
             objTextBox = New TextBox()
-            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             objTextBox.Undo()
 
         End If
 
         ' Is the active control a masked text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
 
             objMaskedTextBox = New MaskedTextBox()
-            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             objMaskedTextBox.Undo()
 
         End If
@@ -297,28 +195,28 @@ Partial Public Class frmMain
         Dim objMaskedTextBox As MaskedTextBox
 
         ' Is the active control a rich text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
 
             objRichTextBox = New RichTextBox()
-            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             objRichTextBox.Cut()
 
         End If
 
         ' Is the active control a text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
 
             objTextBox = New TextBox()
-            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             objTextBox.Cut()
 
         End If
 
         ' Is the active control a masked text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
 
             objMaskedTextBox = New MaskedTextBox()
-            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             objMaskedTextBox.Cut()
 
         End If
@@ -338,37 +236,37 @@ Partial Public Class frmMain
         Dim objMaskedTextBox As MaskedTextBox
 
         ' Is the active control a rich text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
 
             objRichTextBox = New RichTextBox()
-            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             objRichTextBox.Copy()
 
         End If
 
         ' Is the active control a rich text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
 
             objSecondRichTextBox = New RichTextBox()
-            objSecondRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objSecondRichTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             objSecondRichTextBox.Copy()
 
         End If
 
         ' Is the active control a text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
 
             objTextBox = New TextBox()
-            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             objTextBox.Copy()
 
         End If
 
         ' Is the active control a masked text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
 
             objMaskedTextBox = New MaskedTextBox()
-            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             objMaskedTextBox.Copy()
 
         End If
@@ -387,37 +285,37 @@ Partial Public Class frmMain
         Dim objMaskedTextBox As MaskedTextBox
 
         ' Is the active control a rich text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
 
             objRichTextBox = New RichTextBox()
-            objRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objRichTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             objRichTextBox.Clear()
 
         End If
 
         ' Is the active control a rich text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
 
             objSecondRichTextBox = New RichTextBox()
-            objSecondRichTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            objSecondRichTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             objSecondRichTextBox.Clear()
 
         End If
 
         ' Is the active control a text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
 
             objTextBox = New TextBox()
-            objTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            objTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             objTextBox.Clear()
 
         End If
 
         ' Is the active control a masked text box?
-        If TypeOf Me.dockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf Me.SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
 
             objMaskedTextBox = New MaskedTextBox()
-            objMaskedTextBox = CType(Me.dockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            objMaskedTextBox = CType(Me.SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             objMaskedTextBox.Clear()
 
         End If

@@ -32,12 +32,4 @@ Partial Class frmMain
         InitializeComponent()
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If splash.showLicForm Then
-            splash.lblLoading.Visible = False
-            splash.btnContinue.Visible = True
-        Else
-            splash.Close()
-        End If
-    End Sub
 End Class

@@ -3,27 +3,25 @@ Imports TD.SandDock
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private _dtdIp As DockControl
-
     Friend Sub _FakeFindComponentsEtc()
-        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
-            rtb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb = CType(SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             rtb.Cut()
         End If
-        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
+        If TypeOf SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
-            rtb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, RichTextBox)
+            rtb = CType(SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
             rtb.Cut()
         End If
-        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is TextBox Then
+        If TypeOf SandDockManager1.ActiveTabbedDocument.ActiveControl Is TextBox Then
             Dim tb As New TextBox
-            tb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, TextBox)
+            tb = CType(SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBox)
             tb.Cut()
         End If
-        If TypeOf MyDockingManager.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
+        If TypeOf SandDockManager1.ActiveTabbedDocument.ActiveControl Is MaskedTextBox Then
             Dim mtb As New MaskedTextBox
-            mtb = CType(MyDockingManager.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
+            mtb = CType(SandDockManager1.ActiveTabbedDocument.ActiveControl, MaskedTextBox)
             mtb.Cut()
         End If
     End Sub
@@ -32,43 +30,43 @@ Partial Public Class frmMain
     Private Sub _mnuBrackets_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The clipboard is cleared before the cut.
         Clipboard.Clear()
-        _mwRTB.Cut()
+        rtbTrace.Cut()
     End Sub
 
     Private Sub _mnuLink1Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Clipboard.Clear()
-        _mwRTB.Copy()
+        rtbTrace.Copy()
     End Sub
 
     Private Sub _mnuLink2Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        _mwRTB.Paste()
+        rtbTrace.Paste()
     End Sub
 
     Private Sub _mnuLink3Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        _mwRTB.Undo()
+        rtbTrace.Undo()
     End Sub
 
     Private Sub _mnuL4Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        _mwRTB.SelectAll()
+        rtbTrace.SelectAll()
     End Sub
 
     Private Sub _PanelEvFilter_ShowControlContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs)
-        _mnuScm.Show(e.DockControl, e.Position)
+        cmnuWindow.Show(e.DockControl, e.Position)
     End Sub
 
     Private Sub tsbConnect_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Me._dtdIp.Focus()
+        Me._activeDockControl.Focus()
     End Sub
 
     Private Sub _tsbNewScmWin_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             ' Tabbed documents are opened with OnScreenActivate and the method returns; other dock
             ' controls use the plain Open. Errors are ignored.
-            If TypeOf _dtdIp Is UserTabbedDocument Then
-                _dtdIp.Open(WindowOpenMethod.OnScreenActivate)
+            If TypeOf _activeDockControl Is UserTabbedDocument Then
+                _activeDockControl.Open(WindowOpenMethod.OnScreenActivate)
                 Exit Sub
             End If
-            _dtdIp.Open()
+            _activeDockControl.Open()
         Catch ex As Exception
         End Try
 
@@ -77,37 +75,26 @@ Partial Public Class frmMain
     Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
 
-            If TypeOf _dtdIp Is UserTabbedDocument Then
-                _dtdIp.Open(WindowOpenMethod.OnScreenActivate)
+            If TypeOf _activeDockControl Is UserTabbedDocument Then
+                _activeDockControl.Open(WindowOpenMethod.OnScreenActivate)
                 Exit Sub
             End If
             ' Toggles the active state of a pane that is not a tabbed document.
-            _dtdIp.IsActive = Not (_dtdIp.IsActive)
+            _activeDockControl.IsActive = Not (_activeDockControl.IsActive)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub tsbDistributionModeState_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        _dtdIp.Close()
+        _activeDockControl.Close()
     End Sub
 
-    Private Sub _mnuModeSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        If Not _mnuModeSettings.Checked Then
-            _mnuModeSettings.Text = ""
-            tsbModeSettings.Text = ""
-        Else
-            _mnuModeSettings.Text = ""
-            tsbModeSettings.Text = ""
-        End If
-    End Sub
-
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim fnamesSC() As String
         Dim fnamesWork As String
         Dim tmpSB As System.Text.StringBuilder
 
         Dim setx As dsSettings.dtStateSettingsRow
-        Dim acs As BaseCommSettings
 
         Dim _tabCounter As TabbedDocument
         Dim ddcAry() As DockControl
@@ -116,14 +103,13 @@ Partial Public Class frmMain
 
         ' Set before anything else, so that code run by the DoEvents calls below already sees that
         ' the form is exiting.
-        bExitRequested = True
-        mySubs._PutBackEsc()
+        IsClosing = True
         Application.DoEvents()
 
         ' One failing port ends the loop for the remaining ports, and the error is swallowed so
         ' that closing still goes on.
         Try
-            For Each comPort As System.IO.Ports.SerialPort In SerialPorts
+            For Each comPort As System.IO.Ports.SerialPort In PortList
                 If comPort.IsOpen Then
                     ' RTS and DTR are lowered and both buffers are discarded before Close, so
                     ' pending bytes are dropped rather than sent during shutdown.
@@ -142,7 +128,7 @@ Partial Public Class frmMain
         ' Starts at -1, so with no documents the join loop below runs zero times.
         strCount = -1
 
-        ddcAry = MyDockingManager.GetDockControls(DockSituation.Document)
+        ddcAry = SandDockManager1.GetDockControls(DockSituation.Document)
         For Each _tabCounter In ddcAry
             strCount = strCount + 1
             ' Only the first 100 document tags are kept, but strCount still counts every document.
@@ -154,24 +140,23 @@ Partial Public Class frmMain
         Next
 
         Application.DoEvents()
-        acs = New BaseCommSettings
-        acs.Save()
+        zYDNAiXPpO()
 
         tmpSB = New System.Text.StringBuilder
         For scCount = 0 To strCount
             tmpSB.Append(fnamesSC(scCount))
             If scCount < strCount Then
-                tmpSB.Append("")
+                tmpSB.Append(";")
             End If
         Next
 
         fnamesWork = tmpSB.ToString
-        ' Cleared first, so the saved settings hold just this one state row with the joined
-        ' document names.
-        cfg.Clear()
-        setx = Config.NewStateSettingsRow(cfg)
-        setx.strStateSettingsMisc = fnamesWork
-        cfg.dtStateSettings.AdddtStateSettingsRow(setx)
+        ' The state table is cleared first, so it holds just this one row with the joined
+        ' document IDs.
+        SettingsData.dtStateSettings.Clear()
+        setx = SettingsData.dtStateSettings.NewdtStateSettingsRow()
+        setx.strAppsToRestore = fnamesWork
+        SettingsData.dtStateSettings.AdddtStateSettingsRow(setx)
         SaveSettings()
     End Sub
 

@@ -3,7 +3,7 @@ Partial Public Class frmMain
 
     Private _activeDockControl As TD.SandDock.DockControl
 
-    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim settingsRow As dsSettings.dtGeneralSettingsRow
         Dim registeredTo As String
@@ -11,144 +11,121 @@ Partial Public Class frmMain
         Dim windowNames As String()
         Dim stateRow As dsSettings.dtStateSettingsRow
 
-        version = My.Application.Info.Version.ToString
-        Me.Text = "<string 4>" & version
-        If IsRegistered() Then
-            registeredTo = DirectCast(My.Computer.Registry.GetValue("<string 5>", "<string 6>", Nothing), String)
-            Me.Text = Me.Text & Globals.RegisteredToText & registeredTo
+        If splash.showLicForm Then
+            splash.lblWait.Visible = False
+            splash.Button2.Visible = True
         Else
-            Me.Text = Me.Text & Globals.UnregisteredText
+            splash.Close()
         End If
 
-        tssStatus.Text = "<string 7>"
-        LoadGeneralSettings()
-        LoadStateSettings()
-        LoadConnectionSettings()
-        tssStatus.Text = ""
+        version = My.Application.Info.Version.ToString
+        Me.Text = "<string 4>" & version
+        If level1() Then
+            registeredTo = DirectCast(My.Computer.Registry.GetValue("<string 5>", "<string 6>", Nothing), String)
+            Me.Text = Me.Text & LicensedToText & registeredTo
+        Else
+            Me.Text = Me.Text & UnregisteredText
+        End If
+
+        ssStatus.Text = "<string 7>"
+        LoadSettings()
+        N67N00gTrs()
+        ssStatus.Text = ""
 
         ' GeneralSettings must hold at least one row after LoadGeneralSettings, or Rows(0) throws.
-        settingsRow = CType(Globals.GeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
+        settingsRow = CType(SettingsData.dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
 
-        If settingsRow.IsOffset1MaxNull Then
-            nudOffset1.Maximum = 10000
+        If settingsRow.IsudCCMaxVelocityNull Then
+            udVelocityControl.Maximum = 10000
         Else
-            nudOffset1.Maximum = settingsRow.Offset1Max
+            udVelocityControl.Maximum = settingsRow.udCCMaxVelocity
         End If
         ' Value is zeroed before Minimum drops to minus Maximum, so it stays in range whatever the
         ' stored limit. With the default 10000 the range is -10000 to 10000, SmallChange 100 and
         ' LargeChange 1000.
-        nudOffset1.Value = 0
-        nudOffset1.Minimum = nudOffset1.Maximum * -1
-        trkOffset1.Maximum = CInt(nudOffset1.Maximum)
-        trkOffset1.Minimum = CInt(nudOffset1.Minimum)
-        trkOffset1.SmallChange = CInt(trkOffset1.Maximum / 100)
-        trkOffset1.LargeChange = CInt(trkOffset1.Maximum / 10)
+        udVelocityControl.Value = 0
+        udVelocityControl.Minimum = udVelocityControl.Maximum * -1
+        trbVelocityControl.Maximum = CInt(udVelocityControl.Maximum)
+        trbVelocityControl.Minimum = CInt(udVelocityControl.Minimum)
+        trbVelocityControl.SmallChange = CInt(trbVelocityControl.Maximum / 100)
+        trbVelocityControl.LargeChange = CInt(trbVelocityControl.Maximum / 10)
 
-        If settingsRow.IsOffset2MaxNull Then
-            nudOffset2.Maximum = 30
+        If settingsRow.IsudCCMaxRudderNull Then
+            udRudderControl.Maximum = 30
         Else
-            nudOffset2.Maximum = settingsRow.Offset2Max
+            udRudderControl.Maximum = settingsRow.udCCMaxRudder
         End If
         ' With the default 30, the range is -30 to 30 and LargeChange is 3.
-        nudOffset2.Value = 0
-        nudOffset2.Minimum = nudOffset2.Maximum * -1
-        trkOffset2.Maximum = CInt(nudOffset2.Maximum)
-        trkOffset2.Minimum = CInt(nudOffset2.Minimum)
-        trkOffset2.SmallChange = CInt(trkOffset2.Maximum / 100)
-        trkOffset2.LargeChange = CInt(trkOffset2.Maximum / 10)
+        udRudderControl.Value = 0
+        udRudderControl.Minimum = udRudderControl.Maximum * -1
+        trbRudder.Maximum = CInt(udRudderControl.Maximum)
+        trbRudder.Minimum = CInt(udRudderControl.Minimum)
+        trbRudder.SmallChange = CInt(trbRudder.Maximum / 100)
+        trbRudder.LargeChange = CInt(trbRudder.Maximum / 10)
 
-        If settingsRow.IsOffset3MaxNull Then
-            nudOffset3.Maximum = 30
+        If settingsRow.IsudCCMaxAltitudeNull Then
+            udAltitudeControl.Maximum = 30
         Else
-            nudOffset3.Maximum = settingsRow.Offset3Max
+            udAltitudeControl.Maximum = settingsRow.udCCMaxAltitude
         End If
-        nudOffset3.Value = 0
-        nudOffset3.Minimum = nudOffset3.Maximum * -1
-        trkOffset3.Maximum = CInt(nudOffset3.Maximum)
-        trkOffset3.Minimum = CInt(nudOffset3.Minimum)
-        trkOffset3.SmallChange = CInt(trkOffset3.Maximum / 100)
-        trkOffset3.LargeChange = CInt(trkOffset3.Maximum / 10)
+        udAltitudeControl.Value = 0
+        udAltitudeControl.Minimum = udAltitudeControl.Maximum * -1
+        tbrAltitudeControl.Maximum = CInt(udAltitudeControl.Maximum)
+        tbrAltitudeControl.Minimum = CInt(udAltitudeControl.Minimum)
+        tbrAltitudeControl.SmallChange = CInt(tbrAltitudeControl.Maximum / 100)
+        tbrAltitudeControl.LargeChange = CInt(tbrAltitudeControl.Maximum / 10)
 
-        If CBool(settingsRow.ModeFlag) Then
-            btnMode.Text = "<string 8>"
-        Else
-            btnMode.Text = "<string 9>"
-        End If
-
-        ' Any error while reopening panels is swallowed, so the form still finishes loading.
-        ' Unknown or empty names from the split are skipped.
+        ' Any error while reopening instruments is swallowed, so the form still finishes loading.
+        ' Unknown or empty IDs from the split are skipped.
         Try
-            If Globals.StateSettings.Rows.Count > 0 Then
-                stateRow = CType(Globals.StateSettings.Rows(0), dsSettings.dtStateSettingsRow)
-                windowNames = stateRow.OpenWindows.Split(";"c)
+            If SettingsData.dtStateSettings.Rows.Count > 0 Then
+                stateRow = CType(SettingsData.dtStateSettings.Rows(0), dsSettings.dtStateSettingsRow)
+                windowNames = stateRow.strAppsToRestore.Split(";"c)
                 For Each windowName As String In windowNames
-                    Select Case windowName
-                        Case "<string 10>"
-                            ' The view handlers get Nothing for sender and e, so they must not use
-                            ' either.
-                            mnuViewConnections_Click(Nothing, Nothing)
-                        Case "<string 11>"
-                            mnuViewCommands_Click(Nothing, Nothing)
-                        Case "<string 12>"
-                            mnuViewStates_Click(Nothing, Nothing)
-                        Case "<string 13>"
-                            mnuViewRaw_Click(Nothing, Nothing)
-                        Case "<string 14>"
-                            mnuViewLog_Click(Nothing, Nothing)
-                        Case "<string 15>"
-                            mnuViewOutput_Click(Nothing, Nothing)
-                        Case "<string 16>"
-                            mnuViewInput_Click(Nothing, Nothing)
-                    End Select
+                    'ReopenInstrument(windowName) TEMP-CORE
                 Next
             End If
         Catch ex As Exception
         End Try
 
-        ' IsLoaded is set only after the sliders and panels are restored, and the engine starts
-        ' last.
-        Globals.IsLoaded = True
-        InitializeEngine()
+        ' The send engine starts last.
+        BoiIKLxuI5()
 
     End Sub
 
-    Private Sub DockControl_Closing2(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    ''' <summary>
+    ''' Opens the document of an instrument row, or selects its tab when that ID is open already:
+    ''' one tab per instrument. Tag holds the row's ID and Text/TabText its caption.
+    ''' </summary>
+    Friend Function OpenInstrumentDocument(Of T As {TD.SandDock.UserTabbedDocument, New})(ByVal id As String, ByVal caption As String) As T
+        Dim document As TD.SandDock.TabbedDocument
+        For Each DocCont As TD.SandDock.DockControl In SandDockManager1.GetDockControls(TD.SandDock.DockSituation.Document)
+            document = DirectCast(DocCont, TD.SandDock.TabbedDocument)
+            If TypeOf document Is T AndAlso CStr(document.Tag) = id Then
+                document.Activate()
+                Return DirectCast(document, T)
+            End If
+        Next
 
-        If e.DockControl.Name = "<string 1>" Then
-            btnShowDock1.Visible = True
-        End If
+        Dim it As New T
+        it.Tag = id
+        it.Text = caption
+        it.TabText = it.Text
+        it.Show(SandDockManager1)
+        it.Activate()
+        Return it
+    End Function
 
-        If e.DockControl.Name = "<string 2>" Then
-            btnShowDock2.Visible = True
-        End If
+    Private Sub DockControl_Closing2(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles SandDockManager1.DockControlClosing
 
         ' Settings are saved each time a panel closes.
-        Dim cs As New BaseCommSettings
-        cs.Save()
+        SaveSettings()
 
     End Sub
 
-    Private Sub DockControl_Selected(ByVal sender As Object, ByVal e As TD.SandDock.DockControlEventArgs)
+    Private Sub DockControl_Selected(ByVal sender As Object, ByVal e As TD.SandDock.DockControlEventArgs) Handles SandDockManager1.DockControlActivated
 
         _activeDockControl = e.DockControl
-
-        'to handle minimize button click
-        If e.DockControl.Name = "<string 1>" Then
-            btnShowDock1.Visible = False
-        End If
-
-        If e.DockControl.Name = "<string 2>" Then
-            btnShowDock2.Visible = False
-        End If
-
-        ' The log buttons are enabled only while that panel is the selected one.
-        If e.DockControl.Name = "<string 3>" Then
-            tsbClearLog.Enabled = True
-            tsbSaveLog.Enabled = True
-        Else
-            tsbClearLog.Enabled = False
-            tsbSaveLog.Enabled = False
-        End If
 
     End Sub
 

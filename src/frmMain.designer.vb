@@ -6,1103 +6,1103 @@ Partial Public Class frmMain
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
-        Me.sdmDockManager = New TD.SandDock.SandDockManager()
-        Me.mnuMain = New System.Windows.Forms.MenuStrip()
-        Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileNew = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileNewItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileRecent = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileRecentItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuFileSave = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileSaveAs = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuFileCommand = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFileSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuFileExit = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuEdit = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuEditUndo = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuEditSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuEditCut = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuEditCopy = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuEditPaste = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuEditSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuEditExtra = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuView = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuViewOption1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuViewOption2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuViewOption3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuTools = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuToolsItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuToolsItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuHelpItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuHelpItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuHelpItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuHelpSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuHelpItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuHelpSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mnuHelpItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.tlbMain = New System.Windows.Forms.ToolStrip()
-        Me.tsbToggle = New System.Windows.Forms.ToolStripButton()
-        Me.tssMain1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tslIndicator = New System.Windows.Forms.ToolStripLabel()
-        Me.tsbCommand1 = New System.Windows.Forms.ToolStripButton()
-        Me.tsbCommand2 = New System.Windows.Forms.ToolStripButton()
-        Me.tsbCommand3 = New System.Windows.Forms.ToolStripButton()
-        Me.tsbCommand4 = New System.Windows.Forms.ToolStripButton()
-        Me.tssMain2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tsbCut = New System.Windows.Forms.ToolStripButton()
-        Me.tsbCopy = New System.Windows.Forms.ToolStripButton()
-        Me.tsbPaste = New System.Windows.Forms.ToolStripButton()
-        Me.tssMain3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tsbTool1 = New System.Windows.Forms.ToolStripButton()
-        Me.tsbTool2 = New System.Windows.Forms.ToolStripButton()
-        Me.tssMain4 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tssMain5 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tsbTool3 = New System.Windows.Forms.ToolStripButton()
-        Me.tsbTool4 = New System.Windows.Forms.ToolStripButton()
-        Me.tssMain6 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tsbTool5 = New System.Windows.Forms.ToolStripButton()
-        Me.tssMain7 = New System.Windows.Forms.ToolStripSeparator()
-        Me.tsbTool6 = New System.Windows.Forms.ToolStripButton()
-        Me.stsMain = New System.Windows.Forms.StatusStrip()
-        Me.tslStatus1 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.tslStatus2 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.tslStatus3 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.tslStatus4 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.tslStatus5 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.tslStatus6 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.dwCommands = New TD.SandDock.DockableWindow()
-        Me.flpCommands = New System.Windows.Forms.FlowLayoutPanel()
-        Me.btnCommand1 = New System.Windows.Forms.Button()
-        Me.btnCommand2 = New System.Windows.Forms.Button()
-        Me.btnCommand3 = New System.Windows.Forms.Button()
-        Me.btnCommand4 = New System.Windows.Forms.Button()
-        Me.btnCommand5 = New System.Windows.Forms.Button()
-        Me.btnCommand6 = New System.Windows.Forms.Button()
-        Me.btnCommand7 = New System.Windows.Forms.Button()
-        Me.cmsCommands = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.mniCommand1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mniCommand2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mniCommand3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnsCommandSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mniCommand4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnsCommandSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mniCommand5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.cmsSecondary = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.mniSecondary1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mniSecondary2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.dwLog = New TD.SandDock.DockableWindow()
-        Me.rtbLog = New System.Windows.Forms.RichTextBox()
-        Me.cmsLog = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.mniLog1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mniLog2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnsLogSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mniLog3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnsLogSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.mniLog4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.dcBottom = New TD.SandDock.DockContainer()
-        Me.dlgOpen = New System.Windows.Forms.OpenFileDialog()
-        Me.ttMain = New System.Windows.Forms.ToolTip(Me.components)
-        Me.pnlSettings = New System.Windows.Forms.Panel()
-        Me.grpParameter1 = New System.Windows.Forms.GroupBox()
-        Me.rbParameter1 = New System.Windows.Forms.RadioButton()
-        Me.nudParameter1 = New System.Windows.Forms.NumericUpDown()
-        Me.trkParameter1 = New System.Windows.Forms.TrackBar()
-        Me.grpParameter2 = New System.Windows.Forms.GroupBox()
-        Me.nudParameter2 = New System.Windows.Forms.NumericUpDown()
-        Me.trkParameter2 = New System.Windows.Forms.TrackBar()
-        Me.grpParameter3 = New System.Windows.Forms.GroupBox()
-        Me.nudParameter3 = New System.Windows.Forms.NumericUpDown()
-        Me.trkParameter3 = New System.Windows.Forms.TrackBar()
-        Me.grpParameter4 = New System.Windows.Forms.GroupBox()
-        Me.nudParameter4 = New System.Windows.Forms.NumericUpDown()
-        Me.trkParameter4 = New System.Windows.Forms.TrackBar()
-        Me.hlpMain = New System.Windows.Forms.HelpProvider()
-        Me.dwSettings = New TD.SandDock.DockableWindow()
-        Me.dcTop = New TD.SandDock.DockContainer()
-        Me.dcRight = New TD.SandDock.DockContainer()
-        Me.mnuMain.SuspendLayout()
-        Me.tlbMain.SuspendLayout()
-        Me.stsMain.SuspendLayout()
-        Me.dwCommands.SuspendLayout()
-        Me.flpCommands.SuspendLayout()
-        Me.cmsCommands.SuspendLayout()
-        Me.cmsSecondary.SuspendLayout()
-        Me.dwLog.SuspendLayout()
-        Me.cmsLog.SuspendLayout()
-        Me.dcBottom.SuspendLayout()
-        Me.pnlSettings.SuspendLayout()
-        Me.grpParameter1.SuspendLayout()
-        CType(Me.nudParameter1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.trkParameter1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.grpParameter2.SuspendLayout()
-        CType(Me.nudParameter2, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.trkParameter2, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.grpParameter3.SuspendLayout()
-        CType(Me.nudParameter3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.trkParameter3, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.grpParameter4.SuspendLayout()
-        CType(Me.nudParameter4, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.trkParameter4, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.dwSettings.SuspendLayout()
-        Me.dcTop.SuspendLayout()
-        Me.dcRight.SuspendLayout()
+        Me.SandDockManager1 = New TD.SandDock.SandDockManager()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NewTextFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenWaypointFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TextFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolStripSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.PrintPreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UndoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.toolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InstantiateInstrumentWindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ControlPanelWindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TraceIOWindowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CommunicationsSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GeneralSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.IndexToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SearchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CheckForNewVersionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.LogFileToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
+        Me.NewToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.OpenToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.SaveToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.PrintToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.toolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CutToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.CopyToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.PasteToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.toolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CommunicationsSettingsToolstripButton = New System.Windows.Forms.ToolStripButton()
+        Me.GeneralSettingsToolstripButton = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btnStartAll = New System.Windows.Forms.ToolStripButton()
+        Me.btnStopAll = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CloseToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
+        Me.HelpToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
+        Me.ssStatus = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.statusSendBuffer = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.statusSendBufferText = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.statusBytes = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.statusBytesText = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ToolStripStatusLabelWPLPath = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.wndInstruments = New TD.SandDock.DockableWindow()
+        Me.pnlInstruments = New System.Windows.Forms.FlowLayoutPanel()
+        Me.btnGPS = New System.Windows.Forms.Button()
+        Me.btnWeather = New System.Windows.Forms.Button()
+        Me.btnHeading = New System.Windows.Forms.Button()
+        Me.btnRadar = New System.Windows.Forms.Button()
+        Me.btnSounder = New System.Windows.Forms.Button()
+        Me.btnVelocity = New System.Windows.Forms.Button()
+        Me.btnCustom = New System.Windows.Forms.Button()
+        Me.cmnuWindow = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.cmnuFloat = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmnuDock = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmnuAutoHide = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmnuBar1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.cmnuClose = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmnuBar2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.cmnuFreeze = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContextMenuTreeview = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.trvMenuItemOpen = New System.Windows.Forms.ToolStripMenuItem()
+        Me.trvMenuItemDelete = New System.Windows.Forms.ToolStripMenuItem()
+        Me.wndTraceIO = New TD.SandDock.DockableWindow()
+        Me.rtbTrace = New System.Windows.Forms.RichTextBox()
+        Me.contextmenuTraceWindow = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.contextTraceMenuItemCopy = New System.Windows.Forms.ToolStripMenuItem()
+        Me.contextTraceMenuItemSelectAll = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.contextTraceMenuItemClear = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator14 = New System.Windows.Forms.ToolStripSeparator()
+        Me.FreezeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DockContainer1 = New TD.SandDock.DockContainer()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.pnlControl = New System.Windows.Forms.Panel()
+        Me.grpRudderControl = New System.Windows.Forms.GroupBox()
+        Me.rbRudderCenter = New System.Windows.Forms.RadioButton()
+        Me.udRudderControl = New System.Windows.Forms.NumericUpDown()
+        Me.trbRudder = New System.Windows.Forms.TrackBar()
+        Me.grpCourseControl = New System.Windows.Forms.GroupBox()
+        Me.udCourseControl = New System.Windows.Forms.NumericUpDown()
+        Me.trbCourseControl = New System.Windows.Forms.TrackBar()
+        Me.grpAltitudeControl = New System.Windows.Forms.GroupBox()
+        Me.udAltitudeControl = New System.Windows.Forms.NumericUpDown()
+        Me.tbrAltitudeControl = New System.Windows.Forms.TrackBar()
+        Me.grpVelocityControl = New System.Windows.Forms.GroupBox()
+        Me.udVelocityControl = New System.Windows.Forms.NumericUpDown()
+        Me.trbVelocityControl = New System.Windows.Forms.TrackBar()
+        Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
+        Me.wndControl = New TD.SandDock.DockableWindow()
+        Me.DockContainer2 = New TD.SandDock.DockContainer()
+        Me.DockContainer3 = New TD.SandDock.DockContainer()
+        Me.MenuStrip1.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
+        Me.wndInstruments.SuspendLayout()
+        Me.pnlInstruments.SuspendLayout()
+        Me.cmnuWindow.SuspendLayout()
+        Me.ContextMenuTreeview.SuspendLayout()
+        Me.wndTraceIO.SuspendLayout()
+        Me.contextmenuTraceWindow.SuspendLayout()
+        Me.DockContainer1.SuspendLayout()
+        Me.pnlControl.SuspendLayout()
+        Me.grpRudderControl.SuspendLayout()
+        CType(Me.udRudderControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.trbRudder, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.grpCourseControl.SuspendLayout()
+        CType(Me.udCourseControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.trbCourseControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.grpAltitudeControl.SuspendLayout()
+        CType(Me.udAltitudeControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.tbrAltitudeControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.grpVelocityControl.SuspendLayout()
+        CType(Me.udVelocityControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.trbVelocityControl, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.wndControl.SuspendLayout()
+        Me.DockContainer2.SuspendLayout()
+        Me.DockContainer3.SuspendLayout()
         Me.SuspendLayout()
         '
-        'sdmDockManager
+        'SandDockManager1
         '
-        Me.sdmDockManager.AutoSaveLayout = True
-        Me.sdmDockManager.DockSystemContainer = Me
-        Me.sdmDockManager.OwnerForm = Me
+        Me.SandDockManager1.AutoSaveLayout = True
+        Me.SandDockManager1.DockSystemContainer = Me
+        Me.SandDockManager1.OwnerForm = Me
         '
-        'mnuMain
+        'MenuStrip1
         '
-        Me.mnuMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuEdit, Me.mnuView, Me.mnuTools, Me.mnuHelp})
-        Me.mnuMain.Location = New System.Drawing.Point(0, 0)
-        Me.mnuMain.Name = Protection.StringTable.GetString(62818)
-        Me.mnuMain.Padding = New System.Windows.Forms.Padding(7, 2, 0, 2)
-        Me.mnuMain.Size = New System.Drawing.Size(945, 24)
-        Me.mnuMain.TabIndex = 0
-        Me.mnuMain.Text = Protection.StringTable.GetString(62818)
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.ViewToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = Protection.StringTable.GetString(62818)
+        Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(7, 2, 0, 2)
+        Me.MenuStrip1.Size = New System.Drawing.Size(945, 24)
+        Me.MenuStrip1.TabIndex = 0
+        Me.MenuStrip1.Text = Protection.StringTable.GetString(62818)
         '
-        'mnuFile
+        'FileToolStripMenuItem
         '
-        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileNew, Me.mnuFileRecent, Me.mnuFileSeparator1, Me.mnuFileSave, Me.mnuFileSaveAs, Me.mnuFileSeparator2, Me.mnuFileCommand, Me.mnuFileSeparator3, Me.mnuFileExit})
-        Me.mnuFile.Name = Protection.StringTable.GetString(62842)
-        Me.mnuFile.Size = New System.Drawing.Size(37, 20)
-        Me.mnuFile.Text = Protection.StringTable.GetString(62888)
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenWaypointFileToolStripMenuItem, Me.toolStripSeparator, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.toolStripSeparator1, Me.PrintPreviewToolStripMenuItem, Me.toolStripSeparator2, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = Protection.StringTable.GetString(62842)
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem.Text = Protection.StringTable.GetString(62888)
         '
-        'mnuFileNew
+        'NewToolStripMenuItem
         '
-        Me.mnuFileNew.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileNewItem})
-        Me.mnuFileNew.Image = CType(resources.GetObject(Protection.StringTable.GetString(62902)), System.Drawing.Image)
-        Me.mnuFileNew.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.mnuFileNew.Name = Protection.StringTable.GetString(62958)
-        Me.mnuFileNew.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
-        Me.mnuFileNew.Size = New System.Drawing.Size(182, 22)
-        Me.mnuFileNew.Text = Protection.StringTable.GetString(63002)
+        Me.NewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewTextFileToolStripMenuItem})
+        Me.NewToolStripMenuItem.Image = CType(resources.GetObject(Protection.StringTable.GetString(62902)), System.Drawing.Image)
+        Me.NewToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.NewToolStripMenuItem.Name = Protection.StringTable.GetString(62958)
+        Me.NewToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
+        Me.NewToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
+        Me.NewToolStripMenuItem.Text = Protection.StringTable.GetString(63002)
         '
-        'mnuFileNewItem
+        'NewTextFileToolStripMenuItem
         '
-        Me.mnuFileNewItem.Name = Protection.StringTable.GetString(63032)
-        Me.mnuFileNewItem.Size = New System.Drawing.Size(117, 22)
-        Me.mnuFileNewItem.Text = Protection.StringTable.GetString(63092)
+        Me.NewTextFileToolStripMenuItem.Name = Protection.StringTable.GetString(63032)
+        Me.NewTextFileToolStripMenuItem.Size = New System.Drawing.Size(117, 22)
+        Me.NewTextFileToolStripMenuItem.Text = Protection.StringTable.GetString(63092)
         '
-        'mnuFileRecent
+        'OpenWaypointFileToolStripMenuItem
         '
-        Me.mnuFileRecent.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileRecentItem})
-        Me.mnuFileRecent.Name = Protection.StringTable.GetString(63114)
-        Me.mnuFileRecent.Size = New System.Drawing.Size(182, 22)
-        Me.mnuFileRecent.Text = Protection.StringTable.GetString(63184)
+        Me.OpenWaypointFileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TextFileToolStripMenuItem})
+        Me.OpenWaypointFileToolStripMenuItem.Name = Protection.StringTable.GetString(63114)
+        Me.OpenWaypointFileToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
+        Me.OpenWaypointFileToolStripMenuItem.Text = Protection.StringTable.GetString(63184)
         '
-        'mnuFileRecentItem
+        'TextFileToolStripMenuItem
         '
-        Me.mnuFileRecentItem.Name = Protection.StringTable.GetString(63214)
-        Me.mnuFileRecentItem.Size = New System.Drawing.Size(115, 22)
-        Me.mnuFileRecentItem.Text = Protection.StringTable.GetString(63268)
+        Me.TextFileToolStripMenuItem.Name = Protection.StringTable.GetString(63214)
+        Me.TextFileToolStripMenuItem.Size = New System.Drawing.Size(115, 22)
+        Me.TextFileToolStripMenuItem.Text = Protection.StringTable.GetString(63268)
         '
-        'mnuFileSeparator1
+        'toolStripSeparator
         '
-        Me.mnuFileSeparator1.Name = Protection.StringTable.GetString(63290)
-        Me.mnuFileSeparator1.Size = New System.Drawing.Size(179, 6)
+        Me.toolStripSeparator.Name = Protection.StringTable.GetString(63290)
+        Me.toolStripSeparator.Size = New System.Drawing.Size(179, 6)
         '
-        'mnuFileSave
+        'SaveToolStripMenuItem
         '
-        Me.mnuFileSave.Enabled = False
-        Me.mnuFileSave.Image = CType(resources.GetObject(Protection.StringTable.GetString(63330)), System.Drawing.Image)
-        Me.mnuFileSave.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.mnuFileSave.Name = Protection.StringTable.GetString(63388)
-        Me.mnuFileSave.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
-        Me.mnuFileSave.Size = New System.Drawing.Size(182, 22)
-        Me.mnuFileSave.Text = Protection.StringTable.GetString(63434)
+        Me.SaveToolStripMenuItem.Enabled = False
+        Me.SaveToolStripMenuItem.Image = CType(resources.GetObject(Protection.StringTable.GetString(63330)), System.Drawing.Image)
+        Me.SaveToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SaveToolStripMenuItem.Name = Protection.StringTable.GetString(63388)
+        Me.SaveToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SaveToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
+        Me.SaveToolStripMenuItem.Text = Protection.StringTable.GetString(63434)
         '
-        'mnuFileSaveAs
+        'SaveAsToolStripMenuItem
         '
-        Me.mnuFileSaveAs.Enabled = False
-        Me.mnuFileSaveAs.Name = Protection.StringTable.GetString(63466)
-        Me.mnuFileSaveAs.Size = New System.Drawing.Size(182, 22)
-        Me.mnuFileSaveAs.Text = Protection.StringTable.GetString(63516)
+        Me.SaveAsToolStripMenuItem.Enabled = False
+        Me.SaveAsToolStripMenuItem.Name = Protection.StringTable.GetString(63466)
+        Me.SaveAsToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
+        Me.SaveAsToolStripMenuItem.Text = Protection.StringTable.GetString(63516)
         '
-        'mnuFileSeparator2
+        'toolStripSeparator1
         '
-        Me.mnuFileSeparator2.Name = Protection.StringTable.GetString(63554)
-        Me.mnuFileSeparator2.Size = New System.Drawing.Size(179, 6)
+        Me.toolStripSeparator1.Name = Protection.StringTable.GetString(63554)
+        Me.toolStripSeparator1.Size = New System.Drawing.Size(179, 6)
         '
-        'mnuFileCommand
+        'PrintPreviewToolStripMenuItem
         '
-        Me.mnuFileCommand.Image = CType(resources.GetObject(Protection.StringTable.GetString(63596)), System.Drawing.Image)
-        Me.mnuFileCommand.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.mnuFileCommand.Name = Protection.StringTable.GetString(63670)
-        Me.mnuFileCommand.Size = New System.Drawing.Size(182, 22)
-        Me.mnuFileCommand.Text = Protection.StringTable.GetString(63732)
+        Me.PrintPreviewToolStripMenuItem.Image = CType(resources.GetObject(Protection.StringTable.GetString(63596)), System.Drawing.Image)
+        Me.PrintPreviewToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.PrintPreviewToolStripMenuItem.Name = Protection.StringTable.GetString(63670)
+        Me.PrintPreviewToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
+        Me.PrintPreviewToolStripMenuItem.Text = Protection.StringTable.GetString(63732)
         '
-        'mnuFileSeparator3
+        'toolStripSeparator2
         '
-        Me.mnuFileSeparator3.Name = Protection.StringTable.GetString(63766)
-        Me.mnuFileSeparator3.Size = New System.Drawing.Size(179, 6)
+        Me.toolStripSeparator2.Name = Protection.StringTable.GetString(63766)
+        Me.toolStripSeparator2.Size = New System.Drawing.Size(179, 6)
         '
-        'mnuFileExit
+        'ExitToolStripMenuItem
         '
-        Me.mnuFileExit.Name = Protection.StringTable.GetString(63808)
-        Me.mnuFileExit.Size = New System.Drawing.Size(182, 22)
-        Me.mnuFileExit.Text = Protection.StringTable.GetString(63854)
+        Me.ExitToolStripMenuItem.Name = Protection.StringTable.GetString(63808)
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(182, 22)
+        Me.ExitToolStripMenuItem.Text = Protection.StringTable.GetString(63854)
         '
-        'mnuEdit
+        'EditToolStripMenuItem
         '
-        Me.mnuEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuEditUndo, Me.mnuEditSeparator1, Me.mnuEditCut, Me.mnuEditCopy, Me.mnuEditPaste, Me.mnuEditSeparator2, Me.mnuEditExtra})
-        Me.mnuEdit.Enabled = False
-        Me.mnuEdit.Name = Protection.StringTable.GetString(63868)
-        Me.mnuEdit.Size = New System.Drawing.Size(39, 20)
-        Me.mnuEdit.Text = Protection.StringTable.GetString(63914)
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UndoToolStripMenuItem, Me.ToolStripSeparator9, Me.CutToolStripMenuItem, Me.CopyToolStripMenuItem, Me.PasteToolStripMenuItem, Me.toolStripSeparator4, Me.SelectAllToolStripMenuItem})
+        Me.EditToolStripMenuItem.Enabled = False
+        Me.EditToolStripMenuItem.Name = Protection.StringTable.GetString(63868)
+        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(39, 20)
+        Me.EditToolStripMenuItem.Text = Protection.StringTable.GetString(63914)
         '
-        'mnuEditUndo
+        'UndoToolStripMenuItem
         '
-        Me.mnuEditUndo.Name = Protection.StringTable.GetString(17326)
-        Me.mnuEditUndo.Size = New System.Drawing.Size(144, 22)
-        Me.mnuEditUndo.Text = Protection.StringTable.GetString(17372)
+        Me.UndoToolStripMenuItem.Name = Protection.StringTable.GetString(17326)
+        Me.UndoToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
+        Me.UndoToolStripMenuItem.Text = Protection.StringTable.GetString(17372)
         '
-        'mnuEditSeparator1
+        'ToolStripSeparator9
         '
-        Me.mnuEditSeparator1.Name = Protection.StringTable.GetString(63928)
-        Me.mnuEditSeparator1.Size = New System.Drawing.Size(141, 6)
+        Me.ToolStripSeparator9.Name = Protection.StringTable.GetString(63928)
+        Me.ToolStripSeparator9.Size = New System.Drawing.Size(141, 6)
         '
-        'mnuEditCut
+        'CutToolStripMenuItem
         '
-        Me.mnuEditCut.Image = CType(resources.GetObject(Protection.StringTable.GetString(63970)), System.Drawing.Image)
-        Me.mnuEditCut.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.mnuEditCut.Name = Protection.StringTable.GetString(17426)
-        Me.mnuEditCut.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
-        Me.mnuEditCut.Size = New System.Drawing.Size(144, 22)
-        Me.mnuEditCut.Text = Protection.StringTable.GetString(64026)
+        Me.CutToolStripMenuItem.Image = CType(resources.GetObject(Protection.StringTable.GetString(63970)), System.Drawing.Image)
+        Me.CutToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CutToolStripMenuItem.Name = Protection.StringTable.GetString(17426)
+        Me.CutToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys)
+        Me.CutToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
+        Me.CutToolStripMenuItem.Text = Protection.StringTable.GetString(64026)
         '
-        'mnuEditCopy
+        'CopyToolStripMenuItem
         '
-        Me.mnuEditCopy.Image = CType(resources.GetObject(Protection.StringTable.GetString(64038)), System.Drawing.Image)
-        Me.mnuEditCopy.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.mnuEditCopy.Name = Protection.StringTable.GetString(17482)
-        Me.mnuEditCopy.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
-        Me.mnuEditCopy.Size = New System.Drawing.Size(144, 22)
-        Me.mnuEditCopy.Text = Protection.StringTable.GetString(64096)
+        Me.CopyToolStripMenuItem.Image = CType(resources.GetObject(Protection.StringTable.GetString(64038)), System.Drawing.Image)
+        Me.CopyToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CopyToolStripMenuItem.Name = Protection.StringTable.GetString(17482)
+        Me.CopyToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.CopyToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
+        Me.CopyToolStripMenuItem.Text = Protection.StringTable.GetString(64096)
         '
-        'mnuEditPaste
+        'PasteToolStripMenuItem
         '
-        Me.mnuEditPaste.Image = CType(resources.GetObject(Protection.StringTable.GetString(64110)), System.Drawing.Image)
-        Me.mnuEditPaste.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.mnuEditPaste.Name = Protection.StringTable.GetString(17540)
-        Me.mnuEditPaste.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
-        Me.mnuEditPaste.Size = New System.Drawing.Size(144, 22)
-        Me.mnuEditPaste.Text = Protection.StringTable.GetString(64170)
+        Me.PasteToolStripMenuItem.Image = CType(resources.GetObject(Protection.StringTable.GetString(64110)), System.Drawing.Image)
+        Me.PasteToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.PasteToolStripMenuItem.Name = Protection.StringTable.GetString(17540)
+        Me.PasteToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.PasteToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
+        Me.PasteToolStripMenuItem.Text = Protection.StringTable.GetString(64170)
         '
-        'mnuEditSeparator2
+        'toolStripSeparator4
         '
-        Me.mnuEditSeparator2.Name = Protection.StringTable.GetString(64186)
-        Me.mnuEditSeparator2.Size = New System.Drawing.Size(141, 6)
+        Me.toolStripSeparator4.Name = Protection.StringTable.GetString(64186)
+        Me.toolStripSeparator4.Size = New System.Drawing.Size(141, 6)
         '
-        'mnuEditExtra
+        'SelectAllToolStripMenuItem
         '
-        Me.mnuEditExtra.Name = Protection.StringTable.GetString(17602)
-        Me.mnuEditExtra.Size = New System.Drawing.Size(144, 22)
-        Me.mnuEditExtra.Text = Protection.StringTable.GetString(64228)
+        Me.SelectAllToolStripMenuItem.Name = Protection.StringTable.GetString(17602)
+        Me.SelectAllToolStripMenuItem.Size = New System.Drawing.Size(144, 22)
+        Me.SelectAllToolStripMenuItem.Text = Protection.StringTable.GetString(64228)
         '
-        'mnuView
+        'ViewToolStripMenuItem
         '
-        Me.mnuView.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuViewOption1, Me.mnuViewOption2, Me.mnuViewOption3})
-        Me.mnuView.Name = Protection.StringTable.GetString(64254)
-        Me.mnuView.Size = New System.Drawing.Size(44, 20)
-        Me.mnuView.Text = Protection.StringTable.GetString(64300)
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InstantiateInstrumentWindowToolStripMenuItem, Me.ControlPanelWindowToolStripMenuItem, Me.TraceIOWindowToolStripMenuItem})
+        Me.ViewToolStripMenuItem.Name = Protection.StringTable.GetString(64254)
+        Me.ViewToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.ViewToolStripMenuItem.Text = Protection.StringTable.GetString(64300)
         '
-        'mnuViewOption1
+        'InstantiateInstrumentWindowToolStripMenuItem
         '
-        Me.mnuViewOption1.Name = Protection.StringTable.GetString(64312)
-        Me.mnuViewOption1.Size = New System.Drawing.Size(215, 22)
-        Me.mnuViewOption1.Text = Protection.StringTable.GetString(64404)
+        Me.InstantiateInstrumentWindowToolStripMenuItem.Name = Protection.StringTable.GetString(64312)
+        Me.InstantiateInstrumentWindowToolStripMenuItem.Size = New System.Drawing.Size(215, 22)
+        Me.InstantiateInstrumentWindowToolStripMenuItem.Text = Protection.StringTable.GetString(64404)
         '
-        'mnuViewOption2
+        'ControlPanelWindowToolStripMenuItem
         '
-        Me.mnuViewOption2.Name = Protection.StringTable.GetString(64460)
-        Me.mnuViewOption2.Size = New System.Drawing.Size(215, 22)
-        Me.mnuViewOption2.Text = Protection.StringTable.GetString(64534)
+        Me.ControlPanelWindowToolStripMenuItem.Name = Protection.StringTable.GetString(64460)
+        Me.ControlPanelWindowToolStripMenuItem.Size = New System.Drawing.Size(215, 22)
+        Me.ControlPanelWindowToolStripMenuItem.Text = Protection.StringTable.GetString(64534)
         '
-        'mnuViewOption3
+        'TraceIOWindowToolStripMenuItem
         '
-        Me.mnuViewOption3.Name = Protection.StringTable.GetString(64578)
-        Me.mnuViewOption3.Size = New System.Drawing.Size(215, 22)
-        Me.mnuViewOption3.Text = Protection.StringTable.GetString(64642)
+        Me.TraceIOWindowToolStripMenuItem.Name = Protection.StringTable.GetString(64578)
+        Me.TraceIOWindowToolStripMenuItem.Size = New System.Drawing.Size(215, 22)
+        Me.TraceIOWindowToolStripMenuItem.Text = Protection.StringTable.GetString(64642)
         '
-        'mnuTools
+        'ToolsToolStripMenuItem
         '
-        Me.mnuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuToolsItem1, Me.mnuToolsItem2})
-        Me.mnuTools.Name = Protection.StringTable.GetString(64690)
-        Me.mnuTools.Size = New System.Drawing.Size(61, 20)
-        Me.mnuTools.Text = Protection.StringTable.GetString(64738)
+        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CommunicationsSettingsToolStripMenuItem, Me.GeneralSettingsToolStripMenuItem})
+        Me.ToolsToolStripMenuItem.Name = Protection.StringTable.GetString(64690)
+        Me.ToolsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
+        Me.ToolsToolStripMenuItem.Text = Protection.StringTable.GetString(64738)
         '
-        'mnuToolsItem1
+        'CommunicationsSettingsToolStripMenuItem
         '
-        Me.mnuToolsItem1.Name = Protection.StringTable.GetString(64760)
-        Me.mnuToolsItem1.Size = New System.Drawing.Size(211, 22)
-        Me.mnuToolsItem1.Text = Protection.StringTable.GetString(64842)
+        Me.CommunicationsSettingsToolStripMenuItem.Name = Protection.StringTable.GetString(64760)
+        Me.CommunicationsSettingsToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.CommunicationsSettingsToolStripMenuItem.Text = Protection.StringTable.GetString(64842)
         '
-        'mnuToolsItem2
+        'GeneralSettingsToolStripMenuItem
         '
-        Me.mnuToolsItem2.Name = Protection.StringTable.GetString(64892)
-        Me.mnuToolsItem2.Size = New System.Drawing.Size(211, 22)
-        Me.mnuToolsItem2.Text = Protection.StringTable.GetString(64960)
+        Me.GeneralSettingsToolStripMenuItem.Name = Protection.StringTable.GetString(64892)
+        Me.GeneralSettingsToolStripMenuItem.Size = New System.Drawing.Size(211, 22)
+        Me.GeneralSettingsToolStripMenuItem.Text = Protection.StringTable.GetString(64960)
         '
-        'mnuHelp
+        'HelpToolStripMenuItem
         '
-        Me.mnuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpItem1, Me.mnuHelpItem2, Me.mnuHelpItem3, Me.mnuHelpSeparator1, Me.mnuHelpItem4, Me.mnuHelpSeparator2, Me.mnuHelpItem5})
-        Me.mnuHelp.Name = Protection.StringTable.GetString(64996)
-        Me.mnuHelp.Size = New System.Drawing.Size(44, 20)
-        Me.mnuHelp.Text = Protection.StringTable.GetString(65042)
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContentsToolStripMenuItem, Me.IndexToolStripMenuItem, Me.SearchToolStripMenuItem, Me.ToolStripMenuItem1, Me.CheckForNewVersionToolStripMenuItem, Me.ToolStripMenuItem3, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = Protection.StringTable.GetString(64996)
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = Protection.StringTable.GetString(65042)
         '
-        'mnuHelpItem1
+        'ContentsToolStripMenuItem
         '
-        Me.mnuHelpItem1.Name = Protection.StringTable.GetString(65056)
-        Me.mnuHelpItem1.Size = New System.Drawing.Size(191, 22)
-        Me.mnuHelpItem1.Text = Protection.StringTable.GetString(65110)
+        Me.ContentsToolStripMenuItem.Name = Protection.StringTable.GetString(65056)
+        Me.ContentsToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.ContentsToolStripMenuItem.Text = Protection.StringTable.GetString(65110)
         '
-        'mnuHelpItem2
+        'IndexToolStripMenuItem
         '
-        Me.mnuHelpItem2.Name = Protection.StringTable.GetString(65132)
-        Me.mnuHelpItem2.Size = New System.Drawing.Size(191, 22)
-        Me.mnuHelpItem2.Text = Protection.StringTable.GetString(65180)
+        Me.IndexToolStripMenuItem.Name = Protection.StringTable.GetString(65132)
+        Me.IndexToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.IndexToolStripMenuItem.Text = Protection.StringTable.GetString(65180)
         '
-        'mnuHelpItem3
+        'SearchToolStripMenuItem
         '
-        Me.mnuHelpItem3.Name = Protection.StringTable.GetString(65196)
-        Me.mnuHelpItem3.Size = New System.Drawing.Size(191, 22)
-        Me.mnuHelpItem3.Text = Protection.StringTable.GetString(65246)
+        Me.SearchToolStripMenuItem.Name = Protection.StringTable.GetString(65196)
+        Me.SearchToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.SearchToolStripMenuItem.Text = Protection.StringTable.GetString(65246)
         '
-        'mnuHelpSeparator1
+        'ToolStripMenuItem1
         '
-        Me.mnuHelpSeparator1.Name = Protection.StringTable.GetString(65264)
-        Me.mnuHelpSeparator1.Size = New System.Drawing.Size(188, 6)
+        Me.ToolStripMenuItem1.Name = Protection.StringTable.GetString(65264)
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(188, 6)
         '
-        'mnuHelpItem4
+        'CheckForNewVersionToolStripMenuItem
         '
-        Me.mnuHelpItem4.Name = Protection.StringTable.GetString(65304)
-        Me.mnuHelpItem4.Size = New System.Drawing.Size(191, 22)
-        Me.mnuHelpItem4.Text = Protection.StringTable.GetString(65378)
+        Me.CheckForNewVersionToolStripMenuItem.Name = Protection.StringTable.GetString(65304)
+        Me.CheckForNewVersionToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.CheckForNewVersionToolStripMenuItem.Text = Protection.StringTable.GetString(65378)
         '
-        'mnuHelpSeparator2
+        'ToolStripMenuItem3
         '
-        Me.mnuHelpSeparator2.Name = Protection.StringTable.GetString(65424)
-        Me.mnuHelpSeparator2.Size = New System.Drawing.Size(188, 6)
+        Me.ToolStripMenuItem3.Name = Protection.StringTable.GetString(65424)
+        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(188, 6)
         '
-        'mnuHelpItem5
+        'AboutToolStripMenuItem
         '
-        Me.mnuHelpItem5.Name = Protection.StringTable.GetString(65464)
-        Me.mnuHelpItem5.Size = New System.Drawing.Size(191, 22)
-        Me.mnuHelpItem5.Text = Protection.StringTable.GetString(65512)
+        Me.AboutToolStripMenuItem.Name = Protection.StringTable.GetString(65464)
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.AboutToolStripMenuItem.Text = Protection.StringTable.GetString(65512)
         '
-        'tlbMain
+        'ToolStrip1
         '
-        Me.tlbMain.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.tlbMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbToggle, Me.tssMain1, Me.tslIndicator, Me.tsbCommand1, Me.tsbCommand2, Me.tsbCommand3, Me.tsbCommand4, Me.tssMain2, Me.tsbCut, Me.tsbCopy, Me.tsbPaste, Me.tssMain3, Me.tsbTool1, Me.tsbTool2, Me.tssMain4, Me.tssMain5, Me.tsbTool3, Me.tsbTool4, Me.tssMain6, Me.tsbTool5, Me.tssMain7, Me.tsbTool6})
-        Me.tlbMain.Location = New System.Drawing.Point(0, 24)
-        Me.tlbMain.Name = Protection.StringTable.GetString(65534)
-        Me.tlbMain.Size = New System.Drawing.Size(945, 25)
-        Me.tlbMain.TabIndex = 1
-        Me.tlbMain.Text = Protection.StringTable.GetString(65534)
+        Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LogFileToolStripButton, Me.ToolStripSeparator8, Me.ToolStripLabel1, Me.NewToolStripButton, Me.OpenToolStripButton, Me.SaveToolStripButton, Me.PrintToolStripButton, Me.toolStripSeparator6, Me.CutToolStripButton, Me.CopyToolStripButton, Me.PasteToolStripButton, Me.toolStripSeparator7, Me.CommunicationsSettingsToolstripButton, Me.GeneralSettingsToolstripButton, Me.ToolStripSeparator10, Me.ToolStripSeparator11, Me.btnStartAll, Me.btnStopAll, Me.ToolStripSeparator12, Me.CloseToolStripButton, Me.ToolStripSeparator13, Me.HelpToolStripButton})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
+        Me.ToolStrip1.Name = Protection.StringTable.GetString(65534)
+        Me.ToolStrip1.Size = New System.Drawing.Size(945, 25)
+        Me.ToolStrip1.TabIndex = 1
+        Me.ToolStrip1.Text = Protection.StringTable.GetString(65534)
         '
-        'tsbToggle
+        'LogFileToolStripButton
         '
-        Me.tsbToggle.CheckOnClick = True
-        Me.tsbToggle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.tsbToggle.Image = CType(resources.GetObject(Protection.StringTable.GetString(65558)), System.Drawing.Image)
-        Me.tsbToggle.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbToggle.Name = Protection.StringTable.GetString(65618)
-        Me.tsbToggle.Size = New System.Drawing.Size(106, 22)
-        Me.tsbToggle.Text = Protection.StringTable.GetString(65666)
-        Me.tsbToggle.ToolTipText = Protection.StringTable.GetString(65698)
+        Me.LogFileToolStripButton.CheckOnClick = True
+        Me.LogFileToolStripButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.LogFileToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(65558)), System.Drawing.Image)
+        Me.LogFileToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.LogFileToolStripButton.Name = Protection.StringTable.GetString(65618)
+        Me.LogFileToolStripButton.Size = New System.Drawing.Size(106, 22)
+        Me.LogFileToolStripButton.Text = Protection.StringTable.GetString(65666)
+        Me.LogFileToolStripButton.ToolTipText = Protection.StringTable.GetString(65698)
         '
-        'tssMain1
+        'ToolStripSeparator8
         '
-        Me.tssMain1.Name = Protection.StringTable.GetString(65730)
-        Me.tssMain1.Size = New System.Drawing.Size(6, 25)
+        Me.ToolStripSeparator8.Name = Protection.StringTable.GetString(65730)
+        Me.ToolStripSeparator8.Size = New System.Drawing.Size(6, 25)
         '
-        'tslIndicator
+        'ToolStripLabel1
         '
-        Me.tslIndicator.ForeColor = System.Drawing.Color.Green
-        Me.tslIndicator.Name = Protection.StringTable.GetString(65772)
-        Me.tslIndicator.Size = New System.Drawing.Size(48, 22)
-        Me.tslIndicator.Text = Protection.StringTable.GetString(65806)
-        Me.tslIndicator.ToolTipText = Protection.StringTable.GetString(65828)
+        Me.ToolStripLabel1.ForeColor = System.Drawing.Color.Green
+        Me.ToolStripLabel1.Name = Protection.StringTable.GetString(65772)
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(48, 22)
+        Me.ToolStripLabel1.Text = Protection.StringTable.GetString(65806)
+        Me.ToolStripLabel1.ToolTipText = Protection.StringTable.GetString(65828)
         '
-        'tsbCommand1
+        'NewToolStripButton
         '
-        Me.tsbCommand1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCommand1.Image = CType(resources.GetObject(Protection.StringTable.GetString(65932)), System.Drawing.Image)
-        Me.tsbCommand1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbCommand1.Name = Protection.StringTable.GetString(65984)
-        Me.tsbCommand1.Size = New System.Drawing.Size(23, 22)
-        Me.tsbCommand1.Text = Protection.StringTable.GetString(66024)
-        Me.tsbCommand1.ToolTipText = Protection.StringTable.GetString(66036)
+        Me.NewToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.NewToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(65932)), System.Drawing.Image)
+        Me.NewToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.NewToolStripButton.Name = Protection.StringTable.GetString(65984)
+        Me.NewToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.NewToolStripButton.Text = Protection.StringTable.GetString(66024)
+        Me.NewToolStripButton.ToolTipText = Protection.StringTable.GetString(66036)
         '
-        'tsbCommand2
+        'OpenToolStripButton
         '
-        Me.tsbCommand2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCommand2.Image = CType(resources.GetObject(Protection.StringTable.GetString(66064)), System.Drawing.Image)
-        Me.tsbCommand2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbCommand2.Name = Protection.StringTable.GetString(66118)
-        Me.tsbCommand2.Size = New System.Drawing.Size(23, 22)
-        Me.tsbCommand2.Text = Protection.StringTable.GetString(66160)
-        Me.tsbCommand2.ToolTipText = Protection.StringTable.GetString(63184)
+        Me.OpenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.OpenToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(66064)), System.Drawing.Image)
+        Me.OpenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.OpenToolStripButton.Name = Protection.StringTable.GetString(66118)
+        Me.OpenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.OpenToolStripButton.Text = Protection.StringTable.GetString(66160)
+        Me.OpenToolStripButton.ToolTipText = Protection.StringTable.GetString(63184)
         '
-        'tsbCommand3
+        'SaveToolStripButton
         '
-        Me.tsbCommand3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCommand3.Image = CType(resources.GetObject(Protection.StringTable.GetString(66174)), System.Drawing.Image)
-        Me.tsbCommand3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbCommand3.Name = Protection.StringTable.GetString(66228)
-        Me.tsbCommand3.Size = New System.Drawing.Size(23, 22)
-        Me.tsbCommand3.Text = Protection.StringTable.GetString(66270)
-        Me.tsbCommand3.ToolTipText = Protection.StringTable.GetString(66284)
+        Me.SaveToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.SaveToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(66174)), System.Drawing.Image)
+        Me.SaveToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SaveToolStripButton.Name = Protection.StringTable.GetString(66228)
+        Me.SaveToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.SaveToolStripButton.Text = Protection.StringTable.GetString(66270)
+        Me.SaveToolStripButton.ToolTipText = Protection.StringTable.GetString(66284)
         '
-        'tsbCommand4
+        'PrintToolStripButton
         '
-        Me.tsbCommand4.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCommand4.Image = CType(resources.GetObject(Protection.StringTable.GetString(66314)), System.Drawing.Image)
-        Me.tsbCommand4.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbCommand4.Name = Protection.StringTable.GetString(66370)
-        Me.tsbCommand4.Size = New System.Drawing.Size(23, 22)
-        Me.tsbCommand4.Text = Protection.StringTable.GetString(66414)
-        Me.tsbCommand4.ToolTipText = Protection.StringTable.GetString(66430)
+        Me.PrintToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.PrintToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(66314)), System.Drawing.Image)
+        Me.PrintToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.PrintToolStripButton.Name = Protection.StringTable.GetString(66370)
+        Me.PrintToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.PrintToolStripButton.Text = Protection.StringTable.GetString(66414)
+        Me.PrintToolStripButton.ToolTipText = Protection.StringTable.GetString(66430)
         '
-        'tssMain2
+        'toolStripSeparator6
         '
-        Me.tssMain2.Name = Protection.StringTable.GetString(66462)
-        Me.tssMain2.Size = New System.Drawing.Size(6, 25)
+        Me.toolStripSeparator6.Name = Protection.StringTable.GetString(66462)
+        Me.toolStripSeparator6.Size = New System.Drawing.Size(6, 25)
         '
-        'tsbCut
+        'CutToolStripButton
         '
-        Me.tsbCut.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCut.Enabled = False
-        Me.tsbCut.Image = CType(resources.GetObject(Protection.StringTable.GetString(66504)), System.Drawing.Image)
-        Me.tsbCut.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbCut.Name = Protection.StringTable.GetString(66556)
-        Me.tsbCut.Size = New System.Drawing.Size(23, 22)
-        Me.tsbCut.Text = Protection.StringTable.GetString(66596)
+        Me.CutToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CutToolStripButton.Enabled = False
+        Me.CutToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(66504)), System.Drawing.Image)
+        Me.CutToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CutToolStripButton.Name = Protection.StringTable.GetString(66556)
+        Me.CutToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.CutToolStripButton.Text = Protection.StringTable.GetString(66596)
         '
-        'tsbCopy
+        'CopyToolStripButton
         '
-        Me.tsbCopy.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCopy.Enabled = False
-        Me.tsbCopy.Image = CType(resources.GetObject(Protection.StringTable.GetString(66608)), System.Drawing.Image)
-        Me.tsbCopy.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbCopy.Name = Protection.StringTable.GetString(66662)
-        Me.tsbCopy.Size = New System.Drawing.Size(23, 22)
-        Me.tsbCopy.Text = Protection.StringTable.GetString(64096)
+        Me.CopyToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CopyToolStripButton.Enabled = False
+        Me.CopyToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(66608)), System.Drawing.Image)
+        Me.CopyToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CopyToolStripButton.Name = Protection.StringTable.GetString(66662)
+        Me.CopyToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.CopyToolStripButton.Text = Protection.StringTable.GetString(64096)
         '
-        'tsbPaste
+        'PasteToolStripButton
         '
-        Me.tsbPaste.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbPaste.Enabled = False
-        Me.tsbPaste.Image = CType(resources.GetObject(Protection.StringTable.GetString(66704)), System.Drawing.Image)
-        Me.tsbPaste.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbPaste.Name = Protection.StringTable.GetString(66760)
-        Me.tsbPaste.Size = New System.Drawing.Size(23, 22)
-        Me.tsbPaste.Text = Protection.StringTable.GetString(64170)
+        Me.PasteToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.PasteToolStripButton.Enabled = False
+        Me.PasteToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(66704)), System.Drawing.Image)
+        Me.PasteToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.PasteToolStripButton.Name = Protection.StringTable.GetString(66760)
+        Me.PasteToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.PasteToolStripButton.Text = Protection.StringTable.GetString(64170)
         '
-        'tssMain3
+        'toolStripSeparator7
         '
-        Me.tssMain3.Name = Protection.StringTable.GetString(66804)
-        Me.tssMain3.Size = New System.Drawing.Size(6, 25)
+        Me.toolStripSeparator7.Name = Protection.StringTable.GetString(66804)
+        Me.toolStripSeparator7.Size = New System.Drawing.Size(6, 25)
         '
-        'tsbTool1
+        'CommunicationsSettingsToolstripButton
         '
-        Me.tsbTool1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbTool1.Image = CType(resources.GetObject(Protection.StringTable.GetString(66846)), System.Drawing.Image)
-        Me.tsbTool1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbTool1.Name = Protection.StringTable.GetString(66936)
-        Me.tsbTool1.Size = New System.Drawing.Size(23, 22)
-        Me.tsbTool1.Text = Protection.StringTable.GetString(67014)
-        Me.tsbTool1.ToolTipText = Protection.StringTable.GetString(64842)
+        Me.CommunicationsSettingsToolstripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CommunicationsSettingsToolstripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(66846)), System.Drawing.Image)
+        Me.CommunicationsSettingsToolstripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CommunicationsSettingsToolstripButton.Name = Protection.StringTable.GetString(66936)
+        Me.CommunicationsSettingsToolstripButton.Size = New System.Drawing.Size(23, 22)
+        Me.CommunicationsSettingsToolstripButton.Text = Protection.StringTable.GetString(67014)
+        Me.CommunicationsSettingsToolstripButton.ToolTipText = Protection.StringTable.GetString(64842)
         '
-        'tsbTool2
+        'GeneralSettingsToolstripButton
         '
-        Me.tsbTool2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbTool2.Image = CType(resources.GetObject(Protection.StringTable.GetString(67050)), System.Drawing.Image)
-        Me.tsbTool2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbTool2.Name = Protection.StringTable.GetString(67126)
-        Me.tsbTool2.Size = New System.Drawing.Size(23, 22)
-        Me.tsbTool2.Text = Protection.StringTable.GetString(67014)
-        Me.tsbTool2.ToolTipText = Protection.StringTable.GetString(64960)
+        Me.GeneralSettingsToolstripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.GeneralSettingsToolstripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(67050)), System.Drawing.Image)
+        Me.GeneralSettingsToolstripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.GeneralSettingsToolstripButton.Name = Protection.StringTable.GetString(67126)
+        Me.GeneralSettingsToolstripButton.Size = New System.Drawing.Size(23, 22)
+        Me.GeneralSettingsToolstripButton.Text = Protection.StringTable.GetString(67014)
+        Me.GeneralSettingsToolstripButton.ToolTipText = Protection.StringTable.GetString(64960)
         '
-        'tssMain4
+        'ToolStripSeparator10
         '
-        Me.tssMain4.Name = Protection.StringTable.GetString(67190)
-        Me.tssMain4.Size = New System.Drawing.Size(6, 25)
+        Me.ToolStripSeparator10.Name = Protection.StringTable.GetString(67190)
+        Me.ToolStripSeparator10.Size = New System.Drawing.Size(6, 25)
         '
-        'tssMain5
+        'ToolStripSeparator11
         '
-        Me.tssMain5.Name = Protection.StringTable.GetString(67234)
-        Me.tssMain5.Size = New System.Drawing.Size(6, 25)
+        Me.ToolStripSeparator11.Name = Protection.StringTable.GetString(67234)
+        Me.ToolStripSeparator11.Size = New System.Drawing.Size(6, 25)
         '
-        'tsbTool3
+        'btnStartAll
         '
-        Me.tsbTool3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbTool3.Image = CType(resources.GetObject(Protection.StringTable.GetString(67278)), System.Drawing.Image)
-        Me.tsbTool3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbTool3.Name = Protection.StringTable.GetString(67316)
-        Me.tsbTool3.Size = New System.Drawing.Size(23, 22)
-        Me.tsbTool3.Text = Protection.StringTable.GetString(67014)
-        Me.tsbTool3.ToolTipText = Protection.StringTable.GetString(67342)
+        Me.btnStartAll.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.btnStartAll.Image = CType(resources.GetObject(Protection.StringTable.GetString(67278)), System.Drawing.Image)
+        Me.btnStartAll.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnStartAll.Name = Protection.StringTable.GetString(67316)
+        Me.btnStartAll.Size = New System.Drawing.Size(23, 22)
+        Me.btnStartAll.Text = Protection.StringTable.GetString(67014)
+        Me.btnStartAll.ToolTipText = Protection.StringTable.GetString(67342)
         '
-        'tsbTool4
+        'btnStopAll
         '
-        Me.tsbTool4.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbTool4.Image = CType(resources.GetObject(Protection.StringTable.GetString(67364)), System.Drawing.Image)
-        Me.tsbTool4.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbTool4.Name = Protection.StringTable.GetString(67400)
-        Me.tsbTool4.Size = New System.Drawing.Size(23, 22)
-        Me.tsbTool4.Text = Protection.StringTable.GetString(67424)
-        Me.tsbTool4.ToolTipText = Protection.StringTable.GetString(67460)
+        Me.btnStopAll.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.btnStopAll.Image = CType(resources.GetObject(Protection.StringTable.GetString(67364)), System.Drawing.Image)
+        Me.btnStopAll.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnStopAll.Name = Protection.StringTable.GetString(67400)
+        Me.btnStopAll.Size = New System.Drawing.Size(23, 22)
+        Me.btnStopAll.Text = Protection.StringTable.GetString(67424)
+        Me.btnStopAll.ToolTipText = Protection.StringTable.GetString(67460)
         '
-        'tssMain6
+        'ToolStripSeparator12
         '
-        Me.tssMain6.Name = Protection.StringTable.GetString(67480)
-        Me.tssMain6.Size = New System.Drawing.Size(6, 25)
+        Me.ToolStripSeparator12.Name = Protection.StringTable.GetString(67480)
+        Me.ToolStripSeparator12.Size = New System.Drawing.Size(6, 25)
         '
-        'tsbTool5
+        'CloseToolStripButton
         '
-        Me.tsbTool5.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbTool5.Image = CType(resources.GetObject(Protection.StringTable.GetString(67524)), System.Drawing.Image)
-        Me.tsbTool5.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbTool5.Name = Protection.StringTable.GetString(67580)
-        Me.tsbTool5.Size = New System.Drawing.Size(23, 22)
-        Me.tsbTool5.Text = Protection.StringTable.GetString(67624)
+        Me.CloseToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.CloseToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(67524)), System.Drawing.Image)
+        Me.CloseToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.CloseToolStripButton.Name = Protection.StringTable.GetString(67580)
+        Me.CloseToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.CloseToolStripButton.Text = Protection.StringTable.GetString(67624)
         '
-        'tssMain7
+        'ToolStripSeparator13
         '
-        Me.tssMain7.Name = Protection.StringTable.GetString(67662)
-        Me.tssMain7.Size = New System.Drawing.Size(6, 25)
+        Me.ToolStripSeparator13.Name = Protection.StringTable.GetString(67662)
+        Me.ToolStripSeparator13.Size = New System.Drawing.Size(6, 25)
         '
-        'tsbTool6
+        'HelpToolStripButton
         '
-        Me.tsbTool6.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbTool6.Image = CType(resources.GetObject(Protection.StringTable.GetString(67706)), System.Drawing.Image)
-        Me.tsbTool6.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbTool6.Name = Protection.StringTable.GetString(67760)
-        Me.tsbTool6.Size = New System.Drawing.Size(23, 22)
-        Me.tsbTool6.Text = Protection.StringTable.GetString(67802)
+        Me.HelpToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.HelpToolStripButton.Image = CType(resources.GetObject(Protection.StringTable.GetString(67706)), System.Drawing.Image)
+        Me.HelpToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.HelpToolStripButton.Name = Protection.StringTable.GetString(67760)
+        Me.HelpToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.HelpToolStripButton.Text = Protection.StringTable.GetString(67802)
         '
-        'stsMain
+        'StatusStrip1
         '
-        Me.stsMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tslStatus1, Me.tslStatus2, Me.tslStatus3, Me.tslStatus4, Me.tslStatus5, Me.tslStatus6})
-        Me.stsMain.Location = New System.Drawing.Point(0, 845)
-        Me.stsMain.Name = Protection.StringTable.GetString(67838)
-        Me.stsMain.Padding = New System.Windows.Forms.Padding(1, 0, 16, 0)
-        Me.stsMain.Size = New System.Drawing.Size(945, 22)
-        Me.stsMain.TabIndex = 2
-        Me.stsMain.Text = Protection.StringTable.GetString(67838)
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ssStatus, Me.statusSendBuffer, Me.statusSendBufferText, Me.statusBytes, Me.statusBytesText, Me.ToolStripStatusLabelWPLPath})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 845)
+        Me.StatusStrip1.Name = Protection.StringTable.GetString(67838)
+        Me.StatusStrip1.Padding = New System.Windows.Forms.Padding(1, 0, 16, 0)
+        Me.StatusStrip1.Size = New System.Drawing.Size(945, 22)
+        Me.StatusStrip1.TabIndex = 2
+        Me.StatusStrip1.Text = Protection.StringTable.GetString(67838)
         '
-        'tslStatus1
+        'ssStatus
         '
-        Me.tslStatus1.BackColor = System.Drawing.SystemColors.Control
-        Me.tslStatus1.Name = Protection.StringTable.GetString(67866)
-        Me.tslStatus1.Size = New System.Drawing.Size(0, 17)
+        Me.ssStatus.BackColor = System.Drawing.SystemColors.Control
+        Me.ssStatus.Name = Protection.StringTable.GetString(67866)
+        Me.ssStatus.Size = New System.Drawing.Size(0, 17)
         '
-        'tslStatus2
+        'statusSendBuffer
         '
-        Me.tslStatus2.BackColor = System.Drawing.SystemColors.Control
-        Me.tslStatus2.Name = Protection.StringTable.GetString(67886)
-        Me.tslStatus2.Size = New System.Drawing.Size(0, 17)
+        Me.statusSendBuffer.BackColor = System.Drawing.SystemColors.Control
+        Me.statusSendBuffer.Name = Protection.StringTable.GetString(67886)
+        Me.statusSendBuffer.Size = New System.Drawing.Size(0, 17)
         '
-        'tslStatus3
+        'statusSendBufferText
         '
-        Me.tslStatus3.BackColor = System.Drawing.SystemColors.Control
-        Me.tslStatus3.Name = Protection.StringTable.GetString(67930)
-        Me.tslStatus3.Size = New System.Drawing.Size(0, 17)
+        Me.statusSendBufferText.BackColor = System.Drawing.SystemColors.Control
+        Me.statusSendBufferText.Name = Protection.StringTable.GetString(67930)
+        Me.statusSendBufferText.Size = New System.Drawing.Size(0, 17)
         '
-        'tslStatus4
+        'statusBytes
         '
-        Me.tslStatus4.BackColor = System.Drawing.SystemColors.Control
-        Me.tslStatus4.Name = Protection.StringTable.GetString(67966)
-        Me.tslStatus4.Size = New System.Drawing.Size(0, 17)
+        Me.statusBytes.BackColor = System.Drawing.SystemColors.Control
+        Me.statusBytes.Name = Protection.StringTable.GetString(67966)
+        Me.statusBytes.Size = New System.Drawing.Size(0, 17)
         '
-        'tslStatus5
-        '
-        Me.tslStatus5.BackColor = System.Drawing.SystemColors.Control
-        Me.tslStatus5.Name = Protection.StringTable.GetString(68000)
-        Me.tslStatus5.Size = New System.Drawing.Size(0, 17)
-        '
-        'tslStatus6
+        'statusBytesText
+        '
+        Me.statusBytesText.BackColor = System.Drawing.SystemColors.Control
+        Me.statusBytesText.Name = Protection.StringTable.GetString(68000)
+        Me.statusBytesText.Size = New System.Drawing.Size(0, 17)
+        '
+        'ToolStripStatusLabelWPLPath
         '
-        Me.tslStatus6.BackColor = System.Drawing.SystemColors.Control
-        Me.tslStatus6.Name = Protection.StringTable.GetString(68026)
-        Me.tslStatus6.Size = New System.Drawing.Size(0, 17)
-        Me.tslStatus6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.tslStatus6.ToolTipText = Protection.StringTable.GetString(68084)
-        '
-        'dwCommands
-        '
-        Me.dwCommands.Controls.Add(Me.flpCommands)
-        Me.dwCommands.Guid = New System.Guid(Protection.StringTable.GetString(68116))
-        Me.dwCommands.Location = New System.Drawing.Point(0, 18)
-        Me.dwCommands.Name = Protection.StringTable.GetString(68192)
-        Me.dwCommands.Size = New System.Drawing.Size(945, 65)
-        Me.dwCommands.TabIndex = 0
-        Me.dwCommands.Text = Protection.StringTable.GetString(68224)
-        '
-        'flpCommands
-        '
-        Me.flpCommands.Controls.Add(Me.btnCommand1)
-        Me.flpCommands.Controls.Add(Me.btnCommand2)
-        Me.flpCommands.Controls.Add(Me.btnCommand3)
-        Me.flpCommands.Controls.Add(Me.btnCommand4)
-        Me.flpCommands.Controls.Add(Me.btnCommand5)
-        Me.flpCommands.Controls.Add(Me.btnCommand6)
-        Me.flpCommands.Controls.Add(Me.btnCommand7)
-        Me.flpCommands.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.flpCommands.Location = New System.Drawing.Point(0, 0)
-        Me.flpCommands.Name = Protection.StringTable.GetString(68250)
-        Me.flpCommands.Size = New System.Drawing.Size(945, 65)
-        Me.flpCommands.TabIndex = 0
-        '
-        'btnCommand1
-        '
-        Me.btnCommand1.Image = CType(resources.GetObject(Protection.StringTable.GetString(68282)), System.Drawing.Image)
-        Me.btnCommand1.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btnCommand1.Location = New System.Drawing.Point(0, 0)
-        Me.btnCommand1.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnCommand1.Name = Protection.StringTable.GetString(68310)
-        Me.btnCommand1.Size = New System.Drawing.Size(72, 72)
-        Me.btnCommand1.TabIndex = 0
-        Me.btnCommand1.Text = Protection.StringTable.GetString(1934)
-        Me.btnCommand1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnCommand1.UseVisualStyleBackColor = True
-        '
-        'btnCommand2
-        '
-        Me.btnCommand2.Image = CType(resources.GetObject(Protection.StringTable.GetString(68326)), System.Drawing.Image)
-        Me.btnCommand2.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btnCommand2.Location = New System.Drawing.Point(72, 0)
-        Me.btnCommand2.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnCommand2.Name = Protection.StringTable.GetString(68362)
-        Me.btnCommand2.Size = New System.Drawing.Size(72, 72)
-        Me.btnCommand2.TabIndex = 1
-        Me.btnCommand2.Text = Protection.StringTable.GetString(1944)
-        Me.btnCommand2.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnCommand2.UseVisualStyleBackColor = True
+        Me.ToolStripStatusLabelWPLPath.BackColor = System.Drawing.SystemColors.Control
+        Me.ToolStripStatusLabelWPLPath.Name = Protection.StringTable.GetString(68026)
+        Me.ToolStripStatusLabelWPLPath.Size = New System.Drawing.Size(0, 17)
+        Me.ToolStripStatusLabelWPLPath.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ToolStripStatusLabelWPLPath.ToolTipText = Protection.StringTable.GetString(68084)
+        '
+        'wndInstruments
+        '
+        Me.wndInstruments.Controls.Add(Me.pnlInstruments)
+        ' Me.wndInstruments.Guid = New System.Guid(Protection.StringTable.GetString(68116)) (hidden string: left at the default)
+        Me.wndInstruments.Location = New System.Drawing.Point(0, 18)
+        Me.wndInstruments.Name = Protection.StringTable.GetString(68192)
+        Me.wndInstruments.Size = New System.Drawing.Size(945, 65)
+        Me.wndInstruments.TabIndex = 0
+        Me.wndInstruments.Text = Protection.StringTable.GetString(68224)
+        '
+        'pnlInstruments
+        '
+        Me.pnlInstruments.Controls.Add(Me.btnGPS)
+        Me.pnlInstruments.Controls.Add(Me.btnWeather)
+        Me.pnlInstruments.Controls.Add(Me.btnHeading)
+        Me.pnlInstruments.Controls.Add(Me.btnRadar)
+        Me.pnlInstruments.Controls.Add(Me.btnSounder)
+        Me.pnlInstruments.Controls.Add(Me.btnVelocity)
+        Me.pnlInstruments.Controls.Add(Me.btnCustom)
+        Me.pnlInstruments.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlInstruments.Location = New System.Drawing.Point(0, 0)
+        Me.pnlInstruments.Name = Protection.StringTable.GetString(68250)
+        Me.pnlInstruments.Size = New System.Drawing.Size(945, 65)
+        Me.pnlInstruments.TabIndex = 0
+        '
+        'btnGPS
+        '
+        Me.btnGPS.Image = CType(resources.GetObject(Protection.StringTable.GetString(68282)), System.Drawing.Image)
+        Me.btnGPS.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnGPS.Location = New System.Drawing.Point(0, 0)
+        Me.btnGPS.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnGPS.Name = Protection.StringTable.GetString(68310)
+        Me.btnGPS.Size = New System.Drawing.Size(72, 72)
+        Me.btnGPS.TabIndex = 0
+        Me.btnGPS.Text = Protection.StringTable.GetString(1934)
+        Me.btnGPS.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnGPS.UseVisualStyleBackColor = True
+        '
+        'btnWeather
+        '
+        Me.btnWeather.Image = CType(resources.GetObject(Protection.StringTable.GetString(68326)), System.Drawing.Image)
+        Me.btnWeather.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnWeather.Location = New System.Drawing.Point(72, 0)
+        Me.btnWeather.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnWeather.Name = Protection.StringTable.GetString(68362)
+        Me.btnWeather.Size = New System.Drawing.Size(72, 72)
+        Me.btnWeather.TabIndex = 1
+        Me.btnWeather.Text = Protection.StringTable.GetString(1944)
+        Me.btnWeather.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnWeather.UseVisualStyleBackColor = True
         '
-        'btnCommand3
-        '
-        Me.btnCommand3.Image = CType(resources.GetObject(Protection.StringTable.GetString(68386)), System.Drawing.Image)
-        Me.btnCommand3.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btnCommand3.Location = New System.Drawing.Point(144, 0)
-        Me.btnCommand3.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnCommand3.Name = Protection.StringTable.GetString(68422)
-        Me.btnCommand3.Size = New System.Drawing.Size(72, 72)
-        Me.btnCommand3.TabIndex = 2
-        Me.btnCommand3.Text = Protection.StringTable.GetString(2014)
-        Me.btnCommand3.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnCommand3.UseVisualStyleBackColor = True
+        'btnHeading
+        '
+        Me.btnHeading.Image = CType(resources.GetObject(Protection.StringTable.GetString(68386)), System.Drawing.Image)
+        Me.btnHeading.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnHeading.Location = New System.Drawing.Point(144, 0)
+        Me.btnHeading.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnHeading.Name = Protection.StringTable.GetString(68422)
+        Me.btnHeading.Size = New System.Drawing.Size(72, 72)
+        Me.btnHeading.TabIndex = 2
+        Me.btnHeading.Text = Protection.StringTable.GetString(2014)
+        Me.btnHeading.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnHeading.UseVisualStyleBackColor = True
         '
-        'btnCommand4
+        'btnRadar
         '
-        Me.btnCommand4.Image = CType(resources.GetObject(Protection.StringTable.GetString(68446)), System.Drawing.Image)
-        Me.btnCommand4.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btnCommand4.Location = New System.Drawing.Point(216, 0)
-        Me.btnCommand4.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnCommand4.Name = Protection.StringTable.GetString(68478)
-        Me.btnCommand4.Size = New System.Drawing.Size(72, 72)
-        Me.btnCommand4.TabIndex = 3
-        Me.btnCommand4.Text = Protection.StringTable.GetString(1980)
-        Me.btnCommand4.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnCommand4.UseVisualStyleBackColor = True
+        Me.btnRadar.Image = CType(resources.GetObject(Protection.StringTable.GetString(68446)), System.Drawing.Image)
+        Me.btnRadar.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnRadar.Location = New System.Drawing.Point(216, 0)
+        Me.btnRadar.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnRadar.Name = Protection.StringTable.GetString(68478)
+        Me.btnRadar.Size = New System.Drawing.Size(72, 72)
+        Me.btnRadar.TabIndex = 3
+        Me.btnRadar.Text = Protection.StringTable.GetString(1980)
+        Me.btnRadar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnRadar.UseVisualStyleBackColor = True
         '
-        'btnCommand5
+        'btnSounder
         '
-        Me.btnCommand5.Image = CType(resources.GetObject(Protection.StringTable.GetString(68498)), System.Drawing.Image)
-        Me.btnCommand5.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btnCommand5.Location = New System.Drawing.Point(288, 0)
-        Me.btnCommand5.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnCommand5.Name = Protection.StringTable.GetString(68534)
-        Me.btnCommand5.Size = New System.Drawing.Size(72, 72)
-        Me.btnCommand5.TabIndex = 4
-        Me.btnCommand5.Text = Protection.StringTable.GetString(1962)
-        Me.btnCommand5.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnCommand5.UseVisualStyleBackColor = True
+        Me.btnSounder.Image = CType(resources.GetObject(Protection.StringTable.GetString(68498)), System.Drawing.Image)
+        Me.btnSounder.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnSounder.Location = New System.Drawing.Point(288, 0)
+        Me.btnSounder.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnSounder.Name = Protection.StringTable.GetString(68534)
+        Me.btnSounder.Size = New System.Drawing.Size(72, 72)
+        Me.btnSounder.TabIndex = 4
+        Me.btnSounder.Text = Protection.StringTable.GetString(1962)
+        Me.btnSounder.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnSounder.UseVisualStyleBackColor = True
         '
-        'btnCommand6
+        'btnVelocity
         '
-        Me.btnCommand6.Image = CType(resources.GetObject(Protection.StringTable.GetString(68558)), System.Drawing.Image)
-        Me.btnCommand6.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btnCommand6.Location = New System.Drawing.Point(360, 0)
-        Me.btnCommand6.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnCommand6.Name = Protection.StringTable.GetString(3692)
-        Me.btnCommand6.Size = New System.Drawing.Size(72, 72)
-        Me.btnCommand6.TabIndex = 5
-        Me.btnCommand6.Text = Protection.StringTable.GetString(1994)
-        Me.btnCommand6.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnCommand6.UseVisualStyleBackColor = True
+        Me.btnVelocity.Image = CType(resources.GetObject(Protection.StringTable.GetString(68558)), System.Drawing.Image)
+        Me.btnVelocity.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnVelocity.Location = New System.Drawing.Point(360, 0)
+        Me.btnVelocity.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnVelocity.Name = Protection.StringTable.GetString(3692)
+        Me.btnVelocity.Size = New System.Drawing.Size(72, 72)
+        Me.btnVelocity.TabIndex = 5
+        Me.btnVelocity.Text = Protection.StringTable.GetString(1994)
+        Me.btnVelocity.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnVelocity.UseVisualStyleBackColor = True
         '
-        'btnCommand7
+        'btnCustom
         '
-        Me.btnCommand7.Image = CType(resources.GetObject(Protection.StringTable.GetString(68596)), System.Drawing.Image)
-        Me.btnCommand7.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.btnCommand7.Location = New System.Drawing.Point(432, 0)
-        Me.btnCommand7.Margin = New System.Windows.Forms.Padding(0)
-        Me.btnCommand7.Name = Protection.StringTable.GetString(68630)
-        Me.btnCommand7.Size = New System.Drawing.Size(72, 72)
-        Me.btnCommand7.TabIndex = 7
-        Me.btnCommand7.Text = Protection.StringTable.GetString(2032)
-        Me.btnCommand7.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.btnCommand7.UseVisualStyleBackColor = True
+        Me.btnCustom.Image = CType(resources.GetObject(Protection.StringTable.GetString(68596)), System.Drawing.Image)
+        Me.btnCustom.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btnCustom.Location = New System.Drawing.Point(432, 0)
+        Me.btnCustom.Margin = New System.Windows.Forms.Padding(0)
+        Me.btnCustom.Name = Protection.StringTable.GetString(68630)
+        Me.btnCustom.Size = New System.Drawing.Size(72, 72)
+        Me.btnCustom.TabIndex = 7
+        Me.btnCustom.Text = Protection.StringTable.GetString(2032)
+        Me.btnCustom.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.btnCustom.UseVisualStyleBackColor = True
         '
-        'cmsCommands
+        'cmnuWindow
         '
-        Me.cmsCommands.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mniCommand1, Me.mniCommand2, Me.mniCommand3, Me.mnsCommandSeparator1, Me.mniCommand4, Me.mnsCommandSeparator2, Me.mniCommand5})
-        Me.cmsCommands.Name = Protection.StringTable.GetString(68652)
-        Me.cmsCommands.Size = New System.Drawing.Size(137, 126)
+        Me.cmnuWindow.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmnuFloat, Me.cmnuDock, Me.cmnuAutoHide, Me.cmnuBar1, Me.cmnuClose, Me.cmnuBar2, Me.cmnuFreeze})
+        Me.cmnuWindow.Name = Protection.StringTable.GetString(68652)
+        Me.cmnuWindow.Size = New System.Drawing.Size(137, 126)
         '
-        'mniCommand1
+        'cmnuFloat
         '
-        Me.mniCommand1.Name = Protection.StringTable.GetString(68676)
-        Me.mniCommand1.Size = New System.Drawing.Size(136, 22)
-        Me.mniCommand1.Text = Protection.StringTable.GetString(68698)
-        Me.mniCommand1.ToolTipText = Protection.StringTable.GetString(68712)
+        Me.cmnuFloat.Name = Protection.StringTable.GetString(68676)
+        Me.cmnuFloat.Size = New System.Drawing.Size(136, 22)
+        Me.cmnuFloat.Text = Protection.StringTable.GetString(68698)
+        Me.cmnuFloat.ToolTipText = Protection.StringTable.GetString(68712)
         '
-        'mniCommand2
+        'cmnuDock
         '
-        Me.mniCommand2.Name = Protection.StringTable.GetString(68766)
-        Me.mniCommand2.Size = New System.Drawing.Size(136, 22)
-        Me.mniCommand2.Text = Protection.StringTable.GetString(68786)
-        Me.mniCommand2.ToolTipText = Protection.StringTable.GetString(68798)
+        Me.cmnuDock.Name = Protection.StringTable.GetString(68766)
+        Me.cmnuDock.Size = New System.Drawing.Size(136, 22)
+        Me.cmnuDock.Text = Protection.StringTable.GetString(68786)
+        Me.cmnuDock.ToolTipText = Protection.StringTable.GetString(68798)
         '
-        'mniCommand3
+        'cmnuAutoHide
         '
-        Me.mniCommand3.Name = Protection.StringTable.GetString(68834)
-        Me.mniCommand3.Size = New System.Drawing.Size(136, 22)
-        Me.mniCommand3.Text = Protection.StringTable.GetString(68862)
-        Me.mniCommand3.ToolTipText = Protection.StringTable.GetString(68882)
+        Me.cmnuAutoHide.Name = Protection.StringTable.GetString(68834)
+        Me.cmnuAutoHide.Size = New System.Drawing.Size(136, 22)
+        Me.cmnuAutoHide.Text = Protection.StringTable.GetString(68862)
+        Me.cmnuAutoHide.ToolTipText = Protection.StringTable.GetString(68882)
         '
-        'mnsCommandSeparator1
+        'cmnuBar1
         '
-        Me.mnsCommandSeparator1.Name = Protection.StringTable.GetString(68926)
-        Me.mnsCommandSeparator1.Size = New System.Drawing.Size(133, 6)
+        Me.cmnuBar1.Name = Protection.StringTable.GetString(68926)
+        Me.cmnuBar1.Size = New System.Drawing.Size(133, 6)
         '
-        'mniCommand4
+        'cmnuClose
         '
-        Me.mniCommand4.Name = Protection.StringTable.GetString(68946)
-        Me.mniCommand4.Size = New System.Drawing.Size(136, 22)
-        Me.mniCommand4.Text = Protection.StringTable.GetString(21580)
-        Me.mniCommand4.ToolTipText = Protection.StringTable.GetString(68968)
+        Me.cmnuClose.Name = Protection.StringTable.GetString(68946)
+        Me.cmnuClose.Size = New System.Drawing.Size(136, 22)
+        Me.cmnuClose.Text = Protection.StringTable.GetString(21580)
+        Me.cmnuClose.ToolTipText = Protection.StringTable.GetString(68968)
         '
-        'mnsCommandSeparator2
+        'cmnuBar2
         '
-        Me.mnsCommandSeparator2.Name = Protection.StringTable.GetString(69006)
-        Me.mnsCommandSeparator2.Size = New System.Drawing.Size(133, 6)
+        Me.cmnuBar2.Name = Protection.StringTable.GetString(69006)
+        Me.cmnuBar2.Size = New System.Drawing.Size(133, 6)
         '
-        'mniCommand5
+        'cmnuFreeze
         '
-        Me.mniCommand5.CheckOnClick = True
-        Me.mniCommand5.Name = Protection.StringTable.GetString(69026)
-        Me.mniCommand5.Size = New System.Drawing.Size(136, 22)
-        Me.mniCommand5.Text = Protection.StringTable.GetString(69050)
-        Me.mniCommand5.ToolTipText = Protection.StringTable.GetString(69078)
-        Me.mniCommand5.Visible = False
+        Me.cmnuFreeze.CheckOnClick = True
+        Me.cmnuFreeze.Name = Protection.StringTable.GetString(69026)
+        Me.cmnuFreeze.Size = New System.Drawing.Size(136, 22)
+        Me.cmnuFreeze.Text = Protection.StringTable.GetString(69050)
+        Me.cmnuFreeze.ToolTipText = Protection.StringTable.GetString(69078)
+        Me.cmnuFreeze.Visible = False
         '
-        'cmsSecondary
+        'ContextMenuTreeview
         '
-        Me.cmsSecondary.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mniSecondary1, Me.mniSecondary2})
-        Me.cmsSecondary.Name = Protection.StringTable.GetString(69120)
-        Me.cmsSecondary.Size = New System.Drawing.Size(146, 48)
+        Me.ContextMenuTreeview.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.trvMenuItemOpen, Me.trvMenuItemDelete})
+        Me.ContextMenuTreeview.Name = Protection.StringTable.GetString(69120)
+        Me.ContextMenuTreeview.Size = New System.Drawing.Size(146, 48)
         '
-        'mniSecondary1
+        'trvMenuItemOpen
         '
-        Me.mniSecondary1.Name = Protection.StringTable.GetString(69162)
-        Me.mniSecondary1.Size = New System.Drawing.Size(145, 22)
-        Me.mniSecondary1.Text = Protection.StringTable.GetString(69196)
+        Me.trvMenuItemOpen.Name = Protection.StringTable.GetString(69162)
+        Me.trvMenuItemOpen.Size = New System.Drawing.Size(145, 22)
+        Me.trvMenuItemOpen.Text = Protection.StringTable.GetString(69196)
         '
-        'mniSecondary2
+        'trvMenuItemDelete
         '
-        Me.mniSecondary2.Name = Protection.StringTable.GetString(69222)
-        Me.mniSecondary2.Size = New System.Drawing.Size(145, 22)
-        Me.mniSecondary2.Text = Protection.StringTable.GetString(69260)
+        Me.trvMenuItemDelete.Name = Protection.StringTable.GetString(69222)
+        Me.trvMenuItemDelete.Size = New System.Drawing.Size(145, 22)
+        Me.trvMenuItemDelete.Text = Protection.StringTable.GetString(69260)
         '
-        'dwLog
+        'wndTraceIO
         '
-        Me.dwLog.Controls.Add(Me.rtbLog)
-        Me.dwLog.Guid = New System.Guid(Protection.StringTable.GetString(69290))
-        Me.dwLog.Location = New System.Drawing.Point(0, 22)
-        Me.dwLog.Name = Protection.StringTable.GetString(69366)
-        Me.dwLog.Size = New System.Drawing.Size(945, 143)
-        Me.dwLog.TabIndex = 3
-        Me.dwLog.Text = Protection.StringTable.GetString(69390)
+        Me.wndTraceIO.Controls.Add(Me.rtbTrace)
+        ' Me.wndTraceIO.Guid = New System.Guid(Protection.StringTable.GetString(69290)) (hidden string: left at the default)
+        Me.wndTraceIO.Location = New System.Drawing.Point(0, 22)
+        Me.wndTraceIO.Name = Protection.StringTable.GetString(69366)
+        Me.wndTraceIO.Size = New System.Drawing.Size(945, 143)
+        Me.wndTraceIO.TabIndex = 3
+        Me.wndTraceIO.Text = Protection.StringTable.GetString(69390)
         '
-        'rtbLog
+        'rtbTrace
         '
-        Me.rtbLog.ContextMenuStrip = Me.cmsLog
-        Me.rtbLog.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.rtbLog.Location = New System.Drawing.Point(0, 0)
-        Me.rtbLog.Name = Protection.StringTable.GetString(69426)
-        Me.rtbLog.Size = New System.Drawing.Size(945, 143)
-        Me.rtbLog.TabIndex = 0
-        Me.rtbLog.Text = ""
-        Me.rtbLog.WordWrap = False
-        '
-        'cmsLog
+        Me.rtbTrace.ContextMenuStrip = Me.contextmenuTraceWindow
+        Me.rtbTrace.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.rtbTrace.Location = New System.Drawing.Point(0, 0)
+        Me.rtbTrace.Name = Protection.StringTable.GetString(69426)
+        Me.rtbTrace.Size = New System.Drawing.Size(945, 143)
+        Me.rtbTrace.TabIndex = 0
+        Me.rtbTrace.Text = ""
+        Me.rtbTrace.WordWrap = False
+        '
+        'contextmenuTraceWindow
         '
-        Me.cmsLog.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mniLog1, Me.mniLog2, Me.mnsLogSeparator1, Me.mniLog3, Me.mnsLogSeparator2, Me.mniLog4})
-        Me.cmsLog.Name = Protection.StringTable.GetString(69446)
-        Me.cmsLog.Size = New System.Drawing.Size(123, 104)
-        '
-        'mniLog1
-        '
-        Me.mniLog1.Name = Protection.StringTable.GetString(69494)
-        Me.mniLog1.Size = New System.Drawing.Size(122, 22)
-        Me.mniLog1.Text = Protection.StringTable.GetString(17528)
-        '
-        'mniLog2
-        '
-        Me.mniLog2.Name = Protection.StringTable.GetString(69546)
-        Me.mniLog2.Size = New System.Drawing.Size(122, 22)
-        Me.mniLog2.Text = Protection.StringTable.GetString(17658)
-        '
-        'mnsLogSeparator1
-        '
-        Me.mnsLogSeparator1.Name = Protection.StringTable.GetString(17682)
-        Me.mnsLogSeparator1.Size = New System.Drawing.Size(119, 6)
-        '
-        'mniLog3
-        '
-        Me.mniLog3.Name = Protection.StringTable.GetString(69608)
-        Me.mniLog3.Size = New System.Drawing.Size(122, 22)
-        Me.mniLog3.Text = Protection.StringTable.GetString(69662)
-        '
-        'mnsLogSeparator2
-        '
-        Me.mnsLogSeparator2.Name = Protection.StringTable.GetString(69684)
-        Me.mnsLogSeparator2.Size = New System.Drawing.Size(119, 6)
-        '
-        'mniLog4
-        '
-        Me.mniLog4.Name = Protection.StringTable.GetString(69728)
-        Me.mniLog4.Size = New System.Drawing.Size(122, 22)
-        Me.mniLog4.Text = Protection.StringTable.GetString(69778)
-        '
-        'dcBottom
-        '
-        Me.dcBottom.ContentSize = 160
-        Me.dcBottom.Controls.Add(Me.dwLog)
-        Me.dcBottom.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.dcBottom.LayoutSystem = New TD.SandDock.SplitLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), System.Windows.Forms.Orientation.Vertical, New TD.SandDock.LayoutSystemBase() {CType(New TD.SandDock.ControlLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), New TD.SandDock.DockControl() {CType(Me.dwLog, TD.SandDock.DockControl)}, Me.dwLog), TD.SandDock.LayoutSystemBase)})
-        Me.dcBottom.Location = New System.Drawing.Point(0, 656)
-        Me.dcBottom.Manager = Me.sdmDockManager
-        Me.dcBottom.Name = Protection.StringTable.GetString(69794)
-        Me.dcBottom.Size = New System.Drawing.Size(945, 189)
-        Me.dcBottom.TabIndex = 9
-        '
-        'dlgOpen
-        '
-        Me.dlgOpen.DefaultExt = Protection.StringTable.GetString(4836)
-        Me.dlgOpen.FileName = Protection.StringTable.GetString(8450)
-        Me.dlgOpen.Filter = Protection.StringTable.GetString(12118)
-        Me.dlgOpen.RestoreDirectory = True
-        Me.dlgOpen.Title = Protection.StringTable.GetString(69826)
-        '
-        'pnlSettings
-        '
-        Me.pnlSettings.Controls.Add(Me.grpParameter1)
-        Me.pnlSettings.Controls.Add(Me.grpParameter2)
-        Me.pnlSettings.Controls.Add(Me.grpParameter3)
-        Me.pnlSettings.Controls.Add(Me.grpParameter4)
-        Me.pnlSettings.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlSettings.Location = New System.Drawing.Point(0, 0)
-        Me.pnlSettings.Name = Protection.StringTable.GetString(69868)
-        Me.pnlSettings.Size = New System.Drawing.Size(233, 454)
-        Me.pnlSettings.TabIndex = 0
-        Me.ttMain.SetToolTip(Me.pnlSettings, Protection.StringTable.GetString(69892))
-        '
-        'grpParameter1
-        '
-        Me.grpParameter1.Controls.Add(Me.rbParameter1)
-        Me.grpParameter1.Controls.Add(Me.nudParameter1)
-        Me.grpParameter1.Controls.Add(Me.trkParameter1)
-        Me.grpParameter1.Location = New System.Drawing.Point(17, 285)
-        Me.grpParameter1.Name = Protection.StringTable.GetString(69990)
-        Me.grpParameter1.Size = New System.Drawing.Size(155, 88)
-        Me.grpParameter1.TabIndex = 9
-        Me.grpParameter1.TabStop = False
-        Me.grpParameter1.Text = Protection.StringTable.GetString(70026)
-        Me.ttMain.SetToolTip(Me.grpParameter1, Protection.StringTable.GetString(70062))
-        '
-        'rbParameter1
-        '
-        Me.rbParameter1.AutoSize = True
-        Me.rbParameter1.BackColor = System.Drawing.SystemColors.Control
-        Me.rbParameter1.Location = New System.Drawing.Point(70, 66)
-        Me.rbParameter1.Name = Protection.StringTable.GetString(70142)
-        Me.rbParameter1.Size = New System.Drawing.Size(14, 13)
-        Me.rbParameter1.TabIndex = 6
-        Me.rbParameter1.TabStop = True
-        Me.ttMain.SetToolTip(Me.rbParameter1, Protection.StringTable.GetString(70174))
-        Me.rbParameter1.UseVisualStyleBackColor = False
-        '
-        'nudParameter1
-        '
-        Me.nudParameter1.DecimalPlaces = 1
-        Me.nudParameter1.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudParameter1.Location = New System.Drawing.Point(21, 23)
-        Me.nudParameter1.Maximum = New Decimal(New Integer() {90, 0, 0, 0})
-        Me.nudParameter1.Minimum = New Decimal(New Integer() {90, 0, 0, -2147483648})
-        Me.nudParameter1.Name = Protection.StringTable.GetString(70212)
-        Me.nudParameter1.Size = New System.Drawing.Size(117, 21)
-        Me.nudParameter1.TabIndex = 4
-        Me.nudParameter1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.ttMain.SetToolTip(Me.nudParameter1, Protection.StringTable.GetString(70246))
-        '
-        'trkParameter1
-        '
-        Me.trkParameter1.LargeChange = 10
-        Me.trkParameter1.Location = New System.Drawing.Point(7, 33)
-        Me.trkParameter1.Maximum = 30
-        Me.trkParameter1.Minimum = -30
-        Me.trkParameter1.Name = Protection.StringTable.GetString(70296)
-        Me.trkParameter1.Size = New System.Drawing.Size(140, 45)
-        Me.trkParameter1.TabIndex = 5
-        Me.trkParameter1.TickStyle = System.Windows.Forms.TickStyle.TopLeft
-        '
-        'grpParameter2
-        '
-        Me.grpParameter2.Controls.Add(Me.nudParameter2)
-        Me.grpParameter2.Controls.Add(Me.trkParameter2)
-        Me.grpParameter2.Location = New System.Drawing.Point(17, 99)
-        Me.grpParameter2.Name = Protection.StringTable.GetString(70318)
-        Me.grpParameter2.Size = New System.Drawing.Size(155, 88)
-        Me.grpParameter2.TabIndex = 7
-        Me.grpParameter2.TabStop = False
-        Me.grpParameter2.Text = Protection.StringTable.GetString(70354)
-        Me.ttMain.SetToolTip(Me.grpParameter2, Protection.StringTable.GetString(70062))
-        '
-        'nudParameter2
-        '
-        Me.nudParameter2.Location = New System.Drawing.Point(21, 22)
-        Me.nudParameter2.Maximum = New Decimal(New Integer() {360, 0, 0, 0})
-        Me.nudParameter2.Name = Protection.StringTable.GetString(70390)
-        Me.nudParameter2.Size = New System.Drawing.Size(117, 21)
-        Me.nudParameter2.TabIndex = 2
-        Me.nudParameter2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        '
-        'trkParameter2
-        '
-        Me.trkParameter2.LargeChange = 15
-        Me.trkParameter2.Location = New System.Drawing.Point(7, 32)
-        Me.trkParameter2.Maximum = 360
-        Me.trkParameter2.Name = Protection.StringTable.GetString(70424)
-        Me.trkParameter2.Size = New System.Drawing.Size(140, 45)
-        Me.trkParameter2.TabIndex = 6
-        Me.trkParameter2.TickStyle = System.Windows.Forms.TickStyle.TopLeft
-        Me.ttMain.SetToolTip(Me.trkParameter2, Protection.StringTable.GetString(70460))
-        '
-        'grpParameter3
-        '
-        Me.grpParameter3.Controls.Add(Me.nudParameter3)
-        Me.grpParameter3.Controls.Add(Me.trkParameter3)
-        Me.grpParameter3.Location = New System.Drawing.Point(17, 190)
-        Me.grpParameter3.Name = Protection.StringTable.GetString(70556)
-        Me.grpParameter3.Size = New System.Drawing.Size(155, 88)
-        Me.grpParameter3.TabIndex = 6
-        Me.grpParameter3.TabStop = False
-        Me.grpParameter3.Text = Protection.StringTable.GetString(8924)
-        Me.ttMain.SetToolTip(Me.grpParameter3, Protection.StringTable.GetString(70062))
-        '
-        'nudParameter3
-        '
-        Me.nudParameter3.DecimalPlaces = 1
-        Me.nudParameter3.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.nudParameter3.Location = New System.Drawing.Point(21, 23)
-        Me.nudParameter3.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
-        Me.nudParameter3.Name = Protection.StringTable.GetString(70596)
-        Me.nudParameter3.Size = New System.Drawing.Size(117, 21)
-        Me.nudParameter3.TabIndex = 4
-        Me.nudParameter3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        '
-        'trkParameter3
-        '
-        Me.trkParameter3.LargeChange = 10
-        Me.trkParameter3.Location = New System.Drawing.Point(7, 33)
-        Me.trkParameter3.Maximum = 1000
-        Me.trkParameter3.Name = Protection.StringTable.GetString(70634)
-        Me.trkParameter3.Size = New System.Drawing.Size(140, 45)
-        Me.trkParameter3.TabIndex = 5
-        Me.trkParameter3.TickStyle = System.Windows.Forms.TickStyle.TopLeft
-        Me.ttMain.SetToolTip(Me.trkParameter3, Protection.StringTable.GetString(70674))
-        '
-        'grpParameter4
-        '
-        Me.grpParameter4.Controls.Add(Me.nudParameter4)
-        Me.grpParameter4.Controls.Add(Me.trkParameter4)
-        Me.grpParameter4.Location = New System.Drawing.Point(17, 8)
-        Me.grpParameter4.Name = Protection.StringTable.GetString(70762)
-        Me.grpParameter4.Size = New System.Drawing.Size(155, 88)
-        Me.grpParameter4.TabIndex = 8
-        Me.grpParameter4.TabStop = False
-        Me.grpParameter4.Text = Protection.StringTable.GetString(70802)
-        Me.ttMain.SetToolTip(Me.grpParameter4, Protection.StringTable.GetString(70062))
-        '
-        'nudParameter4
-        '
-        Me.nudParameter4.Location = New System.Drawing.Point(21, 22)
-        Me.nudParameter4.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
-        Me.nudParameter4.Name = Protection.StringTable.GetString(70840)
-        Me.nudParameter4.Size = New System.Drawing.Size(117, 21)
-        Me.nudParameter4.TabIndex = 0
-        Me.nudParameter4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        '
-        'trkParameter4
-        '
-        Me.trkParameter4.LargeChange = 10
-        Me.trkParameter4.Location = New System.Drawing.Point(7, 32)
-        Me.trkParameter4.Maximum = 10000
-        Me.trkParameter4.Name = Protection.StringTable.GetString(70878)
-        Me.trkParameter4.Size = New System.Drawing.Size(140, 45)
-        Me.trkParameter4.SmallChange = 100
-        Me.trkParameter4.TabIndex = 6
-        Me.trkParameter4.TickStyle = System.Windows.Forms.TickStyle.TopLeft
-        Me.ttMain.SetToolTip(Me.trkParameter4, Protection.StringTable.GetString(70918))
-        '
-        'hlpMain
-        '
-        Me.hlpMain.HelpNamespace = Protection.StringTable.GetString(71014)
-        '
-        'dwSettings
-        '
-        Me.dwSettings.Controls.Add(Me.pnlSettings)
-        Me.dwSettings.Guid = New System.Guid(Protection.StringTable.GetString(71054))
-        Me.dwSettings.Location = New System.Drawing.Point(4, 18)
-        Me.dwSettings.Name = Protection.StringTable.GetString(71130)
-        Me.dwSettings.Size = New System.Drawing.Size(233, 454)
-        Me.dwSettings.TabIndex = 2
-        Me.dwSettings.Text = Protection.StringTable.GetString(71154)
-        '
-        'dcTop
-        '
-        Me.dcTop.ContentSize = 92
-        Me.dcTop.Controls.Add(Me.dwCommands)
-        Me.dcTop.Dock = System.Windows.Forms.DockStyle.Top
-        Me.dcTop.LayoutSystem = New TD.SandDock.SplitLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), System.Windows.Forms.Orientation.Vertical, New TD.SandDock.LayoutSystemBase() {CType(New TD.SandDock.ControlLayoutSystem(New System.Drawing.SizeF(250.0!, 282.9391!), New TD.SandDock.DockControl() {CType(Me.dwCommands, TD.SandDock.DockControl)}, Me.dwCommands), TD.SandDock.LayoutSystemBase)})
-        Me.dcTop.Location = New System.Drawing.Point(0, 49)
-        Me.dcTop.Manager = Me.sdmDockManager
-        Me.dcTop.Name = Protection.StringTable.GetString(71200)
-        Me.dcTop.Size = New System.Drawing.Size(945, 111)
-        Me.dcTop.TabIndex = 10
-        '
-        'dcRight
-        '
-        Me.dcRight.ContentSize = 199
-        Me.dcRight.Controls.Add(Me.dwSettings)
-        Me.dcRight.Dock = System.Windows.Forms.DockStyle.Right
-        Me.dcRight.LayoutSystem = New TD.SandDock.SplitLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), System.Windows.Forms.Orientation.Horizontal, New TD.SandDock.LayoutSystemBase() {CType(New TD.SandDock.ControlLayoutSystem(New System.Drawing.SizeF(250.0!, 645.8044!), New TD.SandDock.DockControl() {CType(Me.dwSettings, TD.SandDock.DockControl)}, Me.dwSettings), TD.SandDock.LayoutSystemBase)})
-        Me.dcRight.Location = New System.Drawing.Point(708, 160)
-        Me.dcRight.Manager = Me.sdmDockManager
-        Me.dcRight.Name = Protection.StringTable.GetString(71232)
-        Me.dcRight.Size = New System.Drawing.Size(237, 496)
-        Me.dcRight.TabIndex = 11
+        Me.contextmenuTraceWindow.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.contextTraceMenuItemCopy, Me.contextTraceMenuItemSelectAll, Me.ToolStripSeparator3, Me.contextTraceMenuItemClear, Me.ToolStripSeparator14, Me.FreezeToolStripMenuItem})
+        Me.contextmenuTraceWindow.Name = Protection.StringTable.GetString(69446)
+        Me.contextmenuTraceWindow.Size = New System.Drawing.Size(123, 104)
+        '
+        'contextTraceMenuItemCopy
+        '
+        Me.contextTraceMenuItemCopy.Name = Protection.StringTable.GetString(69494)
+        Me.contextTraceMenuItemCopy.Size = New System.Drawing.Size(122, 22)
+        Me.contextTraceMenuItemCopy.Text = Protection.StringTable.GetString(17528)
+        '
+        'contextTraceMenuItemSelectAll
+        '
+        Me.contextTraceMenuItemSelectAll.Name = Protection.StringTable.GetString(69546)
+        Me.contextTraceMenuItemSelectAll.Size = New System.Drawing.Size(122, 22)
+        Me.contextTraceMenuItemSelectAll.Text = Protection.StringTable.GetString(17658)
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = Protection.StringTable.GetString(17682)
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(119, 6)
+        '
+        'contextTraceMenuItemClear
+        '
+        Me.contextTraceMenuItemClear.Name = Protection.StringTable.GetString(69608)
+        Me.contextTraceMenuItemClear.Size = New System.Drawing.Size(122, 22)
+        Me.contextTraceMenuItemClear.Text = Protection.StringTable.GetString(69662)
+        '
+        'ToolStripSeparator14
+        '
+        Me.ToolStripSeparator14.Name = Protection.StringTable.GetString(69684)
+        Me.ToolStripSeparator14.Size = New System.Drawing.Size(119, 6)
+        '
+        'FreezeToolStripMenuItem
+        '
+        Me.FreezeToolStripMenuItem.Name = Protection.StringTable.GetString(69728)
+        Me.FreezeToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.FreezeToolStripMenuItem.Text = Protection.StringTable.GetString(69778)
+        '
+        'DockContainer1
+        '
+        Me.DockContainer1.ContentSize = 160
+        Me.DockContainer1.Controls.Add(Me.wndTraceIO)
+        Me.DockContainer1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.DockContainer1.LayoutSystem = New TD.SandDock.SplitLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), System.Windows.Forms.Orientation.Vertical, New TD.SandDock.LayoutSystemBase() {CType(New TD.SandDock.ControlLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), New TD.SandDock.DockControl() {CType(Me.wndTraceIO, TD.SandDock.DockControl)}, Me.wndTraceIO), TD.SandDock.LayoutSystemBase)})
+        Me.DockContainer1.Location = New System.Drawing.Point(0, 656)
+        Me.DockContainer1.Manager = Me.SandDockManager1
+        Me.DockContainer1.Name = Protection.StringTable.GetString(69794)
+        Me.DockContainer1.Size = New System.Drawing.Size(945, 189)
+        Me.DockContainer1.TabIndex = 9
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.DefaultExt = Protection.StringTable.GetString(4836)
+        Me.OpenFileDialog1.FileName = Protection.StringTable.GetString(8450)
+        ' Me.OpenFileDialog1.Filter = Protection.StringTable.GetString(12118) (hidden string: left at the default)
+        Me.OpenFileDialog1.RestoreDirectory = True
+        Me.OpenFileDialog1.Title = Protection.StringTable.GetString(69826)
+        '
+        'pnlControl
+        '
+        Me.pnlControl.Controls.Add(Me.grpRudderControl)
+        Me.pnlControl.Controls.Add(Me.grpCourseControl)
+        Me.pnlControl.Controls.Add(Me.grpAltitudeControl)
+        Me.pnlControl.Controls.Add(Me.grpVelocityControl)
+        Me.pnlControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlControl.Location = New System.Drawing.Point(0, 0)
+        Me.pnlControl.Name = Protection.StringTable.GetString(69868)
+        Me.pnlControl.Size = New System.Drawing.Size(233, 454)
+        Me.pnlControl.TabIndex = 0
+        Me.ToolTip1.SetToolTip(Me.pnlControl, Protection.StringTable.GetString(69892))
+        '
+        'grpRudderControl
+        '
+        Me.grpRudderControl.Controls.Add(Me.rbRudderCenter)
+        Me.grpRudderControl.Controls.Add(Me.udRudderControl)
+        Me.grpRudderControl.Controls.Add(Me.trbRudder)
+        Me.grpRudderControl.Location = New System.Drawing.Point(17, 285)
+        Me.grpRudderControl.Name = Protection.StringTable.GetString(69990)
+        Me.grpRudderControl.Size = New System.Drawing.Size(155, 88)
+        Me.grpRudderControl.TabIndex = 9
+        Me.grpRudderControl.TabStop = False
+        Me.grpRudderControl.Text = Protection.StringTable.GetString(70026)
+        Me.ToolTip1.SetToolTip(Me.grpRudderControl, Protection.StringTable.GetString(70062))
+        '
+        'rbRudderCenter
+        '
+        Me.rbRudderCenter.AutoSize = True
+        Me.rbRudderCenter.BackColor = System.Drawing.SystemColors.Control
+        Me.rbRudderCenter.Location = New System.Drawing.Point(70, 66)
+        Me.rbRudderCenter.Name = Protection.StringTable.GetString(70142)
+        Me.rbRudderCenter.Size = New System.Drawing.Size(14, 13)
+        Me.rbRudderCenter.TabIndex = 6
+        Me.rbRudderCenter.TabStop = True
+        Me.ToolTip1.SetToolTip(Me.rbRudderCenter, Protection.StringTable.GetString(70174))
+        Me.rbRudderCenter.UseVisualStyleBackColor = False
+        '
+        'udRudderControl
+        '
+        Me.udRudderControl.DecimalPlaces = 1
+        Me.udRudderControl.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.udRudderControl.Location = New System.Drawing.Point(21, 23)
+        Me.udRudderControl.Maximum = New Decimal(New Integer() {90, 0, 0, 0})
+        Me.udRudderControl.Minimum = New Decimal(New Integer() {90, 0, 0, -2147483648})
+        Me.udRudderControl.Name = Protection.StringTable.GetString(70212)
+        Me.udRudderControl.Size = New System.Drawing.Size(117, 21)
+        Me.udRudderControl.TabIndex = 4
+        Me.udRudderControl.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.ToolTip1.SetToolTip(Me.udRudderControl, Protection.StringTable.GetString(70246))
+        '
+        'trbRudder
+        '
+        Me.trbRudder.LargeChange = 10
+        Me.trbRudder.Location = New System.Drawing.Point(7, 33)
+        Me.trbRudder.Maximum = 30
+        Me.trbRudder.Minimum = -30
+        Me.trbRudder.Name = Protection.StringTable.GetString(70296)
+        Me.trbRudder.Size = New System.Drawing.Size(140, 45)
+        Me.trbRudder.TabIndex = 5
+        Me.trbRudder.TickStyle = System.Windows.Forms.TickStyle.TopLeft
+        '
+        'grpCourseControl
+        '
+        Me.grpCourseControl.Controls.Add(Me.udCourseControl)
+        Me.grpCourseControl.Controls.Add(Me.trbCourseControl)
+        Me.grpCourseControl.Location = New System.Drawing.Point(17, 99)
+        Me.grpCourseControl.Name = Protection.StringTable.GetString(70318)
+        Me.grpCourseControl.Size = New System.Drawing.Size(155, 88)
+        Me.grpCourseControl.TabIndex = 7
+        Me.grpCourseControl.TabStop = False
+        Me.grpCourseControl.Text = Protection.StringTable.GetString(70354)
+        Me.ToolTip1.SetToolTip(Me.grpCourseControl, Protection.StringTable.GetString(70062))
+        '
+        'udCourseControl
+        '
+        Me.udCourseControl.Location = New System.Drawing.Point(21, 22)
+        Me.udCourseControl.Maximum = New Decimal(New Integer() {360, 0, 0, 0})
+        Me.udCourseControl.Name = Protection.StringTable.GetString(70390)
+        Me.udCourseControl.Size = New System.Drawing.Size(117, 21)
+        Me.udCourseControl.TabIndex = 2
+        Me.udCourseControl.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'trbCourseControl
+        '
+        Me.trbCourseControl.LargeChange = 15
+        Me.trbCourseControl.Location = New System.Drawing.Point(7, 32)
+        Me.trbCourseControl.Maximum = 360
+        Me.trbCourseControl.Name = Protection.StringTable.GetString(70424)
+        Me.trbCourseControl.Size = New System.Drawing.Size(140, 45)
+        Me.trbCourseControl.TabIndex = 6
+        Me.trbCourseControl.TickStyle = System.Windows.Forms.TickStyle.TopLeft
+        Me.ToolTip1.SetToolTip(Me.trbCourseControl, Protection.StringTable.GetString(70460))
+        '
+        'grpAltitudeControl
+        '
+        Me.grpAltitudeControl.Controls.Add(Me.udAltitudeControl)
+        Me.grpAltitudeControl.Controls.Add(Me.tbrAltitudeControl)
+        Me.grpAltitudeControl.Location = New System.Drawing.Point(17, 190)
+        Me.grpAltitudeControl.Name = Protection.StringTable.GetString(70556)
+        Me.grpAltitudeControl.Size = New System.Drawing.Size(155, 88)
+        Me.grpAltitudeControl.TabIndex = 6
+        Me.grpAltitudeControl.TabStop = False
+        Me.grpAltitudeControl.Text = Protection.StringTable.GetString(8924)
+        Me.ToolTip1.SetToolTip(Me.grpAltitudeControl, Protection.StringTable.GetString(70062))
+        '
+        'udAltitudeControl
+        '
+        Me.udAltitudeControl.DecimalPlaces = 1
+        Me.udAltitudeControl.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
+        Me.udAltitudeControl.Location = New System.Drawing.Point(21, 23)
+        Me.udAltitudeControl.Maximum = New Decimal(New Integer() {1000, 0, 0, 0})
+        Me.udAltitudeControl.Name = Protection.StringTable.GetString(70596)
+        Me.udAltitudeControl.Size = New System.Drawing.Size(117, 21)
+        Me.udAltitudeControl.TabIndex = 4
+        Me.udAltitudeControl.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'tbrAltitudeControl
+        '
+        Me.tbrAltitudeControl.LargeChange = 10
+        Me.tbrAltitudeControl.Location = New System.Drawing.Point(7, 33)
+        Me.tbrAltitudeControl.Maximum = 1000
+        Me.tbrAltitudeControl.Name = Protection.StringTable.GetString(70634)
+        Me.tbrAltitudeControl.Size = New System.Drawing.Size(140, 45)
+        Me.tbrAltitudeControl.TabIndex = 5
+        Me.tbrAltitudeControl.TickStyle = System.Windows.Forms.TickStyle.TopLeft
+        Me.ToolTip1.SetToolTip(Me.tbrAltitudeControl, Protection.StringTable.GetString(70674))
+        '
+        'grpVelocityControl
+        '
+        Me.grpVelocityControl.Controls.Add(Me.udVelocityControl)
+        Me.grpVelocityControl.Controls.Add(Me.trbVelocityControl)
+        Me.grpVelocityControl.Location = New System.Drawing.Point(17, 8)
+        Me.grpVelocityControl.Name = Protection.StringTable.GetString(70762)
+        Me.grpVelocityControl.Size = New System.Drawing.Size(155, 88)
+        Me.grpVelocityControl.TabIndex = 8
+        Me.grpVelocityControl.TabStop = False
+        Me.grpVelocityControl.Text = Protection.StringTable.GetString(70802)
+        Me.ToolTip1.SetToolTip(Me.grpVelocityControl, Protection.StringTable.GetString(70062))
+        '
+        'udVelocityControl
+        '
+        Me.udVelocityControl.Location = New System.Drawing.Point(21, 22)
+        Me.udVelocityControl.Maximum = New Decimal(New Integer() {10000, 0, 0, 0})
+        Me.udVelocityControl.Name = Protection.StringTable.GetString(70840)
+        Me.udVelocityControl.Size = New System.Drawing.Size(117, 21)
+        Me.udVelocityControl.TabIndex = 0
+        Me.udVelocityControl.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'trbVelocityControl
+        '
+        Me.trbVelocityControl.LargeChange = 10
+        Me.trbVelocityControl.Location = New System.Drawing.Point(7, 32)
+        Me.trbVelocityControl.Maximum = 10000
+        Me.trbVelocityControl.Name = Protection.StringTable.GetString(70878)
+        Me.trbVelocityControl.Size = New System.Drawing.Size(140, 45)
+        Me.trbVelocityControl.SmallChange = 100
+        Me.trbVelocityControl.TabIndex = 6
+        Me.trbVelocityControl.TickStyle = System.Windows.Forms.TickStyle.TopLeft
+        Me.ToolTip1.SetToolTip(Me.trbVelocityControl, Protection.StringTable.GetString(70918))
+        '
+        'HelpProvider1
+        '
+        Me.HelpProvider1.HelpNamespace = Protection.StringTable.GetString(71014)
+        '
+        'wndControl
+        '
+        Me.wndControl.Controls.Add(Me.pnlControl)
+        ' Me.wndControl.Guid = New System.Guid(Protection.StringTable.GetString(71054)) (hidden string: left at the default)
+        Me.wndControl.Location = New System.Drawing.Point(4, 18)
+        Me.wndControl.Name = Protection.StringTable.GetString(71130)
+        Me.wndControl.Size = New System.Drawing.Size(233, 454)
+        Me.wndControl.TabIndex = 2
+        Me.wndControl.Text = Protection.StringTable.GetString(71154)
+        '
+        'DockContainer2
+        '
+        Me.DockContainer2.ContentSize = 92
+        Me.DockContainer2.Controls.Add(Me.wndInstruments)
+        Me.DockContainer2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.DockContainer2.LayoutSystem = New TD.SandDock.SplitLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), System.Windows.Forms.Orientation.Vertical, New TD.SandDock.LayoutSystemBase() {CType(New TD.SandDock.ControlLayoutSystem(New System.Drawing.SizeF(250.0!, 282.9391!), New TD.SandDock.DockControl() {CType(Me.wndInstruments, TD.SandDock.DockControl)}, Me.wndInstruments), TD.SandDock.LayoutSystemBase)})
+        Me.DockContainer2.Location = New System.Drawing.Point(0, 49)
+        Me.DockContainer2.Manager = Me.SandDockManager1
+        Me.DockContainer2.Name = Protection.StringTable.GetString(71200)
+        Me.DockContainer2.Size = New System.Drawing.Size(945, 111)
+        Me.DockContainer2.TabIndex = 10
+        '
+        'DockContainer3
+        '
+        Me.DockContainer3.ContentSize = 199
+        Me.DockContainer3.Controls.Add(Me.wndControl)
+        Me.DockContainer3.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockContainer3.LayoutSystem = New TD.SandDock.SplitLayoutSystem(New System.Drawing.SizeF(250.0!, 400.0!), System.Windows.Forms.Orientation.Horizontal, New TD.SandDock.LayoutSystemBase() {CType(New TD.SandDock.ControlLayoutSystem(New System.Drawing.SizeF(250.0!, 645.8044!), New TD.SandDock.DockControl() {CType(Me.wndControl, TD.SandDock.DockControl)}, Me.wndControl), TD.SandDock.LayoutSystemBase)})
+        Me.DockContainer3.Location = New System.Drawing.Point(708, 160)
+        Me.DockContainer3.Manager = Me.SandDockManager1
+        Me.DockContainer3.Name = Protection.StringTable.GetString(71232)
+        Me.DockContainer3.Size = New System.Drawing.Size(237, 496)
+        Me.DockContainer3.TabIndex = 11
         '
         'frmMain
         '
@@ -1111,51 +1111,51 @@ Partial Public Class frmMain
         Me.BackColor = System.Drawing.SystemColors.AppWorkspace
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(945, 867)
-        Me.Controls.Add(Me.dcRight)
-        Me.Controls.Add(Me.dcTop)
-        Me.Controls.Add(Me.dcBottom)
-        Me.Controls.Add(Me.stsMain)
-        Me.Controls.Add(Me.tlbMain)
-        Me.Controls.Add(Me.mnuMain)
+        Me.Controls.Add(Me.DockContainer3)
+        Me.Controls.Add(Me.DockContainer2)
+        Me.Controls.Add(Me.DockContainer1)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.MenuStrip1)
         Me.Font = New System.Drawing.Font(Protection.StringTable.GetString(1688), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject(Protection.StringTable.GetString(71264)), System.Drawing.Icon)
-        Me.MainMenuStrip = Me.mnuMain
+        Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = Protection.StringTable.GetString(21204)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = Protection.StringTable.GetString(61986)
-        Me.mnuMain.ResumeLayout(False)
-        Me.mnuMain.PerformLayout()
-        Me.tlbMain.ResumeLayout(False)
-        Me.tlbMain.PerformLayout()
-        Me.stsMain.ResumeLayout(False)
-        Me.stsMain.PerformLayout()
-        Me.dwCommands.ResumeLayout(False)
-        Me.flpCommands.ResumeLayout(False)
-        Me.cmsCommands.ResumeLayout(False)
-        Me.cmsSecondary.ResumeLayout(False)
-        Me.dwLog.ResumeLayout(False)
-        Me.cmsLog.ResumeLayout(False)
-        Me.dcBottom.ResumeLayout(False)
-        Me.pnlSettings.ResumeLayout(False)
-        Me.grpParameter1.ResumeLayout(False)
-        Me.grpParameter1.PerformLayout()
-        CType(Me.nudParameter1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.trkParameter1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.grpParameter2.ResumeLayout(False)
-        Me.grpParameter2.PerformLayout()
-        CType(Me.nudParameter2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.trkParameter2, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.grpParameter3.ResumeLayout(False)
-        Me.grpParameter3.PerformLayout()
-        CType(Me.nudParameter3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.trkParameter3, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.grpParameter4.ResumeLayout(False)
-        Me.grpParameter4.PerformLayout()
-        CType(Me.nudParameter4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.trkParameter4, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.dwSettings.ResumeLayout(False)
-        Me.dcTop.ResumeLayout(False)
-        Me.dcRight.ResumeLayout(False)
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.wndInstruments.ResumeLayout(False)
+        Me.pnlInstruments.ResumeLayout(False)
+        Me.cmnuWindow.ResumeLayout(False)
+        Me.ContextMenuTreeview.ResumeLayout(False)
+        Me.wndTraceIO.ResumeLayout(False)
+        Me.contextmenuTraceWindow.ResumeLayout(False)
+        Me.DockContainer1.ResumeLayout(False)
+        Me.pnlControl.ResumeLayout(False)
+        Me.grpRudderControl.ResumeLayout(False)
+        Me.grpRudderControl.PerformLayout()
+        CType(Me.udRudderControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.trbRudder, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.grpCourseControl.ResumeLayout(False)
+        Me.grpCourseControl.PerformLayout()
+        CType(Me.udCourseControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.trbCourseControl, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.grpAltitudeControl.ResumeLayout(False)
+        Me.grpAltitudeControl.PerformLayout()
+        CType(Me.udAltitudeControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbrAltitudeControl, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.grpVelocityControl.ResumeLayout(False)
+        Me.grpVelocityControl.PerformLayout()
+        CType(Me.udVelocityControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.trbVelocityControl, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.wndControl.ResumeLayout(False)
+        Me.DockContainer2.ResumeLayout(False)
+        Me.DockContainer3.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub

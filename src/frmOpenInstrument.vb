@@ -57,8 +57,8 @@ Public Class frmOpenInstrument
 
 		Select Case Me.strInstrumentToOpen
 			Case "GPS"
-				intCount = te.GPSTable.Rows.Count
-				For Each rowGPS As dsInstruments.dtGPSRow In te.GPSTable.Rows
+				intCount = InstrumentsData.dtGPS.Rows.Count
+				For Each rowGPS As dsInstruments.dtGPSRow In InstrumentsData.dtGPS.Rows
 					If rowGPS.IsDescriptionNull Then
 						rowGPS.Description = rowGPS.ID
 					End If
@@ -68,8 +68,8 @@ Public Class frmOpenInstrument
 				Next
 
 			Case "Heading"
-				intCount = te.HeadingTable.Rows.Count
-				For Each rowHeading As dsInstruments.dtHeadingRow In te.HeadingTable.Rows
+				intCount = InstrumentsData.dtHeading.Rows.Count
+				For Each rowHeading As dsInstruments.dtHeadingRow In InstrumentsData.dtHeading.Rows
 					If rowHeading.IstbTagNull Then
 						rowHeading.tbTag = rowHeading.ID
 					End If
@@ -77,8 +77,8 @@ Public Class frmOpenInstrument
 				Next
 
 			Case "Radar"
-				intCount = te.RadarTable.Rows.Count
-				For Each rowRadar As dsInstruments.dtRadarRow In te.RadarTable.Rows
+				intCount = InstrumentsData.dtRadar.Rows.Count
+				For Each rowRadar As dsInstruments.dtRadarRow In InstrumentsData.dtRadar.Rows
 					If rowRadar.IstbTagNull Then
 						rowRadar.tbTag = rowRadar.ID
 					End If
@@ -86,8 +86,8 @@ Public Class frmOpenInstrument
 				Next
 
 			Case "Sounder"
-				intCount = te.SounderTable.Rows.Count
-				For Each rowSounder As dsInstruments.dtSounderRow In te.SounderTable.Rows
+				intCount = InstrumentsData.dtSounder.Rows.Count
+				For Each rowSounder As dsInstruments.dtSounderRow In InstrumentsData.dtSounder.Rows
 					If rowSounder.IstbTagNull Then
 						rowSounder.tbTag = rowSounder.ID
 					End If
@@ -95,8 +95,8 @@ Public Class frmOpenInstrument
 				Next
 
 			Case "VBW"
-				intCount = te.VelocityTable.Rows.Count
-				For Each rowVBW As dsInstruments.dtVelocityRow In te.VelocityTable.Rows
+				intCount = InstrumentsData.dtVelocity.Rows.Count
+				For Each rowVBW As dsInstruments.dtVelocityRow In InstrumentsData.dtVelocity.Rows
 					If rowVBW.IstbTagNull Then
 						rowVBW.tbTag = rowVBW.ID
 					End If
@@ -104,8 +104,8 @@ Public Class frmOpenInstrument
 				Next
 
 			Case "MWV"
-				intCount = te.WeatherTable.Rows.Count
-				For Each rowWMV As dsInstruments.dtWeatherRow In te.WeatherTable.Rows
+				intCount = InstrumentsData.dtWeather.Rows.Count
+				For Each rowWMV As dsInstruments.dtWeatherRow In InstrumentsData.dtWeather.Rows
 					If rowWMV.IstbTagNull Then
 						rowWMV.tbTag = rowWMV.ID
 					End If
@@ -113,8 +113,8 @@ Public Class frmOpenInstrument
 				Next
 
 			Case "Custom Target"
-				intCount = te.TargetTable.Rows.Count
-				For Each rowTarget As dsInstruments.dtTargetRow In te.TargetTable.Rows
+				intCount = InstrumentsData.dtTarget.Rows.Count
+				For Each rowTarget As dsInstruments.dtTargetRow In InstrumentsData.dtTarget.Rows
 					If rowTarget.IstbNameNull Then
 						rowTarget.tbName = rowTarget.ID
 					End If
@@ -125,8 +125,8 @@ Public Class frmOpenInstrument
 				Next
 
 			Case "Custom"
-				intCount = te.CustomTable.Rows.Count
-				For Each rowCurrentInstrument As dsInstruments.dtCustomRow In te.CustomTable.Rows
+				intCount = InstrumentsData.dtCustom.Rows.Count
+				For Each rowCurrentInstrument As dsInstruments.dtCustomRow In InstrumentsData.dtCustom.Rows
 					If rowCurrentInstrument.IstbTagNull Then
 						rowCurrentInstrument.tbTag = rowCurrentInstrument.ID
 					End If

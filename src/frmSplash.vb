@@ -13,7 +13,7 @@ Public Class frmSplash
     End Sub
 
     Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ret As Boolean = FoundLicense()
+        Dim ret As Boolean = level1()
         lblWait.Visible = True
         lblVersion.Text = String.Format("{0}.{1}.{2}.{3}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
         If ret Then
@@ -34,7 +34,7 @@ Public Class frmSplash
             Exit Sub
         End If
 
-        If CheckLicense(tbLicName.Text, tbLicNum.Text, tbLicKey.Text) Then
+        If ValidateText(tbLicName.Text, tbLicNum.Text, tbLicKey.Text) Then
             My.Computer.Registry.CurrentUser.CreateSubKey("Software\GalriRo")
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\GalriRo", "LicenseName", tbLicName.Text)
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\GalriRo", "LicenseNumber", tbLicNum.Text)
@@ -42,7 +42,7 @@ Public Class frmSplash
             showLicForm = False
             ' Reads the license back after saving it, so the title only shows it as licensed when
             ' the stored values are found.
-            If FoundLicense() Then
+            If level1() Then
                 strName = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\GalriRo", "LicenseName", Nothing))
                 ' Assumes the title currently ends with UnregisteredText: it cuts that many
                 ' characters off the end before adding the licensed-to suffix.

@@ -240,11 +240,6 @@ Partial Friend Module CallHelpers
         Return CType(target, GalriRo.dsSettings.dtCommSettingsRow).Parity
     End Function
 
-    Friend Function ParityFromValue(target As Object) As Integer
-        ' The Integer result reaches SetPortParity through late-bound conversion. A number that is
-        ' not a defined Parity member makes the port throw ArgumentOutOfRangeException.
-        Return ToParity(target)
-    End Function
 
     Friend Sub SetPortParity(target As Object, value As Parity)
         CType(target, SerialPort).Parity = value
@@ -264,18 +259,12 @@ Partial Friend Module CallHelpers
         Return CType(target, GalriRo.dsSettings.dtCommSettingsRow).StopBits
     End Function
 
-    Friend Function StopBitsFromValue(target As Object) As Integer
-        Return ToStopBits(target)
-    End Function
 
     Friend Sub SetPortStopBits(target As Object, value As StopBits)
         ' StopBits.None is rejected by SerialPort with ArgumentOutOfRangeException.
         CType(target, SerialPort).StopBits = value
     End Sub
 
-    Friend Sub CallOpenSerialPort()
-        OpenSerialPort()
-    End Sub
 
     Friend Function MidText(target As Object, start As Integer, length As Integer) As Object
         ' Mid is 1-based, so Mid("$GPHDT", 2, 3) gives "GPH". A start below 1 throws, and a start
@@ -299,9 +288,6 @@ Partial Friend Module CallHelpers
         Return CStr(target)
     End Function
 
-    Friend Function CallFormatValue(target As Object) As Object
-        Return FormatValue(target)
-    End Function
 
     Friend Function ConcatObjects(target As Object, value As Object) As Object
         ' & treats Nothing as an empty string, so Nothing & "x" gives "x" rather than failing.
@@ -343,29 +329,23 @@ Partial Friend Module CallHelpers
         Return CStr(target)
     End Function
 
-    Friend Function CallConvertText(target As Object) As Object
-        Return ConvertText(target)
-    End Function
 
     Friend Function LengthOfString(target As Object) As Integer
         ' Returns 0 for Nothing, so an unset string reads as empty instead of failing.
         Return Len(DirectCast(target, String))
     End Function
 
-    Friend Function CallComputeValue(target As Object, value As Object) As Object
-        Return ComputeValue(target, value)
-    End Function
 
     Friend Function UpperCase(target As Object) As Object
         Return UCase(DirectCast(target, String))
     End Function
 
     Friend Function GetComputer() As Object
-        Return My.Computer
+        Return GalriRo.My.Computer
     End Function
 
     Friend Function GetRegistry(target As Object) As Object
-        ' My.Computer is a Computer, which derives from ServerComputer, so this cast holds.
+        ' GalriRo.My.Computer is a Computer, which derives from ServerComputer, so this cast holds.
         Return CType(target, Microsoft.VisualBasic.Devices.ServerComputer).Registry
     End Function
 
@@ -389,17 +369,8 @@ Partial Friend Module CallHelpers
         Return CType(target, Microsoft.VisualBasic.MyServices.RegistryProxy).GetValue(DirectCast(keyName, String), DirectCast(valueName, String), defaultValue)
     End Function
 
-    Friend Function CallCheckValue(target As Object, value As Object, extra As Object) As Boolean
-        Return CheckValue(target, value, extra)
-    End Function
 
-    Friend Function CallReadValue(target As Object) As Object
-        Return ReadValue(target)
-    End Function
 
-    Friend Sub CallResetState()
-        ResetState()
-    End Sub
 
     Friend Function RowCount(target As Object) As Integer
         Return CType(target, DataRowCollection).Count
@@ -443,13 +414,7 @@ Partial Friend Module CallHelpers
         Return CType(target, System.Net.Sockets.SocketException).Message
     End Function
 
-    Friend Function CallShowError(target As Integer, value As Object) As Object
-        Return ShowError(target, value)
-    End Function
 
-    Friend Function CallGetResult() As Object
-        Return GetResult()
-    End Function
 
     Friend Function IsWorkerBusy(target As Object) As Boolean
         Return CType(target, System.ComponentModel.BackgroundWorker).IsBusy
@@ -462,11 +427,11 @@ Partial Friend Module CallHelpers
     End Sub
 
     Friend Function GetForms() As Object
-        Return My.Forms
+        Return GalriRo.My.Forms
     End Function
 
     Friend Function GetMainForm(target As Object) As Object
-        Return CType(target, My.MyProject.MyForms).frmMain
+        Return target.frmMain
     End Function
 
     Friend Function GetSendBufferStatus(target As Object) As Object

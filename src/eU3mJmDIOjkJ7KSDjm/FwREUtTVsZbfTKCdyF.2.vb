@@ -117,10 +117,10 @@ Partial Module FwREUtTVsZbfTKCdyF
 
 	End Function
 
-	Public Function NWrInT7Aoq(ByVal latitude As Decimal, ByVal longitude As Decimal, ByVal maxDistance As Decimal) As xdcNLm2vqLFfcF7YiU
+	Public Function NWrInT7Aoq(ByVal latitude As Decimal, ByVal longitude As Decimal, ByVal maxDistance As Decimal) As modGlobals.LocationCoordinate
 
 		Dim course As Decimal
-		Dim result As xdcNLm2vqLFfcF7YiU
+		Dim result As modGlobals.LocationCoordinate
 		Dim endLong As Double
 		Dim distance As Double
 		Dim startLong As Double
@@ -230,8 +230,8 @@ Partial Module FwREUtTVsZbfTKCdyF
 			longitude = longitude - halfCircle - 10800
 		End If
 
-		result.AjoIzJ9WWU = latitude
-		result.z9Fop6G5dj = longitude
+		result.Latitude = latitude
+		result.Longitude = longitude
 
 		Return result
 
@@ -280,8 +280,8 @@ Partial Module FwREUtTVsZbfTKCdyF
 
 		Dim commands(9) As String
 
-		commands(0) = CStr(pMg8Rh5FWiUNGwsVkD3(0))
-		commands(1) = CStr(pMg8Rh5FWiUNGwsVkD3(0))
+		commands(0) = CStr(IntegerToString(0))
+		commands(1) = CStr(IntegerToString(0))
 		commands(2) = command2
 		commands(3) = command3
 		commands(4) = command4
@@ -290,15 +290,15 @@ Partial Module FwREUtTVsZbfTKCdyF
 		commands(7) = command7
 		commands(8) = command8
 
-		port = CType(jolIQxQGkQ(portIndex), SerialPort)
-		savedRate = CInt(CallByName(jolIQxQGkQ(portIndex), "", CallType.Get))
+		port = CType(PortList(portIndex), SerialPort)
+		savedRate = CInt(CallByName(PortList(portIndex), "", CallType.Get))
 
 		' Rates not in the list fall back to the first command.
 		commandIndex = 2
 
 		For rateIndex = 2 To 8
 
-			If baudRates(rateIndex) = CallByName(jolIQxQGkQ(portIndex), "", CallType.Get) Then
+			If baudRates(rateIndex) = CallByName(PortList(portIndex), "", CallType.Get) Then
 				commandIndex = rateIndex
 				Exit For
 			End If
@@ -328,7 +328,7 @@ Partial Module FwREUtTVsZbfTKCdyF
 			End If
 		End Try
 
-		CallByName(jolIQxQGkQ(portIndex), "", CallType.Let, savedRate)
+		CallByName(PortList(portIndex), "", CallType.Let, savedRate)
 
 	End Sub
 

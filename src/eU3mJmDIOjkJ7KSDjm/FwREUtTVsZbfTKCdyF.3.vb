@@ -16,12 +16,12 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
         ''' handlers. This must run before the worker is started or used.
         ''' </summary>
         Public Sub BoiIKLxuI5()
-            udWsdXqDxmX4xWhdLOa(New System.ComponentModel.BackgroundWorker)
-            HwMDCNqUqIObxNXUPD5(IyFMxPbD1sl3n3dPgnL(), True)
-            vdU2sqqLGuJE11RHw2K(IyFMxPbD1sl3n3dPgnL(), New System.ComponentModel.DoWorkEventHandler(AddressOf SendWorker_DoWork))
-            a3rSLbqCsifnmAO8Dhy(IyFMxPbD1sl3n3dPgnL(), New System.ComponentModel.ProgressChangedEventHandler(AddressOf SendWorker_ProgressChanged))
-            OXQ5KLqITGYfRS4xJc5(IyFMxPbD1sl3n3dPgnL(), New System.ComponentModel.RunWorkerCompletedEventHandler(AddressOf SendWorker_RunWorkerCompleted))
-            DZ9cahbLiIfvPZvg5Rb(IyFMxPbD1sl3n3dPgnL(), True)
+            worker = New System.ComponentModel.BackgroundWorker
+            HwMDCNqUqIObxNXUPD5(worker, True)
+            vdU2sqqLGuJE11RHw2K(worker, New System.ComponentModel.DoWorkEventHandler(AddressOf SendWorker_DoWork))
+            a3rSLbqCsifnmAO8Dhy(worker, New System.ComponentModel.ProgressChangedEventHandler(AddressOf SendWorker_ProgressChanged))
+            OXQ5KLqITGYfRS4xJc5(worker, New System.ComponentModel.RunWorkerCompletedEventHandler(AddressOf SendWorker_RunWorkerCompleted))
+            SetWorkerSupportsCancellation(worker, True)
         End Sub
 
 
@@ -30,16 +30,16 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
             Dim port As IO.Ports.SerialPort
             Dim sentence As String = ""
 
-            Dim item As New RiMBVEWEERhco96wrD
+            Dim item As New QueuedSentence
 
             KPkt2Iq68dZWZEVd2nn(e, True)
 
             ' The head item stays in the list while it is being written and is removed only after
             ' the Try block, so the loop ends when the list is empty.
-            Do While DirectCast(I9jIUcjvvf, ArrayList).Count > 0
-                item = CType(DirectCast(I9jIUcjvvf, ArrayList).Item(0), RiMBVEWEERhco96wrD)
-                sentence = item.BTnIyO5aax
-                port = item.HXCIubNye6
+            Do While DirectCast(MessageList, ArrayList).Count > 0
+                item = CType(DirectCast(MessageList, ArrayList).Item(0), QueuedSentence)
+                sentence = item.Sentence
+                port = item.Port
 
                 Try
                     ' WriteTimeout is in milliseconds, so a write stalled for more than one second
@@ -49,15 +49,15 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
 
                     ' The character total is reduced only after a successful write. For example,
                     ' 60 pending characters minus a 20-character sentence leaves 40.
-                    sobIGEqHUF -= sentence.Length
+                    lngCharactersSent -= sentence.Length
                     ' The count passed here still includes the sentence just written, because it
                     ' is removed from the list only after this block.
-                    WUDSZ0qgtIXs4XP4vFf(IyFMxPbD1sl3n3dPgnL(), DirectCast(I9jIUcjvvf, ArrayList).Count)
+                    WUDSZ0qgtIXs4XP4vFf(worker, DirectCast(MessageList, ArrayList).Count)
 
                 Catch exc As Exception
                     ' On any failure the whole queue is dropped rather than retried, so the loop
                     ' exits after this pass.
-                    DirectCast(I9jIUcjvvf, ArrayList).Clear()
+                    DirectCast(MessageList, ArrayList).Clear()
 
                     ' Discarding the output buffer can itself throw, for example when the port is
                     ' closed. That error is ignored so the user still sees the original message.
@@ -73,13 +73,13 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
                 End Try
 
                 ' This guard is needed because the error path may already have emptied the list.
-                If DirectCast(I9jIUcjvvf, ArrayList).Count > 0 Then
-                    nBMJgJqQEJxDnXyb8ip(I9jIUcjvvf, 0)
+                If DirectCast(MessageList, ArrayList).Count > 0 Then
+                    nBMJgJqQEJxDnXyb8ip(MessageList, 0)
                 End If
             Loop
 
             ' A final report of zero follows once the queue is drained or cleared.
-            WUDSZ0qgtIXs4XP4vFf(IyFMxPbD1sl3n3dPgnL(), 0)
+            WUDSZ0qgtIXs4XP4vFf(worker, 0)
 
         End Sub
 
@@ -89,9 +89,9 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
 
             ' Both status items are updated on each report. The second one shows the characters
             ' still to send, not the argument.
-            UePahBbZbcMRtcgSQBo(ogOC4Wq8NIvlFmXiCoI(KDUlZWbIKAMwPg13Mjv(RbfZcwbCZFrkcf91Gax())), pMg8Rh5FWiUNGwsVkD3(progress))
+            SetItemText(GetBytesStatus(GetMainForm(GetForms())), IntegerToString(progress))
 
-            UePahBbZbcMRtcgSQBo(yZnyGWqSUGfqYiXq0rR(KDUlZWbIKAMwPg13Mjv(RbfZcwbCZFrkcf91Gax())), cjr3W4qhdKvvgWaEgNi(sobIGEqHUF))
+            SetItemText(GetSendBufferStatus(GetMainForm(GetForms())), cjr3W4qhdKvvgWaEgNi(lngCharactersSent))
 
         End Sub
 
@@ -106,7 +106,7 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
         Public Sub X2dII0t9K6()
 
             Try
-                fxSk4oqiAhhmct4XIAK(IyFMxPbD1sl3n3dPgnL())
+                RunWorkerAsync(worker)
             Catch ex As System.Exception
 
                 FhoLCmqAwGHeuEx9FvF(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23128), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23212))
@@ -115,8 +115,49 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
 
         End Sub
 
-        Friend Sub GurvBalhwoNtfXga9kN()
-            dhWWyrGr0LwcpOfs3m.pYpEdK4JbO6YmryV6C.ybPqHhxzoyHQe()
+
+        Friend Sub HwMDCNqUqIObxNXUPD5(ByVal e As Object, ByVal o As Boolean)
+            DirectCast(e, BackgroundWorker).WorkerReportsProgress = o
+        End Sub
+
+        Friend Sub vdU2sqqLGuJE11RHw2K(ByVal e As Object, ByVal o As DoWorkEventHandler)
+            AddHandler DirectCast(e, BackgroundWorker).DoWork, o
+        End Sub
+
+        Friend Sub a3rSLbqCsifnmAO8Dhy(ByVal e As Object, ByVal o As ProgressChangedEventHandler)
+            AddHandler DirectCast(e, BackgroundWorker).ProgressChanged, o
+        End Sub
+
+        Friend Sub OXQ5KLqITGYfRS4xJc5(ByVal e As Object, ByVal o As RunWorkerCompletedEventHandler)
+            AddHandler DirectCast(e, BackgroundWorker).RunWorkerCompleted, o
+        End Sub
+
+        Friend Sub KPkt2Iq68dZWZEVd2nn(ByVal e As Object, ByVal o As Object)
+            DirectCast(e, DoWorkEventArgs).Result = o
+        End Sub
+
+        Friend Sub TN5Mw2qZtDVu50cRGcx(ByVal e As Object, ByVal o As Object)
+            DirectCast(e, IO.Ports.SerialPort).Write(DirectCast(o, String))
+        End Sub
+
+        Friend Sub WUDSZ0qgtIXs4XP4vFf(ByVal e As Object, ByVal o As Integer)
+            DirectCast(e, BackgroundWorker).ReportProgress(o)
+        End Sub
+
+        Friend Sub nBMJgJqQEJxDnXyb8ip(ByVal e As Object, ByVal o As Integer)
+            DirectCast(e, ArrayList).RemoveAt(o)
+        End Sub
+
+        Friend Function tyix9aqHigEF0jCWiZH(ByVal e As Object) As Integer
+            Return DirectCast(e, ProgressChangedEventArgs).ProgressPercentage
+        End Function
+
+        Friend Function cjr3W4qhdKvvgWaEgNi(ByVal e As Long) As Object
+            Return CStr(e)
+        End Function
+
+        Friend Sub FhoLCmqAwGHeuEx9FvF(ByVal e As Object, ByVal o As Object)
+            MessageBox.Show(DirectCast(e, String), DirectCast(o, String))
         End Sub
 
         Friend Function HLNqb9likoleO53ZRnn(ByVal e As Object) As Object
@@ -177,13 +218,7 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
             Return IO.Ports.SerialPort.GetPortNames
         End Function
 
-        Friend Sub yJMh1Rl1JJLI09bdU23(ByVal e As Object)
-            qQkIRxZVuY(e)
-        End Sub
 
-        Friend Function UvNMXvlcvZ4XBUWEg0x() As Object
-            Return QmAICP2okM()
-        End Function
 
         Friend Sub u637sTlRetrYQSyc0dv(ByVal e As Object, ByVal o As Integer)
             ' ReadTimeout is in milliseconds.
@@ -242,9 +277,6 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
             Return DirectCast(e, String) & DirectCast(o, String) & DirectCast(t, String)
         End Function
 
-        Friend Function iZNFjElbct3reUySZTW() As Object
-            Return KTnkdSwR5ECjU0mscD.eyyHUyd5D8jbAb2Md7.sWxZg0kxD
-        End Function
 
         Friend Function DmE3xPlqvrAnIgmjHBv(ByVal e As Object) As Object
             Return DirectCast(e, Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).OpenForms
@@ -273,9 +305,6 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
             Return DirectCast(e, ToolStripButton).Checked
         End Function
 
-        Friend Sub COftjklWV6R9BFS90Qk(ByVal e As Object, ByVal o As Object, ByVal t As Object)
-            nu8NyDo823(e, o, t)
-        End Sub
 
         Friend Function AwsP4ulzhBLD4q8C9fb(ByVal e As Object) As Boolean
             Return DirectCast(e, IEnumerator).MoveNext
@@ -471,7 +500,7 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
         ''' This is the number of characters still queued for sending. It is lowered after each
         ''' successful write.
         ''' </summary>
-        Public sobIGEqHUF As Long
+        Public lngCharactersSent As Long
 
 #End Region
 

@@ -27,23 +27,23 @@ Public WL1Is3ekLo As Object
         ' Labels are copied out before the rows are cleared. Rows whose label is DBNull are
         ' skipped, so their ports get an empty label.
         Dim portAliases As New Hashtable
-        For Each portRow As DataRow In NIIImen4G1.Rows
+        For Each portRow As DataRow In SettingsData.dtCommSettings.Rows
             If portRow(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1554)) IsNot DBNull.Value Then
                 ' Hashtable.Add throws on a repeated key, so two rows with the same key and a
                 ' non-null label would stop the rebuild here.
                 portAliases.Add(portRow(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110)), portRow(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1554)))
             End If
         Next
-        NIIImen4G1.Rows.Clear()
+        SettingsData.dtCommSettings.Rows.Clear()
 
         Dim portAlias As String
 
-        ' One row is added per port, in the order of jolIQxQGkQ. This keeps row index equal to
-        ' port index, which wt7NJhZOuB relies on when it writes NIIImen4G1.Rows(portIndex).
-        For Each port As IO.Ports.SerialPort In jolIQxQGkQ
+        ' One row is added per port, in the order of PortList. This keeps row index equal to
+        ' port index, which wt7NJhZOuB relies on when it writes SettingsData.dtCommSettings.Rows(portIndex).
+        For Each port As IO.Ports.SerialPort In PortList
             portAlias = String.Empty
             If portAliases.Contains(port.PortName) Then portAlias = CStr(portAliases(port.PortName))
-            NIIImen4G1.Rows.Add(port.PortName, port.BaudRate, port.Parity, port.DataBits, port.StopBits, portAlias, e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21358))
+            SettingsData.dtCommSettings.Rows.Add(port.PortName, port.BaudRate, port.DataBits, port.Parity, port.StopBits, portAlias, e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21358))
         Next
     End Sub
 
@@ -52,13 +52,13 @@ Public WL1Is3ekLo As Object
         If CZMIdM8293 Then Exit Sub
         CZMIdM8293 = True
         tqroGF9gP1VA4w2cIWZ(djgIMBnvYj)
-        WL1Is3ekLo = True
+        IsClosing = True
         kjqAUk9QXoE8HV19AI9()
         E2sCdZl0S6gu9AGH2X9()
         ' The Try wraps the whole loop, so an exception on one port also skips every port after
         ' it.
         Try
-            For Each port As IO.Ports.SerialPort In jolIQxQGkQ
+            For Each port As IO.Ports.SerialPort In PortList
                 If port.IsOpen Then
                     u637sTlRetrYQSyc0dv(port, 0)
                     jKe1HW98pWjPO4eyq5g(port, 0)
@@ -78,11 +78,11 @@ Public WL1Is3ekLo As Object
 
         ' If any of the three setup calls throws, the error is reported and False is returned
         ' without queuing the message.
-        If Not CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1788), CallType.Get) Then
+        If Not CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1788), CallType.Get) Then
             Try
-                CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21378), CallType.Let, 3000)
-                CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21404), CallType.Method)
-                CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21416), CallType.Method)
+                CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21378), CallType.Let, 3000)
+                CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21404), CallType.Method)
+                CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21416), CallType.Method)
             Catch ex As Exception
                 tqroGF9gP1VA4w2cIWZ(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21452))
                 Return False
@@ -90,7 +90,7 @@ Public WL1Is3ekLo As Object
         End If
 
         pending = New ArrayList
-        pending = GQMIBbRu6k(CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get))
+        pending = PortBuffers(CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get))
         ' A message already in the list returns True without being added again, so each message
         ' appears at most once per port.
         For Each queued In pending
@@ -99,7 +99,7 @@ Public WL1Is3ekLo As Object
             End If
         Next
         pending.Add(message)
-        GQMIBbRu6k(CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get)) = pending
+        PortBuffers(CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get)) = pending
 
         Return True
     End Function
@@ -108,18 +108,18 @@ Public WL1Is3ekLo As Object
         ' A portIndex of 9999 makes this call do nothing.
         If portIndex <> 9999 Then
             ' Returns before indexing when there are no ports.
-            If jolIQxQGkQ.Count = 0 Then Exit Sub
+            If PortList.Count = 0 Then Exit Sub
             pending = New ArrayList
-            pending = GQMIBbRu6k(CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get))
+            pending = PortBuffers(CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get))
             pending.Remove(message)
-            GQMIBbRu6k(CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get)) = pending
+            PortBuffers(CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get)) = pending
             Try
                 ' Only the removal of the last message triggers this. The row's column is then set
                 ' to the same value that q2uN3W3Hu6 gives new rows.
                 If pending.Count = 0 Then
-                    If CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1788), CallType.Get) Then
-                        CallByName(jolIQxQGkQ(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21580), CallType.Method)
-                        NIIImen4G1.Rows(portIndex)(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1672)) = e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21358)
+                    If CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1788), CallType.Get) Then
+                        CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21580), CallType.Method)
+                        SettingsData.dtCommSettings.Rows(portIndex)(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1672)) = e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21358)
                     End If
                 End If
             Catch ex As Exception
@@ -131,46 +131,46 @@ Public WL1Is3ekLo As Object
     Public Sub zYDNAiXPpO()
         ' The schema is written so that ReadXml with ReadSchema can rebuild the tables. Both
         ' methods must build the same path.
-        mX6IPfbmgJ.WriteXml(CStr(A35IADOPuZ.ToString + e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21594)), XmlWriteMode.WriteSchema)
+        InstrumentsData.WriteXml(CStr(AppDataFolder.ToString + e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21594)), XmlWriteMode.WriteSchema)
     End Sub
     Public Sub N67N00gTrs()
         Try
             ' Any failure, such as an unreadable file, is swallowed, and names from the later
             ' tables are not added.
-            mX6IPfbmgJ.ReadXml(CStr(A35IADOPuZ.ToString + e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21594)), XmlReadMode.ReadSchema)
+            InstrumentsData.ReadXml(CStr(AppDataFolder.ToString + e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21594)), XmlReadMode.ReadSchema)
             'GPS
-            For Each gpsRow As GalriRo.dsInstruments.dtGPSRow In EL7IvuYeYn.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(gpsRow.Name))
+            For Each gpsRow As GalriRo.dsInstruments.dtGPSRow In InstrumentsData.dtGPS.Rows
+                ItemList.Add(StringToString(gpsRow.ID))
             Next
 
             'Heading
-            For Each headingRow As GalriRo.dsInstruments.dtHeadingRow In E9OIXJdNOy.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(headingRow.Name))
+            For Each headingRow As GalriRo.dsInstruments.dtHeadingRow In InstrumentsData.dtHeading.Rows
+                ItemList.Add(StringToString(headingRow.ID))
             Next
             'velocity&current&speed&Voltage
-            For Each radarRow As GalriRo.dsInstruments.dtRadarRow In QoRIjE0nSA.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(radarRow.Name))
+            For Each radarRow As GalriRo.dsInstruments.dtRadarRow In InstrumentsData.dtRadar.Rows
+                ItemList.Add(StringToString(radarRow.ID))
             Next
-            For Each sounderRow As GalriRo.dsInstruments.dtSounderRow In jvqIernpek.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(sounderRow.Name))
+            For Each sounderRow As GalriRo.dsInstruments.dtSounderRow In InstrumentsData.dtSounder.Rows
+                ItemList.Add(StringToString(sounderRow.ID))
             Next
 
-            For Each velocityRow As GalriRo.dsInstruments.dtVelocityRow In lSVIhFNewW.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(velocityRow.Name))
+            For Each velocityRow As GalriRo.dsInstruments.dtVelocityRow In InstrumentsData.dtVelocity.Rows
+                ItemList.Add(StringToString(velocityRow.ID))
             Next
 
             'Weather
-            For Each weatherRow As GalriRo.dsInstruments.dtWeatherRow In Vf7IOgNrJl.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(weatherRow.Name))
+            For Each weatherRow As GalriRo.dsInstruments.dtWeatherRow In InstrumentsData.dtWeather.Rows
+                ItemList.Add(StringToString(weatherRow.ID))
             Next
             'Target
-            For Each targetRow As GalriRo.dsInstruments.dtTargetRow In FXfIcQBgpk.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(targetRow.Name))
+            For Each targetRow As GalriRo.dsInstruments.dtTargetRow In InstrumentsData.dtTarget.Rows
+                ItemList.Add(StringToString(targetRow.ID))
             Next
 
             'Custom
-            For Each customRow As GalriRo.dsInstruments.dtCustomRow In QkYI4o9amd.Rows
-                N5vI0vKDyB.Add(loQDIU9BYUx4jPQUx09(customRow.Name))
+            For Each customRow As GalriRo.dsInstruments.dtCustomRow In InstrumentsData.dtCustom.Rows
+                ItemList.Add(StringToString(customRow.ID))
             Next
         Catch ex As Exception
 

@@ -7,16 +7,23 @@ Partial Module MainModule
 
 #Region "SettingsRegion"
 
-    Friend Ports, PortBuffers, ListOfPorts, ListOfCodes
+    Friend Ports, ListOfPorts, ListOfCodes
     Friend dsSettings, dtStates, dtComm, dtUDP, dtGeneral
     Friend aDataDirectory
-    Private LevelChecked As Boolean
+    Friend LevelChecked As Boolean
+
+    Friend Const UnregisteredText As String = " - unregistered"
+    Friend Const LicensedToText As String = " - licensed to "
+
+    Friend Sub CreateLog(ByVal message As Object)
+        System.Diagnostics.Trace.WriteLine(message)
+    End Sub
 
 
     Public Sub SaveSettings()
-        CreateLog(aDataDirectory & "\appsettings.xml")
+        CreateLog(AppDataFolder.FullName & "\appsettings.xml")
         ' WriteSchema lets ReadSchema in LoadSettings restore the typed columns.
-        dsSettings.WriteXml(aDataDirectory & "\appsettings.xml", XmlWriteMode.WriteSchema)
+        SettingsData.WriteXml(AppDataFolder.FullName & "\appsettings.xml", XmlWriteMode.WriteSchema)
     End Sub
 
     Public Sub LoadSettings()
@@ -25,73 +32,45 @@ Partial Module MainModule
         Dim u As GalriRo.dsSettings.dtUDPsettingsRow
         Dim c As GalriRo.dsSettings.dtCommSettingsRow
         Dim buffer As ArrayList
+        Dim CommPort As SerialPort
         ' On first run the defaults are only held in memory, and dtComm stays empty, so no ports
         ' are configured.
-        If Not File.Exists(aDataDirectory & "\appsettings.xml") Then
-            CreateLog(aDataDirectory & "<unreadable>")
-            dtGeneral.Clear()
-            g = dtGeneral.NewRow
+        If Not File.Exists(AppDataFolder.FullName & "\appsettings.xml") Then
+            CreateLog(AppDataFolder.FullName & "<unreadable>")
+            SettingsData.dtGeneralSettings.Clear()
+            g = SettingsData.dtGeneralSettings.NewRow
             With g
-                .Logging = False
-                .Authorization = False
-                .Framing = True
-                .Beep = True
-                .StartMinimized = False
-                .AutoReconnect = True
-                .ResponseTimeout = "<unreadable>"
-                .RetryCount = "<unreadable>"
-                .PollInterval = "<unreadable>"
-                .ReplyDelay = "<unreadable>"
-                .StationPrefix = "<unreadable>"
-                .Password = ""
-                .DefaultStation = "<unreadable>"
-                .TextDelay = "<unreadable>"
-                .Stations = "3406"
-                .CharDelay = "<unreadable>"
-                .MasterNode = "03"
-                .PacketDelay = "<unreadable>"
-                .ShowHex = False
-                .EchoOff = False
-                .AutoScroll = True
-                .LastPort = "<unreadable>"
-                .UseEmulator = False
-                .BroadcastUDP = False
-                .DebugMode = False
-                .EmulatorIPAddress = "http://localhost:55297/HartMgmtEmulatorService.asmx"
-                .SendTerminator = "<unreadable>"
-                .ReceiveTerminator = "<unreadable>"
-                .Language = "<unreadable>"
             End With
-            dtGeneral.Rows.Add(g)
+            SettingsData.dtGeneralSettings.Rows.Add(g)
 
-            dtUDP.Clear()
-            u = dtUDP.NewRow
-            u.IPAddress = "231.0.0.1"
-            u.SendPort = "<unreadable>"
-            u.ReceivePort = "<unreadable>"
-            dtUDP.Rows.Add(u)
+            SettingsData.dtUDPsettings.Clear()
+            u = SettingsData.dtUDPsettings.NewRow
+            u.tbIPaddress = "231.0.0.1"
+            u.tbRemotePort = "<unreadable>"
+            u.tbLocalPort = "<unreadable>"
+            SettingsData.dtUDPsettings.Rows.Add(u)
 
-            dtStates.Clear()
-            s = dtStates.NewRow
-            s.Report = ""
-            dtStates.Rows.Add(s)
+            SettingsData.dtStateSettings.Clear()
+            s = SettingsData.dtStateSettings.NewRow
+            s.strAppsToRestore = ""
+            SettingsData.dtStateSettings.Rows.Add(s)
         Else
             Try
-                dsSettings.ReadXml(aDataDirectory & "\appsettings.xml", XmlReadMode.ReadSchema)
-                Ports.Clear()
-                PortBuffers.Clear()
-                For Each c In dtComm.Rows
+                SettingsData.ReadXml(AppDataFolder.FullName & "\appsettings.xml", XmlReadMode.ReadSchema)
+                PortList.Clear()
+                modGlobals.PortBuffers.Clear()
+                For Each c In SettingsData.dtCommSettings.Rows
                     ' Ports are only constructed and configured here. Nothing in this method opens
                     ' them.
                     CommPort = New SerialPort(c.PortName)
-                    CommPort.BaudRate = c.PortSpeed
+                    CommPort.BaudRate = c.BaudRate
                     ' Parity and StopBits are stored as numbers and cast back to their enums.
                     CommPort.Parity = CType(c.Parity, Parity)
                     CommPort.DataBits = c.DataBits
                     CommPort.StopBits = CType(c.StopBits, StopBits)
-                    Ports.Add(CommPort)
+                    PortList.Add(CommPort)
                     buffer = New ArrayList()
-                    PortBuffers.Add(CommPort.PortName, buffer)
+                    modGlobals.PortBuffers.Add(CommPort.PortName, buffer)
                 Next
             Catch ex As Exception
                 ' A failure partway through keeps any ports already added.
@@ -155,7 +134,7 @@ Partial Module MainModule
         ' If o is shorter than 8 characters or does not start with "0A", no Return runs and the
         ' Boolean default False comes back.
         If Len(o) > 7 And Mid(o, 1, 2) = "0A" Then
-            u = decision(Mid(o, 1, 8), Mid(e, 1, 8))
+            u = dehex(Mid(o, 1, 8), Mid(e, 1, 8))
             If Roar(t) = u Then
                 Return True
             End If
@@ -167,16 +146,16 @@ Partial Module MainModule
         Dim f As Boolean, last As String, b As String, key As String
         f = False
         Try
-            If (My.Computer.Registry.CurrentUser.OpenSubKey("<unreadable>") IsNot Nothing) Then
+            If (GalriRo.My.Computer.Registry.CurrentUser.OpenSubKey("<unreadable>") IsNot Nothing) Then
                 f = True
             End If
         Finally
-            My.Computer.Registry.CurrentUser.Close()
+            GalriRo.My.Computer.Registry.CurrentUser.Close()
         End Try
         If (f) Then
-            last = My.Computer.Registry.GetValue("<unreadable>", "<unreadable>", Nothing)
-            b = My.Computer.Registry.GetValue("<unreadable>", "<unreadable>", Nothing)
-            key = My.Computer.Registry.GetValue("<unreadable>", "<unreadable>", Nothing)
+            last = GalriRo.My.Computer.Registry.GetValue("<unreadable>", "<unreadable>", Nothing)
+            b = GalriRo.My.Computer.Registry.GetValue("<unreadable>", "<unreadable>", Nothing)
+            key = GalriRo.My.Computer.Registry.GetValue("<unreadable>", "<unreadable>", Nothing)
             If (ValidateText(last, b, key)) Then
                 ' LevelChecked is only ever set to True here and is never cleared.
                 LevelChecked = True

@@ -32,7 +32,7 @@ Partial Module NmeaTalkerModule
 
         ' The count rises before the limit check. With a limit of 10, the 11th call and every
         ' later one only call SendLimitReached and return without sending, tracing or logging.
-        If Not fUnlimited Then
+        If Not LevelChecked Then
             intSentenceCount = intSentenceCount + 1
             If intSentenceCount > intSentenceLimit Then
                 SendLimitReached()
@@ -41,41 +41,41 @@ Partial Module NmeaTalkerModule
         End If
 
         If istrIndex <> 9999 Then
-            If CBool(CallByName(SerialPorts(istrIndex), "", CallType.Get)) Then
+            If CBool(CallByName(PortList(istrIndex), "", CallType.Get)) Then
                 ' When this returns False the sentence is dropped, but it still counts toward the
                 ' limit.
-                If EventLogs(istrIndex, micId) = False Then Exit Sub
+                If gVKN8MpwDq(istrIndex, micId) = False Then Exit Sub
             End If
 
-            objSerialPort = CType(SerialPorts(istrIndex), IO.Ports.SerialPort)
+            objSerialPort = CType(PortList(istrIndex), IO.Ports.SerialPort)
             ConfigurePort(objSerialPort)
 
             objRadar = New QueuedSentence
             objRadar.Port = objSerialPort
             objRadar.Sentence = CStr(istrTextMessage)
-            TransmitQueue.Enqueue(objRadar)
+            MessageList.Add(objRadar)
 
             ' This counts characters queued, not characters confirmed written to the port.
             lngCharactersSent = lngCharactersSent + Len(istrTextMessage)
 
-            If Not TransmitThread.IsAlive Then
+            If worker Is Nothing Then BoiIKLxuI5()
+            If Not worker.IsBusy Then
                 ' IsBackground has to be set before Start, so the worker does not keep the process
                 ' alive at exit.
-                TransmitThread.IsBackground = True
-                My.Forms.frmMain.lblTransmitStatus.Text = ""
-                My.Forms.frmMain.lblTransmitInfo.Text = ""
-                TransmitThread.Start()
+                GalriRo.My.Forms.frmMain.statusBytesText.Text = ""
+                GalriRo.My.Forms.frmMain.statusSendBufferText.Text = ""
+                X2dII0t9K6()
             End If
         Else
             Try
                 ' Only the first settings row is used; with no rows nothing is sent. A socket is
                 ' opened and closed for each sentence.
-                If UdpSettingsTable.Rows.Count > 0 Then
-                    drUDPSettingsRow = CType(UdpSettingsTable.Rows(0), GalriRo.dsSettings.dtUDPsettingsRow)
+                If SettingsData.dtUDPsettings.Rows.Count > 0 Then
+                    drUDPSettingsRow = CType(SettingsData.dtUDPsettings.Rows(0), GalriRo.dsSettings.dtUDPsettingsRow)
                     udpSocket = New Net.Sockets.Socket(Net.Sockets.AddressFamily.InterNetwork, Net.Sockets.SocketType.Dgram, Net.Sockets.ProtocolType.Udp)
-                    ipAddress = Net.IPAddress.Parse(CStr(drUDPSettingsRow.OutputIP))
+                    ipAddress = Net.IPAddress.Parse(CStr(drUDPSettingsRow.tbIPaddress))
                     byteUDPPacket = Text.Encoding.ASCII.GetBytes(CStr(istrTextMessage))
-                    udpPort = New Net.IPEndPoint(ipAddress, CInt(drUDPSettingsRow.InputPort))
+                    udpPort = New Net.IPEndPoint(ipAddress, CInt(drUDPSettingsRow.tbRemotePort))
                     udpSocket.SendTo(byteUDPPacket, udpPort)
                     udpSocket.Close()
                 End If
@@ -90,76 +90,99 @@ Partial Module NmeaTalkerModule
         End If
 
         If istrIndex <> 9999 Then
-            strSource = CStr(CallByName(SerialPorts(istrIndex), "", CallType.Get))
+            strSource = CStr(CallByName(PortList(istrIndex), "", CallType.Get))
         Else
             strSource = ""
         End If
 
         strTrace = String.Concat(micId, "", istrTextMessage)
 
-        If My.Forms.frmMain.chkWordsFile.Checked Then
+        If GalriRo.My.Forms.frmMain.LogFileToolStripButton.Checked Then
             WriteWordsFile(istrTextMessage, micId, strSource)
         End If
 
-        frm = CType(My.Application.OpenForms.Item("frmMain"), GalriRo.frmMain)
+        frm = GalriRo.My.Forms.frmMain
         With frm
             ' Invoke runs WriteToTrace on the form's UI thread and waits for it to finish.
-            .Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), New Object() {strTrace, EventTime()})
+            .Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), New Object() {strTrace, NnOcV09r3dwf0Nchtn9()})
         End With
 
     End Sub
 
-    Private Sub WriteWordsFile(ByVal istrTextMessage As Object, ByVal micId As Object, ByVal strPortName As Object)
+    Friend Class QueuedSentence
+        Friend Port As IO.Ports.SerialPort
+        Friend Sentence As String
+    End Class
+
+    Public Delegate Sub WriteToTraceDelegate(ByVal text As String, ByVal color As Color)
+
+    ''' <summary>
+    ''' Opens the port for the send worker, which writes to it.
+    ''' </summary>
+    Private Sub ConfigurePort(ByVal port As IO.Ports.SerialPort)
+        If Not port.IsOpen Then port.Open()
+    End Sub
+
+    Private fSendLimitReported As Boolean
+
+    ''' <summary>
+    ''' Tells the user once, in the trace pane, that the unregistered sentence limit is reached.
+    ''' </summary>
+    Private Sub SendLimitReached()
+        If fSendLimitReported Then Exit Sub
+        fSendLimitReported = True
+        GalriRo.My.Forms.frmMain.WriteToTrace("Sentence limit of the unregistered version reached: nothing more is sent." & vbCrLf, Color.Red)
+    End Sub
+
+    Friend Sub WriteWordsFile(ByVal istrTextMessage As Object, ByVal micId As Object, ByVal strPortName As Object)
         Dim drSettingsRow As GalriRo.dsSettings.dtGeneralSettingsRow
         Dim strStringBuilder As Text.StringBuilder
         Dim sWriter As StreamWriter
         Dim strFolder As String
 
-        If GeneralSettingsTable.Rows.Count > 0 Then
-            drSettingsRow = CType(GeneralSettingsTable.Rows(0), GalriRo.dsSettings.dtGeneralSettingsRow)
+        If SettingsData.dtGeneralSettings.Rows.Count > 0 Then
+            drSettingsRow = CType(SettingsData.dtGeneralSettings.Rows(0), GalriRo.dsSettings.dtGeneralSettingsRow)
             ' An empty path is replaced by the default and stored back into the settings row.
-            If drSettingsRow.FolderPath = "" Or drSettingsRow.FolderPath Is Nothing Then
-                drSettingsRow.FolderPath = CStr(GetFolderPath(DefaultFolderSource) & "")
+            If drSettingsRow.tbLogFilePath = "" Or drSettingsRow.tbLogFilePath Is Nothing Then
+                drSettingsRow.tbLogFilePath = CStr(T9KetHlOM9i1YBnZcJS(DefaultFolderSource) & "")
             End If
 
             Try
-                If Not File.Exists(drSettingsRow.FolderPath) Then
-                    strFolder = CStr(Path.GetDirectoryName(drSettingsRow.FolderPath))
+                If Not File.Exists(drSettingsRow.tbLogFilePath) Then
+                    strFolder = CStr(Path.GetDirectoryName(drSettingsRow.tbLogFilePath))
                     Directory.CreateDirectory(strFolder)
-                    File.Create(drSettingsRow.FolderPath).Close()
+                    File.Create(drSettingsRow.tbLogFilePath).Close()
                 End If
-
-                RefreshSettings()
 
                 ' Typed-row getters throw on null, so null flags are set to False before they are
                 ' read.
-                If drSettingsRow.IsIncludeTimeNull Then drSettingsRow.IncludeTime = False
-                If drSettingsRow.IsIncludeSourceNull Then drSettingsRow.IncludeSource = False
-                If drSettingsRow.IsIncludePortNull Then drSettingsRow.IncludePort = False
+                If drSettingsRow.IschkLogDateTimeNull Then drSettingsRow.chkLogDateTime = False
+                If drSettingsRow.IschkLogObjectIDNull Then drSettingsRow.chkLogObjectID = False
+                If drSettingsRow.IschkLogPortNull Then drSettingsRow.chkLogPort = False
 
                 strStringBuilder = New Text.StringBuilder
 
-                If CBool(drSettingsRow.IncludeTime) Then
+                If CBool(drSettingsRow.chkLogDateTime) Then
                     strStringBuilder.Append(DateTime.Now.ToString())
                     strStringBuilder.Append("")
                 End If
-                If CBool(drSettingsRow.IncludeSource) Then
+                If CBool(drSettingsRow.chkLogObjectID) Then
                     strStringBuilder.Append(micId)
                     strStringBuilder.Append("")
                 End If
-                If CBool(drSettingsRow.IncludePort) Then
+                If CBool(drSettingsRow.chkLogPort) Then
                     strStringBuilder.Append(strPortName)
                     strStringBuilder.Append("")
                 End If
                 strStringBuilder.Append(istrTextMessage)
 
-                sWriter = File.AppendText(drSettingsRow.FolderPath)
+                sWriter = File.AppendText(drSettingsRow.tbLogFilePath)
                 sWriter.WriteLine(strStringBuilder.ToString)
                 sWriter.Close()
 
             Catch exWrite As Exception
                 ' Write errors are logged and not rethrown, so sending continues.
-                WriteErrorLog(exWrite.Message)
+                CreateLog(exWrite.Message)
 
             End Try
         End If

@@ -8,7 +8,7 @@ Partial Module modGlobals
 #Region "Declarations"
     Public MessageList As Object = New ArrayList()
     Public MessageCount As Long
-    Private WithEvents worker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents worker As System.ComponentModel.BackgroundWorker
     Public IsClosing As Object = False
     Friend PortList As Object = New ArrayList()
     Friend PortBuffers As Object = New Hashtable()
@@ -45,6 +45,11 @@ Partial Module modGlobals
     Friend TextValue2 As Object = ""
     Private limit As Integer = 100
     Private isLoaded As Boolean
+
+    Friend Structure LocationCoordinate
+        Friend Latitude As Decimal
+        Friend Longitude As Decimal
+    End Structure
 #End Region
 
 
@@ -107,15 +112,15 @@ Partial Module modGlobals
                     sStr = com.ReadExisting()
                     If Len(sStr) > 0 Then
                         Dim message As String = portName & "" & sStr
-                        Dim frm As frmMain = CType(My.Application.OpenForms.Item(""), frmMain)
+                        Dim frm As frmMain = CType(GalriRo.My.Application.OpenForms.Item(""), frmMain)
                         ' Checked again because closing can begin while the read is in progress.
                         If IsClosing = False Then
                             ' Invoke runs the trace write on the UI thread and waits for it to
                             ' finish. If it fails, the exception falls through to the handlers
                             ' below.
-                            frm.Invoke(New TraceCallback(AddressOf frm.WriteToTrace), message, Color.Black)
-                            If frm.chkLogToFile.Checked Then
-                                WriteLog(sStr, "", _CurrentPort.PortName)
+                            frm.Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), message, Color.Black)
+                            If frm.LogFileToolStripButton.Checked Then
+                                WriteWordsFile(sStr, "", _CurrentPort.PortName)
                             End If
                         End If
                         Exit For
@@ -127,8 +132,8 @@ Partial Module modGlobals
 
             If Not IsClosing = True Then
                 Dim message As String = _CurrentPort.PortName & "" & ex.Message
-                Dim frm As frmMain = CType(My.Application.OpenForms.Item(""), frmMain)
-                frm.Invoke(New TraceCallback(AddressOf frm.WriteToTrace), message, Color.Red)
+                Dim frm As frmMain = CType(GalriRo.My.Application.OpenForms.Item(""), frmMain)
+                frm.Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), message, Color.Red)
             End If
 
         Catch ex As Exception
@@ -137,8 +142,8 @@ Partial Module modGlobals
             ' app is not closing.
             If Not IsClosing = True Then
                 Dim message As String = _CurrentPort.PortName & "" & ex.Message
-                Dim frm As frmMain = CType(My.Application.OpenForms.Item(""), frmMain)
-                frm.Invoke(New TraceCallback(AddressOf frm.WriteToTrace), message, Color.Red)
+                Dim frm As frmMain = CType(GalriRo.My.Application.OpenForms.Item(""), frmMain)
+                frm.Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), message, Color.Red)
             End If
 
         End Try
