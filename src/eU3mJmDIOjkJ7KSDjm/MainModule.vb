@@ -40,6 +40,21 @@ Partial Module MainModule
             SettingsData.dtGeneralSettings.Clear()
             g = SettingsData.dtGeneralSettings.NewRow
             With g
+                .tbMagVar = "0"
+                .rbMagVarEast = "True"
+                .rbMagVarWest = "False"
+                .tbUTCoffset = "0"
+                .rbNauticalMiles = "True"
+                .rbKilometers = "False"
+                .rbVersion220 = "False"
+                .rbVersion230 = "True"
+                .rbSaveAlways = "True"
+                .rbSaveNever = "False"
+                .rbSaveAsk = "False"
+                .chkLogDateTime = "False"
+                .chkLogObjectID = "False"
+                .chkLogPort = "False"
+                .udNoOfDecimalsLatLon = "4"
             End With
             SettingsData.dtGeneralSettings.Rows.Add(g)
 
