@@ -55,6 +55,7 @@ Partial Public Class BaseVelocity
             Dim sp As IO.Ports.SerialPort = modGlobals.PortList(m_intEventCount)
             lblPortParameters.Text = sp.PortName & "," & sp.BaudRate & "," & sp.Parity.ToString & "," & sp.DataBits & "," & sp.StopBits.ToString
         Else
+            m_intEventCount = 9999
             lblPortParameters.Text = modGlobals.SettingsData.dtUDPsettings(0).tbIPaddress & "," & modGlobals.SettingsData.dtUDPsettings(0).tbRemotePort
         End If
     End Sub
