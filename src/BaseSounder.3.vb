@@ -14,7 +14,6 @@ Partial Public Class BaseSounder
 
 #Region " Variables declaration "
 
-	Private pnlIndex As Integer
 
 #End Region
 
@@ -24,15 +23,15 @@ Partial Public Class BaseSounder
 	''' Builds one randomized depth per tick and sends each checked sentence separately, so all
 	''' sentences in a tick share the same depth.
 	''' </summary>
-	Private Sub timerSounder_Tick(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub timerSounder_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timerSounder.Tick
 
 		Dim depth, deviation, fathoms, feet, meters, offset, percent As Double
 		Dim sentence As String
 		Dim sbDBT, sbDPT, sbDBS, sbDBK As StringBuilder
 
-		depth = CDbl(Me.nudDepth.Value)
-		offset = CDbl(Me.nudOffset.Value)
-		percent = CDbl(Me.nudVariation.Value)
+		depth = CDbl(Me.udDepth.Value)
+		offset = CDbl(Me.udOffset.Value)
+		percent = CDbl(Me.udRandomVar.Value)
 
 		' Reseeds Rnd from the system timer on every tick.
 		Randomize()
@@ -42,13 +41,13 @@ Partial Public Class BaseSounder
 		deviation = depth * percent / 100
 
 		' Show the range the depth varies in
-		If Me.nudVariation.Value = "" Then
+		If Me.udRandomVar.Value = "" Then
 
-			Me.lblRange.Text = ""
+			Me.lblCelsius.Text = ""
 
 		Else
 
-			Me.lblRange.Text = "" & Replace(Format(depth + deviation, ""), "", "", 1, -1, CompareMethod.Binary) & "" & Replace(Format(depth - deviation, ""), "", "", 1, -1, CompareMethod.Binary) & ""
+			Me.lblCelsius.Text = "" & Replace(Format(depth + deviation, ""), "", "", 1, -1, CompareMethod.Binary) & "" & Replace(Format(depth - deviation, ""), "", "", 1, -1, CompareMethod.Binary) & ""
 
 		End If
 
@@ -56,7 +55,7 @@ Partial Public Class BaseSounder
 		depth = ((depth + deviation) - (depth - deviation)) * Rnd() + (depth - deviation)
 
 		' Feet
-		If Me.rbFeet.Checked Then
+		If Me.optFeet.Checked Then
 
 			' If no unit button is checked, feet, meters and fathoms all stay 0. One fathom is 6
 			' feet or 1.8288 meters.
@@ -67,7 +66,7 @@ Partial Public Class BaseSounder
 		End If
 
 		' Meters
-		If Me.rbMeters.Checked Then
+		If Me.optMeters.Checked Then
 
 			feet = depth * 3.2808
 			meters = depth
@@ -77,7 +76,7 @@ Partial Public Class BaseSounder
 		End If
 
 		' Fathoms
-		If Me.rbFathoms.Checked Then
+		If Me.optFathoms.Checked Then
 
 			feet = depth * 6
 			meters = depth * 1.8288
@@ -86,16 +85,16 @@ Partial Public Class BaseSounder
 		End If
 
 		' Depth below transducer
-		If Me.chkBelowTransducer.Checked Then
+		If Me.chkDBT.Checked Then
 
 			sbDBT = New StringBuilder
 
-			If Me.rbCustomTalker.Checked Then
+			If Me.optP.Checked Then
 
 				' The custom talker text is sent as typed, with no length check.
-				sbDBT.Append(Me.txtTalkerId.Text)
+				sbDBT.Append(Me.strP.Text)
 
-			ElseIf Me.rbSecondTalker.Checked Then
+			ElseIf Me.optII.Checked Then
 
 				sbDBT.Append("")
 
@@ -114,20 +113,20 @@ Partial Public Class BaseSounder
 			sbDBT.Append(",F,")
 
 			sentence = sbDBT.ToString()
-			Me.Manager.SendSentence(Me.pnlIndex, sentence, Me.chkChecksum.Checked)
+			NmeaTalkerModule.SendSentence(Me.Text, Me.m_intCurrentPort, sentence, Me.chkChecksum.Checked)
 
 		End If
 
 		' Depth with offset
-		If Me.chkDepth.Checked Then
+		If Me.chkDPT.Checked Then
 
 			sbDPT = New StringBuilder
 
-			If Me.rbCustomTalker.Checked Then
+			If Me.optP.Checked Then
 
-				sbDPT.Append(Me.txtTalkerId.Text)
+				sbDPT.Append(Me.strP.Text)
 
-			ElseIf Me.rbSecondTalker.Checked Then
+			ElseIf Me.optII.Checked Then
 
 				sbDPT.Append("")
 
@@ -143,7 +142,7 @@ Partial Public Class BaseSounder
 			sbDPT.Append("")
 
 			' The sign comes only from this button; the offset value is formatted as entered.
-			If Me.rbNegativeOffset.Checked Then
+			If Me.optToKeel.Checked Then
 
 				sbDPT.Append("")
 
@@ -151,34 +150,34 @@ Partial Public Class BaseSounder
 
 			sbDPT.Append(Replace(Format(offset, "##0.0"), "", "", 1, -1, CompareMethod.Binary))
 
-			If Me.dptSettings.MaxRange.Enabled Then
+			If Me.udMaxRange.Enabled Then
 
 				sbDPT.Append("")
 
 				' Only if maximum range is positive
-				If Me.nudMaxRange.Value > 0 Then
+				If Me.udMaxRange.Value > 0 Then
 
-					sbDPT.Append(Replace(Format(Me.nudMaxRange.Value, "##0.0"), "", "", 1, -1, CompareMethod.Binary))
+					sbDPT.Append(Replace(Format(Me.udMaxRange.Value, "##0.0"), "", "", 1, -1, CompareMethod.Binary))
 
 				End If
 
 			End If
 
 			sentence = sbDPT.ToString()
-			Me.Manager.SendSentence(Me.pnlIndex, sentence, Me.chkChecksum.Checked)
+			NmeaTalkerModule.SendSentence(Me.Text, Me.m_intCurrentPort, sentence, Me.chkChecksum.Checked)
 
 		End If
 
 		' Depth below surface
-		If Me.chkBelowSurface.Checked Then
+		If Me.chkDBS.Checked Then
 
 			sbDBS = New StringBuilder
 
-			If Me.rbCustomTalker.Checked Then
+			If Me.optP.Checked Then
 
-				sbDBS.Append(Me.txtTalkerId.Text)
+				sbDBS.Append(Me.strP.Text)
 
-			ElseIf Me.rbSecondTalker.Checked Then
+			ElseIf Me.optII.Checked Then
 
 				sbDBS.Append("")
 
@@ -197,20 +196,20 @@ Partial Public Class BaseSounder
 			sbDBS.Append(",F,")
 
 			sentence = sbDBS.ToString()
-			Me.Manager.SendSentence(Me.pnlIndex, sentence, Me.chkChecksum.Checked)
+			NmeaTalkerModule.SendSentence(Me.Text, Me.m_intCurrentPort, sentence, Me.chkChecksum.Checked)
 
 		End If
 
 		' Depth below keel
-		If Me.chkBelowKeel.Checked Then
+		If Me.chkDBK.Checked Then
 
 			sbDBK = New StringBuilder
 
-			If Me.rbCustomTalker.Checked Then
+			If Me.optP.Checked Then
 
-				sbDBK.Append(Me.txtTalkerId.Text)
+				sbDBK.Append(Me.strP.Text)
 
-			ElseIf Me.rbSecondTalker.Checked Then
+			ElseIf Me.optII.Checked Then
 
 				sbDBK.Append("")
 
@@ -229,7 +228,7 @@ Partial Public Class BaseSounder
 			sbDBK.Append(",F,")
 
 			sentence = sbDBK.ToString()
-			Me.Manager.SendSentence(Me.pnlIndex, sentence, Me.chkChecksum.Checked)
+			NmeaTalkerModule.SendSentence(Me.Text, Me.m_intCurrentPort, sentence, Me.chkChecksum.Checked)
 
 		End If
 
@@ -238,17 +237,85 @@ Partial Public Class BaseSounder
 	''' <summary>
 	''' The talker text box is editable only while the custom talker is selected.
 	''' </summary>
-	Private Sub rbCustomTalker_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub rbCustomTalker_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optP.CheckedChanged
 
-		If Me.rbCustomTalker.Checked Then
+		If Me.optP.Checked Then
 
-			Me.txtTalkerId.Enabled = True
+			Me.strP.Enabled = True
 
 		Else
 
-			Me.txtTalkerId.Enabled = False
+			Me.strP.Enabled = False
 
 		End If
+
+	End Sub
+
+	''' <summary>
+	''' The last entry of the port list is UDP (index 9999); the others are the serial ports in
+	''' port-list order.
+	''' </summary>
+	Private Sub cmbSelectedPort_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
+
+		If Me.cmbSelectedPort.SelectedIndex = modGlobals.PortList.Count Then
+
+			Me.m_intCurrentPort = 9999
+			Dim drUDP As dsSettings.dtUDPsettingsRow = modGlobals.SettingsData.dtUDPsettings(0)
+			Me.lblPortParameters.Text = drUDP.tbIPaddress & ", " & drUDP.tbRemotePort
+
+		ElseIf Me.cmbSelectedPort.SelectedIndex >= 0 Then
+
+			Me.m_intCurrentPort = Me.cmbSelectedPort.SelectedIndex
+			Dim port As IO.Ports.SerialPort = modGlobals.PortList(Me.m_intCurrentPort)
+			Me.lblPortParameters.Text = port.PortName & ", " & port.BaudRate & ", " & port.Parity.ToString() & ", " & port.DataBits & ", " & port.StopBits.ToString()
+
+		End If
+
+	End Sub
+
+	''' <summary>
+	''' Registers the tab with its serial port (UDP needs none) and sends every tbInterval seconds;
+	''' an interval of 0 sends once.
+	''' </summary>
+	Private Sub btnStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStart.Click
+
+		If Me.cmbSelectedPort.SelectedIndex < 0 Then
+
+			Me.cmbSelectedPort.Focus()
+			Exit Sub
+
+		End If
+
+		If Me.m_intCurrentPort <> 9999 Then
+
+			If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(Me.m_intCurrentPort, Me.Text) = False Then Exit Sub
+
+		End If
+
+		Me.btnStart.Enabled = False
+		Me.btnStop.Enabled = True
+		Me.cmbSelectedPort.Enabled = False
+
+		If Me.tbInterval.Value > 0 Then
+
+			Me.timerSounder.Interval = CInt(Me.tbInterval.Value * 1000)
+			Me.timerSounder.Start()
+
+		Else
+
+			timerSounder_Tick(Nothing, Nothing)
+
+		End If
+
+	End Sub
+
+	Private Sub btnStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStop.Click
+
+		Me.timerSounder.Stop()
+		FwREUtTVsZbfTKCdyF.wt7NJhZOuB(Me.m_intCurrentPort, Me.Text)
+		Me.btnStart.Enabled = True
+		Me.btnStop.Enabled = False
+		Me.cmbSelectedPort.Enabled = True
 
 	End Sub
 

@@ -7,6 +7,7 @@ Partial Public Class BaseSounder
     ''' it, which is why Dispose checks it first.
     ''' </summary>
     Private components As System.ComponentModel.IContainer
+    Friend Const DOCK_TITLE As String = "Sounder"
     Friend WithEvents timerSounder As System.Windows.Forms.Timer
 
     Private tmrWriteXMLCount As Integer
