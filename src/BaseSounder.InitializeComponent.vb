@@ -340,7 +340,6 @@ Partial Class BaseSounder
         '
         'cmbSelectedPort
         '
-        Me.cmbSelectedPort.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSelectedPort.Location = New System.Drawing.Point(80, 19)
         Me.cmbSelectedPort.Name = "cmbSelectedPort"
         Me.cmbSelectedPort.Size = New System.Drawing.Size(150, 21)
