@@ -8,6 +8,28 @@ Partial Public Class dsInstruments
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+#If OTHER_VERSION Then
+        Private columnCType As Global.System.Data.DataColumn
+        
+        Private columnCTypeVersion As Global.System.Data.DataColumn
+        
+        Private columnLanguage As Global.System.Data.DataColumn
+        
+        Private columnLanguageName As Global.System.Data.DataColumn
+        
+        Private columnLanguageVersion As Global.System.Data.DataColumn
+        
+        Private columnDialect As Global.System.Data.DataColumn
+        
+        Private columnDialectCodePage As Global.System.Data.DataColumn
+        
+        Private columnAuthor As Global.System.Data.DataColumn
+        
+        Private columnOwnership As Global.System.Data.DataColumn
+        
+        Private columnDescription As Global.System.Data.DataColumn
+        
+#End If
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Public Event dtCustomRowChanging As dtCustomRowChangeEventHandler
         
@@ -20,6 +42,33 @@ Partial Public Class dsInstruments
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Public Event dtCustomRowDeleted As dtCustomRowChangeEventHandler
         
+#If OTHER_VERSION Then
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnCType = New Global.System.Data.DataColumn("CType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCType)
+            Me.columnCTypeVersion = New Global.System.Data.DataColumn("CTypeVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCTypeVersion)
+            Me.columnLanguage = New Global.System.Data.DataColumn("Language", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLanguage)
+            Me.columnLanguageName = New Global.System.Data.DataColumn("LanguageName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLanguageName)
+            Me.columnLanguageVersion = New Global.System.Data.DataColumn("LanguageVersion", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLanguageVersion)
+            Me.columnDialect = New Global.System.Data.DataColumn("Dialect", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDialect)
+            Me.columnDialectCodePage = New Global.System.Data.DataColumn("DialectCodePage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDialectCodePage)
+            Me.columnAuthor = New Global.System.Data.DataColumn("Author", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAuthor)
+            Me.columnOwnership = New Global.System.Data.DataColumn("Ownership", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOwnership)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+        End Sub
+        
+#End If
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Public Function NewdtCustomRow() As dtCustomRow
@@ -137,6 +186,13 @@ Partial Public Class dsInstruments
             xs.Add(dsSchema)
             Return type
         End Function
+#If OTHER_VERSION Then
+        
+        Private Sub dtCustomDataTable_ColumnChanging(ByVal sender As Object, ByVal e As Global.System.Data.DataColumnChangeEventArgs)
+            If (e.Column.ColumnName = Me.CTypeColumn.ColumnName) Then
+            End If
+        End Sub
+#End If
     End Class
     
 End Class

@@ -240,6 +240,13 @@ Partial Friend Module CallHelpers
         Return CType(target, GalriRo.dsSettings.dtCommSettingsRow).Parity
     End Function
 
+#If OTHER_VERSION Then
+    Friend Function ParityFromValue(target As Object) As Integer
+        ' The Integer result reaches SetPortParity through late-bound conversion. A number that is
+        ' not a defined Parity member makes the port throw ArgumentOutOfRangeException.
+        Return ToParity(target)
+    End Function
+#End If
 
     Friend Sub SetPortParity(target As Object, value As Parity)
         CType(target, SerialPort).Parity = value
@@ -259,12 +266,22 @@ Partial Friend Module CallHelpers
         Return CType(target, GalriRo.dsSettings.dtCommSettingsRow).StopBits
     End Function
 
+#If OTHER_VERSION Then
+    Friend Function StopBitsFromValue(target As Object) As Integer
+        Return ToStopBits(target)
+    End Function
+#End If
 
     Friend Sub SetPortStopBits(target As Object, value As StopBits)
         ' StopBits.None is rejected by SerialPort with ArgumentOutOfRangeException.
         CType(target, SerialPort).StopBits = value
     End Sub
 
+#If OTHER_VERSION Then
+    Friend Sub CallOpenSerialPort()
+        OpenSerialPort()
+    End Sub
+#End If
 
     Friend Function MidText(target As Object, start As Integer, length As Integer) As Object
         ' Mid is 1-based, so Mid("$GPHDT", 2, 3) gives "GPH". A start below 1 throws, and a start
@@ -288,6 +305,11 @@ Partial Friend Module CallHelpers
         Return CStr(target)
     End Function
 
+#If OTHER_VERSION Then
+    Friend Function CallFormatValue(target As Object) As Object
+        Return FormatValue(target)
+    End Function
+#End If
 
     Friend Function ConcatObjects(target As Object, value As Object) As Object
         ' & treats Nothing as an empty string, so Nothing & "x" gives "x" rather than failing.
@@ -329,12 +351,22 @@ Partial Friend Module CallHelpers
         Return CStr(target)
     End Function
 
+#If OTHER_VERSION Then
+    Friend Function CallConvertText(target As Object) As Object
+        Return ConvertText(target)
+    End Function
+#End If
 
     Friend Function LengthOfString(target As Object) As Integer
         ' Returns 0 for Nothing, so an unset string reads as empty instead of failing.
         Return Len(DirectCast(target, String))
     End Function
 
+#If OTHER_VERSION Then
+    Friend Function CallComputeValue(target As Object, value As Object) As Object
+        Return ComputeValue(target, value)
+    End Function
+#End If
 
     Friend Function UpperCase(target As Object) As Object
         Return UCase(DirectCast(target, String))
@@ -369,8 +401,23 @@ Partial Friend Module CallHelpers
         Return CType(target, Microsoft.VisualBasic.MyServices.RegistryProxy).GetValue(DirectCast(keyName, String), DirectCast(valueName, String), defaultValue)
     End Function
 
+#If OTHER_VERSION Then
+    Friend Function CallCheckValue(target As Object, value As Object, extra As Object) As Boolean
+        Return CheckValue(target, value, extra)
+    End Function
+#End If
 
+#If OTHER_VERSION Then
+    Friend Function CallReadValue(target As Object) As Object
+        Return ReadValue(target)
+    End Function
+#End If
 
+#If OTHER_VERSION Then
+    Friend Sub CallResetState()
+        ResetState()
+    End Sub
+#End If
 
     Friend Function RowCount(target As Object) As Integer
         Return CType(target, DataRowCollection).Count
@@ -414,7 +461,17 @@ Partial Friend Module CallHelpers
         Return CType(target, System.Net.Sockets.SocketException).Message
     End Function
 
+#If OTHER_VERSION Then
+    Friend Function CallShowError(target As Integer, value As Object) As Object
+        Return ShowError(target, value)
+    End Function
+#End If
 
+#If OTHER_VERSION Then
+    Friend Function CallGetResult() As Object
+        Return GetResult()
+    End Function
+#End If
 
     Friend Function IsWorkerBusy(target As Object) As Boolean
         Return CType(target, System.ComponentModel.BackgroundWorker).IsBusy

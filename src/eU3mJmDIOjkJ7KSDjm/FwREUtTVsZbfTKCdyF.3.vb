@@ -218,7 +218,17 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
             Return IO.Ports.SerialPort.GetPortNames
         End Function
 
+#If OTHER_VERSION Then
+        Friend Sub yJMh1Rl1JJLI09bdU23(ByVal e As Object)
+            qQkIRxZVuY(e)
+        End Sub
+#End If
 
+#If OTHER_VERSION Then
+        Friend Function UvNMXvlcvZ4XBUWEg0x() As Object
+            Return QmAICP2okM()
+        End Function
+#End If
 
         Friend Sub u637sTlRetrYQSyc0dv(ByVal e As Object, ByVal o As Integer)
             ' ReadTimeout is in milliseconds.
@@ -277,6 +287,11 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
             Return DirectCast(e, String) & DirectCast(o, String) & DirectCast(t, String)
         End Function
 
+#If OTHER_VERSION Then
+        Friend Function iZNFjElbct3reUySZTW() As Object
+            Return KTnkdSwR5ECjU0mscD.eyyHUyd5D8jbAb2Md7.sWxZg0kxD
+        End Function
+#End If
 
         Friend Function DmE3xPlqvrAnIgmjHBv(ByVal e As Object) As Object
             Return DirectCast(e, Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).OpenForms
@@ -305,6 +320,11 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
             Return DirectCast(e, ToolStripButton).Checked
         End Function
 
+#If OTHER_VERSION Then
+        Friend Sub COftjklWV6R9BFS90Qk(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+            nu8NyDo823(e, o, t)
+        End Sub
+#End If
 
         Friend Function AwsP4ulzhBLD4q8C9fb(ByVal e As Object) As Boolean
             Return DirectCast(e, IEnumerator).MoveNext
