@@ -27,38 +27,48 @@ Partial Public Class frmMain
     End Sub
 
 
+    ''' <summary>
+    ''' The active document's active text control, which the Edit commands act on.
+    ''' </summary>
+    Private ReadOnly Property _mwRTB() As TextBoxBase
+        Get
+            Return CType(SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBoxBase)
+        End Get
+    End Property
+
     Private Sub _mnuBrackets_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The clipboard is cleared before the cut.
         Clipboard.Clear()
-        rtbTrace.Cut()
+        _mwRTB.Cut()
     End Sub
 
     Private Sub _mnuLink1Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Clipboard.Clear()
-        rtbTrace.Copy()
+        _mwRTB.Copy()
     End Sub
 
-    Private Sub _mnuLink2Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        rtbTrace.Paste()
+    Private Sub _mnuLink2Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, PasteToolStripButton.Click
+        _mwRTB.Paste()
     End Sub
 
     Private Sub _mnuLink3Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        rtbTrace.Undo()
+        _mwRTB.Undo()
     End Sub
 
-    Private Sub _mnuL4Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        rtbTrace.SelectAll()
+    Private Sub _mnuL4Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
+        _mwRTB.SelectAll()
     End Sub
 
-    Private Sub _PanelEvFilter_ShowControlContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs)
+    Private Sub _PanelEvFilter_ShowControlContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs) Handles SandDockManager1.ShowControlContextMenu
+        _activeDockControl = e.DockControl
         cmnuWindow.Show(e.DockControl, e.Position)
     End Sub
 
-    Private Sub tsbConnect_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tsbConnect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuDock.Click
         Me._activeDockControl.Focus()
     End Sub
 
-    Private Sub _tsbNewScmWin_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub _tsbNewScmWin_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuFloat.Click
         Try
             ' Tabbed documents are opened with OnScreenActivate and the method returns; other dock
             ' controls use the plain Open. Errors are ignored.
@@ -72,7 +82,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuAutoHide.Click
         Try
 
             If TypeOf _activeDockControl Is UserTabbedDocument Then
@@ -85,7 +95,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub tsbDistributionModeState_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tsbDistributionModeState_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuClose.Click
         _activeDockControl.Close()
     End Sub
 
