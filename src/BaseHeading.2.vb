@@ -8,19 +8,20 @@ Partial Public Class BaseHeading
 
     Dim CS As Integer
     Dim DoNotAccessSerial As Boolean
+    Dim GeneralSettings As dsSettings.dtGeneralSettingsRow
 
-    Private Sub BaseHeading_DockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub BaseHeading_DockControlClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles Me.Closing
         ' When both settings are on, stopping the timer and saving run here and again in the Yes
         ' or No branch below.
-        If CBool(GeneralSettings.AutoSenden) Then
+        If CBool(GeneralSettings.rbSaveAlways) Then
             ' The flag is raised before the timer stops, and the port is closed last, after the
             ' text has been handed back.
             DoNotAccessSerial = True
             timerHeading.Stop()
-            SaveDocumentText(CS, Me.Text)
-            CloseSerialPort()
+            SaveDocumentText(channelIndex, Me.Text)
+            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(channelIndex, Me.Text)
         End If
-        If CBool(GeneralSettings.Nachfragen) Then
+        If CBool(GeneralSettings.rbSaveAsk) Then
             ' Cancel sets e.Cancel and leaves before anything else, so the document stays open;
             ' Yes also closes the serial port, while No stops the timer and saves the text but
             ' leaves the port open.
@@ -31,48 +32,52 @@ Partial Public Class BaseHeading
                 Case Windows.Forms.DialogResult.Yes
                     DoNotAccessSerial = True
                     timerHeading.Stop()
-                    SaveDocumentText(CS, Me.Text)
-                    CloseSerialPort()
+                    SaveDocumentText(channelIndex, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(channelIndex, Me.Text)
                 Case Windows.Forms.DialogResult.No
                     DoNotAccessSerial = True
                     timerHeading.Stop()
-                    SaveDocumentText(CS, Me.Text)
+                    SaveDocumentText(channelIndex, Me.Text)
             End Select
         End If
     End Sub
 
-    Private Sub BaseHeading_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BaseHeading_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' With no settings row, GeneralSettings keeps its earlier value.
-        If Common.Data.dtGeneralSettings.Rows.Count > 0 Then GeneralSettings = CType(Common.Data.dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If SettingsData.dtGeneralSettings.Rows.Count > 0 Then GeneralSettings = CType(SettingsData.dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
         ' Unsorted, the ports keep their list order with "TaktNav" last.
-        cmbAvailableGPS.Sorted = False
-        For Each Sp As SerialPort In Common.Data.SerialPorts
-            cmbAvailableGPS.Items.Add(Sp.PortName)
+        cmbSelectedPort.Sorted = False
+        For Each Sp As SerialPort In PortList
+            cmbSelectedPort.Items.Add(Sp.PortName)
         Next
-        cmbAvailableGPS.Items.Add("TaktNav")
+        cmbSelectedPort.Items.Add("TaktNav")
         ' "TaktNav" is the default, and Tag records the item selected through it.
-        cmbAvailableGPS.Text = "TaktNav"
-        cmbAvailableGPS.Tag = cmbAvailableGPS.SelectedItem
+        cmbSelectedPort.Text = "TaktNav"
+        cmbSelectedPort.Tag = cmbSelectedPort.SelectedItem
+        ' Left out: no DataSet has a device table, and the column names are hidden; the row's port
+        ' is selected by InitControls.
         ' Only the first matching row is applied, because of Exit For.
-        For Each Row As DataRow In Common.Data.dtDevices.Rows
-            If Row("") = "" Then
-                cmbAvailableGPS.Text = CStr(Row(""))
-                cmbAvailableGPS.Tag = cmbAvailableGPS.SelectedItem
-                Exit For
-            End If
-        Next
+        'For Each Row As DataRow In Common.Data.dtDevices.Rows
+        '    If Row("") = "" Then
+        '        cmbAvailableGPS.Text = CStr(Row(""))
+        '        cmbAvailableGPS.Tag = cmbAvailableGPS.SelectedItem
+        '        Exit For
+        '    End If
+        'Next
         InitControls()
-        CheckControls()
-        My.Forms.frmMain.chkROT.Checked = chkROT.Checked
+        optP_CheckedChanged(Nothing, Nothing)
+        ' Left out: frmMain has no rate-of-turn check box.
+        'My.Forms.frmMain.chkROT.Checked = chkROT.Checked
+        ' Left out: the general settings have no dynamic-sending or native-format column.
         ' This is checked after InitControls and CheckControls, so its state as those calls leave
         ' it decides whether the settings apply.
-        If GroupBox6.Enabled Then
-            chkDynamic.Checked = CBool(GeneralSettings.DynamischesSenden)
-            If CBool(GeneralSettings.NativesFormat) Then
-                optNative.Checked = True
-            Else
-                optII.Checked = True
-            End If
-        End If
+        'If GroupBox6.Enabled Then
+        '    chkDynamic.Checked = CBool(GeneralSettings.DynamischesSenden)
+        '    If CBool(GeneralSettings.NativesFormat) Then
+        '        optNative.Checked = True
+        '    Else
+        '        optII.Checked = True
+        '    End If
+        'End If
     End Sub
 End Class

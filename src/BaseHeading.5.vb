@@ -4,7 +4,7 @@ Partial Class BaseHeading
     ''' <summary>
     ''' Keeps strP editable only while optP is checked.
     ''' </summary>
-    Private Sub optP_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub optP_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optP.CheckedChanged
         If Me.optP.Checked Then
             Me.strP.Enabled = True
         Else

@@ -36,6 +36,11 @@ Partial Class BaseHeading
     Public RestoreTraceScreen As Boolean
 
     ''' <summary>
+    ''' Default caption of a new heading instrument (read by frmMain's opener).
+    ''' </summary>
+    Friend Const DOCK_TITLE As String = "Heading"
+
+    ''' <summary>
     ''' MyBase.New must run first so the SandDock document is set up before the designer adds
     ''' controls to it.
     ''' </summary>
