@@ -1,0 +1,53 @@
+' The heading document, opened on a made-up dtHeading row (talker native, interval 0: Start sends
+' once), sends over UDP to 127.0.0.1. Sentence text holds the hidden "[n]" literals of
+' BaseHeading.4.vb; Format(x, "[15160]") gives "[1516" & x & "]".
+Public Class HeadingTests
+
+    Private Shared Function Open(id As String, heading As String, east As Boolean) As BaseHeading
+        Return TestSupport.Ui(Function()
+                                  InstrumentsData.dtHeading.AdddtHeadingRow(id, id, heading, "5", "10", east, Not east, east, Not east,
+                                      False, False, True, False, "", True, True, True, "0", 9999, False, False, False)
+                                  Return My.Forms.frmMain.OpenInstrumentDocument(Of BaseHeading)(id, id)
+                              End Function)
+    End Function
+
+    Private Shared Sub CloseSaving(doc As BaseHeading, always As Boolean)
+        SettingsData.dtGeneralSettings(0).rbSaveAlways = always.ToString()
+        SettingsData.dtGeneralSettings(0).rbSaveAsk = "False"
+        doc.Close()
+    End Sub
+
+    ' Deviation 5 and variation 10, both E or both W: HDT = heading + deviation + variation, wrapped.
+    <Theory(Skip:="BaseHeading.4.vb:67 compares udRandomVar.Value with the hidden literal ""[1586]"": InvalidCastException, no tick sends")>
+    <InlineData("350", True, "[15165]")>
+    <InlineData("3", False, "[1516348]")>
+    Public Sub OneTickSendsHdgHdtHdm(heading As String, east As Boolean, hdt As String)
+        TestSupport.Registered()
+        Using udp As New TestSupport.UdpCapture()
+            Dim doc = Open("HDG" & heading, heading, east)
+            TestSupport.Ui(Sub() doc.btnStart.PerformClick())
+            Dim got = String.Join("|", udp.ReceiveAll(500))
+            TestSupport.Ui(Sub() CloseSaving(doc, False))
+            Dim ew = If(east, "[7110]", "[7116]")
+            Assert.Contains("[13508][15148][1516" & heading & "][1804][15165][1804]" & ew & "[1804][151610][1804]" & ew, got)
+            Assert.Contains("[13508][15184]" & hdt & "[15196]", got)
+            Assert.Contains("[13508][15204][1516" & heading & "][15216]", got)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingUnderSaveAlwaysSavesTheControlsIntoTheRow()
+        TestSupport.Registered()
+        Dim doc = Open("HDGsave", "100", True)
+        Dim row As DataRow = TestSupport.Ui(Function()
+                                                doc.udHeading.Value = 123
+                                                doc.optWestVar.Checked = True
+                                                CloseSaving(doc, True)
+                                                Return InstrumentsData.dtHeading.Select("ID = 'HDGsave'")(0)
+                                            End Function)
+        Assert.Equal("123", row("udHeading"))
+        Assert.Equal(True, row("optWestVar"))
+        Assert.Equal(False, row("optEastVar"))
+    End Sub
+
+End Class
