@@ -7,7 +7,7 @@ Public Class HeadingTests
         Return TestSupport.Ui(Function()
                                   InstrumentsData.dtHeading.AdddtHeadingRow(id, id, heading, "5", "10", east, Not east, east, Not east,
                                       False, False, True, False, "", True, True, True, "0", 9999, False, False, False)
-                                  Return My.Forms.frmMain.OpenInstrumentDocument(Of BaseHeading)(id, id)
+                                  Return MainForm().OpenInstrumentDocument(Of BaseHeading)(id, id)
                               End Function)
     End Function
 
