@@ -57,27 +57,33 @@ Partial Public Class BaseHeading
         ' Left out: no DataSet has a device table, and the column names are hidden; the row's port
         ' is selected by InitControls.
         ' Only the first matching row is applied, because of Exit For.
-        'For Each Row As DataRow In Common.Data.dtDevices.Rows
-        '    If Row("") = "" Then
-        '        cmbAvailableGPS.Text = CStr(Row(""))
-        '        cmbAvailableGPS.Tag = cmbAvailableGPS.SelectedItem
-        '        Exit For
-        '    End If
-        'Next
+#If OTHER_VERSION Then
+        For Each Row As DataRow In Common.Data.dtDevices.Rows
+            If Row("") = "" Then
+                cmbAvailableGPS.Text = CStr(Row(""))
+                cmbAvailableGPS.Tag = cmbAvailableGPS.SelectedItem
+                Exit For
+            End If
+        Next
+#End If
         InitControls()
         optP_CheckedChanged(Nothing, Nothing)
         ' Left out: frmMain has no rate-of-turn check box.
-        'My.Forms.frmMain.chkROT.Checked = chkROT.Checked
+#If OTHER_VERSION Then
+        My.Forms.frmMain.chkROT.Checked = chkROT.Checked
+#End If
         ' Left out: the general settings have no dynamic-sending or native-format column.
         ' This is checked after InitControls and CheckControls, so its state as those calls leave
         ' it decides whether the settings apply.
-        'If GroupBox6.Enabled Then
-        '    chkDynamic.Checked = CBool(GeneralSettings.DynamischesSenden)
-        '    If CBool(GeneralSettings.NativesFormat) Then
-        '        optNative.Checked = True
-        '    Else
-        '        optII.Checked = True
-        '    End If
-        'End If
+#If OTHER_VERSION Then
+        If GroupBox6.Enabled Then
+            chkDynamic.Checked = CBool(GeneralSettings.DynamischesSenden)
+            If CBool(GeneralSettings.NativesFormat) Then
+                optNative.Checked = True
+            Else
+                optII.Checked = True
+            End If
+        End If
+#End If
     End Sub
 End Class
