@@ -21,12 +21,12 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub WriteToTrace(ByVal sentence As String, ByVal color As Color)
         Dim fon As Font
-        If Not PauseButton.Checked Then
+        If Not FreezeToolStripMenuItem.Checked Then
             fon = New Font("Courier new", 9, FontStyle.Regular)
-            OutPutTextBox.SelectionColor = color
-            OutPutTextBox.SelectionFont = fon
-            OutPutTextBox.AppendText(sentence)
-            OutPutTextBox.ScrollToCaret()
+            rtbTrace.SelectionColor = color
+            rtbTrace.SelectionFont = fon
+            rtbTrace.AppendText(sentence)
+            rtbTrace.ScrollToCaret()
         End If
 
     End Sub
@@ -35,6 +35,7 @@ Partial Public Class frmMain
     End Sub
 #End Region
 
+#If OTHER_VERSION Then
 #End Region
 #Region "Send-Window"
     Private Sub SedTextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -94,6 +95,7 @@ Partial Public Class frmMain
 
     End Sub
 
+#End If
 #End Region
 
 End Class
