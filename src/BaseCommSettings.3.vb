@@ -15,7 +15,7 @@ Partial Class BaseCommSettings
         'apply the gridview settings to all matching commports
         For Each comm As DataGridViewRow In Me.dgvCommSettings.Rows
 
-            For Each newPort In Globals.CommDrivers.SerialPorts
+            For Each newPort In PortList
                 ' Ports are matched by name; grid rows with no matching port, and ports with no
                 ' row, are left untouched.
                 If newPort.PortName = comm.Cells("PortName").Value Then
@@ -23,26 +23,29 @@ Partial Class BaseCommSettings
                     newPort.DataBits = CInt(comm.Cells("DataBits").Value)
                     ' The array order matches the Parity enum values (None=0 … Space=4), so the
                     ' index of the cell text is the enum value, e.g. "Even" gives 2.
-                    newPort.Parity = CType(Array.IndexOf(parityRow, CStr(comm.Cells("Parity").Value)), System.IO.Ports.Parity)
+                    newPort.Parity = CType(Array.IndexOf(parityRow, CStr(comm.Cells("Parity").FormattedValue)), System.IO.Ports.Parity)
                     ' This order likewise matches the StopBits enum values, e.g. "OnePointFive"
                     ' gives 3.
-                    newPort.StopBits = CType(Array.IndexOf(stopBits, CStr(comm.Cells("StopBits").Value)), System.IO.Ports.StopBits)
+                    newPort.StopBits = CType(Array.IndexOf(stopBits, CStr(comm.Cells("StopBits").FormattedValue)), System.IO.Ports.StopBits)
+#If OTHER_VERSION Then
+                    ' The Mode column belongs to another version; dtCommSettings has none.
                     If Not comm.Cells("Mode") Is DBNull.Value Then
                         ' The table row is picked by grid row index, so grid and table rows must
                         ' stay in the same order.
                         Globals.CommDrivers.CommSettingsTable.Rows(comm.Index)("Mode") = CStr(comm.Cells("Mode").Value)
                     End If
+#End If
                 End If
             Next
 
         Next
 
-        RefreshCommDrivers()
+        q2uN3W3Hu6()
     End Sub
 #End Region
 #Region "Validation and Buttons"
 
-    Private Sub udsIp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub udsIp(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbIPAddress.Validated
         'validates the IP input with regular expression (regex)
 
         Dim ValidIpAddressRegex As String
@@ -78,7 +81,7 @@ Partial Class BaseCommSettings
     End Sub
 
 
-    Private Sub PortDeselect(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PortDeselect(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbLocalPort.Validated
 
         If IsNumeric(Me.tbLocalPort.Text) Then
             Exit Sub
@@ -90,7 +93,7 @@ Partial Class BaseCommSettings
         Me.ToolTip1.ToolTipTitle = ""
     End Sub
 
-    Private Sub Port2Deselect(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Port2Deselect(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbRemotePort.Validated
 
         If IsNumeric(Me.tbRemotePort.Text) Then
             Exit Sub
@@ -102,6 +105,8 @@ Partial Class BaseCommSettings
         Me.ToolTip1.ToolTipTitle = ""
     End Sub
 
+#If OTHER_VERSION Then
+    ' Another version's reload (StopCommDrivers ends the program's sending); btnReload runs ReloadCommSettings.
     Private Sub ReloadSettings(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim row As DataGridViewRow
 
@@ -132,19 +137,20 @@ Partial Class BaseCommSettings
             Me.Refresh()
         End If
     End Sub
+#End If
 
-    Private Sub GridDataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub GridDataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvCommSettings.DataError
         Dim column As Integer = e.ColumnIndex
         Dim rowIndex As Integer = e.RowIndex
     End Sub
 
-    Private Sub GridCellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridCellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCommSettings.CellValueChanged
         Try
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub GridCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub GridCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCommSettings.CellClick
         Dim row As DataGridViewRow
 
         If Me.dgvCommSettings.CurrentCell.OwningColumn.Name <> "Mode" Then

@@ -6,6 +6,8 @@ Partial Public Class BaseGeneralSettings
 
     Private supress As Boolean
 
+#If OTHER_VERSION Then
+    ' Another version's Load (Option1-8, Setting1-7…); this tab shows its row in ShowSettings.
     Private Sub BaseGeneralSettings_Load(ByVal e As Object, ByVal o As System.EventArgs)
         Dim selectedRow As dsSettings.dtGeneralSettingsRow
         Me.supress = False
@@ -52,19 +54,19 @@ Partial Public Class BaseGeneralSettings
                 Me.rbChoice3.Checked = CBool(selectedRow.Choice3)
                 ' Missing ranges default to 10000, 30 and 30.
                 If selectedRow.IsRange1Null Then
-                    Me.nudRange1.Value = 10000
+                    Me.udCCMaxVelocity.Value = 10000
                 Else
-                    Me.nudRange1.Value = CDec(selectedRow.Range1)
+                    Me.udCCMaxVelocity.Value = CDec(selectedRow.Range1)
                 End If
                 If selectedRow.IsRange2Null Then
-                    Me.nudRange2.Value = 30
+                    Me.udCCMaxRudder.Value = 30
                 Else
-                    Me.nudRange2.Value = CDec(selectedRow.Range2)
+                    Me.udCCMaxRudder.Value = CDec(selectedRow.Range2)
                 End If
                 If selectedRow.IsRange3Null Then
-                    Me.nudRange3.Value = 30
+                    Me.udCCMaxAltitude.Value = 30
                 Else
-                    Me.nudRange3.Value = CDec(selectedRow.Range3)
+                    Me.udCCMaxAltitude.Value = CDec(selectedRow.Range3)
                 End If
                 If selectedRow.IsIntervalNull Then
                     Me.nudInterval.Value = 10
@@ -103,7 +105,10 @@ Partial Public Class BaseGeneralSettings
         Me.txtLogFile.Text = Me.dlgLogFile.FileName
     End Sub
 
-    Private Sub cmdOK_Click(ByVal e As Object, ByVal o As System.EventArgs)
+#End If
+
+    Private Sub cmdOK_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles btnSaveSettings.Click
+#If OTHER_VERSION Then
         Try
             ' A failure here only shows its message. Saving and applying the ranges still go
             ' ahead.
@@ -116,49 +121,53 @@ Partial Public Class BaseGeneralSettings
         Catch ex As System.Exception
             MessageBox.Show("" & ex.Message & "")
         End Try
-        Me.SaveSettings()
-        DataModule.LoadSettings()
+#End If
+        ' The controls go into the settings row (LoadSettings, .2.vb) and the row to the settings file.
+        Me.LoadSettings()
+        MainModule.SaveSettings()
 
         ' Zero lies inside every symmetric range set below, so the current value stays valid
         ' whatever the new maximum is.
-        My.Forms.frmMain.nudValue1.Value = 0
-        My.Forms.frmMain.nudValue1.Maximum = Me.nudRange1.Value
+        My.Forms.frmMain.udVelocityControl.Value = 0
+        My.Forms.frmMain.udVelocityControl.Maximum = Me.udCCMaxVelocity.Value
         ' The range is symmetric about zero, so a stored 10000 gives -10000 to 10000.
-        My.Forms.frmMain.nudValue1.Minimum = My.Forms.frmMain.nudValue1.Maximum * -1
+        My.Forms.frmMain.udVelocityControl.Minimum = My.Forms.frmMain.udVelocityControl.Maximum * -1
         ' TrackBar bounds are Integer, so decimal bounds are rounded. A range beyond Integer
         ' limits throws here, outside the Try.
-        My.Forms.frmMain.tbValue1.Maximum = CInt(My.Forms.frmMain.nudValue1.Maximum)
-        My.Forms.frmMain.tbValue1.Minimum = CInt(My.Forms.frmMain.nudValue1.Minimum)
+        My.Forms.frmMain.trbVelocityControl.Maximum = CInt(My.Forms.frmMain.udVelocityControl.Maximum)
+        My.Forms.frmMain.trbVelocityControl.Minimum = CInt(My.Forms.frmMain.udVelocityControl.Minimum)
         ' Steps are 1% and 10% of the maximum. A range of 10000 gives 100 and 1000. A range of 30
         ' gives CInt(0.3) = 0 and CInt(3) = 3.
-        My.Forms.frmMain.tbValue1.SmallChange = CInt(My.Forms.frmMain.tbValue1.Maximum / 100)
-        My.Forms.frmMain.tbValue1.LargeChange = CInt(My.Forms.frmMain.tbValue1.Maximum / 10)
+        My.Forms.frmMain.trbVelocityControl.SmallChange = CInt(My.Forms.frmMain.trbVelocityControl.Maximum / 100)
+        My.Forms.frmMain.trbVelocityControl.LargeChange = CInt(My.Forms.frmMain.trbVelocityControl.Maximum / 10)
 
-        My.Forms.frmMain.nudValue2.Value = 0
-        My.Forms.frmMain.nudValue2.Maximum = Me.nudRange2.Value
-        My.Forms.frmMain.nudValue2.Minimum = My.Forms.frmMain.nudValue2.Maximum * -1
-        My.Forms.frmMain.tbValue2.Maximum = CInt(My.Forms.frmMain.nudValue2.Maximum)
-        My.Forms.frmMain.tbValue2.Minimum = CInt(My.Forms.frmMain.nudValue2.Minimum)
-        My.Forms.frmMain.tbValue2.SmallChange = CInt(My.Forms.frmMain.tbValue2.Maximum / 100)
-        My.Forms.frmMain.tbValue2.LargeChange = CInt(My.Forms.frmMain.tbValue2.Maximum / 10)
+        My.Forms.frmMain.udRudderControl.Value = 0
+        My.Forms.frmMain.udRudderControl.Maximum = Me.udCCMaxRudder.Value
+        My.Forms.frmMain.udRudderControl.Minimum = My.Forms.frmMain.udRudderControl.Maximum * -1
+        My.Forms.frmMain.trbRudder.Maximum = CInt(My.Forms.frmMain.udRudderControl.Maximum)
+        My.Forms.frmMain.trbRudder.Minimum = CInt(My.Forms.frmMain.udRudderControl.Minimum)
+        My.Forms.frmMain.trbRudder.SmallChange = CInt(My.Forms.frmMain.trbRudder.Maximum / 100)
+        My.Forms.frmMain.trbRudder.LargeChange = CInt(My.Forms.frmMain.trbRudder.Maximum / 10)
 
-        My.Forms.frmMain.nudValue3.Value = 0
-        My.Forms.frmMain.nudValue3.Maximum = Me.nudRange3.Value
-        My.Forms.frmMain.nudValue3.Minimum = My.Forms.frmMain.nudValue3.Maximum * -1
-        My.Forms.frmMain.tbValue3.Maximum = CInt(My.Forms.frmMain.nudValue3.Maximum)
-        My.Forms.frmMain.tbValue3.Minimum = CInt(My.Forms.frmMain.nudValue3.Minimum)
-        My.Forms.frmMain.tbValue3.SmallChange = CInt(My.Forms.frmMain.tbValue3.Maximum / 100)
-        My.Forms.frmMain.tbValue3.LargeChange = CInt(My.Forms.frmMain.tbValue3.Maximum / 10)
+        My.Forms.frmMain.udAltitudeControl.Value = 0
+        My.Forms.frmMain.udAltitudeControl.Maximum = Me.udCCMaxAltitude.Value
+        My.Forms.frmMain.udAltitudeControl.Minimum = My.Forms.frmMain.udAltitudeControl.Maximum * -1
+        My.Forms.frmMain.tbrAltitudeControl.Maximum = CInt(My.Forms.frmMain.udAltitudeControl.Maximum)
+        My.Forms.frmMain.tbrAltitudeControl.Minimum = CInt(My.Forms.frmMain.udAltitudeControl.Minimum)
+        My.Forms.frmMain.tbrAltitudeControl.SmallChange = CInt(My.Forms.frmMain.tbrAltitudeControl.Maximum / 100)
+        My.Forms.frmMain.tbrAltitudeControl.LargeChange = CInt(My.Forms.frmMain.tbrAltitudeControl.Maximum / 10)
 
+#If OTHER_VERSION Then
         If Me.chkMode.Checked Then
             My.Forms.frmMain.lblMode.Text = ""
         Else
             My.Forms.frmMain.lblMode.Text = ""
         End If
+#End If
         Me.Close()
     End Sub
 
-    Private Sub cmdCancel_Click(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub cmdCancel_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 

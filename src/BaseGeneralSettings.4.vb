@@ -11,7 +11,7 @@ Partial Public Class BaseGeneralSettings
     ''' text is left as typed and focus returns to the box; otherwise the box is rewritten as the
     ''' parsed decimal.
     ''' </summary>
-    Private Sub tbInitLatPosValidated(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub tbInitLatPosValidated(ByVal e As Object, ByVal o As System.EventArgs) Handles tbInitLatPos.Validated
         Dim dLatPos As Decimal
         Dim sLatPos As String
         sLatPos = Replace(Me.tbInitLatPos.Text, "", "")
@@ -19,7 +19,7 @@ Partial Public Class BaseGeneralSettings
         Mid(sLatPos, 14, 1) = ""
         ' CDec parses using the current culture and throws if the text is not a number.
         dLatPos = CDec(sLatPos)
-        If modGlobals.bRunning And Not Me.resetSettings Then
+        If modGlobals.IsRunning And Not Me.resetSettings Then
             Me.ToolTip1.ToolTipTitle = ""
             Me.ToolTip1.Show("", Me.tbInitLatPos, 5000)
             Me.tbInitLatPos.Focus()
@@ -32,14 +32,14 @@ Partial Public Class BaseGeneralSettings
     ''' <summary>
     ''' Same rules as the latitude handler, applied to the longitude box.
     ''' </summary>
-    Private Sub tbInitLonPosValidated(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub tbInitLonPosValidated(ByVal e As Object, ByVal o As System.EventArgs) Handles tbInitLonPos.Validated
         Dim dLonPos As Decimal
         Dim sLonPos As String
         sLonPos = Replace(Me.tbInitLonPos.Text, "", "")
         Mid(sLonPos, 5, 1) = ""
         Mid(sLonPos, 15, 1) = ""
         dLonPos = CDec(sLonPos)
-        If modGlobals.bRunning And Not Me.resetSettings Then
+        If modGlobals.IsRunning And Not Me.resetSettings Then
             Me.ToolTip1.ToolTipTitle = ""
             Me.ToolTip1.Show("", Me.tbInitLonPos, 5000)
             Me.tbInitLonPos.Focus()
@@ -49,28 +49,28 @@ Partial Public Class BaseGeneralSettings
         End If
     End Sub
 
-    Private Sub udNoOfDecimalsValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub udNoOfDecimalsValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udNoOfDecimals.ValueChanged
     End Sub
 
-    Private Sub udCCMaxRudderValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub udCCMaxRudderValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udCCMaxRudder.ValueChanged
     End Sub
 
-    Private Sub udCCMaxVelocityValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub udCCMaxVelocityValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udCCMaxVelocity.ValueChanged
     End Sub
 
-    Private Sub udCCMaxAltitudeValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub udCCMaxAltitudeValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udCCMaxAltitude.ValueChanged
     End Sub
 
-    Private Sub OnBrowseLogFilePath(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub OnBrowseLogFilePath(ByVal e As Object, ByVal o As System.EventArgs) Handles btnBrowseLogFilePath.Click
         Dim sFileName As String
-        Me.ofd.Filter = "All Files|*.*"
+        Me.openLogFileDialog.Filter = "All Files|*.*"
         ' Opens the dialog on the current log path; a path with invalid characters makes these
         ' calls throw.
-        Me.ofd.InitialDirectory = System.IO.Path.GetDirectoryName(Me.tbLogFilePath.Text)
-        Me.ofd.FileName = System.IO.Path.GetFileName(Me.tbLogFilePath.Text)
+        Me.openLogFileDialog.InitialDirectory = System.IO.Path.GetDirectoryName(Me.tbLogFilePath.Text)
+        Me.openLogFileDialog.FileName = System.IO.Path.GetFileName(Me.tbLogFilePath.Text)
         ' Only OK changes the path; cancelling keeps the old one.
-        If Me.ofd.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            sFileName = Me.ofd.FileName
+        If Me.openLogFileDialog.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            sFileName = Me.openLogFileDialog.FileName
             Me.tbLogFilePath.Text = sFileName
         End If
     End Sub

@@ -27,26 +27,26 @@ Partial Public Class frmMain
     ''' The menu item and toolbar button do the same two steps, so any change here must be made in
     ''' both.
     ''' </summary>
-    Private Sub miwSettings_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub miwSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommunicationsSettingsToolStripMenuItem.Click
 
         ' Disable the settings commands while the tab is shown.
-        Me.miwSettings.Enabled = False
+        Me.CommunicationsSettingsToolStripMenuItem.Enabled = False
         ' OpenCommSettings does no search for an existing tab, so disabling both commands is what
         ' keeps this code from opening a second settings tab.
-        Me.btnSettings.Enabled = False
+        Me.CommunicationsSettingsToolstripButton.Enabled = False
 
         ' Open the communication settings tab.
         Me.OpenCommSettings()
 
     End Sub
 
-    Private Sub btnSettings_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CommunicationsSettingsToolstripButton.Click
 
         ' Disable the settings commands while the tab is shown.
-        Me.miwSettings.Enabled = False
+        Me.CommunicationsSettingsToolStripMenuItem.Enabled = False
         ' OpenCommSettings does no search for an existing tab, so disabling both commands is what
         ' keeps this code from opening a second settings tab.
-        Me.btnSettings.Enabled = False
+        Me.CommunicationsSettingsToolstripButton.Enabled = False
 
         ' Open the communication settings tab.
         Me.OpenCommSettings()
@@ -61,7 +61,7 @@ Partial Public Class frmMain
         Dim stgPortCommunication As BaseCommSettings
 
         ' Let the user know something is happening.
-        Me.lblStatus.Text = "Please wait..."
+        Me.ssStatus.Text = "Please wait..."
 
         ' Create a new Port Communication Settings tab.
         stgPortCommunication = New BaseCommSettings()
@@ -77,8 +77,32 @@ Partial Public Class frmMain
         stgPortCommunication.Open()
 
         ' Clear the status.
-        Me.lblStatus.Text = ""
+        Me.ssStatus.Text = ""
 
+    End Sub
+
+    ''' <summary>
+    ''' Tools → General settings and its toolbar button: both are disabled while the tab is open
+    ''' (the tab enables them again when it closes).
+    ''' </summary>
+    Private Sub GeneralSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GeneralSettingsToolStripMenuItem.Click, GeneralSettingsToolstripButton.Click
+        Me.GeneralSettingsToolStripMenuItem.Enabled = False
+        Me.GeneralSettingsToolstripButton.Enabled = False
+        Me.OpenGeneralSettings()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the general settings tab, in the pattern of OpenCommSettings.
+    ''' </summary>
+    Private Sub OpenGeneralSettings()
+        Dim stgGeneral As BaseGeneralSettings
+        Me.ssStatus.Text = "Please wait..."
+        stgGeneral = New BaseGeneralSettings()
+        stgGeneral.Manager = Me.SandDockManager1
+        stgGeneral.Text = "General settings"
+        stgGeneral.TabText = stgGeneral.Text
+        stgGeneral.Open()
+        Me.ssStatus.Text = ""
     End Sub
 
     Private Sub miwLogging_Click(ByVal sender As Object, ByVal e As EventArgs)

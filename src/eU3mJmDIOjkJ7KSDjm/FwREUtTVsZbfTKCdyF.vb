@@ -43,7 +43,7 @@ Public WL1Is3ekLo As Object
         For Each port As IO.Ports.SerialPort In PortList
             portAlias = String.Empty
             If portAliases.Contains(port.PortName) Then portAlias = CStr(portAliases(port.PortName))
-            SettingsData.dtCommSettings.Rows.Add(port.PortName, port.BaudRate, port.DataBits, port.Parity, port.StopBits, portAlias, e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21358))
+            SettingsData.dtCommSettings.Rows.Add(port.PortName, port.BaudRate, port.DataBits, CInt(port.Parity), CInt(port.StopBits), portAlias, e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21358))
         Next
     End Sub
 
