@@ -80,14 +80,14 @@
 		'
 		Me.imlInstruments.ImageStream = CType(resources.GetObject("imlInstruments.ImageStream"), System.Windows.Forms.ImageListStreamer)
 		Me.imlInstruments.TransparentColor = System.Drawing.Color.Transparent
-		Me.imlInstruments.Images.SetKeyName(0, "displaysinglecolumn_5411.png")
-		Me.imlInstruments.Images.SetKeyName(1, "label_6265.png")
-		Me.imlInstruments.Images.SetKeyName(2, "barchart_compare_analytics_2400.png")
-		Me.imlInstruments.Images.SetKeyName(3, "analytics_field_bar_chart_now_6265.png")
-		Me.imlInstruments.Images.SetKeyName(4, "arrow_right_16xLG.png")
-		Me.imlInstruments.Images.SetKeyName(5, "compass_arrow.png")
-		Me.imlInstruments.Images.SetKeyName(6, "add_5412.png")
-		Me.imlInstruments.Images.SetKeyName(7, "regedit.png")
+		' Me.imlInstruments.Images.SetKeyName(0, "displaysinglecolumn_5411.png") (missing art: the image list stays empty)
+		' Me.imlInstruments.Images.SetKeyName(1, "label_6265.png") (missing art: the image list stays empty)
+		' Me.imlInstruments.Images.SetKeyName(2, "barchart_compare_analytics_2400.png") (missing art: the image list stays empty)
+		' Me.imlInstruments.Images.SetKeyName(3, "analytics_field_bar_chart_now_6265.png") (missing art: the image list stays empty)
+		' Me.imlInstruments.Images.SetKeyName(4, "arrow_right_16xLG.png") (missing art: the image list stays empty)
+		' Me.imlInstruments.Images.SetKeyName(5, "compass_arrow.png") (missing art: the image list stays empty)
+		' Me.imlInstruments.Images.SetKeyName(6, "add_5412.png") (missing art: the image list stays empty)
+		' Me.imlInstruments.Images.SetKeyName(7, "regedit.png") (missing art: the image list stays empty)
 		'
 		'frmOpenInstrument
 		'
