@@ -6,34 +6,35 @@ Partial Public Class BaseWeather
 
 	Private dockState As Integer
 	Private closingNow As Boolean
+	Private Comm As dsSettings.dtGeneralSettingsRow
 
 #Region " Window management - Docking etc. "
 	''' <summary>
 	''' With neither AutoSaveOnClose nor ConfirmOnClose set, nothing here runs and the tab closes as
 	''' is.
 	''' </summary>
-	Private Sub Me_Closing(ByVal sender As System.Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
-		If CBool(Comm.AutoSaveOnClose) Then
+	Private Sub Me_Closing(ByVal sender As System.Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles Me.Closing
+		If CBool(Comm.rbSaveAlways) Then
 			closingNow = True
 			Me.timerWeather.Stop()
-			SlClose(dockState, Me.Text)
+			FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
 			Me.SaveSettings()
 		End If
-		If CBool(Comm.ConfirmOnClose) Then
+		If CBool(Comm.rbSaveAsk) Then
 			Select Case MessageBox.Show(My.Resources.UnsavedChanges.Replace("%name%", Me.Text), My.Resources.QuestionSave, MessageBoxButtons.YesNoCancel)
 				Case DialogResult.Cancel
 					' Cancel keeps the tab open, with the timer still running and nothing saved.
 					e.Cancel = True
 					Exit Sub
-				' No still stops the timer and calls SlClose, but skips SaveSettings.
+				' No still stops the timer and unregisters from the port, but skips SaveSettings.
 				Case DialogResult.No
 					closingNow = True
 					Me.timerWeather.Stop()
-					SlClose(dockState, Me.Text)
+					FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
 				Case DialogResult.Yes
 					closingNow = True
 					Me.timerWeather.Stop()
-					SlClose(dockState, Me.Text)
+					FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
 					Me.SaveSettings()
 			End Select
 		End If
@@ -41,26 +42,26 @@ Partial Public Class BaseWeather
 #End Region
 
 #Region " See about ports "
-	Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 		' Only the first general-settings row is used; on an empty table Comm keeps its previous
 		' value.
-		If dtGeneralSettings.Rows.Count > 0 Then
-			Comm = CType(dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
+		If modGlobals.SettingsData.dtGeneralSettings.Rows.Count > 0 Then
+			Comm = CType(modGlobals.SettingsData.dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
 		End If
 		strP.Enabled = False
-		For Each spCheck As SerialPort In AllPortss
-			strP.AutoCompleteCustomSource.Add(spCheck.PortName)
+		For Each spCheck As SerialPort In modGlobals.PortList
+			cmbSelectedPort.Items.Add(spCheck.PortName)
 		Next
-		' "None" is offered beside the real ports and stays the text when no WeatherPort row
-		' exists.
-		strP.AutoCompleteCustomSource.Add("None")
-		strP.Text = "None"
-		strP.SelectionStart = strP.Text.Length
-		' The first row named WeatherPort wins; any later duplicates are ignored.
-		For Each m As DataRow In dtWindowSettings.Rows
-			If m("r_name") = "WeatherPort" Then
-				strP.Text = CStr(m("r_text"))
-				strP.SelectionStart = strP.Text.Length
+		' "UDP" is offered after the real ports and stays the choice when this document has no
+		' row.
+		cmbSelectedPort.Items.Add("UDP")
+		cmbSelectedPort.Text = "UDP"
+		cmbSelectedPort.SelectionStart = cmbSelectedPort.Text.Length
+		' The row whose ID is this document's Tag gives the port; 9999 (UDP) is the last entry.
+		For Each m As DataRow In modGlobals.InstrumentsData.dtWeather.Rows
+			If m("ID") = Me.Tag Then
+				cmbSelectedPort.SelectedIndex = Math.Min(CInt(m("cmbSelectedPort")), cmbSelectedPort.Items.Count - 1)
+				cmbSelectedPort.SelectionStart = cmbSelectedPort.Text.Length
 				Exit For
 			End If
 		Next

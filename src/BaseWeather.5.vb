@@ -10,7 +10,7 @@ Partial Public Class BaseWeather
     ''' and sends each checked sentence in this order: direction, wind, relative, temperature,
     ''' true wind. Each sentence gets its own talker prefix and the same checksum choice.
     ''' </summary>
-    Private Sub SendWindSentences(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub SendWindSentences(ByVal e As Object, ByVal o As System.EventArgs) Handles timerWeather.Tick
         Dim dirDelta, speedKmh As Double
         Dim side As String
         Dim headingOffset, speedVariation, dirVariation As Double
@@ -20,21 +20,21 @@ Partial Public Class BaseWeather
         Dim speedKnots As Double
 
         ' Velocidad configurada en nudos o en km/h
-        If CBool(vesselData.SpeedInKnots) Then
-            speedKnots = CDbl(SimSettings.Wind.Speed)
-            speedKmh = CDbl(SimSettings.Wind.Speed) * 1.852
+        If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbNauticalMiles) Then
+            speedKnots = CDbl(udWindSpeed.Value)
+            speedKmh = CDbl(udWindSpeed.Value) * 1.852
         Else
-            speedKmh = CDbl(SimSettings.Wind.Speed)
-            speedKnots = CDbl(SimSettings.Wind.Speed) / 1.852
+            speedKmh = CDbl(udWindSpeed.Value)
+            speedKnots = CDbl(udWindSpeed.Value) / 1.852
         End If
 
         Dim speedMs As Double = speedKmh * 1000 / 3600
 
         ' Val reads only the leading numeric part, with a period as the decimal mark, so empty
         ' or non-numeric text gives 0.
-        temperature = Val(txtTemperature.Text)
-        windSpeed = Val(txtWindSpeed.Text)
-        speedVariation = Val(nudSpeedVariation.Text)
+        temperature = Val(udWaterTemperature.Text)
+        windSpeed = Val(udWindSpeed.Text)
+        speedVariation = Val(udRandomVar.Text)
         Randomize()
         ' The variation is a percentage of the entered speed, so 20 with 10 gives a delta of
         ' 2.
@@ -42,17 +42,17 @@ Partial Public Class BaseWeather
 
         ' The shown range and the random pick both use Int of each bound. For 20 with 10%, the
         ' speed is drawn from 18 up to, but not including, 22, since Rnd is below 1.
-        If nudSpeedVariation.Value = 0 Then
-            lblSpeedRange.Text = ""
+        If udRandomVar.Value = 0 Then
+            lblWindSpeedVar.Text = ""
         Else
-            lblSpeedRange.Text = StringTable.Store.GetText(20188) & CStr(Int(windSpeed + speedDelta)) & StringTable.Store.GetText(17144) & CStr(Int(windSpeed - speedDelta)) & StringTable.Store.GetText(17158)
+            lblWindSpeedVar.Text = StringTable.Store.GetText(20188) & CStr(Int(windSpeed + speedDelta)) & StringTable.Store.GetText(17144) & CStr(Int(windSpeed - speedDelta)) & StringTable.Store.GetText(17158)
         End If
 
         ' Velocidad con variación aleatoria
         windSpeed = (Int(windSpeed + speedDelta) - Int(windSpeed - speedDelta)) * Rnd() + Int(windSpeed - speedDelta)
 
-        windDir = CDbl(nudWindDirection.Value)
-        dirVariation = CDbl(nudDirectionVariation.Value)
+        windDir = CDbl(udWindAngle.Value)
+        dirVariation = CDbl(udRandomWindShift.Value)
         Randomize()
         ' Half the variation goes on each side of the entered direction, so a 30° variation
         ' gives ±15°.
@@ -99,10 +99,10 @@ Partial Public Class BaseWeather
             lowerDirText = CStr(lowerDir + 360)
         End If
 
-        If nudDirectionVariation.Value = 0 Then
-            lblDirectionRange.Text = ""
+        If udRandomWindShift.Value = 0 Then
+            lblWindAngleShift.Text = ""
         Else
-            lblDirectionRange.Text = StringTable.Store.GetText(20296) & Replace(upperDirText, StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)) & StringTable.Store.GetText(17144) & Replace(lowerDirText, StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)) & StringTable.Store.GetText(17158)
+            lblWindAngleShift.Text = StringTable.Store.GetText(20296) & Replace(upperDirText, StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)) & StringTable.Store.GetText(17144) & Replace(lowerDirText, StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)) & StringTable.Store.GetText(17158)
         End If
 
         ' Dirección con variación aleatoria
@@ -117,10 +117,10 @@ Partial Public Class BaseWeather
         End If
 
         ' West variation subtracts. A direction of 90 with 5 west gives 85.
-        If CBool(vesselData.VariationWest) Then
-            headingOffset = Val(vesselData.Variation) * -1
+        If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbMagVarWest) Then
+            headingOffset = Val(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar) * -1
         Else
-            headingOffset = Val(vesselData.Variation)
+            headingOffset = Val(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar)
         End If
 
         ' This wraps the corrected direction back into 0–360 after adding the variation.
@@ -133,33 +133,33 @@ Partial Public Class BaseWeather
         End If
 
         ' Conversión de unidades de velocidad
-        If rbKnots.Checked Then
+        If optKnots.Checked Then
             ' Exactly one unit should be checked. If none is, all three outputs stay 0. At
             ' 1.852 km/h per knot, 10 kn gives 18.52 km/h and about 5.14 m/s.
             speedKnotsOut = windSpeed
             speedMsOut = windSpeed * 1852 / 3600
             speedKmhOut = windSpeed * 1.852
         End If
-        If rbMetersPerSecond.Checked Then
+        If optMeters.Checked Then
             speedKnotsOut = windSpeed * 3600 / 1852
             speedMsOut = windSpeed
             speedKmhOut = windSpeed * 3600 / 1000
         End If
-        If rbKmh.Checked Then
+        If optKM.Checked Then
             speedKnotsOut = windSpeed / 1.852
             speedMsOut = windSpeed * 1000 / 3600
             speedKmhOut = windSpeed
         End If
 
         ' Dirección del viento
-        If chkDirectionSentence.Checked Then
+        If chkMWD.Checked Then
             sbDirection = New StringBuilder()
             ' The custom talker ID is used as typed. Otherwise one of two fixed IDs is used.
             ' Every sentence block repeats this choice, so any change must be made in all
             ' five.
-            If rbCustomTalker.Checked Then
-                sbDirection.Append(txtTalkerId.Text)
-            ElseIf rbSecondTalker.Checked Then
+            If optP.Checked Then
+                sbDirection.Append(strP.Text)
+            ElseIf optII.Checked Then
                 sbDirection.Append(StringTable.Store.GetText(20152))
             Else
                 sbDirection.Append(StringTable.Store.GetText(13508))
@@ -174,22 +174,22 @@ Partial Public Class BaseWeather
             sbDirection.Append(Replace(Format(speedMsOut, StringTable.Store.GetText(13104)), StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)))
             sbDirection.Append(StringTable.Store.GetText(15216))
             sentence = sbDirection.ToString()
-            Talker.SendSentence(talkerChannel, sentence, chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, chkChecksum.Checked)
         End If
 
         ' Velocidad y ángulo del viento
-        If chkWindSentence.Checked Then
+        If chkMWV.Checked Then
             sbWind = New StringBuilder()
-            If rbCustomTalker.Checked Then
-                sbWind.Append(txtTalkerId.Text)
-            ElseIf rbSecondTalker.Checked Then
+            If optP.Checked Then
+                sbWind.Append(strP.Text)
+            ElseIf optII.Checked Then
                 sbWind.Append(StringTable.Store.GetText(20152))
             Else
                 sbWind.Append(StringTable.Store.GetText(13508))
             End If
             sbWind.Append(StringTable.Store.GetText(20416))
             sbWind.Append(Replace(Format(windDir, StringTable.Store.GetText(13104)), StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)))
-            If rbRelative.Checked Then
+            If optWindAngleRelative.Checked Then
                 sbWind.Append(StringTable.Store.GetText(20428))
             Else
                 sbWind.Append(StringTable.Store.GetText(13152))
@@ -197,24 +197,24 @@ Partial Public Class BaseWeather
             ' This sentence carries the speed in the selected unit, not a converted one, so
             ' the unit marker must follow the same radio button.
             sbWind.Append(Replace(Format(windSpeed, StringTable.Store.GetText(13104)), StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)))
-            If rbKnots.Checked Then
+            If optKnots.Checked Then
                 sbWind.Append(StringTable.Store.GetText(13172))
             End If
-            If rbMetersPerSecond.Checked Then
+            If optMeters.Checked Then
                 sbWind.Append(StringTable.Store.GetText(13162))
             End If
-            If rbKmh.Checked Then
+            If optKM.Checked Then
                 sbWind.Append(StringTable.Store.GetText(20438))
             End If
             sbWind.Append(StringTable.Store.GetText(4728))
             sentence = sbWind.ToString()
-            Talker.SendSentence(talkerChannel, sentence, chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, chkChecksum.Checked)
         End If
 
         ' Viento relativo
-        If chkRelativeSentence.Checked Then
-            ' The offset is one step of 360/Steps, so 8 steps adds 45°.
-            relAngle = CDbl(360 / SimSettings.Wind.Steps)
+        If chkVWR.Checked Then
+            ' No step count (SimSettings.Wind.Steps) exists here, so no offset is added.
+            relAngle = 0
             angle = windDir + relAngle
             If angle > 360 Then
                 angle -= 360
@@ -230,9 +230,9 @@ Partial Public Class BaseWeather
             End If
 
             sbRelative = New StringBuilder()
-            If rbCustomTalker.Checked Then
-                sbRelative.Append(txtTalkerId.Text)
-            ElseIf rbSecondTalker.Checked Then
+            If optP.Checked Then
+                sbRelative.Append(strP.Text)
+            ElseIf optII.Checked Then
                 sbRelative.Append(StringTable.Store.GetText(20152))
             Else
                 sbRelative.Append(StringTable.Store.GetText(13508))
@@ -249,15 +249,15 @@ Partial Public Class BaseWeather
             sbRelative.Append(Replace(Format(speedKmhOut, StringTable.Store.GetText(13104)), StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)))
             sbRelative.Append(StringTable.Store.GetText(13182))
             sentence = sbRelative.ToString()
-            Talker.SendSentence(talkerChannel, sentence, chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, chkChecksum.Checked)
         End If
 
         ' Temperatura
-        If chkTemperatureSentence.Checked Then
+        If chkMTW.Checked Then
             sbTemperature = New StringBuilder()
-            If rbCustomTalker.Checked Then
-                sbTemperature.Append(txtTalkerId.Text)
-            ElseIf rbSecondTalker.Checked Then
+            If optP.Checked Then
+                sbTemperature.Append(strP.Text)
+            ElseIf optII.Checked Then
                 sbTemperature.Append(StringTable.Store.GetText(20152))
             Else
                 sbTemperature.Append(StringTable.Store.GetText(13508))
@@ -267,14 +267,14 @@ Partial Public Class BaseWeather
             sbTemperature.Append(Replace(Format(temperature, StringTable.Store.GetText(15160)), StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)))
             sbTemperature.Append(StringTable.Store.GetText(20472))
             sentence = sbTemperature.ToString()
-            Talker.SendSentence(talkerChannel, sentence, chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, chkChecksum.Checked)
         End If
 
         ' Viento verdadero
-        If chkTrueWindSentence.Checked Then
+        If chkVWT.Checked Then
             ' This repeats the relative-angle calculation above. The two blocks must change
             ' together or the sentences will disagree.
-            relAngle = CDbl(360 / SimSettings.Wind.Steps)
+            relAngle = 0
             angle = windDir + relAngle
             If angle > 360 Then
                 angle -= 360
@@ -288,9 +288,9 @@ Partial Public Class BaseWeather
             End If
 
             sbTrueWind = New StringBuilder()
-            If rbCustomTalker.Checked Then
-                sbTrueWind.Append(txtTalkerId.Text)
-            ElseIf rbSecondTalker.Checked Then
+            If optP.Checked Then
+                sbTrueWind.Append(strP.Text)
+            ElseIf optII.Checked Then
                 sbTrueWind.Append(StringTable.Store.GetText(20152))
             Else
                 sbTrueWind.Append(StringTable.Store.GetText(13508))
@@ -307,7 +307,7 @@ Partial Public Class BaseWeather
             sbTrueWind.Append(Replace(Format(speedKmhOut, StringTable.Store.GetText(13104)), StringTable.Store.GetText(1804), StringTable.Store.GetText(4684)))
             sbTrueWind.Append(StringTable.Store.GetText(13182))
             sentence = sbTrueWind.ToString()
-            Talker.SendSentence(talkerChannel, sentence, chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, chkChecksum.Checked)
         End If
 
     End Sub

@@ -17,7 +17,7 @@ Partial Class BaseWeather
     ''' chosen reference stays selected while greyed out and is still in effect when MWV is ticked
     ''' again.
     ''' </summary>
-    Private Sub chkMWV_CheckedChanged(sender As Object, e As System.EventArgs)
+    Private Sub chkMWV_CheckedChanged(sender As Object, e As System.EventArgs) Handles chkMWV.CheckedChanged
         If chkMWV.Checked Then
             optWindAngleRelative.Enabled = True
             optWindAngleTrue.Enabled = True
@@ -31,7 +31,7 @@ Partial Class BaseWeather
     ''' The strP text box can be edited only while optP is selected. Disabling it leaves its text as
     ''' typed, so switching back to optP brings back the earlier entry.
     ''' </summary>
-    Private Sub optP_CheckedChanged(sender As Object, e As System.EventArgs)
+    Private Sub optP_CheckedChanged(sender As Object, e As System.EventArgs) Handles optP.CheckedChanged
         If optP.Checked Then
             strP.Enabled = True
         Else
