@@ -8,7 +8,7 @@ Public Class WeatherTests
     Private Shared Function OpenStarted(id As String, units As Boolean(), relative As Boolean, mwv As Boolean, vwr As Boolean, mtw As Boolean, interval As String) As BaseWeather
         Return TestSupport.Ui(Function()
                                   modGlobals.InstrumentsData.dtWeather.AdddtWeatherRow(id, "Wind " & id, "12", units(0), units(1), units(2), "0", "45", Not relative, relative, "0", "15", True, False, False, "", False, mwv, vwr, False, mtw, interval, 9999, False)
-                                  Dim doc = My.Forms.frmMain.OpenInstrumentDocument(Of BaseWeather)(id, "Wind " & id)
+                                  Dim doc = MainForm().OpenInstrumentDocument(Of BaseWeather)(id, "Wind " & id)
                                   doc.btnStart.PerformClick()
                                   Return doc
                               End Function)
@@ -55,6 +55,27 @@ Public Class WeatherTests
             Assert.Equal("[13508][20416][131454][20428][131124]" & marker & "[4728]", mwv)
             ' Angle 45 is under 180: one side marker, angle as is.
             Assert.Equal("[13508][20448][131454][1804][4776][1804]" & knots & "[13172]" & ms & "[13162]" & kmh & "[13182]", vwr)
+        End Using
+    End Sub
+
+    ' Closing with the default "save always" stops the document and writes the controls back
+    ' into its row; the UDP choice shows the UDP settings row.
+    <Fact>
+    Public Sub ClosingSavesTheRow()
+        TestSupport.Registered()
+        Using udp As New TestSupport.UdpCapture()
+            Dim doc = OpenStarted("wx-save", {True, False, False}, False, False, False, True, "0")
+            Dim row = TestSupport.Ui(Function()
+                                         Assert.StartsWith("127.0.0.1, ", doc.lblPortParameters.Text)
+                                         doc.udWindSpeed.Value = 20
+                                         doc.optMeters.Checked = True
+                                         doc.Close()
+                                         Return CType(modGlobals.InstrumentsData, dsInstruments).dtWeather.Select("ID = 'wx-save'")(0)
+                                     End Function)
+            Assert.Equal("20", row("udWindSpeed"))
+            Assert.True(row("optMeters"))
+            Assert.False(row("optKnots"))
+            Assert.Equal(9999, row("cmbSelectedPort"))
         End Using
     End Sub
 
