@@ -21,12 +21,11 @@ Partial Class BaseCommSettings
                 If newPort.PortName = comm.Cells("PortName").Value Then
                     newPort.BaudRate = CInt(comm.Cells("BaudRate").Value)
                     newPort.DataBits = CInt(comm.Cells("DataBits").Value)
-                    ' The array order matches the Parity enum values (None=0 … Space=4), so the
-                    ' index of the cell text is the enum value, e.g. "Even" gives 2.
-                    newPort.Parity = CType(Array.IndexOf(parityRow, CStr(comm.Cells("Parity").FormattedValue)), System.IO.Ports.Parity)
-                    ' This order likewise matches the StopBits enum values, e.g. "OnePointFive"
-                    ' gives 3.
-                    newPort.StopBits = CType(Array.IndexOf(stopBits, CStr(comm.Cells("StopBits").FormattedValue)), System.IO.Ports.StopBits)
+                    ' The cells hold the enum values as numbers, the form the settings file keeps
+                    ' (parityRow/stopBits list the names in that order), e.g. "2" gives Even.
+                    newPort.Parity = CType(CInt(comm.Cells("Parity").Value), System.IO.Ports.Parity)
+                    ' Likewise "3" gives StopBits.OnePointFive.
+                    newPort.StopBits = CType(CInt(comm.Cells("StopBits").Value), System.IO.Ports.StopBits)
 #If OTHER_VERSION Then
                     ' The Mode column belongs to another version; dtCommSettings has none.
                     If Not comm.Cells("Mode") Is DBNull.Value Then

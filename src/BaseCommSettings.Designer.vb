@@ -24,6 +24,8 @@ Partial Class BaseCommSettings
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
+        ' The tab's own bindings to the settings store, apart from those of earlier (closed) tabs.
+        Me.BindingContext = New System.Windows.Forms.BindingContext
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.dgvCommSettings = New System.Windows.Forms.DataGridView
         Me.PortName = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -92,23 +94,19 @@ Partial Class BaseCommSettings
         Me.DataBits.Items.AddRange(New Object() {"5", "6", "7", "8"})
         Me.DataBits.Name = "DataBits"
         '
-        'Parity (stored as the enum number, shown by name)
+        'Parity (the enum value: 0 None, 1 Odd, 2 Even, 3 Mark, 4 Space)
         '
         Me.Parity.DataPropertyName = "Parity"
-        Me.Parity.DisplayMember = "Key"
         Me.Parity.HeaderText = "Parity"
-        Me.Parity.Items.AddRange(New Object() {New DictionaryEntry("None", "0"), New DictionaryEntry("Odd", "1"), New DictionaryEntry("Even", "2"), New DictionaryEntry("Mark", "3"), New DictionaryEntry("Space", "4")})
+        Me.Parity.Items.AddRange(New Object() {"0", "1", "2", "3", "4"})
         Me.Parity.Name = "Parity"
-        Me.Parity.ValueMember = "Value"
         '
-        'StopBits (stored as the enum number, shown by name)
+        'StopBits (the enum value: 1 One, 2 Two, 3 OnePointFive)
         '
         Me.StopBits.DataPropertyName = "StopBits"
-        Me.StopBits.DisplayMember = "Key"
         Me.StopBits.HeaderText = "Stop bits"
-        Me.StopBits.Items.AddRange(New Object() {New DictionaryEntry("None", "0"), New DictionaryEntry("One", "1"), New DictionaryEntry("Two", "2"), New DictionaryEntry("OnePointFive", "3")})
+        Me.StopBits.Items.AddRange(New Object() {"1", "2", "3"})
         Me.StopBits.Name = "StopBits"
-        Me.StopBits.ValueMember = "Value"
         '
         'UsedSerialPort
         '
