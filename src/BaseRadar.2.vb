@@ -9,35 +9,35 @@ Partial Public Class BaseRadar
     ''' on, the first block's steps run and the question is still asked afterwards.
     ''' </summary>
     Private Sub BaseRadar_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles Me.Closing
-        If My.Settings.OvAl_RadarClosing = True Then
+        If modGlobals.SettingsData.dtGeneralSettings(0).rbSaveAlways = True Then
             VIP_AlarmGoing = True
             Me.timerRadar.Stop()
-            Save_PictureHistory(VIP_Picturehisitory, Me.Text)
-            FloatWindow(Me)
+            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
+            SaveRadar()
         End If
 
-        If My.Settings.RadarClosing_manuell = True Then
+        If modGlobals.SettingsData.dtGeneralSettings(0).rbSaveAsk = True Then
             Dim ergebnis As DialogResult
 
-            ' The window title sits between two translated fragments, so those fragments must
+            ' The window title sits between two resource fragments, so those fragments must
             ' carry their own spacing.
-            ergebnis = MessageBox.Show(Translate(SC.Miscel("CloseQ")) & Me.Text & Translate(SC.Miscel("CloseQ2")), Translate(SC.Miscel("CloseQTitle")), MessageBoxButtons.YesNoCancel)
+            ergebnis = MessageBox.Show(My.Resources.CloseQ & Me.Text & My.Resources.CloseQ2, My.Resources.CloseQTitle, MessageBoxButtons.YesNoCancel)
             Select Case ergebnis
                 Case DialogResult.Cancel
-                    ' Keeps the window open. If the first setting is also on, its timer stop, save
-                    ' and float have already happened by now.
+                    ' Keeps the window open. If the first setting is also on, its timer stop,
+                    ' unregister and save have already happened by now.
                     e.Cancel = True
                     Exit Sub
                 Case DialogResult.Yes
                     VIP_AlarmGoing = True
                     Me.timerRadar.Stop()
-                    Save_PictureHistory(VIP_Picturehisitory, Me.Text)
-                    FloatWindow(Me)
-                ' Same as Yes, except the window is not floated.
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
+                    SaveRadar()
+                ' Same as Yes, except the row is not saved.
                 Case DialogResult.No
                     VIP_AlarmGoing = True
                     Me.timerRadar.Stop()
-                    Save_PictureHistory(VIP_Picturehisitory, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
             End Select
         End If
 

@@ -12,113 +12,112 @@ Partial Public Class BaseRadar
 
     Private m_CacheIndex As Integer
 
-    Private Sub SendRadarData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SendRadarData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
 
         Dim sendBuf As StringBuilder
         Dim row As dsSettings.dtUDPsettingsRow
         Dim sb As StringBuilder
 
-        If txtTarget.Text <> Rsx.strUDP Then
+        If cmbSelectedPort.Text <> Rsx.strUDP Then
 
-            ' Tag must hold an integer index into sCacheArray. An index outside the array throws,
-            ' and a non-numeric Tag fails the conversion.
-            m_CacheIndex = CInt(sender.Tag)
+            ' The combo lists the ports in PortList order, so its index is the port index.
+            m_CacheIndex = CInt(sender.SelectedIndex)
 
             sb = New StringBuilder
 
-            sb.Append(frmMain.defaultsDs.sCacheArray(m_CacheIndex).Bearing.ToString)
+            sb.Append(modGlobals.PortList(m_CacheIndex).BaudRate.ToString)
             sb.Append(Rsx.strFieldSeparator)
-            sb.Append(frmMain.defaultsDs.sCacheArray(m_CacheIndex).Range.ToString)
+            sb.Append(modGlobals.PortList(m_CacheIndex).DataBits.ToString)
             sb.Append(Rsx.strFieldSeparator)
-            sb.Append(frmMain.defaultsDs.sCacheArray(m_CacheIndex).Speed.ToString)
+            sb.Append(modGlobals.PortList(m_CacheIndex).Parity.ToString)
             sb.Append(Rsx.strFieldSeparator)
-            sb.Append(frmMain.defaultsDs.sCacheArray(m_CacheIndex).Course.ToString)
+            sb.Append(modGlobals.PortList(m_CacheIndex).StopBits.ToString)
 
-            Me.rtbRadar.AppendText(sb.ToString)
+            Me.lblPortParameters.Text = sb.ToString
 
         Else
 
             ' Only the first settings row is used, so dtUDPsettings needs at least one row.
-            row = CType(frmMain.defaultsDs.dtUDPsettings.Rows(0), dsSettings.dtUDPsettingsRow)
+            row = CType(modGlobals.SettingsData.dtUDPsettings.Rows(0), dsSettings.dtUDPsettingsRow)
 
             sendBuf = New StringBuilder
 
-            sendBuf.Append(row.srcHost)
+            sendBuf.Append(row.tbIPaddress)
             sendBuf.Append(Rsx.strFieldSeparator)
-            sendBuf.Append(row.srcPort)
+            sendBuf.Append(row.tbRemotePort)
             sendBuf.Append(Rsx.strFieldSeparator)
-            sendBuf.Append(row.proto)
+            sendBuf.Append(row.tbLocalPort)
 
-            Me.rtbRadar.AppendText(sendBuf.ToString)
+            Me.lblPortParameters.Text = sendBuf.ToString
 
         End If
 
     End Sub
 
-    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 
         ' Both buttons switch before validation so Start cannot fire twice. The empty-target path
         ' puts them back.
         btnStop.Enabled = True
         btnStart.Enabled = False
 
-        If txtTarget.Text = "" Then
+        If cmbSelectedPort.Text = "" Then
 
-            ttRadar.ToolTipTitle = Rsx.strNoData
-            ttRadar.Show(Rsx.strSelectTarget, txtTarget, 5000)
+            ToolTip1.ToolTipTitle = Rsx.strNoData
+            ToolTip1.Show(Rsx.strSelectTarget, cmbSelectedPort, 5000)
             btnStop.Enabled = False
             btnStart.Enabled = True
-            txtTarget.Focus()
-            ttRadar.ToolTipTitle = ""
+            cmbSelectedPort.Focus()
+            ToolTip1.ToolTipTitle = ""
 
             Exit Sub
 
         End If
 
-        frmMain.tsStatusLabel.Text = Rsx.strRadarInitConnection & txtTarget.Text & Rsx.strRadarInitConnectionEnd
+        frmMain.ssStatus.Text = Rsx.strRadarInitConnection & cmbSelectedPort.Text & Rsx.strRadarInitConnectionEnd
         ' Lets the status label repaint before the target check runs.
         Application.DoEvents()
 
-        If txtTarget.Text = Rsx.strUDP Then
+        If cmbSelectedPort.Text = Rsx.strUDP Then
             ' Used in place of a cache index for the UDP settings target. The UDP branch of
             ' SendRadarData never reads it.
             m_CacheIndex = 9999
         Else
-            If CheckRadarTarget(m_CacheIndex, Me.Text) = False Then
+            If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_CacheIndex, Me.Text) = False Then
                 Exit Sub
             End If
         End If
 
-        frmMain.tsStatusLabel.Text = ""
+        frmMain.ssStatus.Text = ""
 
-        If CDbl(Me.tsUDPsendInt.Value) > 0 Then
+        If CDbl(Me.tbInterval.Value) > 0 Then
             ' Seconds become milliseconds, e.g. 2.5 becomes 2500.
-            tmrRadar.Interval = CInt(Me.tsUDPsendInt.Value * 1000)
-            tmrRadar.Start()
-            txtTarget.Enabled = False
+            timerRadar.Interval = CInt(Me.tbInterval.Value * 1000)
+            timerRadar.Start()
+            cmbSelectedPort.Enabled = False
         Else
             ' A zero interval sends once by calling the tick handler directly.
-            tmrRadar_Tick(Nothing, Nothing)
-            txtTarget.Enabled = False
+            NewSentenceChanged(Nothing, Nothing)
+            cmbSelectedPort.Enabled = False
         End If
 
     End Sub
 
-    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
-        tmrRadar.Stop()
+        timerRadar.Stop()
         btnStop.Enabled = False
         btnStart.Enabled = True
 
     End Sub
 
-    Private Sub UDPsendInt_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UDPsendInt_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbInterval.ValueChanged
 
         ' Zero stops the timer rather than being set as an interval.
-        If CDbl(Me.tsUDPsendInt.Value) > 0 Then
-            tmrRadar.Interval = CInt(Me.tsUDPsendInt.Value * 1000)
+        If CDbl(Me.tbInterval.Value) > 0 Then
+            timerRadar.Interval = CInt(Me.tbInterval.Value * 1000)
         Else
-            tmrRadar.Stop()
+            timerRadar.Stop()
         End If
 
     End Sub
@@ -129,15 +128,15 @@ Partial Public Class BaseRadar
 
     End Sub
 
-    Private Sub ShowInNewTab_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowInNewTab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsDock.Click
 
-        ShowRichTextBoxInDocument(Me, WindowOpenMethod.OnScreenActivate)
+        OpenDockDocument(Me, WindowOpenMethod.OnScreenActivate)
 
     End Sub
 
-    Private Sub CloseBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CloseBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsClose.Click
 
-        CloseDocument(Me)
+        CloseDockControl(Me)
 
     End Sub
 

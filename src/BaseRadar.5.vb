@@ -27,10 +27,10 @@ Partial Public Class BaseRadar
         ' returns an empty string past the end of the text, so short input gives short fields
         ' instead of an error.
         parts(0) = "%"
-        parts(1) = Mid(txtLatitude.Text, 1, 2)
-        parts(2) = Mid(txtLatitude.Text, 5, 8)
+        parts(1) = Mid(DegreesInputBox1.Text, 1, 2)
+        parts(2) = Mid(DegreesInputBox1.Text, 5, 8)
         parts(3) = "%"
-        parts(4) = Mid(txtLatitude.Text, 15, 1)
+        parts(4) = Mid(DegreesInputBox1.Text, 15, 1)
         latitude = String.Concat(parts)
 
         ' Build the longitude part
@@ -38,14 +38,14 @@ Partial Public Class BaseRadar
         parts(0) = "%"
         ' Same as latitude, but with one more leading character, so the pieces are 1-3, 6-13 and
         ' 16.
-        parts(1) = Mid(txtLongitude.Text, 1, 3)
-        parts(2) = Mid(txtLongitude.Text, 6, 8)
+        parts(1) = Mid(DegreesInputBox2.Text, 1, 3)
+        parts(2) = Mid(DegreesInputBox2.Text, 6, 8)
         parts(3) = "%"
-        parts(4) = Mid(txtLongitude.Text, 16, 1)
+        parts(4) = Mid(DegreesInputBox2.Text, 16, 1)
         longitude = String.Concat(parts)
 
-        ' The time field is read back from dtpTime.Text, so each rebuild stamps the current time.
-        dtpTime.Value = Now
+        ' The time field is read back from dtpUTC.Text, so each rebuild stamps the current time.
+        dtpUTC.Value = Now
 
         ' Target latitude and longitude sentence
         '-------------------------------------------------------------------------------
@@ -55,30 +55,30 @@ Partial Public Class BaseRadar
             ' The custom prefix is copied as typed, with no length check.
             If optP.Checked Then
                 sbTll.Append(strP.Text)
-            ElseIf optRadar.Checked Then
+            ElseIf optNative.Checked Then
                 sbTll.Append("")
             Else
                 sbTll.Append("")
             End If
 
             sbTll.Append("")
-            sbTll.Append(txtTargetNumber.Text & "")
+            sbTll.Append(udTargetNumber.Text & "")
             sbTll.Append(latitude)
             sbTll.Append(longitude)
             sbTll.Append("%")
-            sbTll.Append(txtTargetName.Text)
+            sbTll.Append(tbName.Text)
             sbTll.Append("%")
-            sbTll.Append(Replace(dtpTime.Text & "", "%", ","))
+            sbTll.Append(Replace(dtpUTC.Text & "", "%", ","))
             sbTll.Append("%")
             ' Only the first character of the status selection is sent. An empty selection leaves
             ' the field empty.
-            sbTll.Append(Mid(cboStatus.Text, 1, 1))
+            sbTll.Append(Mid(cmbStatus.Text, 1, 1))
             sbTll.Append("%")
-            If chkReference.Checked Then sbTll.Append("")
+            If chkReferenceTarget.Checked Then sbTll.Append("")
 
             sentence = sbTll.ToString()
-            ' Both messages are sent with the same changedIndex, the position message first.
-            SentenceHost.UpdateSentence(changedIndex, sentence, chkActive.Checked)
+            ' Both messages are sent to the same port, the position message first.
+            NmeaTalkerModule.SendSentence(Me.Text, m_CacheIndex, sentence, chkChecksum.Checked)
         End If
 
         ' Tracked target message
@@ -88,54 +88,54 @@ Partial Public Class BaseRadar
 
             If optP.Checked Then
                 sbTtm.Append(strP.Text)
-            ElseIf optRadar.Checked Then
+            ElseIf optNative.Checked Then
                 sbTtm.Append("")
             Else
                 sbTtm.Append("")
             End If
 
             sbTtm.Append("")
-            sbTtm.Append(txtTargetNumber.Text & "")
+            sbTtm.Append(udTargetNumber.Text & "")
             sbTtm.Append("%")
-            sbTtm.Append(Replace(txtDistance.Text & "", "%", ","))
+            sbTtm.Append(Replace(udDistance.Text & "", "%", ","))
             sbTtm.Append("%")
-            sbTtm.Append(Replace(txtBearing.Text & "", "%", ","))
+            sbTtm.Append(Replace(udBearing.Text & "", "%", ","))
             sbTtm.Append("%")
-            sbTtm.Append(Mid(cboBearingUnits.Text, 1, 1))
+            sbTtm.Append(Mid(cmbBearing.Text, 1, 1))
             sbTtm.Append("%")
-            sbTtm.Append(Replace(txtSpeed.Text & "", "%", ","))
+            sbTtm.Append(Replace(udSpeed.Text & "", "%", ","))
             sbTtm.Append("%")
-            sbTtm.Append(Replace(txtCourse.Text & "", "%", ","))
+            sbTtm.Append(Replace(udCourse.Text & "", "%", ","))
             sbTtm.Append("%")
-            sbTtm.Append(Mid(cboCourseUnits.Text, 1, 1))
+            sbTtm.Append(Mid(cmbCourse.Text, 1, 1))
             sbTtm.Append("%")
-            sbTtm.Append(Replace(txtCpaDistance.Text & "", "%", ","))
+            sbTtm.Append(Replace(udCPADistance.Text & "", "%", ","))
             sbTtm.Append("%")
-            sbTtm.Append(Replace(txtCpaTime.Text & "", "%", ","))
+            sbTtm.Append(Replace(udCPATime.Text & "", "%", ","))
             sbTtm.Append("%")
 
-            ' CBool throws if useNauticalMiles holds text that is neither a boolean nor a number.
-            If CBool(useNauticalMiles) Then
+            ' CBool throws if rbNauticalMiles holds text that is neither a boolean nor a number.
+            If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbNauticalMiles) Then
                 sbTtm.Append("")
             Else
                 sbTtm.Append("")
             End If
 
             sbTtm.Append("%")
-            sbTtm.Append(txtTargetName.Text)
+            sbTtm.Append(tbName.Text)
             sbTtm.Append("%")
-            sbTtm.Append(Mid(cboStatus.Text, 1, 1))
+            sbTtm.Append(Mid(cmbStatus.Text, 1, 1))
             sbTtm.Append("%")
             ' The separator after the reference flag is always written, so the later fields keep
             ' their positions whether or not the box is checked.
-            If chkReference.Checked Then sbTtm.Append("")
+            If chkReferenceTarget.Checked Then sbTtm.Append("")
             sbTtm.Append("%")
-            sbTtm.Append(Replace(dtpTime.Text & "", "%", ","))
+            sbTtm.Append(Replace(dtpUTC.Text & "", "%", ","))
             sbTtm.Append("%")
-            sbTtm.Append(Mid(cboAcquisition.Text, 1, 1))
+            sbTtm.Append(Mid(cmbType.Text, 1, 1))
 
             sentence = sbTtm.ToString()
-            SentenceHost.UpdateSentence(changedIndex, sentence, chkActive.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, m_CacheIndex, sentence, chkChecksum.Checked)
         End If
 
     End Sub
@@ -146,7 +146,7 @@ Partial Public Class BaseRadar
     ''' <param name="e"></param>
     ''' <param name="o"></param>
     ''' <remarks></remarks>
-    Private Sub optP_CheckedChanged(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub optP_CheckedChanged(ByVal e As Object, ByVal o As EventArgs) Handles optP.CheckedChanged
 
         If optP.Checked Then
             strP.Enabled = True

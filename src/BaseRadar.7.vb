@@ -44,7 +44,7 @@ Partial Public Class BaseRadar
     End Function
 
     Friend Shared Sub CallRuntimeHelper(ByVal target As Object, ByVal index As Integer, ByVal value As Object, ByVal flag As Boolean)
-        eU3mJmDIOjkJ7KSDjm.FwREUtTVsZbfTKCdyF.JS9NuiQRYr(target, index, value, flag)
+        eU3mJmDIOjkJ7KSDjm.NmeaTalkerModule.SendSentence(target, index, value, flag)
     End Sub
 
     ''' <summary>

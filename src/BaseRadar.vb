@@ -11,8 +11,8 @@ Partial Public Class BaseRadar
     Public PositionUpdateTimerInterval As Long
 
     ''' <summary>
-    ''' Its Tick runs PositionUpdateTimer_Tick, which is attached in New rather than through a
-    ''' Handles clause, so this timer shares that handler.
+    ''' Its Tick runs NewSentenceChanged, which is attached in New rather than through a
+    ''' Handles clause.
     ''' </summary>
     Friend WithEvents timerRadar As New System.Windows.Forms.Timer
 
@@ -32,13 +32,15 @@ Partial Public Class BaseRadar
     Public Speed As Single
     Public Course As Single
 
+    Friend Const DOCK_TITLE As String = "Radar"
+
     Public Sub New()
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        AddHandler timerRadar.Tick, AddressOf PositionUpdateTimer_Tick
+        AddHandler timerRadar.Tick, AddressOf NewSentenceChanged
 
         Me.AddCloseButton()
     End Sub
