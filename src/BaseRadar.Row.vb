@@ -19,6 +19,13 @@ Partial Public Class BaseRadar
     End Sub
 
     ''' <summary>
+    ''' Float (ZoomBtn_Click): the docking stand-in has no floating windows, so this does nothing
+    ''' and tsFloat is left unwired.
+    ''' </summary>
+    Private Sub ZoomView(ByVal document As Object)
+    End Sub
+
+    ''' <summary>
     ''' Lists the ports (PortList order) and UDP, then loads the row into the controls named like
     ''' its columns; the port column holds the port index, 9999 (past the list) being UDP.
     ''' </summary>
@@ -49,7 +56,7 @@ Partial Public Class BaseRadar
                 target.Text = CStr(row(column))
             End If
         Next
-        If Not row.IsoptRANull Then optNative.Checked = row.optRA
+        If Not row.IsNull("optRA") Then optNative.Checked = row.optRA
     End Sub
 
     ''' <summary>
