@@ -11,32 +11,34 @@ Partial Public Class BaseCustom
 
     Private bClosingAccepted As Boolean
 
+    Private drGeneralSettings As dsSettings.dtGeneralSettingsRow
+
     ''' <summary>
-    ''' With AutoSave the tab is saved without asking; AskSave then still prompts. Only Cancel keeps
+    ''' With "save always" the tab is saved without asking; "ask" then still prompts. Only Cancel keeps
     ''' the tab open.
     ''' </summary>
-    Private Sub BaseCustom_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs)
+    Private Sub BaseCustom_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles Me.Closing
         Dim dlgResult As DialogResult
 
-        If CBool(drGeneralSettings.AutoSaveCustom) Then
+        If CBool(drGeneralSettings.rbSaveAlways) Then
             bClosingAccepted = True
             timerCustom.Stop()
-            modMain.UpdateInstrument(iDateLastInstrumentChange, Me.Text)
+            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
             SaveCustom()
         End If
 
-        If CBool(drGeneralSettings.AskSaveCustom) Then
+        If CBool(drGeneralSettings.rbSaveAsk) Then
             dlgResult = MessageBox.Show("" & Me.Text & "", "", MessageBoxButtons.YesNoCancel)
             Select Case dlgResult
                 Case DialogResult.Yes
                     bClosingAccepted = True
                     timerCustom.Stop()
-                    modMain.UpdateInstrument(iDateLastInstrumentChange, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
                     SaveCustom()
                 Case DialogResult.No
                     bClosingAccepted = True
                     timerCustom.Stop()
-                    modMain.UpdateInstrument(iDateLastInstrumentChange, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
                 Case DialogResult.Cancel
                     ' Exits before the Start button is disabled, so a cancelled close leaves it
                     ' enabled.
@@ -45,35 +47,38 @@ Partial Public Class BaseCustom
             End Select
         End If
 
-        My.Forms.frmMain.btnStartCustom.Enabled = False
+        ' frmMain has no start button for this document (its btnCustom opens it), so the line stays out.
+        'My.Forms.frmMain.btnStartCustom.Enabled = False
     End Sub
 
-    Private Sub BaseCustom_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BaseCustom_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim sp As SerialPort
         Dim dr As DataRow
 
         ' With no settings row, drGeneralSettings keeps whatever value it already had.
-        If modMain.dtGeneralSettings.Rows.Count > 0 Then
-            drGeneralSettings = CType(modMain.dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
+        If modGlobals.SettingsData.dtGeneralSettings.Rows.Count > 0 Then
+            drGeneralSettings = CType(modGlobals.SettingsData.dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
         End If
 
-        cbPort.Enabled = False
-        For Each sp In modMain.alSerialPorts
-            cbPort.Items.Add(sp.PortName)
+        cmbSelectedPort.Enabled = False
+        For Each sp In modGlobals.PortList
+            cmbSelectedPort.Items.Add(sp.PortName)
         Next
-        ' The empty entry lets the user pick no port.
-        cbPort.Items.Add("")
-        cbPort.Text = ""
-        cbPort.SelectionStart = Len(cbPort.Text)
+        ' The last entry, after the ports, is UDP (port index 9999); its text is hidden.
+        cmbSelectedPort.Items.Add("")
+        cmbSelectedPort.Text = ""
+        cmbSelectedPort.SelectionStart = Len(cmbSelectedPort.Text)
 
+#If False Then ' other version: a port name read from a table dsInstruments lacks; LoadCustom sets the port from the row
         ' The first matching row sets the port; later matches are ignored.
         For Each dr In modMain.dtInstruments.Rows
             If dr("") = "" Then
-                cbPort.Text = CStr(dr(""))
-                cbPort.SelectionStart = Len(cbPort.Text)
+                cmbSelectedPort.Text = CStr(dr(""))
+                cmbSelectedPort.SelectionStart = Len(cmbSelectedPort.Text)
                 Exit For
             End If
         Next
+#End If
 
         LoadCustom()
     End Sub
@@ -83,8 +88,8 @@ Partial Public Class BaseCustom
         Dim bFound As Boolean
 
         bFound = False
-        For Each row In modMain.dtCustom.Rows
-            If row.Name = Me.Text Then
+        For Each row In modGlobals.InstrumentsData.dtCustom.Rows
+            If row.ID = CStr(Me.Tag) Then
                 bFound = True
                 Exit For
             End If
@@ -92,28 +97,27 @@ Partial Public Class BaseCustom
 
         ' A missing row is added first, so the loop below always finds a row to fill.
         If Not bFound Then
-            row = CType(modMain.dtCustom.NewRow(), dsInstruments.dtCustomRow)
-            row.Name = Me.Text
-            modMain.dtCustom.Rows.Add(row)
+            row = CType(modGlobals.InstrumentsData.dtCustom.NewRow(), dsInstruments.dtCustomRow)
+            row.ID = CStr(Me.Tag)
+            modGlobals.InstrumentsData.dtCustom.Rows.Add(row)
         End If
 
         Try
-            For Each row In modMain.dtCustom.Rows
-                If row.Name = Me.Text Then
-                    row.Name = Me.Text
-                    row.Info = ""
-                    row.Active = chkActive.Checked
-                    row.Checksum = chkChecksum.Checked
-                    row.Port = cbPort.Text
-                    ' CInt rounds halves to even, so an interval of 2.5 is stored as 2.
-                    row.Interval = CInt(nudInterval.Value)
-                    row.Alt = tbAlt.Text
-                    row.Course = tbCourse.Text
-                    row.Velocity = tbVelocity.Text
-                    row.Rudder = tbRudder.Text
+            For Each row In modGlobals.InstrumentsData.dtCustom.Rows
+                If row.ID = CStr(Me.Tag) Then
+                    row.ID = CStr(Me.Tag)
+                    row.tbTag = ""
+                    row.chkBurstMode = chkBurstMode.Checked
+                    row.chkCheckSum = chkChecksum.Checked
+                    row.cmbSelectedPort = cmbSelectedPort.SelectedIndex
+                    row.tbInterval = CStr(tbInterval.Value)
+                    row.tbAlt = tbAlt.Text
+                    row.tbCourse = tbCourse.Text
+                    row.tbVelocity = tbVelocity.Text
+                    row.tbRudder = tbRudder.Text
                     ' False overwrites the file instead of appending.
-                    Dim sw As StreamWriter = New StreamWriter(modMain.diData.FullName & "" & Me.Text & "", False)
-                    sw.Write(tbCustomText.Text)
+                    Dim sw As StreamWriter = New StreamWriter(modGlobals.AppDataFolder.FullName & "" & Me.Text & "", False)
+                    sw.Write(tbCustomSentences.Text)
                     sw.Close()
                     Exit For
                 End If
@@ -122,7 +126,7 @@ Partial Public Class BaseCustom
         End Try
 
         ' Runs even if the row update threw, because that error is caught.
-        modMain.SaveInstruments()
+        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
     End Sub
 
     Private Sub LoadCustom()
@@ -130,22 +134,23 @@ Partial Public Class BaseCustom
         Dim sr As StreamReader
 
         Try
-            For Each row In modMain.dtCustom.Rows
-                If row.Name = Me.Text Then
-                    chkActive.Checked = row.Active
+            For Each row In modGlobals.InstrumentsData.dtCustom.Rows
+                If row.ID = CStr(Me.Tag) Then
+                    chkBurstMode.Checked = row.chkBurstMode
                     ' An interval outside the control's range throws here, and the catch skips the
                     ' remaining fields.
-                    nudInterval.Value = CDec(row.Interval)
-                    chkChecksum.Checked = row.Checksum
-                    tbAlt.Text = row.Alt
-                    tbCourse.Text = row.Course
-                    tbVelocity.Text = row.Velocity
-                    tbRudder.Text = row.Rudder
+                    tbInterval.Value = CDec(row.tbInterval)
+                    chkChecksum.Checked = row.chkCheckSum
+                    If row.cmbSelectedPort < cmbSelectedPort.Items.Count Then cmbSelectedPort.SelectedIndex = row.cmbSelectedPort
+                    tbAlt.Text = row.tbAlt
+                    tbCourse.Text = row.tbCourse
+                    tbVelocity.Text = row.tbVelocity
+                    tbRudder.Text = row.tbRudder
                     ' True lets the reader detect the encoding from a byte order mark.
-                    sr = New StreamReader(modMain.diData.FullName & "" & Me.Text & "", True)
-                    tbCustomText.Text = sr.ReadToEnd()
+                    sr = New StreamReader(modGlobals.AppDataFolder.FullName & "" & Me.Text & "", True)
+                    tbCustomSentences.Text = sr.ReadToEnd()
                     sr.Close()
-                    tbCustomText.Select(Len(tbCustomText.Text), 0)
+                    tbCustomSentences.Select(Len(tbCustomSentences.Text), 0)
                 End If
             Next
         Catch ex As Exception

@@ -17,70 +17,71 @@ Partial Public Class BaseCustom
 
 	' Public Methods (2) 
 
-    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 
         ' Restarts one-line mode at the first template line.
         m_iProcessedCount = 0
         btnStop.Enabled = True
         btnStart.Enabled = False
 
-        If cboSource.Text = "" Then
+        If cmbSelectedPort.Text = "" Then
             ToolTip1.ToolTipTitle = ""
-            ToolTip1.Show("", cboSource, 5000)
+            ToolTip1.Show("", cmbSelectedPort, 5000)
             btnStop.Enabled = False
             btnStart.Enabled = True
-            cboSource.Focus()
+            cmbSelectedPort.Focus()
             ToolTip1.ToolTipTitle = ""
         Else
-            My.Forms.frmMain.tsslStatus.Text = "" & cboSource.Text & ""
+            My.Forms.frmMain.ssStatus.Text = "" & cmbSelectedPort.Text & ""
             ' Lets the status text repaint before the port is opened.
             Application.DoEvents()
 
-            If cboSource.Text = "" Then
+            If cmbSelectedPort.Text = "" Then
                 m_iEtoMsgCount = 9999
             Else
                 ' If the port fails to open, the method returns before the timer starts.
-                If OpenPort(m_iEtoMsgCount, Talker) = False Then
+                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_iEtoMsgCount, Me.Text) = False Then
                     Exit Sub
                 End If
             End If
 
-            My.Forms.frmMain.tsslStatus.Text = ""
+            My.Forms.frmMain.ssStatus.Text = ""
 
-            If nudInterval.Value > 0.0 Then
+            If tbInterval.Value > 0.0 Then
                 ' Seconds to milliseconds, for example 0.5 becomes 500.
-                tmrSend.Interval = CInt(nudInterval.Value * 1000)
-                tmrSend.Start()
+                timerCustom.Interval = CInt(tbInterval.Value * 1000)
+                timerCustom.Start()
             Else
                 ' With a zero interval the template is sent once, without the timer.
                 tmrSend_Tick(Nothing, Nothing)
             End If
 
-            cboSource.Enabled = False
+            cmbSelectedPort.Enabled = False
         End If
 
-        grpOptions.Enabled = False
+        GroupBox3.Enabled = False
 
     End Sub
 
-    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
-        tmrSend.Stop()
+        timerCustom.Stop()
+        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
         btnStop.Enabled = False
         btnStart.Enabled = True
-        grpOptions.Enabled = True
+        GroupBox3.Enabled = True
 
     End Sub
 
 	' Private Methods (6) 
 
-    Private Sub nudInterval_ValueChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub nudInterval_ValueChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles tbInterval.ValueChanged
 
-        If nudInterval.Value > 0.0 Then
-            tmrSend.Interval = CInt(nudInterval.Value * 1000)
+        If tbInterval.Value > 0.0 Then
+            timerCustom.Interval = CInt(tbInterval.Value * 1000)
         Else
             ' A zero interval stops repeated sending.
-            tmrSend.Stop()
+            timerCustom.Stop()
         End If
 
     End Sub
@@ -89,7 +90,7 @@ Partial Public Class BaseCustom
         Me.Open(TD.SandDock.WindowOpenMethod.OnScreenActivate)
     End Sub
 
-    Private Sub tmrSend_Tick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub tmrSend_Tick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles timerCustom.Tick
 
         Dim lLineCount As Long, lLen As Long
         Dim sLine As String, sNew As String
@@ -99,10 +100,10 @@ Partial Public Class BaseCustom
         lStart = 1
 
         ' Scanning stops at 32767 characters, so text beyond that is never sent.
-        If Len(tbTemplate.Text) >= 32768 Then
+        If Len(tbCustomSentences.Text) >= 32768 Then
             lLen = 32767
         Else
-            lLen = Len(tbTemplate.Text)
+            lLen = Len(tbCustomSentences.Text)
         End If
 
         If lLen < 2 Then
@@ -110,18 +111,18 @@ Partial Public Class BaseCustom
         End If
 
         'the template must end with a line break
-        If Mid(tbTemplate.Text, CInt(lLen - 1), 2) <> vbCrLf Then
-            tbTemplate.Text = tbTemplate.Text & vbCrLf
+        If Mid(tbCustomSentences.Text, CInt(lLen - 1), 2) <> vbCrLf Then
+            tbCustomSentences.Text = tbCustomSentences.Text & vbCrLf
         End If
 
         Do
 
-            lEnd = InStr(CInt(lStart), tbTemplate.Text, "")
+            lEnd = InStr(CInt(lStart), tbCustomSentences.Text, "")
 
             If lEnd = 0 Then
-                sLine = Mid(tbTemplate.Text, CInt(lStart), Len(tbTemplate.Text) - 2)
+                sLine = Mid(tbCustomSentences.Text, CInt(lStart), Len(tbCustomSentences.Text) - 2)
             Else
-                sLine = Mid(tbTemplate.Text, CInt(lStart), CInt(lEnd - lStart))
+                sLine = Mid(tbCustomSentences.Text, CInt(lStart), CInt(lEnd - lStart))
             End If
 
             ' An empty line ends the scan, so template lines after a blank line are never sent.
@@ -145,19 +146,19 @@ Partial Public Class BaseCustom
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbValue1.Text
+                            sNew = sNew & tbAlt.Text
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbValue2.Text
+                            sNew = sNew & tbCourse.Text
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbValue3.Text
+                            sNew = sNew & tbVelocity.Text
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
@@ -171,7 +172,7 @@ Partial Public Class BaseCustom
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbValue4.Text
+                            sNew = sNew & tbRudder.Text
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
@@ -188,11 +189,11 @@ Partial Public Class BaseCustom
 
             sLine = Replace(sLine, "\r", ";")
 
-            If chkSendAll.Checked Then
-                Talker.SendSentence(m_iEtoMsgCount, sLine, chkChecksum.Checked)
+            If chkBurstMode.Checked Then
+                NmeaTalkerModule.SendSentence(Me.Text, m_iEtoMsgCount, sLine, chkChecksum.Checked)
             Else
                 If lLineCount = m_iProcessedCount Then
-                    Talker.SendSentence(m_iEtoMsgCount, sLine, chkChecksum.Checked)
+                    NmeaTalkerModule.SendSentence(Me.Text, m_iEtoMsgCount, sLine, chkChecksum.Checked)
                 End If
 
                 lLineCount = lLineCount + 1
@@ -204,7 +205,7 @@ Partial Public Class BaseCustom
         Loop While lStart <= lLen
 
         'one line per tick: moving to the next line
-        If Not chkSendAll.Checked Then
+        If Not chkBurstMode.Checked Then
             m_iProcessedCount = m_iProcessedCount + 1
 
             ' Wraps back to the first line once every line has been sent once.
@@ -216,6 +217,7 @@ Partial Public Class BaseCustom
 
     End Sub
 
+#If False Then ' other version: its menu and these routines are not in this document
     Private Sub mnuRefresh_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
         RefreshSources()
     End Sub
@@ -223,41 +225,42 @@ Partial Public Class BaseCustom
     Private Sub mnuWindow_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
         OpenWinWindowForm()
     End Sub
+#End If
 
-    Private Sub cboSource_SelectedIndexChanged(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub cmbSelectedPort_SelectedIndexChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
 
         Dim sbSettings As StringBuilder
         Dim rowUDP As dsSettings.dtUDPsettingsRow
         Dim sbInfo As StringBuilder
 
-        If cboSource.Text = "" Then
+        If cmbSelectedPort.Text = "" Then
 
-            rowUDP = CType(modGlobals.gData.dtUDPsettings.Rows(0), dsSettings.dtUDPsettingsRow)
+            rowUDP = CType(modGlobals.SettingsData.dtUDPsettings.Rows(0), dsSettings.dtUDPsettingsRow)
 
             sbSettings = New StringBuilder()
-            sbSettings.Append(rowUDP.RemoteIP)
+            sbSettings.Append(rowUDP.tbIPaddress)
             sbSettings.Append(vbCrLf)
-            sbSettings.Append(rowUDP.RemotePort)
+            sbSettings.Append(rowUDP.tbRemotePort)
             sbSettings.Append(vbCrLf)
-            sbSettings.Append(rowUDP.LocalPort)
+            sbSettings.Append(rowUDP.tbLocalPort)
 
-            lblInfo.Text = sbSettings.ToString()
+            lblPortParameters.Text = sbSettings.ToString()
 
         Else
 
-            ' The port index comes from e.Tag and is used both for this display and for OpenPort.
-            m_iEtoMsgCount = CInt(e.Tag)
+            ' The port index is the chosen entry's index and is used both for this display and for opening the port.
+            m_iEtoMsgCount = cmbSelectedPort.SelectedIndex
 
             sbInfo = New StringBuilder()
-            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).PortName.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).PortName.ToString())
             sbInfo.Append(vbCrLf)
-            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).BaudRate.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).BaudRate.ToString())
             sbInfo.Append(vbCrLf)
-            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).DataBits.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).DataBits.ToString())
             sbInfo.Append(vbCrLf)
-            sbInfo.Append(modGlobals.gData.Ports(m_iEtoMsgCount).Parity.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).Parity.ToString())
 
-            lblInfo.Text = sbInfo.ToString()
+            lblPortParameters.Text = sbInfo.ToString()
 
         End If
 
