@@ -4,6 +4,7 @@ Partial Public Class dsInstruments
     Partial Public Class dtHeadingDataTable
         Inherits Global.System.Data.DataTable
         
+#If OTHER_VERSION Then
         Private _dtHeadingheadingColumn As Global.System.Data.DataColumn
         
         Private _dtHeadingheading2Column As Global.System.Data.DataColumn
@@ -135,6 +136,7 @@ Partial Public Class dsInstruments
             Me._dtHeadingNTST_IsMineColumn.Caption = "Is Mine"
         End Sub
         
+#End If
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function NewdtHeadingRow() As dtHeadingRow
             Return CType(Me.NewRow,dtHeadingRow)

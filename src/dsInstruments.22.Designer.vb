@@ -5,6 +5,7 @@ Partial Public Class dsInstruments
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+#If OTHER_VERSION Then
         Private nOxReJU9Y5 As Global.System.Data.DataColumn
         
         Private HGnRhFPBhy As Global.System.Data.DataColumn
@@ -133,6 +134,7 @@ Partial Public Class dsInstruments
             Me.OYxYp4k0Sp.DefaultValue = CType("", String)
         End Sub
         
+#End If
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function NewdtRadarRow() As dtRadarRow
             Return CType(Me.NewRow,dtRadarRow)
