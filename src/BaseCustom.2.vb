@@ -69,7 +69,7 @@ Partial Public Class BaseCustom
         cmbSelectedPort.Text = ""
         cmbSelectedPort.SelectionStart = Len(cmbSelectedPort.Text)
 
-#If False Then ' other version: a port name read from a table dsInstruments lacks; LoadCustom sets the port from the row
+#If OTHER_VERSION Then ' other version: a port name read from a table dsInstruments lacks; LoadCustom sets the port from the row
         ' The first matching row sets the port; later matches are ignored.
         For Each dr In modMain.dtInstruments.Rows
             If dr("") = "" Then
@@ -147,7 +147,7 @@ Partial Public Class BaseCustom
                     tbVelocity.Text = row.tbVelocity
                     tbRudder.Text = row.tbRudder
                     ' True lets the reader detect the encoding from a byte order mark.
-                    sr = New StreamReader(modGlobals.AppDataFolder.FullName & "" & Me.Text & "", True)
+                    sr = New StreamReader(CStr(modGlobals.AppDataFolder.FullName & "" & Me.Text & ""), True)
                     tbCustomSentences.Text = sr.ReadToEnd()
                     sr.Close()
                     tbCustomSentences.Select(Len(tbCustomSentences.Text), 0)

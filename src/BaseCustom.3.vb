@@ -217,7 +217,7 @@ Partial Public Class BaseCustom
 
     End Sub
 
-#If False Then ' other version: its menu and these routines are not in this document
+#If OTHER_VERSION Then ' other version: its menu and these routines are not in this document
     Private Sub mnuRefresh_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
         RefreshSources()
     End Sub
