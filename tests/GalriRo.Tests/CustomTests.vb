@@ -34,12 +34,16 @@ Public Class CustomTests
     End Sub
 
     ' Save always: the controls go to the row and the template to its file; save never: both stay.
+    ' Closing unregisters port index 0 (only Start sets 9999), and with serial ports listed that
+    ' fails on the hidden CallByName member in wt7NJhZOuB, so the ports are set aside meanwhile.
     <Theory>
     <InlineData(True)>
     <InlineData(False)>
     Public Sub ClosingSavesRowAndTemplateOnlyUnderSaveAlways(always As Boolean)
         TestSupport.Registered()
         Dim id = "CUSTsave" & always.ToString()
+        Dim ports As ArrayList = CType(PortList, ArrayList).Clone()
+        PortList.Clear()
         Dim doc = Open(id)
         Dim row As DataRow = TestSupport.Ui(Function()
                                                 doc.tbAlt.Text = "999"
@@ -48,6 +52,7 @@ Public Class CustomTests
                                                 CloseSaving(doc, always)
                                                 Return InstrumentsData.dtCustom.Select("ID = '" & id & "'")(0)
                                             End Function)
+        PortList.AddRange(ports)
         Assert.Equal(If(always, "999", "120"), row("tbAlt"))
         Assert.Equal(Not always, row("chkBurstMode"))
         Assert.Equal(always, IO.File.Exists(AppDataFolder.FullName & id))
