@@ -15,6 +15,7 @@ Public Class SettingsFileTests
                    work()
                Finally
                    modGlobals.AppDataFolder = kept
+                   CType(modGlobals.PortList, ArrayList).Clear()
                    CType(modGlobals.SettingsData, dsSettings).Clear()
                    MainModule.LoadSettings()
                End Try
