@@ -8,6 +8,7 @@ Partial Public Class dsInstruments
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+#If OTHER_VERSION Then
         Private columnInstrumentID As Global.System.Data.DataColumn
         
         Private columnName As Global.System.Data.DataColumn
@@ -134,6 +135,7 @@ Partial Public Class dsInstruments
             Me.columnAisChannel.DefaultValue = "0"
         End Sub
         
+#End If
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function NewdtSounderRow() As dtSounderRow
             Return CType(Me.NewRow,dtSounderRow)

@@ -5,6 +5,7 @@ Partial Public Class dsInstruments
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+#If OTHER_VERSION Then
         Private columnFfoneID As Global.System.Data.DataColumn
         
         Private columnGroupID As Global.System.Data.DataColumn
@@ -119,6 +120,7 @@ Partial Public Class dsInstruments
             Me.columnFreq5.DefaultValue = CType("", String)
         End Sub
         
+#End If
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function NewdtVelocityRow() As dtVelocityRow
             Return CType(Me.NewRow,dtVelocityRow)

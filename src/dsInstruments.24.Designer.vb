@@ -8,6 +8,7 @@ Partial Public Class dsInstruments
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+#If OTHER_VERSION Then
         Private columnCType As Global.System.Data.DataColumn
         
         Private columnCTypeVersion As Global.System.Data.DataColumn
@@ -28,6 +29,7 @@ Partial Public Class dsInstruments
         
         Private columnDescription As Global.System.Data.DataColumn
         
+#End If
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Public Event dtCustomRowChanging As dtCustomRowChangeEventHandler
         
@@ -40,6 +42,7 @@ Partial Public Class dsInstruments
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Public Event dtCustomRowDeleted As dtCustomRowChangeEventHandler
         
+#If OTHER_VERSION Then
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Private Sub InitClass()
@@ -65,6 +68,7 @@ Partial Public Class dsInstruments
             MyBase.Columns.Add(Me.columnDescription)
         End Sub
         
+#End If
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
         Public Function NewdtCustomRow() As dtCustomRow
@@ -182,11 +186,13 @@ Partial Public Class dsInstruments
             xs.Add(dsSchema)
             Return type
         End Function
+#If OTHER_VERSION Then
         
         Private Sub dtCustomDataTable_ColumnChanging(ByVal sender As Object, ByVal e As Global.System.Data.DataColumnChangeEventArgs)
             If (e.Column.ColumnName = Me.CTypeColumn.ColumnName) Then
             End If
         End Sub
+#End If
     End Class
     
 End Class
