@@ -106,6 +106,8 @@ Partial Public Class BaseRadar
     Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
         timerRadar.Stop()
+        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
+        cmbSelectedPort.Enabled = True
         btnStop.Enabled = False
         btnStart.Enabled = True
 
