@@ -8,34 +8,38 @@ Partial Public Class BaseGPS
 	''' Cancel keeps the tab open. Yes and No both stop the timer and unregister the document, but
 	''' only Yes also runs Cleanup.
 	''' </summary>
-	Private Sub TabbedDocumentClosing(ByVal e As Object, ByVal o As TD.SandDock.DockControlClosingEventArgs)
+	Private Sub TabbedDocumentClosing(ByVal e As Object, ByVal o As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
 		Dim Result As System.Windows.Forms.DialogResult
-		If Me.MySettings.CloseOnExit Then
+		If Me.MySettings.rbSaveAlways Then
             CleanupInited = True
             Me.PositionUpdateTimer.Stop()
-            Globals.UnregisterDocument(InstanceIndex, Me.TabKey)
+            Me.timerGPS.Stop()
+            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(gpsLifestyle, Me.Text)
             Me.Cleanup()
         End If
-		If Me.MySettings.AskOnClose Then
+		If Me.MySettings.rbSaveAsk Then
             'Ask what to do with the app and handle that code here
-            Result = MessageBox.Show(String.Format("", Me.TabKey, ""), "", MessageBoxButtons.YesNoCancel)
+            Result = MessageBox.Show(String.Format("", Me.TabText, ""), "", MessageBoxButtons.YesNoCancel)
 			Select Case Result
 				Case System.Windows.Forms.DialogResult.Cancel
 					o.Cancel = True
                 Case System.Windows.Forms.DialogResult.Yes
                     CleanupInited = True
                     Me.PositionUpdateTimer.Stop()
-                    Globals.UnregisterDocument(InstanceIndex, Me.TabKey)
+                    Me.timerGPS.Stop()
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(gpsLifestyle, Me.Text)
                     Me.Cleanup()
 				Case System.Windows.Forms.DialogResult.No
                     CleanupInited = True
                     Me.PositionUpdateTimer.Stop()
-                    Globals.UnregisterDocument(InstanceIndex, Me.TabKey)
+                    Me.timerGPS.Stop()
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(gpsLifestyle, Me.Text)
             End Select
 		End If
 
 	End Sub
 
+#If OTHER_VERSION Then
 	Private Sub OnLoadEvent(ByVal e As Object, ByVal o As System.EventArgs)
         Dim Lattitude, Longitude As Decimal
 		Dim TileSelection As Globals.clsCurrentSelection
@@ -126,5 +130,6 @@ Partial Public Class BaseGPS
         My.Forms.frmMain.cboMessageType.SelectedIndex = 0
         My.Forms.frmMain.nupdInterval.Value = Decimal.Zero
 	End Sub
+#End If
 
 End Class

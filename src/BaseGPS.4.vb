@@ -8,6 +8,7 @@ Partial Public Class BaseGPS
     Dim LastPositionReceivedTime As DateTime
 
 #Region "NMEA Specific Functions"
+#If OTHER_VERSION Then
     Private Function ExtractDataFromNMEA(ByVal input As String) As NMEAData
         Dim temp As String
         Dim bufferS() As String
@@ -83,11 +84,13 @@ Partial Public Class BaseGPS
 
         Return resGPGGA
     End Function
+#End If
 
 #End Region
 
 #Region "UDP Input Data Processing"
 
+#If OTHER_VERSION Then
     Private Sub btnImportSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim sbSettings As StringBuilder
         Dim setting As dsSettings.dtUDPsettingsRow
@@ -117,6 +120,7 @@ Partial Public Class BaseGPS
             rtbCapturedDataPreview.Text = sbConnection.ToString()
         End If
     End Sub
+#End If
 
 #End Region
 
@@ -126,9 +130,9 @@ Partial Public Class BaseGPS
     'Extrapolates the next position (latitude and longitude in minutes)
     'from the speed and course along a rhumb line
     '******************************************************************************
-    Private Function ComputeDestinationPosition(ByVal lat As Decimal, ByVal lng As Decimal, ByVal course As Decimal, ByVal speed As Decimal) As modGlobals.LocationCoordinate
+    Private Function ComputeDestinationPosition(ByVal lat As Decimal, ByVal lng As Decimal, ByVal course As Decimal, ByVal speed As Decimal) As LocationCoordinate
         Dim dLngDest_Degree As Double
-        Dim tmpRetLocCoord As modGlobals.LocationCoordinate
+        Dim tmpRetLocCoord As LocationCoordinate
         Dim dApproxDist_Minutes As Double
         Dim dLngDec As Double
         Dim dLngDeg As Double
@@ -172,7 +176,7 @@ Partial Public Class BaseGPS
 
         ' The elapsed time is in seconds: 1 when the update rate is zero, otherwise the timer
         ' interval in milliseconds divided by 1000.
-        If nudUpdateRate.Value = 0 Then
+        If udPosUpdate.Value = 0 Then
             milis = DateDiff(DateInterval.Second, LastPositionReceivedTime, Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
             milis = 1.0#
         Else
@@ -251,6 +255,7 @@ Partial Public Class BaseGPS
 
 #End Region
 
+#If OTHER_VERSION Then
     Private Sub txtLatitude_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim value As Decimal
         Dim sText As String
@@ -280,5 +285,6 @@ Partial Public Class BaseGPS
     Private Sub txtLongitude_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         txtLongitude.SelectionStart = 0
     End Sub
+#End If
 
 End Class

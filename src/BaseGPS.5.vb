@@ -17,12 +17,15 @@ Partial Public Class BaseGPS
 
     Private counter As Integer
 
+#If OTHER_VERSION Then
     Private tmpPos As DegMinSec
+#End If
 
 #End Region
 
 #Region " Event handlers "
 
+#If OTHER_VERSION Then
     Private Sub GCTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim lon As Decimal
         Dim query As String
@@ -45,6 +48,7 @@ Partial Public Class BaseGPS
             txtLon.Text = DecLonToDDMMSSDDDdddd(lon)
         End If
     End Sub
+#End If
 
     Private Sub txtLL_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         ' Spaces are dropped so the characters keep the fixed positions that the Mid edits and the
@@ -55,6 +59,7 @@ Partial Public Class BaseGPS
 
     End Sub
 
+#If OTHER_VERSION Then
     Private Sub GCTestTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
         If txtTestData.Text <> "(text 7116)" Then
             txtTestData.Text = "(text 7116)"
@@ -160,32 +165,35 @@ Partial Public Class BaseGPS
             End Try
         End If
     End Sub
+#End If
 
-    Private Sub TimerIntervals_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TimerIntervals_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udPosUpdate.ValueChanged
         ' For example, 5 seconds becomes 5000 ms. A Windows Forms Timer rejects an interval below
         ' 1 ms, so 0 throws here.
-        PositionUpdateTimerInterval = CLng(intPosUpdate.Value * 1000) 'seconds to milliseconds
-        timerRefresh.Interval = CInt(PositionUpdateTimerInterval)
+        PositionUpdateTimerInterval = CLng(udPosUpdate.Value * 1000) 'seconds to milliseconds
+        PositionUpdateTimer.Interval = CInt(PositionUpdateTimerInterval)
 
     End Sub
 
 #End Region
-    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         btnStop.Enabled = True
         btnStart.Enabled = False
+#If OTHER_VERSION Then
         btnBrowse.Enabled = False
+#End If
 
-        If Not chkLive.Checked And txtPosFile.Text = "" Then
-            LoadPositions()
+        If rbNavigate.Checked Then
+            LoadWaypoints()
         End If
 
-        If cboPort.Text <> "" Then
-            frmMain.lblStatus.Text = "(text 4546)" & cboPort.Text & "(text 4576)"
+        If cmbSelectedPort.Text <> "" Then
+            frmMain.ssStatus.Text = "(text 4546)" & cmbSelectedPort.Text & "(text 4576)"
             ' This lets the status text repaint before opening the port, which may block.
             Application.DoEvents()
 
-            If cboPort.Text <> "(text 1924)" Then
-                If OpenPort(gpsLifestyle, PortName) = False Then
+            If cmbSelectedPort.Text <> "(text 1924)" Then
+                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(gpsLifestyle, Me.Text) = False Then
                     Return
                 End If
             Else
@@ -194,33 +202,33 @@ Partial Public Class BaseGPS
             End If
 
             whenQuery = Now
-            frmMain.lblStatus.Text = ""
+            frmMain.ssStatus.Text = ""
 
             ' refresh the dialog panels and start query timers
-            timerRefresh.Interval = CInt(PositionUpdateTimerInterval)
-            timerRefresh.Start()
+            PositionUpdateTimer.Interval = CInt(PositionUpdateTimerInterval)
+            PositionUpdateTimer.Start()
 
-            If CDbl(intGPSTime.Value) > 0 Then
-                timerGPSTime.Interval = CInt(intGPSTime.Value * 1000)
-                timerGPSTime.Start()
-                cboPort.Enabled = False
+            If CDbl(tbInterval.Value) > 0 Then
+                timerGPS.Interval = CInt(tbInterval.Value * 1000)
+                timerGPS.Start()
+                cmbSelectedPort.Enabled = False
             Else
                 ' With no GPS time interval set, both queries run once directly and the buttons
                 ' are reset. The tick handlers are passed Nothing, so they must not use sender or
                 ' e.
-                timerRefresh.Stop()
-                timerRefresh_Tick(Nothing, Nothing)
-                timerGPSTime_Tick(Nothing, Nothing)
-                cboPort.Enabled = False
+                PositionUpdateTimer.Stop()
+                PositionUpdateTimer_Tick(Nothing, Nothing)
+                animateLogTimer_Tick(Nothing, Nothing)
+                cmbSelectedPort.Enabled = False
                 btnStart.Enabled = True
                 btnStop.Enabled = False
             End If
         Else
             ToolTip1.ToolTipTitle = "(text 4442)"
-            ToolTip1.Show("(text 4484)", cboPort, 5000)
+            ToolTip1.Show("(text 4484)", cmbSelectedPort, 5000)
             btnStop.Enabled = False
             btnStart.Enabled = True
-            cboPort.Focus()
+            cmbSelectedPort.Focus()
             ToolTip1.ToolTipTitle = ""
         End If
     End Sub

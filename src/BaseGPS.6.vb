@@ -8,14 +8,23 @@ Partial Public Class BaseGPS
 
 #Region " Control Events "
 
-    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
         lblStatus.ResetText()
+#If OTHER_VERSION Then
         pbGPS.ResetText()
+#End If
         btnStop.Enabled = False
         btnStart.Enabled = True
+#If OTHER_VERSION Then
         btnSettings.Enabled = True
+#End If
+        cmbSelectedPort.Enabled = True
+        PositionUpdateTimer.Stop()
+        timerGPS.Stop()
+        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(gpsLifestyle, Me.Text)
     End Sub
 
+#If OTHER_VERSION Then
     Private Sub tmrUpdater_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Zero or a negative count clears the display instead of showing "0".
         If CDbl(_gpsCommand.MaxPending) > 0 Then
@@ -50,20 +59,25 @@ Partial Public Class BaseGPS
             chkGraph.Checked = False
         End If
     End Sub
+#End If
 
 #Region " Form Events "
 
+#If OTHER_VERSION Then
     Private Sub ClearScreen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Clear()
     End Sub
+#End If
 
-    Private Sub ActivateClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ActivateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsDock.Click
         Open(TD.SandDock.WindowOpenMethod.OnScreenActivate)
     End Sub
 
+#If OTHER_VERSION Then
     Private Sub PropertyClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         DoPropertyChangeUpdate()
     End Sub
+#End If
 
 #End Region
 

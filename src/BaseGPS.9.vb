@@ -3,7 +3,7 @@ Imports TD.SandDock
 Partial Public Class BaseGPS
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub UpdateNavigationControls(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateNavigationControls(ByVal e As System.Object, ByVal o As System.EventArgs) Handles rbNavigate.CheckedChanged
 
         If Me.rbAuto.Checked Then
             Me.gbSentences.Enabled = False
@@ -31,7 +31,7 @@ Partial Public Class BaseGPS
 
     End Sub
 
-    Private Sub UpdateModeControls(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub UpdateModeControls(ByVal e As System.Object, ByVal o As System.EventArgs) Handles rbNormal.CheckedChanged, rbAuto.CheckedChanged
 
         If Me.rbAuto.Checked Then
             Me.gbSentences.Enabled = False
@@ -47,7 +47,7 @@ Partial Public Class BaseGPS
 
     End Sub
 
-    Private Sub BaseGPS_Load(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub BaseGPS_Load(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
         'Set defaults
         If Me.rbAuto.Checked Then
             Me.tbCourse.Text = ""
@@ -55,7 +55,7 @@ Partial Public Class BaseGPS
             Me.tbXTE.Text = ""
             Me.tbSteer.Text = ""
             Me.tbDist.Text = ""
-            My.Forms.frmMain.StatusLabel.Text = ""
+            My.Forms.frmMain.ssStatus.Text = ""
         Else
             RestoreDefaults()
         End If
@@ -76,7 +76,7 @@ Partial Public Class BaseGPS
         a = CDbl(ToBearing(c.course, b.course)) * Math.PI / 180
         ' Sine of the angle times the distance from x3 to x2; for example 30 degrees over 4
         ' nautical miles gives 2. A negative angle yields a negative distance.
-        d = Math.Sin(a) * CDbl(c.ToNauticMiles)
+        d = Math.Sin(a) * CDbl(c.Distance)
 
         Return d
     End Function

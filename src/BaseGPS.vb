@@ -74,7 +74,9 @@ Partial Public Class BaseGPS
     ''' </summary>
     Dim iCurrentWaypoint As Integer
     Dim decDistance As Decimal = 0
+#If OTHER_VERSION Then
     Private oHelper As GpsHelper
+#End If
 
     ''' <summary>
     ''' InitializeComponent assigns every WithEvents control field below; until it returns they are
