@@ -463,13 +463,16 @@ Partial Class BaseGPS
         Me.tbPdop.DecimalPlaces = 1
         Me.tbHdop.DecimalPlaces = 1
         Me.tbVdop.DecimalPlaces = 1
-        Me.tbHeight.SetRange(-9999, 9999)
+        Me.tbHeight.Minimum = -9999
+        Me.tbHeight.Maximum = 9999
         Me.tbSats.Maximum = 12
-        Me.udUTCOffset.SetRange(-13, 13)
+        Me.udUTCOffset.Minimum = -13
+        Me.udUTCOffset.Maximum = 13
         Me.udUTCOffset.DecimalPlaces = 1
         Me.tbInterval.Maximum = 3600
         Me.tbInterval.Value = 1
-        Me.udPosUpdate.SetRange(1, 3600)
+        Me.udPosUpdate.Minimum = 1
+        Me.udPosUpdate.Maximum = 3600
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.DateTimePicker1.ShowUpDown = True
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short

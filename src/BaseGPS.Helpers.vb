@@ -30,7 +30,7 @@ Partial Public Class BaseGPS
 
     Private ReadOnly Property MySettings() As dsSettings.dtGeneralSettingsRow
         Get
-            Return CType(modGlobals.SettingsData, dsSettings).dtGeneralSettings(0)
+            Return CType(CType(modGlobals.SettingsData, dsSettings).dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
         End Get
     End Property
 

@@ -102,7 +102,7 @@ Partial Public Class BaseGPS
         Dim port As IO.Ports.SerialPort
         If cmbSelectedPort.SelectedIndex = cmbSelectedPort.Items.Count - 1 Then
             gpsLifestyle = 9999
-            udp = CType(modGlobals.SettingsData, dsSettings).dtUDPsettings(0)
+            udp = CType(CType(modGlobals.SettingsData, dsSettings).dtUDPsettings.Rows(0), dsSettings.dtUDPsettingsRow)
             lblPortParameters.Text = udp.tbIPaddress & ":" & udp.tbRemotePort
         ElseIf cmbSelectedPort.SelectedIndex >= 0 Then
             gpsLifestyle = cmbSelectedPort.SelectedIndex
