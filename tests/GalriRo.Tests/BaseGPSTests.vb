@@ -36,7 +36,7 @@ Public Class BaseGPSTests
     Private Shared Function Tick(doc As BaseGPS) As String()
         Using udp As New TestSupport.UdpCapture()
             TestSupport.Ui(Sub() doc.btnStart.PerformClick())
-            Dim sentences As New List(Of String)(udp.ReceiveAll(500))
+            Dim sentences As New Collections.Generic.List(Of String)(udp.ReceiveAll(500))
             TestSupport.Ui(Sub()
                                doc.btnStop.PerformClick()
                                doc.Close()
