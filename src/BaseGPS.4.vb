@@ -130,9 +130,9 @@ Partial Public Class BaseGPS
     'Extrapolates the next position (latitude and longitude in minutes)
     'from the speed and course along a rhumb line
     '******************************************************************************
-    Private Function ComputeDestinationPosition(ByVal lat As Decimal, ByVal lng As Decimal, ByVal course As Decimal, ByVal speed As Decimal) As LocationCoordinate
+    Private Function ComputeDestinationPosition(ByVal lat As Decimal, ByVal lng As Decimal, ByVal course As Decimal, ByVal speed As Decimal) As modGlobals.LocationCoordinate
         Dim dLngDest_Degree As Double
-        Dim tmpRetLocCoord As LocationCoordinate
+        Dim tmpRetLocCoord As modGlobals.LocationCoordinate
         Dim dApproxDist_Minutes As Double
         Dim dLngDec As Double
         Dim dLngDeg As Double

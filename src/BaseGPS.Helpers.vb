@@ -1,14 +1,4 @@
 ''' <summary>
-''' A position in minutes of arc (north and east positive), the result of
-''' BaseGPS.ComputeDestinationPosition. FwREUtTVsZbfTKCdyF.NWrInT7Aoq returns the same structure
-''' under the name xdcNLm2vqLFfcF7YiU (fields AjoIzJ9WWU, z9Fop6G5dj).
-''' </summary>
-Public Structure LocationCoordinate
-    Public Latitude As Decimal
-    Public Longitude As Decimal
-End Structure
-
-''' <summary>
 ''' The runtime helpers of animateLogTimer_Tick that have no twin in CallHelpers or
 ''' FwREUtTVsZbfTKCdyF, one line each.
 ''' </summary>

@@ -116,7 +116,7 @@ Partial Public Class BaseGPS
     ''' bearing, distance and cross-track error toward the current waypoint are worked out.
     ''' </summary>
     Private Sub PositionUpdateTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles PositionUpdateTimer.Tick
-        Dim position As LocationCoordinate
+        Dim position As modGlobals.LocationCoordinate
         If rbAuto.Checked Then
             ' ComputeDestinationPosition counts longitude west-positive.
             position = ComputeDestinationPosition(PositionMinutes(DegreesInputBox1.Text, 2), -PositionMinutes(DegreesInputBox2.Text, 3), CDec(Val(tbCourse.Text)), CDec(Val(tbVelocity.Text)))
@@ -189,7 +189,7 @@ Partial Public Class BaseGPS
             Next
         End If
         iCurrentWaypoint = 1
-        frmMain.ToolStripStatusLabelWPLPath.Text = lblHiddenWPLFilePath.Text
+        My.Forms.frmMain.ToolStripStatusLabelWPLPath.Text = lblHiddenWPLFilePath.Text
     End Sub
 
     ''' <summary>
