@@ -9,7 +9,7 @@ Partial Public Class BaseGPS
     ''' with the same target and final flag. The blocks do not depend on one another, except for
     ''' the shared latitude, longitude, mode and decimals values worked out first.
     ''' </summary>
-    Private Sub animateLogTimer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub animateLogTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timerGPS.Tick
         Dim mode As String
         Dim latitude As String
         Dim longitude As String

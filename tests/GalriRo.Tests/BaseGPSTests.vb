@@ -1,10 +1,10 @@
 ' The GPS document on a row of its own, sending over UDP to 127.0.0.1, with the first-run general
 ' settings (4 decimals, NMEA 2.30, knots). With tbInterval 0, Start runs one position tick and one
-' sentence tick at once. Separators and sentence heads are hidden
+' sentence tick at once; otherwise timerGPS ticks every tbInterval seconds. Separators and sentence heads are hidden
 ' strings: "[1804]" stands between fields.
 Public Class BaseGPSTests
 
-    Private Shared Function OpenGps(id As String, mode As String, course As String, speed As String, Optional wplFile As String = Nothing) As BaseGPS
+    Private Shared Function OpenGps(id As String, mode As String, course As String, speed As String, Optional wplFile As String = Nothing, Optional interval As String = "0") As BaseGPS
         TestSupport.Registered()
         Return TestSupport.Ui(Function()
                                   Dim row As DataRow = CType(modGlobals.InstrumentsData, dsInstruments).dtGPS.NewRow()
@@ -16,7 +16,7 @@ Public Class BaseGPSTests
                                   row("tbVelocity") = speed
                                   row(mode) = True
                                   row("udPosUpdate") = "10"
-                                  row("tbInterval") = "0"
+                                  row("tbInterval") = interval
                                   If wplFile IsNot Nothing Then row("WPLFilePath") = wplFile
                                   CType(modGlobals.InstrumentsData, dsInstruments).dtGPS.Rows.Add(row)
                                   Dim doc = TestSupport.MainForm().OpenInstrumentDocument(Of BaseGPS)(id, id)
@@ -33,10 +33,14 @@ Public Class BaseGPSTests
     Private Shared Function Tick(doc As BaseGPS) As String()
         Using udp As New TestSupport.UdpCapture()
             TestSupport.Ui(Sub() doc.btnStart.PerformClick())
-            Dim sentences As New Collections.Generic.List(Of String)(udp.ReceiveAll(500))
+            Dim sentences As New Collections.Generic.List(Of String) From {udp.Receive(3000)}
+            sentences.AddRange(udp.ReceiveAll(300))
             TestSupport.Ui(Sub()
                                doc.btnStop.PerformClick()
                                doc.Close()
+                               ' The row goes again, so the shared store holds only other tests' rows.
+                               Dim table = CType(modGlobals.InstrumentsData, dsInstruments).dtGPS
+                               table.Rows.Remove(table.Select("ID = '" & CStr(doc.Tag) & "'")(0))
                            End Sub)
             Return sentences.ToArray()
         End Using
@@ -48,7 +52,8 @@ Public Class BaseGPSTests
 
     <Fact>
     Public Sub SendsGllRmcAndGgaFromPositionAndCourse()
-        Dim all = Tick(OpenGps("gps-normal", "rbNormal", "123", "10"))
+        ' A 1 s interval: the sentences come from timerGPS's tick.
+        Dim all = Tick(OpenGps("gps-normal", "rbNormal", "123", "10", interval:="1"))
         Dim position = "[1804]5045.0000[1804]N[1804]00414.2500[1804]W"
         Assert.Contains(position, Sentence(all, 11872))
         Assert.Contains(position, Sentence(all, 13232))
