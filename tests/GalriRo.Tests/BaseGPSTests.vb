@@ -1,7 +1,7 @@
 ' The GPS document on a row of its own, sending over UDP to 127.0.0.1, with the first-run general
 ' settings (4 decimals, NMEA 2.30, knots). With tbInterval 0, Start runs one position tick and one
-' sentence tick at once; otherwise timerGPS ticks every tbInterval seconds. Separators and sentence heads are hidden
-' strings: "[1804]" stands between fields.
+' sentence tick at once; otherwise timerGPS ticks every tbInterval seconds. Separators and
+' sentence heads are hidden strings: "[1804]" stands between fields.
 Public Class BaseGPSTests
 
     Private Shared Function OpenGps(id As String, mode As String, course As String, speed As String, Optional wplFile As String = Nothing, Optional interval As String = "0") As BaseGPS
