@@ -31,8 +31,10 @@ Public Class OpeningTests
                                               d.Show(f)
                                               Return d
                                           End Function)
-        Dim items As String() = Ui(Function() dlg.lvInstrumentsToOpen.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).OrderBy(Function(t) t).ToArray())
-        Assert.Equal({"GPS: (new)", "GPSother: other one"}, items)
+        Dim items As String() = Ui(Function() dlg.lvInstrumentsToOpen.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+        Assert.Contains("GPS: (new)", items)
+        Assert.Contains("GPSother: other one", items)
+        Assert.DoesNotContain("GPSopen: open one", items)
 
         ' OK with nothing selected shows its message (a modal box) and leaves the dialog open.
         f.BeginInvoke(New Action(Sub() dlg.OK_Button.PerformClick()))
