@@ -124,11 +124,13 @@ Partial Public Class BaseRadar
 
     End Sub
 
+#If OTHER_VERSION Then ' ZoomView has no counterpart: the docking stand-in has no floating windows (tsFloat).
     Private Sub ZoomBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ZoomView(Me)
 
     End Sub
+#End If
 
     Private Sub ShowInNewTab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsDock.Click
 

@@ -19,13 +19,6 @@ Partial Public Class BaseRadar
     End Sub
 
     ''' <summary>
-    ''' Float (ZoomBtn_Click): the docking stand-in has no floating windows, so this does nothing
-    ''' and tsFloat is left unwired.
-    ''' </summary>
-    Private Sub ZoomView(ByVal document As Object)
-    End Sub
-
-    ''' <summary>
     ''' Lists the ports (PortList order) and UDP, then loads the row into the controls named like
     ''' its columns; the port column holds the port index, 9999 (past the list) being UDP.
     ''' </summary>
