@@ -11,6 +11,7 @@ Public Class SettingsDocumentsTests
         Ui(Sub()
                Dim kept As Object = modGlobals.AppDataFolder
                Dim keptPorts As New ArrayList(CType(modGlobals.PortList, ArrayList))
+               Dim keptStore As DataSet = Store.Copy()
                modGlobals.AppDataFolder = New IO.DirectoryInfo(folder)
                Try
                    work()
@@ -19,7 +20,7 @@ Public Class SettingsDocumentsTests
                    CType(modGlobals.PortList, ArrayList).Clear()
                    CType(modGlobals.PortList, ArrayList).AddRange(keptPorts)
                    Store.Clear()
-                   MainModule.LoadSettings()
+                   Store.Merge(keptStore)
                End Try
            End Sub)
     End Sub
