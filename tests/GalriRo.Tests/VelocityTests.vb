@@ -2,14 +2,14 @@
 ' numbers formatted with the hidden format 15160 come out as "[1516" & rounded value & "]".
 Public Class VelocityTests
 
-    ' Sets the general settings, the control panel's heading and a row of our own, then opens the
+    ' Sets the general settings (closing keeps the default "save always"), the control panel's heading and a row of our own, then opens the
     ' document on UDP with a one-second interval.
     Private Shared Function Open(id As String, speed As Decimal, knots As Boolean, east As Boolean, v230 As Boolean) As BaseVelocity
         Return TestSupport.Ui(Function()
                                   Dim gs = CType(modGlobals.SettingsData, dsSettings).dtGeneralSettings(0)
                                   gs.rbNauticalMiles = CStr(knots) : gs.rbKilometers = CStr(Not knots)
                                   gs.tbMagVar = "3" : gs.rbMagVarEast = CStr(east) : gs.rbMagVarWest = CStr(Not east)
-                                  gs.rbVersion230 = CStr(v230) : gs.rbSaveAlways = "False" : gs.rbSaveAsk = "False" : gs.rbSaveNever = "True"
+                                  gs.rbVersion230 = CStr(v230)
                                   TestSupport.MainForm().udCourseControl.Value = 90
                                   CType(modGlobals.InstrumentsData, dsInstruments).dtVelocity.AdddtVelocityRow(id, id, CStr(speed), "0", "0", "5", "2", "3", "4",
                                       "0", "100", True, False, False, "", True, True, True, "1", 0, False, "A", "A", "V", "A")
@@ -23,13 +23,16 @@ Public Class VelocityTests
     Private Shared Function OneTick(doc As BaseVelocity) As String()
         Using udp As New TestSupport.UdpCapture()
             TestSupport.Ui(Sub() doc.btnStart.PerformClick())
-            Dim got As New Collections.Generic.List(Of String) From {udp.Receive(5000)}
-            got.AddRange(udp.ReceiveAll(300))
+            Dim got = {udp.Receive(5000), udp.Receive(5000), udp.Receive(5000)}
             TestSupport.Ui(Sub()
                                doc.btnStop.PerformClick()
                                doc.Close()
+                               ' Back to the first-run defaults, for the other documents' tests.
+                               Dim gs = CType(modGlobals.SettingsData, dsSettings).dtGeneralSettings(0)
+                               gs.tbMagVar = "0" : gs.rbMagVarEast = "True" : gs.rbMagVarWest = "False"
+                               gs.rbNauticalMiles = "True" : gs.rbKilometers = "False" : gs.rbVersion230 = "True"
                            End Sub)
-            Return got.ToArray()
+            Return got
         End Using
     End Function
 
@@ -77,7 +80,6 @@ Public Class VelocityTests
                                      doc.chkVLW.Checked = False
                                      CType(modGlobals.SettingsData, dsSettings).dtGeneralSettings(0).rbSaveAlways = "True"
                                      doc.Close()
-                                     CType(modGlobals.SettingsData, dsSettings).dtGeneralSettings(0).rbSaveAlways = "False"
                                      Return CType(modGlobals.InstrumentsData, dsInstruments).dtVelocity.Select("ID = 'vel-save'")(0)
                                  End Function)
         Assert.Equal(7.5D, CDec(row("udTrip")))
