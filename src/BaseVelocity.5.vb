@@ -88,7 +88,7 @@ Partial Public Class BaseVelocity
 
     End Sub
 
-#If False Then ' other version: its controls are not in this document
+#If OTHER_VERSION Then ' other version: its controls are not in this document
     Private Sub nupBase_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Setting total raises its ValueChanged, which sets base back to total minus offset, the
         ' same value; ValueChanged fires only on a change, so the chain ends there. Example: base
@@ -119,7 +119,7 @@ Partial Public Class BaseVelocity
         udTrip.Value = 0
     End Sub
 
-#If False Then ' other version
+#If OTHER_VERSION Then ' other version
     ''' <summary>
     ''' Opens and activates this document
     ''' </summary>

@@ -105,6 +105,7 @@ Partial Public Class frmMain
         Me.ssStatus.Text = ""
     End Sub
 
+#If OTHER_VERSION Then
     Private Sub miwLogging_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         ' Used to open logging window.
@@ -160,6 +161,7 @@ Partial Public Class frmMain
         Me.OpenScript()
 
     End Sub
+#End If
 
 #End Region
 

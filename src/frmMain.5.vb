@@ -82,7 +82,7 @@ Partial Public Class frmMain
                 stateRow = CType(SettingsData.dtStateSettings.Rows(0), dsSettings.dtStateSettingsRow)
                 windowNames = stateRow.strAppsToRestore.Split(";"c)
                 For Each windowName As String In windowNames
-                    'ReopenInstrument(windowName) TEMP-CORE
+                    ReopenInstrument(windowName)
                 Next
             End If
         Catch ex As Exception
