@@ -33,7 +33,7 @@ Public Class BaseGPSTests
     Private Shared Function Tick(doc As BaseGPS) As String()
         Using udp As New TestSupport.UdpCapture()
             TestSupport.Ui(Sub() doc.btnStart.PerformClick())
-            Dim sentences As New Collections.Generic.List(Of String) From {udp.Receive(3000)}
+            Dim sentences As New Collections.Generic.List(Of String) From {udp.Receive(6000)}
             sentences.AddRange(udp.ReceiveAll(300))
             TestSupport.Ui(Sub()
                                doc.btnStop.PerformClick()

@@ -17,6 +17,7 @@ Public Class CustomTests
         SettingsData.dtGeneralSettings(0).rbSaveAlways = always.ToString()
         SettingsData.dtGeneralSettings(0).rbSaveAsk = "False"
         doc.Close()
+        SettingsData.dtGeneralSettings(0).rbSaveAlways = "True"
     End Sub
 
     <Fact>

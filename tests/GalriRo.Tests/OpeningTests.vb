@@ -53,4 +53,57 @@ Public Class OpeningTests
            End Sub)
     End Sub
 
+    Private Shared Function WaitForForm(Of T As Form)() As T
+        For tries As Integer = 1 To 50
+            Threading.Thread.Sleep(100)
+            Dim found As T = Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault())
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub InstrumentButtonOpensANewInstrumentAsASelectedTabAndCancelOpensNothing()
+        Dim f As frmMain = MainForm()
+        f.BeginInvoke(New Action(Sub() f.btnRadar.PerformClick()))
+        Dim dlg As frmOpenInstrument = WaitForForm(Of frmOpenInstrument)()
+        Assert.NotNull(dlg)
+        Ui(Sub()
+               dlg.lvInstrumentsToOpen.Items("Radar").Selected = True
+               dlg.OK_Button.PerformClick()
+           End Sub)
+        ' The click goes on (the chosen document opens) once the dialog's modal loop has ended.
+        Dim doc As TD.SandDock.TabbedDocument = Nothing
+        For tries As Integer = 1 To 50
+            doc = Ui(Function() f.SandDockManager1.ActiveTabbedDocument)
+            If TypeOf doc Is BaseRadar Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.IsType(Of BaseRadar)(doc)
+        Dim id As String = Ui(Function() CStr(doc.Tag))
+        Assert.True(Ui(Function() CType(InstrumentsData, dsInstruments).dtRadar.Rows.Cast(Of DataRow)().Any(Function(r) CStr(r("ID")) = id)))
+
+        f.BeginInvoke(New Action(Sub() f.btnRadar.PerformClick()))
+        dlg = WaitForForm(Of frmOpenInstrument)()
+        Ui(Sub() dlg.Cancel_Button.PerformClick())
+        Assert.Same(doc, Ui(Function() f.SandDockManager1.ActiveTabbedDocument))
+        Ui(Sub() doc.Close())
+    End Sub
+
+    <Fact>
+    Public Sub SettingsCommandsAreDisabledWhileTheirDocumentIsOpen()
+        Dim f As frmMain = MainForm()
+        Ui(Sub()
+               f.CommunicationsSettingsToolStripMenuItem.PerformClick()
+               Dim comm As BaseCommSettings = CType(f.SandDockManager1.ActiveTabbedDocument, BaseCommSettings)
+               Assert.False(f.CommunicationsSettingsToolstripButton.Enabled)
+               f.GeneralSettingsToolstripButton.PerformClick()
+               Dim general As BaseGeneralSettings = CType(f.SandDockManager1.ActiveTabbedDocument, BaseGeneralSettings)
+               Assert.False(f.GeneralSettingsToolStripMenuItem.Enabled)
+               comm.Close()
+               general.Close()
+               Assert.True(f.CommunicationsSettingsToolStripMenuItem.Enabled AndAlso f.GeneralSettingsToolstripButton.Enabled)
+           End Sub)
+    End Sub
+
 End Class

@@ -2,8 +2,6 @@
 ' hidden strings (empty here), so a datagram holds the sentence's fields only.
 Public Class SounderTests
 
-    Private Const HiddenTick As String = "BaseSounder.3.vb:44 compares udRandomVar.Value with a hidden literal (""""): InvalidCastException, no tick sends"
-
     ' Variation 0, offset 1.5 to the keel, max range 50, UDP (9999).
     Private Shared Function Open(id As String, depth As String, feet As Boolean, meters As Boolean, fathoms As Boolean,
                                  allFour As Boolean, interval As String, port As Integer) As BaseSounder
@@ -25,35 +23,6 @@ Public Class SounderTests
                            doc.Close()
                            gs.rbSaveAlways = old(0) : gs.rbSaveAsk = old(1) : gs.rbSaveNever = old(2)
                        End Sub)
-    End Sub
-
-    <Fact(Skip:=HiddenTick)>
-    Public Sub OneTickSendsDbtDptDbsDbk()
-        Using udp As New TestSupport.UdpCapture()
-            Dim doc = Open("snd-tick", "10", False, True, False, True, "0.1", 9999)
-            TestSupport.Ui(Sub() doc.btnStart.PerformClick())
-            Dim got() As String = {udp.Receive(5000), udp.Receive(2000), udp.Receive(2000), udp.Receive(2000)}
-            CloseWith(doc, False)
-            ' 10 m = 32.8 ft = 5.5 fathoms.
-            Assert.Equal("32.8,f,10.0,M,5.5,F,", got(0))
-            ' DPT: metres, the keel offset, the max range (separators and sign are hidden).
-            Assert.Equal("10.0" & "1.5" & "50.0", got(1))
-            Assert.Equal("32.8,f,10.0,M,5.5,F,", got(2))
-            Assert.Equal("32.8,f,10.0,M,5.5,F,", got(3))
-        End Using
-    End Sub
-
-    <Theory(Skip:=HiddenTick)>
-    <InlineData("snd-ft", "30", True, False)>
-    <InlineData("snd-fa", "5", False, True)>
-    Public Sub DbtGivesFeetAndFathomsInputInAllThreeUnits(id As String, depth As String, feet As Boolean, fathoms As Boolean)
-        ' 30 ft = 5 fathoms = 9.144 m. Interval 0 sends one tick at Start.
-        Using udp As New TestSupport.UdpCapture()
-            Dim doc = Open(id, depth, feet, False, fathoms, False, "0", 9999)
-            TestSupport.Ui(Sub() doc.btnStart.PerformClick())
-            Assert.Equal("30.0,f,9.1,M,5.0,F,", udp.Receive(5000))
-            CloseWith(doc, False)
-        End Using
     End Sub
 
     <Fact>

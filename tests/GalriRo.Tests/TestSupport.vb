@@ -57,6 +57,8 @@ Friend Module TestSupport
                    Dim row As dsSettings.dtUDPsettingsRow = CType(modGlobals.SettingsData, dsSettings).dtUDPsettings(0)
                    row.tbIPaddress = "127.0.0.1"
                    row.tbRemotePort = CStr(port)
+                   ' Each sent line is echoed in the trace pane; a long pane slows Mono's text box down.
+                   MainForm().rtbTrace.Clear()
                End Sub)
         End Sub
 
