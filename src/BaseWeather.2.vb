@@ -59,7 +59,8 @@ Partial Public Class BaseWeather
 		cmbSelectedPort.SelectionStart = cmbSelectedPort.Text.Length
 		' The row whose ID is this document's Tag gives the port; 9999 (UDP) is the last entry.
 		For Each m As DataRow In modGlobals.InstrumentsData.dtWeather.Rows
-			If m("ID") = Me.Tag Then
+			' A new instrument's row has no values yet: the controls keep their defaults.
+			If m("ID") = Me.Tag AndAlso Not IsDBNull(m("cmbSelectedPort")) Then
 				cmbSelectedPort.SelectedIndex = Math.Min(CInt(m("cmbSelectedPort")), cmbSelectedPort.Items.Count - 1)
 				cmbSelectedPort.SelectionStart = cmbSelectedPort.Text.Length
 				Exit For

@@ -9,7 +9,7 @@ Partial Public Class BaseWeather
     ''' </summary>
     Private Sub ShowWeather()
         For Each dr As dsInstruments.dtWeatherRow In modGlobals.InstrumentsData.dtWeather.Rows
-            If dr.ID = Me.Tag Then
+            If dr.ID = Me.Tag AndAlso Not dr.IsudWindSpeedNull Then
                 udWindSpeed.Value = dr.udWindSpeed
                 optKnots.Checked = dr.optKnots
                 optMeters.Checked = dr.optMeters

@@ -106,4 +106,32 @@ Public Class OpeningTests
            End Sub)
     End Sub
 
+    ' A "(new)" row holds only its ID and caption; each document must open on it.
+    Private Shared Sub OpenOnNewRow(Of T As {TD.SandDock.UserTabbedDocument, New})(ByVal table As DataTable, ByVal id As String)
+        Ui(Sub()
+               Dim row As DataRow = table.NewRow()
+               row("ID") = id
+               row(If(table.Columns.Contains("Description"), "Description", "tbTag")) = id
+               table.Rows.Add(row)
+               MainForm().OpenInstrumentDocument(Of T)(id, id)
+           End Sub)
+        Ui(Sub()
+               Dim doc As TD.SandDock.TabbedDocument = MainForm().SandDockManager1.ActiveTabbedDocument
+               Assert.Equal(id, CStr(doc.Tag))
+               doc.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryInstrumentOpensOnANewRow()
+        Dim store As dsInstruments = CType(InstrumentsData, dsInstruments)
+        OpenOnNewRow(Of BaseGPS)(store.dtGPS, "GPSnew")
+        OpenOnNewRow(Of BaseWeather)(store.dtWeather, "MWVnew")
+        OpenOnNewRow(Of BaseHeading)(store.dtHeading, "HDGnew")
+        OpenOnNewRow(Of BaseRadar)(store.dtRadar, "RADnew")
+        OpenOnNewRow(Of BaseSounder)(store.dtSounder, "SNDnew")
+        OpenOnNewRow(Of BaseVelocity)(store.dtVelocity, "VBWnew")
+        OpenOnNewRow(Of BaseCustom)(store.dtCustom, "CUSnew")
+    End Sub
+
 End Class
