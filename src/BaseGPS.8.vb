@@ -50,7 +50,7 @@ Partial Public Class BaseGPS
         fields(2) = MidText(Me.DegreesInputBox1.Text, 5, decimals + 3)
         fields(3) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
         fields(4) = MidText(Me.DegreesInputBox1.Text, 15, 1)
-        latitude = AFhd2vQBoctorBsPrsE(fields)
+        latitude = BaseRadar.ConcatStrings(fields)
 
         fields = New String(4) {}
         fields(0) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
@@ -61,7 +61,7 @@ Partial Public Class BaseGPS
         fields(2) = MidText(Me.DegreesInputBox2.Text, 6, decimals + 3)
         fields(3) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
         fields(4) = MidText(Me.DegreesInputBox2.Text, 16, 1)
-        longitude = AFhd2vQBoctorBsPrsE(fields)
+        longitude = BaseRadar.ConcatStrings(fields)
 
         ' These are checked in this order, so the last option that is true decides mode. If
         ' none is true, the starting value stays.
@@ -83,8 +83,8 @@ Partial Public Class BaseGPS
             fields(3) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             ' The same value and the same format 13006 appear in several sentences. Keep them
             ' matched if one is changed.
-            fields(4) = UBtBuXQHREFLHMw1VIA(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006))
-            sentence = AFhd2vQBoctorBsPrsE(fields)
+            fields(4) = BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006))
+            sentence = BaseRadar.ConcatStrings(fields)
             sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), MidText(mDTas4gyBcyPBuDVVHR().Millisecond.ToString(), 1, 2))
             ' When this flag is set, each sentence uses its own selection. Otherwise every
             ' sentence takes the common cmbStatus value. The test passes when the
@@ -106,8 +106,8 @@ Partial Public Class BaseGPS
         If Me.chkRMC.Checked Then
             ' The value is read again here rather than shared. Each sentence gets its own
             ' reading, taken when its block runs.
-            timeText = UBtBuXQHREFLHMw1VIA(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
-            sentence = qe3H8HQ59mTw0LwXkFr(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13052), UBtBuXQHREFLHMw1VIA(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            timeText = BaseRadar.FormatValue(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
+            sentence = qe3H8HQ59mTw0LwXkFr(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13052), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
                 selection2 = Me.cmbRMCmode.Text
                 If DabcvYlPrfHxbSb2fRw(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse DabcvYlPrfHxbSb2fRw(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
@@ -129,19 +129,19 @@ Partial Public Class BaseGPS
                 ' Every formatted number passes through the same substitution of one constant
                 ' for another. Keep it on any new numeric field so that all fields share one
                 ' form.
-                sentence = Ol3q0U9otXpgLhj8piT(sentence, cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+                sentence = Ol3q0U9otXpgLhj8piT(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             Else
-                sentence = Ol3q0U9otXpgLhj8piT(sentence, cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+                sentence = Ol3q0U9otXpgLhj8piT(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             End If
-            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(FmfWXI6HsytrXPqA5BP(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), BaseRadar.ReplaceText(BaseRadar.FormatValue(FmfWXI6HsytrXPqA5BP(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             fields = New String(5) {}
             fields(0) = sentence
             fields(1) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(2) = UBtBuXQHREFLHMw1VIA(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13118))
+            fields(2) = BaseRadar.FormatValue(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13118))
             fields(3) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(4) = cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(FmfWXI6HsytrXPqA5BP(Me.tbMagVar.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
+            fields(4) = BaseRadar.ReplaceText(BaseRadar.FormatValue(FmfWXI6HsytrXPqA5BP(Me.tbMagVar.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
             fields(5) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            sentence = AFhd2vQBoctorBsPrsE(fields)
+            sentence = BaseRadar.ConcatStrings(fields)
             ' The lblEW value is appended directly, with no separator added
             ' before it here.
             sentence = Ol3q0U9otXpgLhj8piT(sentence, Me.lblEW.Text)
@@ -154,8 +154,8 @@ Partial Public Class BaseGPS
         End If
 
         If Me.chkVTG.Checked Then
-            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13134), cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(FmfWXI6HsytrXPqA5BP(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
-            value = FmfWXI6HsytrXPqA5BP(cgSPSFQ4VJEeyMY81Yv(Me.tbMagVar.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13134), BaseRadar.ReplaceText(BaseRadar.FormatValue(FmfWXI6HsytrXPqA5BP(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
+            value = FmfWXI6HsytrXPqA5BP(BaseRadar.ReplaceText(Me.tbMagVar.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             ' The sign comes from the same lblEW value that the previous block
             ' appends to its sentence. Both sentences therefore change together when that
             ' control changes.
@@ -174,19 +174,19 @@ Partial Public Class BaseGPS
             If value < 0 Then
                 value += 360
             End If
-            sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162))
             ' In both branches the first speed field gets the value divided by 1.852 and the
             ' second gets the value multiplied by 1.852. The flag only says which of the two
             ' units the entered speed is already in. 1.852 is the number of kilometres in a
             ' nautical mile, so 10 knots pairs with 18.52 km/h.
             If NCLiQO9TORO181bmK8i(MySettings.rbKilometers) Then
-                sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
+                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
                 value = F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text) * 1.852
-                sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
+                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
             Else
                 value = F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text) / 1.852
-                sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
-                sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
+                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
+                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
             End If
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
                 sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbVTGmode.Text)
@@ -195,9 +195,9 @@ Partial Public Class BaseGPS
         End If
 
         If Me.chkZDA.Checked Then
-            timeText2 = UBtBuXQHREFLHMw1VIA(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
-            sentence = qe3H8HQ59mTw0LwXkFr(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13190), UBtBuXQHREFLHMw1VIA(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, UBtBuXQHREFLHMw1VIA(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13208)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            timeText2 = BaseRadar.FormatValue(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
+            sentence = qe3H8HQ59mTw0LwXkFr(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13190), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.FormatValue(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13208)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             wholePart = Q7c15lQ3LxMCwIO0itj(T0LOxwQEJa2HsV7dEUe(Me.udUTCOffset.Value))
             ' Only the first decimal digit of the remainder survives the multiply by 10. Its
             ' sign is dropped next, because the whole part already carries it. Multiplying by
@@ -218,27 +218,27 @@ Partial Public Class BaseGPS
                 ' block reads mode.
                 mode = Me.cmbGGAmode.Text
             End If
-            timeText3 = UBtBuXQHREFLHMw1VIA(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
-            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13232), UBtBuXQHREFLHMw1VIA(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText3)
+            timeText3 = BaseRadar.FormatValue(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
+            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13232), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText3)
             fields = New String(4) {}
             fields(0) = sentence
             fields(1) = latitude
             fields(2) = longitude
             fields(3) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             fields(4) = mode
-            sentence = AFhd2vQBoctorBsPrsE(fields)
+            sentence = BaseRadar.ConcatStrings(fields)
             fields = New String(9) {}
             fields(0) = sentence
             fields(1) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(2) = UBtBuXQHREFLHMw1VIA(Me.tbSats.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13250))
+            fields(2) = BaseRadar.FormatValue(Me.tbSats.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13250))
             fields(3) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(4) = cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(Me.tbHdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13258)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
+            fields(4) = BaseRadar.ReplaceText(BaseRadar.FormatValue(Me.tbHdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13258)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
             fields(5) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             fields(6) = StringToString(Me.tbAltitude.Text)
             fields(7) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162)
-            fields(8) = cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(Me.tbHeight.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13270)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
+            fields(8) = BaseRadar.ReplaceText(BaseRadar.FormatValue(Me.tbHeight.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13270)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
             fields(9) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162)
-            sentence = AFhd2vQBoctorBsPrsE(fields)
+            sentence = BaseRadar.ConcatStrings(fields)
             ' optFix1 is the same option that sets mode at the top. Here it also
             ' decides whether two values from MySettings, or only the single constant, end the
             ' sentence.
@@ -303,12 +303,12 @@ Partial Public Class BaseGPS
             Next
             fields = New String(5) {}
             fields(0) = sentence
-            fields(1) = cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(Me.tbPdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(12452)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
+            fields(1) = BaseRadar.ReplaceText(BaseRadar.FormatValue(Me.tbPdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(12452)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
             fields(2) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(3) = cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(Me.tbHdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(12452)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
+            fields(3) = BaseRadar.ReplaceText(BaseRadar.FormatValue(Me.tbHdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(12452)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
             fields(4) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(5) = cgSPSFQ4VJEeyMY81Yv(UBtBuXQHREFLHMw1VIA(Me.tbVdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(12452)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
-            sentence = AFhd2vQBoctorBsPrsE(fields)
+            fields(5) = BaseRadar.ReplaceText(BaseRadar.FormatValue(Me.tbVdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(12452)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
+            sentence = BaseRadar.ConcatStrings(fields)
             NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
         End If
 
@@ -341,7 +341,7 @@ Partial Public Class BaseGPS
             Else
                 sentence = cYGLXZl5uVi00n89GsA(sentence, Me.cmbStatus.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             End If
-            sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             ' The text of tbSteer must equal the constant exactly for the first
             ' choice. Any other text, including empty, picks the second.
             sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, J4JdCqHtTY6npU6TPCE(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
@@ -358,20 +358,20 @@ Partial Public Class BaseGPS
             fields(2) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             fields(3) = kXbZFIhQsI.QBS11X1JsR
             fields(4) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            sentence = AFhd2vQBoctorBsPrsE(fields)
+            sentence = BaseRadar.ConcatStrings(fields)
             fields = New String(4) {}
             fields(0) = sentence
             fields(1) = MidText(kXbZFIhQsI.DcL1nL9f3q, 1, 9)
             fields(2) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             fields(3) = kXbZFIhQsI.uVG1DFB9qW
             fields(4) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            sentence = AFhd2vQBoctorBsPrsE(fields)
-            sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = BaseRadar.ConcatStrings(fields)
+            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             sentence = cYGLXZl5uVi00n89GsA(sentence, Me.tbBearing.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(Me.tbVelocity.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbVelocity.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             ' Values below 0.5 pick the first constant. Exactly 0.5 and anything above picks
             ' the second.
-            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(sentence, J4JdCqHtTY6npU6TPCE(FmfWXI6HsytrXPqA5BP(cgSPSFQ4VJEeyMY81Yv(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)) < 0.5, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))))
+            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(sentence, J4JdCqHtTY6npU6TPCE(FmfWXI6HsytrXPqA5BP(BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)) < 0.5, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))))
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
                 sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbRMBmode.Text)
             End If
@@ -392,7 +392,7 @@ Partial Public Class BaseGPS
             End If
             ' This constant is appended whatever the choice above it was.
             sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, cgSPSFQ4VJEeyMY81Yv(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, J4JdCqHtTY6npU6TPCE(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
             sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(7222))
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then

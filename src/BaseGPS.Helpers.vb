@@ -1,6 +1,6 @@
 ''' <summary>
-''' The runtime helpers of animateLogTimer_Tick that have no twin in CallHelpers or
-''' FwREUtTVsZbfTKCdyF, one line each.
+''' The runtime helpers of animateLogTimer_Tick that have no twin in CallHelpers,
+''' FwREUtTVsZbfTKCdyF or BaseRadar.7.vb, one line each.
 ''' </summary>
 Partial Public Class BaseGPS
     Inherits TD.SandDock.UserTabbedDocument
@@ -23,18 +23,6 @@ Partial Public Class BaseGPS
             Return CType(CType(modGlobals.SettingsData, dsSettings).dtGeneralSettings.Rows(0), dsSettings.dtGeneralSettingsRow)
         End Get
     End Property
-
-    Private Shared Function AFhd2vQBoctorBsPrsE(ByVal e As Object) As Object
-        Return String.Concat(DirectCast(e, String()))
-    End Function
-
-    Private Shared Function UBtBuXQHREFLHMw1VIA(ByVal e As Object, ByVal o As Object) As Object
-        Return Format(e, DirectCast(o, String))
-    End Function
-
-    Private Shared Function cgSPSFQ4VJEeyMY81Yv(ByVal e As Object, ByVal o As Object, ByVal t As Object, ByVal u As Integer, ByVal v As Integer, ByVal w As CompareMethod) As Object
-        Return Replace(DirectCast(e, String), DirectCast(o, String), DirectCast(t, String), u, v, w)
-    End Function
 
     Private Shared Function qe3H8HQ59mTw0LwXkFr(ByVal e As Object, ByVal o As Object, ByVal t As Object, ByVal u As Object) As Object
         Return DirectCast(e, String) & DirectCast(o, String) & DirectCast(t, String) & DirectCast(u, String)
