@@ -13,6 +13,7 @@ Partial Public Class frmMain
 
         If splash.showLicForm Then
             splash.lblWait.Visible = False
+            splash.pnlLicense.Visible = True
             splash.Button2.Visible = True
         Else
             splash.Close()

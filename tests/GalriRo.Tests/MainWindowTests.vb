@@ -19,12 +19,39 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub LicenceCheckRefusesAMadeUpKeyAndTheProgramStaysUnregistered()
+    Public Sub SplashShowsTheLicencePanelRefusesEmptyAndMadeUpKeysAndContinueClosesIt()
         Dim f As frmMain = MainForm()
-        Assert.False(MainModule.ValidateText("Jane Doe", "0A1B2C3D4E", "ABCD-EFGH-1234"))
+        Dim splash As frmSplash = Ui(Function() Application.OpenForms.OfType(Of frmSplash)().Single())
+        Ui(Sub() Assert.True(splash.pnlLicense.Visible AndAlso splash.Button2.Visible))
+        For Each key As String In {"", "ABCD-EFGH-1234"}
+            Ui(Sub()
+                   splash.tbLicName.Text = "Jane Doe"
+                   splash.tbLicNum.Text = "0A1B2C3D4E"
+                   splash.tbLicKey.Text = key
+               End Sub)
+            f.BeginInvoke(New Action(Sub() splash.Button1.PerformClick()))
+            Dim message As Form = Nothing
+            For tries As Integer = 1 To 50
+                Threading.Thread.Sleep(100)
+                message = Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal))
+                If message IsNot Nothing Then Exit For
+            Next
+            Assert.NotNull(message)
+            Assert.Contains("Please enter your license information.", Ui(Function() MessageText(message)))
+            Ui(Sub() message.Close())
+            Ui(Sub() Assert.True(splash.Visible))
+        Next
         Assert.False(MainModule.level1())
         Assert.EndsWith(MainModule.UnregisteredText, Ui(Function() f.Text))
+        Ui(Sub() splash.Button2.PerformClick())
+        Ui(Sub() Assert.Empty(Application.OpenForms.OfType(Of frmSplash)()))
     End Sub
+
+    ''' <summary>The strings a message box holds (its text is kept in a private field).</summary>
+    Private Shared Function MessageText(ByVal message As Form) As String
+        Return String.Join("|", message.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(message))))
+    End Function
 
     <Fact>
     Public Sub TracePaneClearsAndAFrozenPaneTakesNoLine()
@@ -44,21 +71,39 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub StopAllStopsARunningDocumentsTimer()
+    Public Sub StartAllAndStopAllReachEveryDocumentWhicheverTabShows()
         Dim f As frmMain = MainForm()
         Registered()
-        Dim doc As BaseHeading = Ui(Function()
-                                       InstrumentsData.dtHeading.AdddtHeadingRow("HDGall", "HDGall", "90", "0", "0", True, False, True, False,
-                                           False, False, True, False, "", True, True, True, "60", 9999, False, False, False)
-                                       Return f.OpenInstrumentDocument(Of BaseHeading)("HDGall", "HDGall")
-                                   End Function)
-        Ui(Sub()
-               f.btnStartAll.PerformClick()
-               Assert.True(doc.timerHeading.Enabled)
-               f.btnStopAll.PerformClick()
-               Assert.False(doc.timerHeading.Enabled)
-               doc.Close()
-           End Sub)
+        Using udp As New UdpCapture()
+            Dim docs As Control() = Ui(Function()
+                                        InstrumentsData.dtRadar.AdddtRadarRow("RadarAll", "Radar all", "7", "BUOY", False,
+                                            "48° 07.03800' N", "011° 31.00000' E", 2, 0, Now.ToString(), "0", "1.5", "6",
+                                            "45.5", 0, "270", 1, "3.25", "12.5", True, False, False, "", True, True, "1", 9999, False)
+                                        InstrumentsData.dtWeather.AdddtWeatherRow("WindAll", "Wind all", "12", True, False, False, "0", "45", False, True,
+                                            "0", "15", True, False, False, "", False, True, False, False, False, "1", 9999, False)
+                                        Return New Control() {f.OpenInstrumentDocument(Of BaseRadar)("RadarAll", "Radar all"),
+                                                           f.OpenInstrumentDocument(Of BaseWeather)("WindAll", "Wind all")}
+                                    End Function)
+            Dim radar As BaseRadar = CType(docs(0), BaseRadar)
+            Dim weather As BaseWeather = CType(docs(1), BaseWeather)
+            Ui(Sub()
+                   Assert.False(radar.btnStart.CanSelect)
+                   f.btnStartAll.PerformClick()
+                   Assert.True(radar.timerRadar.Enabled AndAlso weather.timerWeather.Enabled)
+               End Sub)
+            Threading.Thread.Sleep(1600)
+            Ui(Sub()
+                   f.btnStopAll.PerformClick()
+                   Assert.False(radar.timerRadar.Enabled OrElse weather.timerWeather.Enabled)
+               End Sub)
+            Dim sent As List(Of String) = udp.ReceiveAll(500)
+            Ui(Sub()
+                   radar.Close()
+                   weather.Close()
+               End Sub)
+            Assert.Contains(sent, Function(s) s.StartsWith("7%"))
+            Assert.Contains(sent, Function(s) s.StartsWith("[13508]"))
+        End Using
     End Sub
 
     <Fact>
