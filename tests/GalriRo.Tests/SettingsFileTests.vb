@@ -59,6 +59,15 @@ Public Class SettingsFileTests
                      Assert.Equal(1, Store.dtStateSettings.Count)
                      Assert.Equal(0, Store.dtCommSettings.Count)
 
+                     ' The general settings document, opened on the first-run row and saved unchanged,
+                     ' gives the same row: every column it writes, and a document reads, holds a value.
+                     Dim firstRun As Object() = Store.dtGeneralSettings(0).ItemArray
+                     Dim general As New BaseGeneralSettings With {.Manager = MainForm().SandDockManager1}
+                     general.Open()
+                     general.btnSaveSettings.PerformClick()
+                     general.Close()
+                     Assert.Equal(firstRun, Store.dtGeneralSettings(0).ItemArray)
+
                      IO.File.WriteAllText(IO.Path.Combine(modGlobals.AppDataFolder.FullName, "appsettings.xml"), "not < xml")
                      Store.dtUDPsettings(0).tbIPaddress = "127.0.0.1"
                      MainModule.LoadSettings()
