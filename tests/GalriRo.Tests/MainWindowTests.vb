@@ -30,12 +30,7 @@ Public Class MainWindowTests
                    splash.tbLicKey.Text = key
                End Sub)
             f.BeginInvoke(New Action(Sub() splash.Button1.PerformClick()))
-            Dim message As Form = Nothing
-            For tries As Integer = 1 To 50
-                Threading.Thread.Sleep(100)
-                message = Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Modal))
-                If message IsNot Nothing Then Exit For
-            Next
+            Dim message As Form = WaitForForm(Of Form)(Function(x) x.Modal)
             Assert.NotNull(message)
             Assert.Contains("Please enter your license information.", Ui(Function() MessageText(message)))
             Ui(Sub() message.Close())
@@ -75,17 +70,12 @@ Public Class MainWindowTests
         Dim f As frmMain = MainForm()
         Registered()
         Using udp As New UdpCapture()
-            Dim docs As Control() = Ui(Function()
-                                        InstrumentsData.dtRadar.AdddtRadarRow("RadarAll", "Radar all", "7", "BUOY", False,
-                                            "48° 07.03800' N", "011° 31.00000' E", 2, 0, Now.ToString(), "0", "1.5", "6",
-                                            "45.5", 0, "270", 1, "3.25", "12.5", True, False, False, "", True, True, "1", 9999, False)
-                                        InstrumentsData.dtWeather.AdddtWeatherRow("WindAll", "Wind all", "12", True, False, False, "0", "45", False, True,
-                                            "0", "15", True, False, False, "", False, True, False, False, False, "1", 9999, False)
-                                        Return New Control() {f.OpenInstrumentDocument(Of BaseRadar)("RadarAll", "Radar all"),
-                                                           f.OpenInstrumentDocument(Of BaseWeather)("WindAll", "Wind all")}
-                                    End Function)
-            Dim radar As BaseRadar = CType(docs(0), BaseRadar)
-            Dim weather As BaseWeather = CType(docs(1), BaseWeather)
+            Dim radar As BaseRadar = RadarTests.OpenRadar("RadarAll", interval:="1")
+            Dim weather As BaseWeather = Ui(Function()
+                                                InstrumentsData.dtWeather.AdddtWeatherRow("WindAll", "Wind all", "12", True, False, False, "0", "45", False, True,
+                                                    "0", "15", True, False, False, "", False, True, False, False, False, "1", 9999, False)
+                                                Return f.OpenInstrumentDocument(Of BaseWeather)("WindAll", "Wind all")
+                                            End Function)
             Ui(Sub()
                    Assert.False(radar.btnStart.CanSelect)
                    f.btnStartAll.PerformClick()

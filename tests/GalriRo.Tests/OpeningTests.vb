@@ -38,12 +38,7 @@ Public Class OpeningTests
 
         ' OK with nothing selected shows its message (a modal box) and leaves the dialog open.
         f.BeginInvoke(New Action(Sub() dlg.OK_Button.PerformClick()))
-        Dim message As Form = Nothing
-        For tries As Integer = 1 To 50
-            Threading.Thread.Sleep(100)
-            message = Ui(Function() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x IsNot dlg AndAlso x IsNot f AndAlso x.Modal))
-            If message IsNot Nothing Then Exit For
-        Next
+        Dim message As Form = WaitForForm(Of Form)(Function(x) x IsNot dlg AndAlso x IsNot f AndAlso x.Modal)
         Assert.NotNull(message)
         Ui(Sub() message.Close())
         Ui(Sub()
@@ -52,15 +47,6 @@ Public Class OpeningTests
                dlg.Close()
            End Sub)
     End Sub
-
-    Private Shared Function WaitForForm(Of T As Form)() As T
-        For tries As Integer = 1 To 50
-            Threading.Thread.Sleep(100)
-            Dim found As T = Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault())
-            If found IsNot Nothing Then Return found
-        Next
-        Return Nothing
-    End Function
 
     <Fact>
     Public Sub InstrumentButtonOpensANewInstrumentAsASelectedTabAndCancelOpensNothing()

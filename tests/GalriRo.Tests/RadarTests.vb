@@ -4,11 +4,11 @@ Imports System.Text.RegularExpressions
 ' sentence names are hidden strings (empty here), so the sentences start at the target number.
 Public Class RadarTests
 
-    Private Shared Function OpenRadar(id As String, Optional port As Integer = 9999) As BaseRadar
+    Friend Shared Function OpenRadar(id As String, Optional port As Integer = 9999, Optional interval As String = "0") As BaseRadar
         Return TestSupport.Ui(Function()
                                   modGlobals.InstrumentsData.dtRadar.AdddtRadarRow(id, "Radar test", "7", "BUOY", False,
                                       "48° 07.03800' N", "011° 31.00000' E", 2, 0, Now.ToString(), "0", "1.5", "6",
-                                      "45.5", 0, "270", 1, "3.25", "12.5", True, False, False, "", True, True, "0", port, False)
+                                      "45.5", 0, "270", 1, "3.25", "12.5", True, False, False, "", True, True, interval, port, False)
                                   Return MainForm().OpenInstrumentDocument(Of BaseRadar)(id, "Radar test")
                               End Function)
     End Function

@@ -39,6 +39,16 @@ Friend Module TestSupport
         Return CType(MainForm().Invoke(func), T)
     End Function
 
+    ''' <summary>The first open form of type T (that matches, where a match is given), waiting up to 5 s; else Nothing.</summary>
+    Friend Function WaitForForm(Of T As Form)(Optional ByVal match As Func(Of T, Boolean) = Nothing) As T
+        For tries As Integer = 1 To 50
+            Threading.Thread.Sleep(100)
+            Dim found As T = Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) match Is Nothing OrElse match(x)))
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
     ''' <summary>The test itself sets the licence check's registered state.</summary>
     Friend Sub Registered(Optional ByVal value As Boolean = True)
         Ui(Sub() MainModule.LevelChecked = value)
