@@ -28,7 +28,7 @@ Partial Class BaseCommSettings
                     newPort.StopBits = CType(CInt(comm.Cells("StopBits").Value), System.IO.Ports.StopBits)
 #If OTHER_VERSION Then
                     ' The Mode column belongs to another version; dtCommSettings has none.
-                    If Not comm.Cells("Mode") Is DBNull.Value Then
+                    If Not comm.Cells("Mode").Value Is DBNull.Value Then
                         ' The table row is picked by grid row index, so grid and table rows must
                         ' stay in the same order.
                         Globals.CommDrivers.CommSettingsTable.Rows(comm.Index)("Mode") = CStr(comm.Cells("Mode").Value)
