@@ -161,7 +161,8 @@ Partial Public Class BaseCustom
         Dim child As TreeNode
         Dim parts As String()
 
-        For Each child In node.Nodes
+        For i As Integer = node.Nodes.Count - 1 To 0 Step -1
+            child = node.Nodes(i)
             parts = child.Text.Split(" "c)
             ' Matches on the first space-separated word of the node text.
             If parts(0) = Me.Text Then

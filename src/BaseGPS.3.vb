@@ -139,6 +139,7 @@ Partial Public Class BaseGPS
                     Me.txtEastingCoordinate.Text = dtInstrument.GPSEastCoordinate
                     Me.txtNorthingOffset.Text = dtInstrument.GPSNorthOffset
                     Me.txtEastingOffset.Text = dtInstrument.GPSEastOffset
+                    Me.chkChecksum.Checked = dtInstrument.GPSCheckSum
                     Me.cboConfidenceLevel.SelectedIndex = CInt(dtInstrument.GPSConfidenceLevel)
                     Me.cboStdDevHorizontal.Text = dtInstrument.GPSHRMS
                     Me.cboStdDevVertical.Text = dtInstrument.GPSVRMS
@@ -175,7 +176,8 @@ Partial Public Class BaseGPS
     ''' </summary>
     Private Sub FindAntennaTree(ByVal e As TreeNode)
         Dim xx As TreeNode, strNode() As String
-        For Each xx In e.Nodes
+        For i As Integer = e.Nodes.Count - 1 To 0 Step -1
+            xx = e.Nodes(i)
             strNode = xx.Text.Split(" "c)
             If strNode(0) = Me.Alias Then
                 xx.Remove()

@@ -170,7 +170,8 @@ Partial Public Class BaseVelocity
     Private Sub AddNodeTo(ByVal e As System.Windows.Forms.TreeNode)
         Dim oRw As TreeNode
         Dim Instrument() As String
-        For Each oRw In e.Nodes
+        For i As Integer = e.Nodes.Count - 1 To 0 Step -1
+            oRw = e.Nodes(i)
             Instrument = oRw.ToString.Split(" "c)
             If Instrument(0) = Me.SerialNumber Then
                 oRw.Remove()
