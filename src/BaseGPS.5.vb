@@ -101,7 +101,7 @@ Partial Public Class BaseGPS
                     If queryList.Count >= 2 Then
                         counter = 0
                         temp1 = CStr(queryList(counter))
-                        If Mid(temp1, 1, 6) = "@GCN " Then
+                        If Mid(temp1, 1, 5) = "@GCN " Then
                             tmpPos = GetConvertedData(temp1)
 
                             ' Latitude degrees take two characters and longitude degrees take
@@ -120,7 +120,7 @@ Partial Public Class BaseGPS
 
                             counter = counter + 1
                             temp2 = CStr(queryList(counter))
-                            If Mid(temp2, 1, 6) = "@GCN " Then
+                            If Mid(temp2, 1, 5) = "@GCN " Then
                                 frmMain.lblPosFile.Text = txtPosFile.Text
                                 tmpPos = GetConvertedData(temp2)
 
