@@ -95,7 +95,7 @@ Partial Public Class BaseGPS
 
                     cdTemp2 = New CourseAndDistance(drTemp.myPosition, AveragePos)
 
-                    decAverageSpeed = cdTemp2.Distance / (intLoop * decMinutes / 60)
+                    decAverageSpeed = cdTemp2.Distance / (intLoop * CDec(((intMinutes - 1) Mod 60) + 1) / 60)
                     decAverageCourse = cdTemp2.Course
 
                     ' A negative distance runs the offset back along the course.
