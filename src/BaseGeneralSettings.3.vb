@@ -18,8 +18,8 @@ Partial Public Class BaseGeneralSettings
         ' This default is set before the Try, so it holds when the table is empty or loading
         ' fails.
         Me.nudInterval.Value = 10
-        ' Any failure ends loading silently. Controls set before the failing line keep the loaded
-        ' values, and the rest keep their defaults.
+        ' Any failure ends loading and shows its message. Controls set before the failing line keep
+        ' the loaded values, and the rest keep their defaults.
         Try
             If DataModule.Settings.dtGeneralSettings.Rows.Count > 0 Then
                 ' Only the first row is read. Any further rows are ignored.
@@ -92,6 +92,7 @@ Partial Public Class BaseGeneralSettings
                 End If
             End If
         Catch ex As System.Exception
+            MessageBox.Show("" & ex.Message & "")
         End Try
     End Sub
 
@@ -116,7 +117,7 @@ Partial Public Class BaseGeneralSettings
                 Directory.CreateDirectory(Path.GetDirectoryName(Me.txtLogFile.Text))
             End If
             If Not File.Exists(Me.txtLogFile.Text) Then
-                File.Create(Me.txtLogFile.Text)
+                File.Create(Me.txtLogFile.Text).Close()
             End If
         Catch ex As System.Exception
             MessageBox.Show("" & ex.Message & "")
