@@ -27,7 +27,7 @@ Partial Public Class BaseHeading
         While dockIndex < dockControls.Length
             dockControl = dockControls(dockIndex)
             If dockControl.DockSituation = TD.SandDock.DockSituation.Document Then
-                If Mid(dockControl.Text, 1, 3) = "DS" Then
+                If Mid(dockControl.Text, 1, 2) = "DS" Then
                     Me.ParentInstrument.InstrumentHeading.Add(dockControl.Text)
                     ' Runs on every match, so after the loop the active heading is the first
                     ' listed title; if nothing matches it keeps its previous value.
