@@ -222,9 +222,9 @@ Partial Public Class BaseRadar
         Dim myTreeLine() As String
 
         For Each someTreeNode As TreeNode In rootNode.Nodes
-            ' CStr(Nothing) yields an empty string, so a missing Tag still splits into one element
-            ' and index 0 exists.
-            myTreeLine = CStr(someTreeNode.Tag).Split(" "c)
+            ' CStr(Nothing) yields Nothing, so appending an empty string makes a missing Tag still
+            ' split into one element and index 0 exists.
+            myTreeLine = (CStr(someTreeNode.Tag) & "").Split(" "c)
             If myTreeLine(0) = Me.RadarNumber Then
                 someTreeNode.Expand()
             End If
