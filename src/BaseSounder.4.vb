@@ -62,7 +62,9 @@ Partial Public Class BaseSounder
         ' Recursive function to navigate tree and remove nodes of the given sentence type
         Dim node As TreeNode
         Dim re As String = ""
-        For Each node In nodes
+        Dim nodeList(nodes.Count - 1) As TreeNode
+        nodes.CopyTo(nodeList, 0)
+        For Each node In nodeList
             re = s(1)
             If (node.Name = re) Then
                 node.Remove()
@@ -82,6 +84,8 @@ Partial Public Class BaseSounder
     End Sub
 
 
+    Private bDbsNodeFound As Boolean
+
     ''' <summary>
     ''' Walks the tree depth first and stops at the first node whose text starts with "DBS".
     ''' </summary>
@@ -91,6 +95,7 @@ Partial Public Class BaseSounder
         Dim strDebug As String
         Dim sChar As String
         ' Recursive function to navigate tree and find selected nodes
+        bDbsNodeFound = False
         For Each node In nodes
             strSend = node.Text
             strDebug = ""
@@ -111,9 +116,11 @@ Partial Public Class BaseSounder
             Dim sAge() As String = strDebug.Split(" ")
             If sAge(0) <> "DBS" Then
                 CheckNodes(node.Nodes())
+                If bDbsNodeFound Then Exit Sub
             Else
                 Dim e As Object
                 SelectNode(e)
+                bDbsNodeFound = True
                 Exit Sub
             End If
         Next
@@ -148,10 +155,10 @@ Partial Public Class BaseSounder
         If UDP_OutBuf Is Nothing Then
             ReDim UDP_OutBuf(500)
         End If
-        ' Grows the buffer by 500 once the write pointer reaches 500, keeping the bytes already
+        ' Grows the buffer once the sentence would run past its end, keeping the bytes already
         ' queued.
-        If UDP_OutPtr >= 500 Then
-            ReDim Preserve UDP_OutBuf(UDP_OutPtr + 500)
+        If UDP_OutPtr + sValue.Length + 5 > UBound(UDP_OutBuf) Then
+            ReDim Preserve UDP_OutBuf(UDP_OutPtr + sValue.Length + 500)
         End If
         Array.Copy(Buf, 0, UDP_OutBuf, 2, Buf.Length)
         ' 36 is '$'.
