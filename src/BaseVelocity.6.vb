@@ -34,8 +34,8 @@ Partial Public Class BaseVelocity
         ' ArgumentOutOfRangeException.
         Me.udWaterSpeedLong.Value = CDec(actualSpeed)
 
-        ' DateDiff with seconds yields whole seconds only, so a gap under one second gives 0.
-        Dim elapseTimeInSeconds As Double = DateDiff(DateInterval.Second, Me.dHiLMOKcK9, Now)
+        ' Elapsed time keeps fractions of a second.
+        Dim elapseTimeInSeconds As Double = (Now - Me.dHiLMOKcK9).TotalSeconds
         ' The timestamp is replaced even when no distance is added below.
         Me.dHiLMOKcK9 = Now
 

@@ -60,13 +60,16 @@ Public Class VelocityTests
     End Sub
 
     <Fact>
-    Public Sub OneTickAddsSpeedTimesIntervalToTripAndTotal()
+    Public Sub OneTickAddsSpeedTimesElapsedTimeToTripAndTotal()
         TestSupport.Registered()
-        ' 360 kn over the one-second interval run 0.1 miles: trip 0 -> 0.1, total 100 -> 100.1.
+        ' 360 kn run 0.1 miles a second, counted from Start to the tick: the one-second interval
+        ' and the fraction of a second past it, at most the time the whole run took.
         Dim doc = Open("vel-vlw", 360, True, False, True)
+        Dim clock = Diagnostics.Stopwatch.StartNew()
         Dim sent = OneTick(doc)
-        Assert.Equal(0.1D, Math.Round(TestSupport.Ui(Function() doc.udTrip.Value), 4))
-        Assert.Equal(100.1D, Math.Round(TestSupport.Ui(Function() doc.udTotal.Value), 4))
+        Dim trip = TestSupport.Ui(Function() doc.udTrip.Value)
+        Assert.InRange(trip, 0.1000001D, CDec(clock.Elapsed.TotalSeconds / 10))
+        Assert.Equal(100D, Math.Round(TestSupport.Ui(Function() doc.udTotal.Value) - trip, 6))
         ' VLW's distances are written with hidden format 19254, which holds no digit placeholder.
         Assert.Equal("[13508][19242][19254][13172][19254][19278]", sent(1))
     End Sub
