@@ -1650,6 +1650,9 @@ Partial Public Class BaseWeather
         '
         'tabcontrolSettings
         '
+        Me.tabcontrolSettings.Controls.Add(Me.theBaseSettingsTab)
+        Me.tabcontrolSettings.Controls.Add(Me.tpSpeech)
+        Me.tabcontrolSettings.Controls.Add(Me.tpScheduled)
         Me.tabcontrolSettings.Alignment = System.Windows.Forms.TabAlignment.Bottom
         Me.tabcontrolSettings.Location = New System.Drawing.Point(1, 1)
         Me.tabcontrolSettings.Name = "tabcontrolSettings"
@@ -1685,6 +1688,7 @@ Partial Public Class BaseWeather
         'BaseWeather
         '
         Me.ClientSize = New System.Drawing.Size(650, 450)
+        Me.Controls.Add(Me.tabcontrolSettings)
         Me.Name = "BaseWeather"
         CType(Me.numlocmaxs, System.ComponentModel.ISupportInitialize).EndInit()
         Me.groupboxWeather.ResumeLayout(False)
