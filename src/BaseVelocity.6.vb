@@ -16,9 +16,10 @@ Partial Public Class BaseVelocity
         ' thousands separators, so small steps would be lost and Val would stop at the comma.
         Dim tripDistance As Double = Me.udTrip.Value
         Dim totalDistance As Double = Me.udTotal.Value
-        ' Val reads only a leading number, so blank or non-numeric text gives 0 rather than an
-        ' error.
-        Dim speed As Double = Val(Me.udWaterSpeedLong.Text)
+        ' The speed is read from Value: its Text has the culture's decimal mark and thousands
+        ' separators, where Val would stop. Val reads only a leading number, so blank or
+        ' non-numeric text gives 0 rather than an error.
+        Dim speed As Double = Me.udWaterSpeedLong.Value
         Dim deviationPercent As Double = Val(Me.udRandomVar.Text)
         ' Randomize reseeds Rnd from the system timer on every tick.
         Randomize()
@@ -29,7 +30,7 @@ Partial Public Class BaseVelocity
         speed = (speed + deviation - (speed - deviation)) * Rnd() + (speed - deviation)
         ' The offset is added after the random variation, so it shifts every value by the same
         ' amount. The plain speed stays in use for one field of the speed sentence.
-        Dim actualSpeed As Double = speed + Val(Me.udOffset.Text)
+        Dim actualSpeed As Double = speed + Me.udOffset.Value
         ' Assigning Value outside the control's Minimum/Maximum throws
         ' ArgumentOutOfRangeException.
         Me.udWaterSpeedLong.Value = CDec(actualSpeed)
@@ -51,7 +52,7 @@ Partial Public Class BaseVelocity
 
         If Me.chkVHW.Checked Then
             ' Magnetic course is the heading plus the configured variation (west positive, east negative).
-            Dim courseMagnetic As Double = Val(My.Forms.frmMain.udCourseControl.Text) + IIf(CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbMagVarEast), -1, 1) * Val(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar)
+            Dim courseMagnetic As Double = Val(My.Forms.frmMain.udCourseControl.Text) + IIf(CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbMagVarEast), -1, 1) * CDbl(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar)
             Dim courseSb As New StringBuilder()
             If Me.optP.Checked Then
                 courseSb.Append(Me.strP.Text)

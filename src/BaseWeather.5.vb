@@ -30,10 +30,11 @@ Partial Public Class BaseWeather
 
         Dim speedMs As Double = speedKmh * 1000 / 3600
 
+        ' Temperature and speed are read from Value, as their Text has the culture's decimal mark.
         ' Val reads only the leading numeric part, with a period as the decimal mark, so empty
         ' or non-numeric text gives 0.
-        temperature = Val(udWaterTemperature.Text)
-        windSpeed = Val(udWindSpeed.Text)
+        temperature = udWaterTemperature.Value
+        windSpeed = udWindSpeed.Value
         speedVariation = Val(udRandomVar.Text)
         Randomize()
         ' The variation is a percentage of the entered speed, so 20 with 10 gives a delta of
@@ -118,9 +119,9 @@ Partial Public Class BaseWeather
 
         ' West variation subtracts. A direction of 90 with 5 west gives 85.
         If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbMagVarWest) Then
-            headingOffset = Val(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar) * -1
+            headingOffset = CDbl(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar) * -1
         Else
-            headingOffset = Val(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar)
+            headingOffset = CDbl(modGlobals.SettingsData.dtGeneralSettings(0).tbMagVar)
         End If
 
         ' This wraps the corrected direction back into 0–360 after adding the variation.

@@ -170,7 +170,7 @@ Public Class CourseAndDistance
             End If
         End If
 
-        _course = CDec(Val(Format(courseAngle, "0.00")))
+        _course = CDec(Round(courseAngle, 2, MidpointRounding.AwayFromZero))
 
         courseAngle /= degPerRad
 

@@ -35,4 +35,16 @@ Public Class CourseAndDistanceTests
         Assert.Equal(60D, Math.Round(west.Distance, 6))
     End Sub
 
+    <Fact>
+    Public Sub CourseKeepsItsHundredthsWhereTheCultureWritesADecimalComma()
+        ' Half a degree east for one north: atan(0.5° / 1.00003° of Mercator latitude) = 26.56°.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Equal(26.56D, New CourseAndDistance(Pos(0, 0), Pos(60, 30)).Course)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
 End Class
