@@ -127,7 +127,7 @@ Partial Public Class dsInstruments
             Me._dtHeadingtreeImageColumn.Caption = "Tree Image"
             Me._dtHeadingtreeSelectedImageColumn.Caption = "Tree Selected Image"
             Me._dtHeadingColorColumn.Caption = "Color"
-            Me._dtHeadingparentIDColumn.Caption = "Moons_AllowCheckback_Background"
+            Me._dtHeadingparentIDColumn.Caption = "Parent ID"
             Me._dtHeadingMoons_AllowCheckbox_BodyColumn.Caption = "Allow Checkbox Body"
             Me._dtHeadingNTST_ColumnWidthColumn.DefaultValue = CType(False, Object)
             Me._dtHeadingNTST_StorageLocationColumn.DefaultValue = CType("", Object)
