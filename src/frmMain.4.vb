@@ -148,6 +148,7 @@ Partial Public Class frmMain
             End If
             _tabCounter.Close()
         Next
+        If strCount > 99 Then strCount = 99
 
         Application.DoEvents()
         zYDNAiXPpO()
