@@ -25,11 +25,14 @@ Public Class frmVersionUpdate
         text.Append("<br>")
         lblVersion.Text = text.ToString
         hasTortoiseSVNInstalled = False
+        Dim tortoiseKey As Microsoft.Win32.RegistryKey = Nothing
         Try
-            If Not (My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\svntortoise")) Is Nothing Then
+            tortoiseKey = My.Computer.Registry.CurrentUser.OpenSubKey("SOFTWARE\TortoiseSVN")
+            If Not tortoiseKey Is Nothing Then
                 hasTortoiseSVNInstalled = True
             End If
         Finally
+            If Not tortoiseKey Is Nothing Then tortoiseKey.Close()
             My.Computer.Registry.CurrentUser.Close()
         End Try
         ' Clears the builder so the license label does not repeat the version text.
