@@ -6,132 +6,132 @@ Partial Public Class dsInstruments
         Implements Global.System.Collections.IEnumerable
         
 #If OTHER_VERSION Then
-        Private nOxReJU9Y5 As Global.System.Data.DataColumn
+        Private columnbox_instrument_id As Global.System.Data.DataColumn
         
-        Private HGnRhFPBhy As Global.System.Data.DataColumn
+        Private columnbox_crs_heading As Global.System.Data.DataColumn
         
-        Private UhSR4GWHbR As Global.System.Data.DataColumn
+        Private columnbox_crs_trim As Global.System.Data.DataColumn
         
-        Private R4ERcx9THo As Global.System.Data.DataColumn
+        Private columnbox_range As Global.System.Data.DataColumn
         
-        Private uLyR3ABbhC As Global.System.Data.DataColumn
+        Private columnbox_range_idx As Global.System.Data.DataColumn
         
-        Private r8cRdaum3h As Global.System.Data.DataColumn
+        Private columnbearing As Global.System.Data.DataColumn
         
-        Private BGHR8cK2pQ As Global.System.Data.DataColumn
+        Private columnspeed As Global.System.Data.DataColumn
         
-        Private USARJlssUd As Global.System.Data.DataColumn
+        Private columnx As Global.System.Data.DataColumn
         
-        Private lTjRAjFomb As Global.System.Data.DataColumn
+        Private columny As Global.System.Data.DataColumn
         
-        Private z9TR0if5AM As Global.System.Data.DataColumn
+        Private columntime As Global.System.Data.DataColumn
         
-        Private D90RfpkdHL As Global.System.Data.DataColumn
+        Private columncolor As Global.System.Data.DataColumn
         
-        Private ViORF5ABO1 As Global.System.Data.DataColumn
+        Private columnbox_type As Global.System.Data.DataColumn
         
-        Private tDqRSGqAf4 As Global.System.Data.DataColumn
+        Private columnbox_last_offset As Global.System.Data.DataColumn
         
-        Private rvtRqt1SMV As Global.System.Data.DataColumn
+        Private columnbox_last_hdg As Global.System.Data.DataColumn
         
-        Private LJARTUAOgm As Global.System.Data.DataColumn
+        Private columnbox_source_id As Global.System.Data.DataColumn
         
-        Private aiIRrJZHis As Global.System.Data.DataColumn
+        Private columnbox_last_update As Global.System.Data.DataColumn
         
-        Private WWDRVnPhx8 As Global.System.Data.DataColumn
+        Private columnbox_heading_time As Global.System.Data.DataColumn
         
-        Private e4XRwKhUa7 As Global.System.Data.DataColumn
+        Private columnbox_bearing_time As Global.System.Data.DataColumn
         
-        Private zmOR58PVHj As Global.System.Data.DataColumn
+        Private columnbox_range_time As Global.System.Data.DataColumn
         
-        Private wj3RuCsOk1 As Global.System.Data.DataColumn
+        Private columnbox_count As Global.System.Data.DataColumn
         
-        Private EtRRyVTHen As Global.System.Data.DataColumn
+        Private columnbox_tracking As Global.System.Data.DataColumn
         
-        Private B9hRzwygQ4 As Global.System.Data.DataColumn
+        Private columnbox_obj_locked As Global.System.Data.DataColumn
         
-        Private OYxYp4k0Sp As Global.System.Data.DataColumn
+        Private columnbox_destination As Global.System.Data.DataColumn
         
-        Private DG1YlGqHJ2 As Global.System.Data.DataColumn
+        Private columnsig_class As Global.System.Data.DataColumn
         
-        Private El4Y9saevb As Global.System.Data.DataColumn
+        Private columnsig_password As Global.System.Data.DataColumn
         
-        Private BJSYEkLS53 As Global.System.Data.DataColumn
+        Private columnsig_info As Global.System.Data.DataColumn
         
-        Private VIBYx0M1gf As Global.System.Data.DataColumn
+        Private columnsart_bits As Global.System.Data.DataColumn
         
-        Private oeAYZvhQXe As Global.System.Data.DataColumn
+        Private columnsource_flags As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            Me.nOxReJU9Y5 = New Global.System.Data.DataColumn("box_instrument_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.nOxReJU9Y5)
-            Me.HGnRhFPBhy = New Global.System.Data.DataColumn("box_crs_heading", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.HGnRhFPBhy)
-            Me.UhSR4GWHbR = New Global.System.Data.DataColumn("box_crs_trim", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.UhSR4GWHbR)
-            Me.R4ERcx9THo = New Global.System.Data.DataColumn("box_range", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.R4ERcx9THo)
-            Me.uLyR3ABbhC = New Global.System.Data.DataColumn("box_range_idx", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.uLyR3ABbhC)
-            Me.r8cRdaum3h = New Global.System.Data.DataColumn("bearing", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.r8cRdaum3h)
-            Me.BGHR8cK2pQ = New Global.System.Data.DataColumn("speed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.BGHR8cK2pQ)
-            Me.USARJlssUd = New Global.System.Data.DataColumn("x", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.USARJlssUd)
-            Me.lTjRAjFomb = New Global.System.Data.DataColumn("y", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.lTjRAjFomb)
-            Me.z9TR0if5AM = New Global.System.Data.DataColumn("time", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.z9TR0if5AM)
-            Me.D90RfpkdHL = New Global.System.Data.DataColumn("color", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.D90RfpkdHL)
-            Me.ViORF5ABO1 = New Global.System.Data.DataColumn("box_type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.ViORF5ABO1)
-            Me.tDqRSGqAf4 = New Global.System.Data.DataColumn("box_last_offset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.tDqRSGqAf4)
-            Me.rvtRqt1SMV = New Global.System.Data.DataColumn("box_last_hdg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.rvtRqt1SMV)
-            Me.LJARTUAOgm = New Global.System.Data.DataColumn("box_source_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.LJARTUAOgm)
-            Me.aiIRrJZHis = New Global.System.Data.DataColumn("box_last_update", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.aiIRrJZHis)
-            Me.WWDRVnPhx8 = New Global.System.Data.DataColumn("box_heading_time", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.WWDRVnPhx8)
-            Me.e4XRwKhUa7 = New Global.System.Data.DataColumn("box_bearing_time", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.e4XRwKhUa7)
-            Me.zmOR58PVHj = New Global.System.Data.DataColumn("box_range_time", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.zmOR58PVHj)
-            Me.wj3RuCsOk1 = New Global.System.Data.DataColumn("box_count", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.wj3RuCsOk1)
-            Me.EtRRyVTHen = New Global.System.Data.DataColumn("box_tracking", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.EtRRyVTHen)
-            Me.B9hRzwygQ4 = New Global.System.Data.DataColumn("box_obj_locked", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.B9hRzwygQ4)
-            Me.OYxYp4k0Sp = New Global.System.Data.DataColumn("box_destination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.OYxYp4k0Sp)
-            Me.DG1YlGqHJ2 = New Global.System.Data.DataColumn("sig_class", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.DG1YlGqHJ2)
-            Me.El4Y9saevb = New Global.System.Data.DataColumn("sig_password", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.El4Y9saevb)
-            Me.BJSYEkLS53 = New Global.System.Data.DataColumn("sig_info", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.BJSYEkLS53)
-            Me.VIBYx0M1gf = New Global.System.Data.DataColumn("sart_bits", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.VIBYx0M1gf)
-            Me.oeAYZvhQXe = New Global.System.Data.DataColumn("source_flags", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.oeAYZvhQXe)
-            Me.UhSR4GWHbR.DefaultValue = CType("", String)
-            Me.r8cRdaum3h.DefaultValue = CType("", String)
-            Me.BGHR8cK2pQ.DefaultValue = CType("", String)
-            Me.z9TR0if5AM.DefaultValue = CType("", String)
-            Me.D90RfpkdHL.DefaultValue = CType("", String)
-            Me.aiIRrJZHis.Caption = "box_last_hdg"
-            Me.WWDRVnPhx8.Caption = "box_source_id"
-            Me.e4XRwKhUa7.Caption = "box_last_hdg"
-            Me.zmOR58PVHj.Caption = "box_last_hdg"
-            Me.wj3RuCsOk1.Caption = ""
-            Me.B9hRzwygQ4.DefaultValue = CType(False, Boolean)
-            Me.OYxYp4k0Sp.DefaultValue = CType("", String)
+            Me.columnbox_instrument_id = New Global.System.Data.DataColumn("box_instrument_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_instrument_id)
+            Me.columnbox_crs_heading = New Global.System.Data.DataColumn("box_crs_heading", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_crs_heading)
+            Me.columnbox_crs_trim = New Global.System.Data.DataColumn("box_crs_trim", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_crs_trim)
+            Me.columnbox_range = New Global.System.Data.DataColumn("box_range", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_range)
+            Me.columnbox_range_idx = New Global.System.Data.DataColumn("box_range_idx", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_range_idx)
+            Me.columnbearing = New Global.System.Data.DataColumn("bearing", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbearing)
+            Me.columnspeed = New Global.System.Data.DataColumn("speed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnspeed)
+            Me.columnx = New Global.System.Data.DataColumn("x", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnx)
+            Me.columny = New Global.System.Data.DataColumn("y", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columny)
+            Me.columntime = New Global.System.Data.DataColumn("time", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntime)
+            Me.columncolor = New Global.System.Data.DataColumn("color", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncolor)
+            Me.columnbox_type = New Global.System.Data.DataColumn("box_type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_type)
+            Me.columnbox_last_offset = New Global.System.Data.DataColumn("box_last_offset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_last_offset)
+            Me.columnbox_last_hdg = New Global.System.Data.DataColumn("box_last_hdg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_last_hdg)
+            Me.columnbox_source_id = New Global.System.Data.DataColumn("box_source_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_source_id)
+            Me.columnbox_last_update = New Global.System.Data.DataColumn("box_last_update", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_last_update)
+            Me.columnbox_heading_time = New Global.System.Data.DataColumn("box_heading_time", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_heading_time)
+            Me.columnbox_bearing_time = New Global.System.Data.DataColumn("box_bearing_time", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_bearing_time)
+            Me.columnbox_range_time = New Global.System.Data.DataColumn("box_range_time", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_range_time)
+            Me.columnbox_count = New Global.System.Data.DataColumn("box_count", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_count)
+            Me.columnbox_tracking = New Global.System.Data.DataColumn("box_tracking", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_tracking)
+            Me.columnbox_obj_locked = New Global.System.Data.DataColumn("box_obj_locked", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_obj_locked)
+            Me.columnbox_destination = New Global.System.Data.DataColumn("box_destination", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbox_destination)
+            Me.columnsig_class = New Global.System.Data.DataColumn("sig_class", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsig_class)
+            Me.columnsig_password = New Global.System.Data.DataColumn("sig_password", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsig_password)
+            Me.columnsig_info = New Global.System.Data.DataColumn("sig_info", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsig_info)
+            Me.columnsart_bits = New Global.System.Data.DataColumn("sart_bits", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsart_bits)
+            Me.columnsource_flags = New Global.System.Data.DataColumn("source_flags", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsource_flags)
+            Me.columnbox_crs_trim.DefaultValue = CType("", String)
+            Me.columnbearing.DefaultValue = CType("", String)
+            Me.columnspeed.DefaultValue = CType("", String)
+            Me.columntime.DefaultValue = CType("", String)
+            Me.columncolor.DefaultValue = CType("", String)
+            Me.columnbox_last_update.Caption = "box_last_hdg"
+            Me.columnbox_heading_time.Caption = "box_source_id"
+            Me.columnbox_bearing_time.Caption = "box_last_hdg"
+            Me.columnbox_range_time.Caption = "box_last_hdg"
+            Me.columnbox_count.Caption = ""
+            Me.columnbox_obj_locked.DefaultValue = CType(False, Boolean)
+            Me.columnbox_destination.DefaultValue = CType("", String)
         End Sub
         
 #End If

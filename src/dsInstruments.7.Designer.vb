@@ -5,99 +5,99 @@ Partial Public Class dsInstruments
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private npP6VA7BXc As Global.System.Data.DataColumn
+        Private columntbCOG As Global.System.Data.DataColumn
         
-        Private Xe76wJAaMG As Global.System.Data.DataColumn
+        Private columntbHDG As Global.System.Data.DataColumn
         
-        Private hr36567KKC As Global.System.Data.DataColumn
+        Private columntbROT As Global.System.Data.DataColumn
         
-        Private YDW6uNEiJ6 As Global.System.Data.DataColumn
+        Private columntbAltitude As Global.System.Data.DataColumn
         
-        Private SWB6yuWfvV As Global.System.Data.DataColumn
+        Private columncmbNavStatus As Global.System.Data.DataColumn
         
-        Private Nll6zPyJ9B As Global.System.Data.DataColumn
+        Private columnchkSpecManInd As Global.System.Data.DataColumn
         
-        Private nk7ipDtfwd As Global.System.Data.DataColumn
+        Private columnchkOwnShip As Global.System.Data.DataColumn
         
-        Private fkKil67B9X As Global.System.Data.DataColumn
+        Private columncmbSelectedPort As Global.System.Data.DataColumn
         
-        Private K5ti9TPpUW As Global.System.Data.DataColumn
+        Private columntbInterval1 As Global.System.Data.DataColumn
         
-        Private vuaiEh3SLD As Global.System.Data.DataColumn
+        Private columntbInterval2 As Global.System.Data.DataColumn
         
-        Private z6Mixs2oby As Global.System.Data.DataColumn
+        Private columntbIntervalMessage18 As Global.System.Data.DataColumn
         
-        Private NbiiZ2M5Cg As Global.System.Data.DataColumn
+        Private columntbIntervalMessage19 As Global.System.Data.DataColumn
         
-        Private LkJi12pDmh As Global.System.Data.DataColumn
+        Private columntbIntervalMessage24 As Global.System.Data.DataColumn
         
-        Private sIxinETpTW As Global.System.Data.DataColumn
+        Private columntbIntervalMessage14 As Global.System.Data.DataColumn
         
-        Private ah8iD5hu99 As Global.System.Data.DataColumn
+        Private columntbMsg14SafetyMessage As Global.System.Data.DataColumn
         
-        Private a8oiKCq1h4 As Global.System.Data.DataColumn
+        Private columntbVendorId As Global.System.Data.DataColumn
         
-        Private alQiWDqsCs As Global.System.Data.DataColumn
+        Private columnchkMsg1Xmit As Global.System.Data.DataColumn
         
-        Private XcJiLNJ6OK As Global.System.Data.DataColumn
+        Private columnchkMsg2Xmit As Global.System.Data.DataColumn
         
-        Private dRkiNMLJe7 As Global.System.Data.DataColumn
+        Private columnchkMsg3Xmit As Global.System.Data.DataColumn
         
-        Private Lv9iILBCUd As Global.System.Data.DataColumn
+        Private columnchkMsg4Xmit As Global.System.Data.DataColumn
         
-        Private KEbioe6WFX As Global.System.Data.DataColumn
+        Private columnchkMsg5Xmit As Global.System.Data.DataColumn
         
-        Private Nqxi6iBUqu As Global.System.Data.DataColumn
+        Private columnchkMsg6Xmit As Global.System.Data.DataColumn
         
-        Private XEqii1U6L2 As Global.System.Data.DataColumn
+        Private columnchkMsg7Xmit As Global.System.Data.DataColumn
         
-        Private WsFiC6xCHu As Global.System.Data.DataColumn
+        Private columnchkMsg8Xmit As Global.System.Data.DataColumn
         
-        Private AJciRUxW5F As Global.System.Data.DataColumn
+        Private columnchkMsg9Xmit As Global.System.Data.DataColumn
         
-        Private D7jiY2t3YV As Global.System.Data.DataColumn
+        Private columnchkMsg10Xmit As Global.System.Data.DataColumn
         
-        Private sLmiUxDqfL As Global.System.Data.DataColumn
+        Private columnchkMsg11Xmit As Global.System.Data.DataColumn
         
-        Private B28iG9hxZf As Global.System.Data.DataColumn
+        Private columnchkMsg12Xmit As Global.System.Data.DataColumn
         
-        Private BdGikDieXM As Global.System.Data.DataColumn
+        Private columnchkMsg13Xmit As Global.System.Data.DataColumn
         
-        Private aEVisAon1i As Global.System.Data.DataColumn
+        Private columnchkMsg14Xmit As Global.System.Data.DataColumn
         
-        Private N0EiQ5mtqK As Global.System.Data.DataColumn
+        Private columnchkMsg15Xmit As Global.System.Data.DataColumn
         
-        Private Ae0iB1kAQT As Global.System.Data.DataColumn
+        Private columnchkMsg16Xmit As Global.System.Data.DataColumn
         
-        Private g1JiHees58 As Global.System.Data.DataColumn
+        Private columnchkMsg17Xmit As Global.System.Data.DataColumn
         
-        Private RsDiaph1Vt As Global.System.Data.DataColumn
+        Private columnchkMsg18Xmit As Global.System.Data.DataColumn
         
-        Private DIii7EpqOV As Global.System.Data.DataColumn
+        Private columnchkMsg19Xmit As Global.System.Data.DataColumn
         
-        Private ytJibWmNS6 As Global.System.Data.DataColumn
+        Private columnchkMsg20Xmit As Global.System.Data.DataColumn
         
-        Private eaBit5R1CM As Global.System.Data.DataColumn
+        Private columnchkMsg21Xmit As Global.System.Data.DataColumn
         
-        Private fxQimXCsjO As Global.System.Data.DataColumn
+        Private columnchkMsg22Xmit As Global.System.Data.DataColumn
         
-        Private FwVi2QfQUn As Global.System.Data.DataColumn
+        Private columnchkMsg23Xmit As Global.System.Data.DataColumn
         
-        Private hdhigyQEAM As Global.System.Data.DataColumn
+        Private columnchkMsg24Xmit As Global.System.Data.DataColumn
         
-        Private CToiMNaxHS As Global.System.Data.DataColumn
+        Private columnchkMsg25Xmit As Global.System.Data.DataColumn
         
-        Private XIxiPWmTIm As Global.System.Data.DataColumn
+        Private columnchkMsg26Xmit As Global.System.Data.DataColumn
         
-        Private W6div5Xhq4 As Global.System.Data.DataColumn
+        Private columnchkOffPositionInd As Global.System.Data.DataColumn
         
-        Private sM1iOsYiCu As Global.System.Data.DataColumn
+        Private columnAtoNStatus As Global.System.Data.DataColumn
         
-        Private kgaiXySHqw As Global.System.Data.DataColumn
+        Private columnchkVirtualAtonFlag As Global.System.Data.DataColumn
         
-        Private RgmijbZRsm As Global.System.Data.DataColumn
+        Private columnchkLinkGPS As Global.System.Data.DataColumn
         
-        Private BX2ieBvn9A As Global.System.Data.DataColumn
+        Private columncmbGPS As Global.System.Data.DataColumn
         
         Public Event dtTargetRowChanging As dtTargetRowChangeEventHandler
         
@@ -110,329 +110,329 @@ Partial Public Class dsInstruments
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbCOGColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.npP6VA7BXc
+                Return Me.columntbCOG
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbHDGColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.Xe76wJAaMG
+                Return Me.columntbHDG
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbROTColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.hr36567KKC
+                Return Me.columntbROT
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbAltitudeColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.YDW6uNEiJ6
+                Return Me.columntbAltitude
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property cmbNavStatusColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.SWB6yuWfvV
+                Return Me.columncmbNavStatus
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkSpecManIndColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.Nll6zPyJ9B
+                Return Me.columnchkSpecManInd
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkOwnShipColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.nk7ipDtfwd
+                Return Me.columnchkOwnShip
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property cmbSelectedPortColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.fkKil67B9X
+                Return Me.columncmbSelectedPort
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbInterval1Column() As Global.System.Data.DataColumn
             Get
-                Return Me.K5ti9TPpUW
+                Return Me.columntbInterval1
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbInterval2Column() As Global.System.Data.DataColumn
             Get
-                Return Me.vuaiEh3SLD
+                Return Me.columntbInterval2
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbIntervalMessage18Column() As Global.System.Data.DataColumn
             Get
-                Return Me.z6Mixs2oby
+                Return Me.columntbIntervalMessage18
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbIntervalMessage19Column() As Global.System.Data.DataColumn
             Get
-                Return Me.NbiiZ2M5Cg
+                Return Me.columntbIntervalMessage19
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbIntervalMessage24Column() As Global.System.Data.DataColumn
             Get
-                Return Me.LkJi12pDmh
+                Return Me.columntbIntervalMessage24
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbIntervalMessage14Column() As Global.System.Data.DataColumn
             Get
-                Return Me.sIxinETpTW
+                Return Me.columntbIntervalMessage14
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbMsg14SafetyMessageColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.ah8iD5hu99
+                Return Me.columntbMsg14SafetyMessage
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property tbVendorIdColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.a8oiKCq1h4
+                Return Me.columntbVendorId
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg1XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.alQiWDqsCs
+                Return Me.columnchkMsg1Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg2XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.XcJiLNJ6OK
+                Return Me.columnchkMsg2Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg3XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.dRkiNMLJe7
+                Return Me.columnchkMsg3Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg4XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.Lv9iILBCUd
+                Return Me.columnchkMsg4Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg5XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.KEbioe6WFX
+                Return Me.columnchkMsg5Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg6XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.Nqxi6iBUqu
+                Return Me.columnchkMsg6Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg7XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.XEqii1U6L2
+                Return Me.columnchkMsg7Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg8XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.WsFiC6xCHu
+                Return Me.columnchkMsg8Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg9XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.AJciRUxW5F
+                Return Me.columnchkMsg9Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg10XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.D7jiY2t3YV
+                Return Me.columnchkMsg10Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg11XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.sLmiUxDqfL
+                Return Me.columnchkMsg11Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg12XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.B28iG9hxZf
+                Return Me.columnchkMsg12Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg13XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.BdGikDieXM
+                Return Me.columnchkMsg13Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg14XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.aEVisAon1i
+                Return Me.columnchkMsg14Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg15XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.N0EiQ5mtqK
+                Return Me.columnchkMsg15Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg16XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.Ae0iB1kAQT
+                Return Me.columnchkMsg16Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg17XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.g1JiHees58
+                Return Me.columnchkMsg17Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg18XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.RsDiaph1Vt
+                Return Me.columnchkMsg18Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg19XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.DIii7EpqOV
+                Return Me.columnchkMsg19Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg20XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.ytJibWmNS6
+                Return Me.columnchkMsg20Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg21XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.eaBit5R1CM
+                Return Me.columnchkMsg21Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg22XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.fxQimXCsjO
+                Return Me.columnchkMsg22Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg23XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.FwVi2QfQUn
+                Return Me.columnchkMsg23Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg24XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.hdhigyQEAM
+                Return Me.columnchkMsg24Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg25XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.CToiMNaxHS
+                Return Me.columnchkMsg25Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkMsg26XmitColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.XIxiPWmTIm
+                Return Me.columnchkMsg26Xmit
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkOffPositionIndColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.W6div5Xhq4
+                Return Me.columnchkOffPositionInd
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property AtoNStatusColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.sM1iOsYiCu
+                Return Me.columnAtoNStatus
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkVirtualAtonFlagColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.kgaiXySHqw
+                Return Me.columnchkVirtualAtonFlag
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property chkLinkGPSColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.RgmijbZRsm
+                Return Me.columnchkLinkGPS
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property cmbGPSColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.BX2ieBvn9A
+                Return Me.columncmbGPS
             End Get
         End Property
         

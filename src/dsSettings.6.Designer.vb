@@ -6,160 +6,160 @@ Partial Public Class dsSettings
         Implements Global.System.Collections.IEnumerable
         
 #If OTHER_VERSION Then
-        Private NTXUCUKxH8 As Global.System.Data.DataColumn
+        Private columnlLastVersion As Global.System.Data.DataColumn
         
-        Private MJXURv8CbJ As Global.System.Data.DataColumn
+        Private columnlVocalCount As Global.System.Data.DataColumn
         
-        Private t7cUYWvRF2 As Global.System.Data.DataColumn
+        Private columnlStartWindow As Global.System.Data.DataColumn
         
-        Private aHkUUMkTD4 As Global.System.Data.DataColumn
+        Private columnlTransparency As Global.System.Data.DataColumn
         
-        Private pYeUGeGJ1H As Global.System.Data.DataColumn
+        Private columnlSerialVoiceData As Global.System.Data.DataColumn
         
-        Private ncVUksFE97 As Global.System.Data.DataColumn
+        Private columnsToken As Global.System.Data.DataColumn
         
-        Private f7WUs3Zlyw As Global.System.Data.DataColumn
+        Private columnsVoiceList As Global.System.Data.DataColumn
         
-        Private sE8UQeq8Qg As Global.System.Data.DataColumn
+        Private columnbIDillusions As Global.System.Data.DataColumn
         
-        Private ShVUBxjMnI As Global.System.Data.DataColumn
+        Private columnbAlerts As Global.System.Data.DataColumn
         
-        Private VHVUHWrTkn As Global.System.Data.DataColumn
+        Private columnbVoiceOn As Global.System.Data.DataColumn
         
-        Private xjEUatmxi3 As Global.System.Data.DataColumn
+        Private columnlEngineScale As Global.System.Data.DataColumn
         
-        Private TMPU7Blj10 As Global.System.Data.DataColumn
+        Private columnbPauseMultitasking As Global.System.Data.DataColumn
         
-        Private cVRUbtvlDq As Global.System.Data.DataColumn
+        Private columnlMenuColor As Global.System.Data.DataColumn
         
-        Private IA7Ut8H7wJ As Global.System.Data.DataColumn
+        Private columnbShowText As Global.System.Data.DataColumn
         
-        Private cImUmIxkV1 As Global.System.Data.DataColumn
+        Private columnlStartupTime As Global.System.Data.DataColumn
         
-        Private uLdU2XbWea As Global.System.Data.DataColumn
+        Private columnbBroadcast As Global.System.Data.DataColumn
         
-        Private YmLUgSYlrE As Global.System.Data.DataColumn
+        Private columnsLanguage As Global.System.Data.DataColumn
         
-        Private DCCUM6xed3 As Global.System.Data.DataColumn
+        Private columnbAppear As Global.System.Data.DataColumn
         
-        Private AAjUPe8ONh As Global.System.Data.DataColumn
+        Private columnbIntrusive As Global.System.Data.DataColumn
         
-        Private vkCUv8GGXV As Global.System.Data.DataColumn
+        Private columnbShowIcon As Global.System.Data.DataColumn
         
-        Private X2SUOSJros As Global.System.Data.DataColumn
+        Private columnbStartWithWindows As Global.System.Data.DataColumn
         
-        Private sDSUXPmvZ5 As Global.System.Data.DataColumn
+        Private columnbLoop As Global.System.Data.DataColumn
         
-        Private VnKUjX1N1O As Global.System.Data.DataColumn
+        Private columndtGeneralSettings_Id As Global.System.Data.DataColumn
         
-        Private Fa7UeFPqsb As Global.System.Data.DataColumn
+        Private columnbNoCapReq As Global.System.Data.DataColumn
         
-        Private y5hUhjxsah As Global.System.Data.DataColumn
+        Private columnbPreview As Global.System.Data.DataColumn
         
-        Private vE7U4JaoRt As Global.System.Data.DataColumn
+        Private columnbAnim As Global.System.Data.DataColumn
         
-        Private ISQUcUIOoG As Global.System.Data.DataColumn
+        Private columnbVocalsOff As Global.System.Data.DataColumn
         
-        Private sOfU35nBXT As Global.System.Data.DataColumn
+        Private columnlDownloadVoices As Global.System.Data.DataColumn
         
-        Private yrpUdZk2tY As Global.System.Data.DataColumn
+        Private columnbMono As Global.System.Data.DataColumn
         
-        Private qL4U8whLP2 As Global.System.Data.DataColumn
+        Private columnbSprites As Global.System.Data.DataColumn
         
-        Private MjMUJQZFmj As Global.System.Data.DataColumn
+        Private columnbNewSpeech As Global.System.Data.DataColumn
         
-        Private uDLUAQOxve As Global.System.Data.DataColumn
+        Private columnbFeedIns As Global.System.Data.DataColumn
         
-        Private cBYU0BaYpq As Global.System.Data.DataColumn
+        Private columnbAutoUpdate As Global.System.Data.DataColumn
         
-        Private N1VUfjHrW3 As Global.System.Data.DataColumn
+        Private columnbRandom As Global.System.Data.DataColumn
         
-        Private zsGUF4NHVR As Global.System.Data.DataColumn
+        Private columnlUserName As Global.System.Data.DataColumn
         
-        Private IgCUSK2yIp As Global.System.Data.DataColumn
+        Private columnsLineEnding As Global.System.Data.DataColumn
         
         <Global.System.Runtime.CompilerServices.MethodImpl(Global.System.Runtime.CompilerServices.MethodImplOptions.NoInlining),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            Me.NTXUCUKxH8 = New Global.System.Data.DataColumn("lLastVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.NTXUCUKxH8)
-            Me.MJXURv8CbJ = New Global.System.Data.DataColumn("lVocalCount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.MJXURv8CbJ)
-            Me.t7cUYWvRF2 = New Global.System.Data.DataColumn("lStartWindow", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.t7cUYWvRF2)
-            Me.aHkUUMkTD4 = New Global.System.Data.DataColumn("lTransparency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.aHkUUMkTD4)
-            Me.pYeUGeGJ1H = New Global.System.Data.DataColumn("lSerialVoiceData", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.pYeUGeGJ1H)
-            Me.ncVUksFE97 = New Global.System.Data.DataColumn("sToken", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.ncVUksFE97)
-            Me.f7WUs3Zlyw = New Global.System.Data.DataColumn("sVoiceList", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.f7WUs3Zlyw)
-            Me.sE8UQeq8Qg = New Global.System.Data.DataColumn("bIDillusions", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.sE8UQeq8Qg)
-            Me.ShVUBxjMnI = New Global.System.Data.DataColumn("bAlerts", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.ShVUBxjMnI)
-            Me.VHVUHWrTkn = New Global.System.Data.DataColumn("bVoiceOn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.VHVUHWrTkn)
-            Me.xjEUatmxi3 = New Global.System.Data.DataColumn("lEngineScale", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.xjEUatmxi3)
-            Me.TMPU7Blj10 = New Global.System.Data.DataColumn("bPauseMultitasking", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.TMPU7Blj10)
-            Me.cVRUbtvlDq = New Global.System.Data.DataColumn("lMenuColor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.cVRUbtvlDq)
-            Me.IA7Ut8H7wJ = New Global.System.Data.DataColumn("bShowText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.IA7Ut8H7wJ)
-            Me.cImUmIxkV1 = New Global.System.Data.DataColumn("lStartupTime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.cImUmIxkV1)
-            Me.uLdU2XbWea = New Global.System.Data.DataColumn("bBroadcast", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.uLdU2XbWea)
-            Me.YmLUgSYlrE = New Global.System.Data.DataColumn("sLanguage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.YmLUgSYlrE)
-            Me.DCCUM6xed3 = New Global.System.Data.DataColumn("bAppear", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.DCCUM6xed3)
-            Me.AAjUPe8ONh = New Global.System.Data.DataColumn("bIntrusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.AAjUPe8ONh)
-            Me.vkCUv8GGXV = New Global.System.Data.DataColumn("bShowIcon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.vkCUv8GGXV)
-            Me.X2SUOSJros = New Global.System.Data.DataColumn("bStartWithWindows", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.X2SUOSJros)
-            Me.sDSUXPmvZ5 = New Global.System.Data.DataColumn("bLoop", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.sDSUXPmvZ5)
-            Me.VnKUjX1N1O = New Global.System.Data.DataColumn("dtGeneralSettings_Id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.VnKUjX1N1O)
-            Me.Fa7UeFPqsb = New Global.System.Data.DataColumn("bNoCapReq", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.Fa7UeFPqsb)
-            Me.y5hUhjxsah = New Global.System.Data.DataColumn("bPreview", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.y5hUhjxsah)
-            Me.vE7U4JaoRt = New Global.System.Data.DataColumn("bAnim", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.vE7U4JaoRt)
-            Me.ISQUcUIOoG = New Global.System.Data.DataColumn("bVocalsOff", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.ISQUcUIOoG)
-            Me.sOfU35nBXT = New Global.System.Data.DataColumn("lDownloadVoices", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.sOfU35nBXT)
-            Me.yrpUdZk2tY = New Global.System.Data.DataColumn("bMono", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.yrpUdZk2tY)
-            Me.qL4U8whLP2 = New Global.System.Data.DataColumn("bSprites", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.qL4U8whLP2)
-            Me.MjMUJQZFmj = New Global.System.Data.DataColumn("bNewSpeech", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.MjMUJQZFmj)
-            Me.uDLUAQOxve = New Global.System.Data.DataColumn("bFeedIns", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.uDLUAQOxve)
-            Me.cBYU0BaYpq = New Global.System.Data.DataColumn("bAutoUpdate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.cBYU0BaYpq)
-            Me.N1VUfjHrW3 = New Global.System.Data.DataColumn("bRandom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.N1VUfjHrW3)
-            Me.zsGUF4NHVR = New Global.System.Data.DataColumn("lUserName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.zsGUF4NHVR)
-            Me.IgCUSK2yIp = New Global.System.Data.DataColumn("sLineEnding", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Me.IgCUSK2yIp)
-            Me.NTXUCUKxH8.DefaultValue = ""
-            Me.AAjUPe8ONh.DefaultValue = ""
-            Me.vkCUv8GGXV.DefaultValue = ""
-            Me.X2SUOSJros.DefaultValue = ""
-            Me.sDSUXPmvZ5.DefaultValue = ""
-            Me.VnKUjX1N1O.DefaultValue = ""
-            Me.IgCUSK2yIp.DefaultValue = ""
+            Me.columnlLastVersion = New Global.System.Data.DataColumn("lLastVersion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlLastVersion)
+            Me.columnlVocalCount = New Global.System.Data.DataColumn("lVocalCount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlVocalCount)
+            Me.columnlStartWindow = New Global.System.Data.DataColumn("lStartWindow", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlStartWindow)
+            Me.columnlTransparency = New Global.System.Data.DataColumn("lTransparency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlTransparency)
+            Me.columnlSerialVoiceData = New Global.System.Data.DataColumn("lSerialVoiceData", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlSerialVoiceData)
+            Me.columnsToken = New Global.System.Data.DataColumn("sToken", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnsToken)
+            Me.columnsVoiceList = New Global.System.Data.DataColumn("sVoiceList", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnsVoiceList)
+            Me.columnbIDillusions = New Global.System.Data.DataColumn("bIDillusions", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbIDillusions)
+            Me.columnbAlerts = New Global.System.Data.DataColumn("bAlerts", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbAlerts)
+            Me.columnbVoiceOn = New Global.System.Data.DataColumn("bVoiceOn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbVoiceOn)
+            Me.columnlEngineScale = New Global.System.Data.DataColumn("lEngineScale", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlEngineScale)
+            Me.columnbPauseMultitasking = New Global.System.Data.DataColumn("bPauseMultitasking", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbPauseMultitasking)
+            Me.columnlMenuColor = New Global.System.Data.DataColumn("lMenuColor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlMenuColor)
+            Me.columnbShowText = New Global.System.Data.DataColumn("bShowText", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbShowText)
+            Me.columnlStartupTime = New Global.System.Data.DataColumn("lStartupTime", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlStartupTime)
+            Me.columnbBroadcast = New Global.System.Data.DataColumn("bBroadcast", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbBroadcast)
+            Me.columnsLanguage = New Global.System.Data.DataColumn("sLanguage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnsLanguage)
+            Me.columnbAppear = New Global.System.Data.DataColumn("bAppear", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbAppear)
+            Me.columnbIntrusive = New Global.System.Data.DataColumn("bIntrusive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbIntrusive)
+            Me.columnbShowIcon = New Global.System.Data.DataColumn("bShowIcon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbShowIcon)
+            Me.columnbStartWithWindows = New Global.System.Data.DataColumn("bStartWithWindows", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbStartWithWindows)
+            Me.columnbLoop = New Global.System.Data.DataColumn("bLoop", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbLoop)
+            Me.columndtGeneralSettings_Id = New Global.System.Data.DataColumn("dtGeneralSettings_Id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columndtGeneralSettings_Id)
+            Me.columnbNoCapReq = New Global.System.Data.DataColumn("bNoCapReq", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbNoCapReq)
+            Me.columnbPreview = New Global.System.Data.DataColumn("bPreview", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbPreview)
+            Me.columnbAnim = New Global.System.Data.DataColumn("bAnim", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbAnim)
+            Me.columnbVocalsOff = New Global.System.Data.DataColumn("bVocalsOff", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbVocalsOff)
+            Me.columnlDownloadVoices = New Global.System.Data.DataColumn("lDownloadVoices", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlDownloadVoices)
+            Me.columnbMono = New Global.System.Data.DataColumn("bMono", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbMono)
+            Me.columnbSprites = New Global.System.Data.DataColumn("bSprites", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbSprites)
+            Me.columnbNewSpeech = New Global.System.Data.DataColumn("bNewSpeech", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbNewSpeech)
+            Me.columnbFeedIns = New Global.System.Data.DataColumn("bFeedIns", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbFeedIns)
+            Me.columnbAutoUpdate = New Global.System.Data.DataColumn("bAutoUpdate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbAutoUpdate)
+            Me.columnbRandom = New Global.System.Data.DataColumn("bRandom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnbRandom)
+            Me.columnlUserName = New Global.System.Data.DataColumn("lUserName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnlUserName)
+            Me.columnsLineEnding = New Global.System.Data.DataColumn("sLineEnding", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.columnsLineEnding)
+            Me.columnlLastVersion.DefaultValue = ""
+            Me.columnbIntrusive.DefaultValue = ""
+            Me.columnbShowIcon.DefaultValue = ""
+            Me.columnbStartWithWindows.DefaultValue = ""
+            Me.columnbLoop.DefaultValue = ""
+            Me.columndtGeneralSettings_Id.DefaultValue = ""
+            Me.columnsLineEnding.DefaultValue = ""
         End Sub
 #End If
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
