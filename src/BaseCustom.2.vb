@@ -23,7 +23,7 @@ Partial Public Class BaseCustom
         If CBool(drGeneralSettings.rbSaveAlways) Then
             bClosingAccepted = True
             timerCustom.Stop()
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
+            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
             SaveCustom()
         End If
 
@@ -33,12 +33,12 @@ Partial Public Class BaseCustom
                 Case DialogResult.Yes
                     bClosingAccepted = True
                     timerCustom.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
                     SaveCustom()
                 Case DialogResult.No
                     bClosingAccepted = True
                     timerCustom.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
                 Case DialogResult.Cancel
                     ' Exits before the Start button is disabled, so a cancelled close leaves it
                     ' enabled.

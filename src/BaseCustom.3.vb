@@ -6,7 +6,7 @@ Partial Public Class BaseCustom
 
 #Region "Fields (2)"
 
-	Private m_iEtoMsgCount As Integer
+	Private m_iCurrentPort As Integer
 	Private m_iProcessedCount As Integer
 
 #End Region
@@ -37,10 +37,10 @@ Partial Public Class BaseCustom
             Application.DoEvents()
 
             If cmbSelectedPort.Text = "" Then
-                m_iEtoMsgCount = 9999
+                m_iCurrentPort = 9999
             Else
                 ' If the port fails to open, the method returns before the timer starts.
-                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_iEtoMsgCount, Me.Text) = False Then
+                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_iCurrentPort, Me.Text) = False Then
                     Exit Sub
                 End If
             End If
@@ -66,7 +66,7 @@ Partial Public Class BaseCustom
     Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
         timerCustom.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iEtoMsgCount, Me.Text)
+        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
         btnStop.Enabled = False
         btnStart.Enabled = True
         GroupBox3.Enabled = True
@@ -190,10 +190,10 @@ Partial Public Class BaseCustom
             sLine = Replace(sLine, "\r", ";")
 
             If chkBurstMode.Checked Then
-                NmeaTalkerModule.SendSentence(Me.Text, m_iEtoMsgCount, sLine, chkChecksum.Checked)
+                NmeaTalkerModule.SendSentence(Me.Text, m_iCurrentPort, sLine, chkChecksum.Checked)
             Else
                 If lLineCount = m_iProcessedCount Then
-                    NmeaTalkerModule.SendSentence(Me.Text, m_iEtoMsgCount, sLine, chkChecksum.Checked)
+                    NmeaTalkerModule.SendSentence(Me.Text, m_iCurrentPort, sLine, chkChecksum.Checked)
                 End If
 
                 lLineCount = lLineCount + 1
@@ -249,16 +249,16 @@ Partial Public Class BaseCustom
         Else
 
             ' The port index is the chosen entry's index and is used both for this display and for opening the port.
-            m_iEtoMsgCount = cmbSelectedPort.SelectedIndex
+            m_iCurrentPort = cmbSelectedPort.SelectedIndex
 
             sbInfo = New StringBuilder()
-            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).PortName.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iCurrentPort).PortName.ToString())
             sbInfo.Append(vbCrLf)
-            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).BaudRate.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iCurrentPort).BaudRate.ToString())
             sbInfo.Append(vbCrLf)
-            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).DataBits.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iCurrentPort).DataBits.ToString())
             sbInfo.Append(vbCrLf)
-            sbInfo.Append(modGlobals.PortList(m_iEtoMsgCount).Parity.ToString())
+            sbInfo.Append(modGlobals.PortList(m_iCurrentPort).Parity.ToString())
 
             lblPortParameters.Text = sbInfo.ToString()
 

@@ -148,7 +148,7 @@ Partial Public Class BaseGPS
         Dim dResult_Degree As Double
         Dim dResultDeg As Double
         Dim dResultMinutes As Double
-        Dim milis As Double
+        Dim elapsedSeconds As Double
         Dim wholerevolution As Long
         Dim dLatDest_Degree As Double
         Dim dLatDestMercator As Double
@@ -177,16 +177,16 @@ Partial Public Class BaseGPS
         ' The elapsed time is in seconds: 1 when the update rate is zero, otherwise the timer
         ' interval in milliseconds divided by 1000.
         If udPosUpdate.Value = 0 Then
-            milis = DateDiff(DateInterval.Second, LastPositionReceivedTime, Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
-            milis = 1.0#
+            elapsedSeconds = DateDiff(DateInterval.Second, LastPositionReceivedTime, Now, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+            elapsedSeconds = 1.0#
         Else
-            milis = CDbl(PositionUpdateTimerInterval / 1000.0#)
+            elapsedSeconds = CDbl(PositionUpdateTimerInterval / 1000.0#)
         End If
         LastPositionReceivedTime = Now
 
         ' Speed per hour over 3600, times seconds, gives the distance in minutes of arc. Example:
         ' 10 for 1 second gives 0.00278.
-        dApproxDist_Minutes = CDbl(speed / 3600) * milis
+        dApproxDist_Minutes = CDbl(speed / 3600) * elapsedSeconds
 
         courseDegreesToRadian = CDbl(course)
         courseDegree = courseDegreesToRadian

@@ -9,7 +9,7 @@ Partial Public Class BaseGPS
 
 #Region "Private variables"
 
-    Private gpsLifestyle As Integer
+    Private portIndex As Integer
     Private GpsConnected As Boolean
 
     Private whenQuery As DateTime
@@ -193,12 +193,12 @@ Partial Public Class BaseGPS
             Application.DoEvents()
 
             If cmbSelectedPort.Text <> "(text 1924)" Then
-                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(gpsLifestyle, Me.Text) = False Then
+                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(portIndex, Me.Text) = False Then
                     Return
                 End If
             Else
                 ' This port choice opens no port and sets this marker value instead.
-                gpsLifestyle = 9999
+                portIndex = 9999
             End If
 
             whenQuery = Now

@@ -36,7 +36,7 @@ Partial Public Class BaseGPS
         ' An empty setting falls back to 5 decimals. The minutes text below is cut to decimals
         ' + 3 characters, so the default takes 8.
         If DabcvYlPrfHxbSb2fRw(MySettings.udNoOfDecimalsLatLon, String.Empty, False) <> 0 Then
-            decimals = CInt(ObjectToInteger(FmfWXI6HsytrXPqA5BP(MySettings.udNoOfDecimalsLatLon)))
+            decimals = CInt(ObjectToInteger(ValOfString(MySettings.udNoOfDecimalsLatLon)))
         Else
             decimals = 5
         End If
@@ -85,7 +85,7 @@ Partial Public Class BaseGPS
             ' matched if one is changed.
             fields(4) = BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006))
             sentence = BaseRadar.ConcatStrings(fields)
-            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), MidText(mDTas4gyBcyPBuDVVHR().Millisecond.ToString(), 1, 2))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), MidText(CurrentDateTime().Millisecond.ToString(), 1, 2))
             ' When this flag is set, each sentence uses its own selection. Otherwise every
             ' sentence takes the common cmbStatus value. The test passes when the
             ' comparison returns 0 for either of the two constants, and the same pattern
@@ -100,14 +100,14 @@ Partial Public Class BaseGPS
             Else
                 sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbStatus.Text)
             End If
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkRMC.Checked Then
             ' The value is read again here rather than shared. Each sentence gets its own
             ' reading, taken when its block runs.
-            timeText = BaseRadar.FormatValue(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
-            sentence = qe3H8HQ59mTw0LwXkFr(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13052), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            timeText = BaseRadar.FormatValue(CurrentDateTime(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
+            sentence = ConcatFourStrings(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13052), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
                 selection2 = Me.cmbRMCmode.Text
                 If DabcvYlPrfHxbSb2fRw(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse DabcvYlPrfHxbSb2fRw(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
@@ -118,8 +118,8 @@ Partial Public Class BaseGPS
             Else
                 sentence = Ol3q0U9otXpgLhj8piT(sentence, Me.cmbStatus.Text)
             End If
-            sentence = qe3H8HQ59mTw0LwXkFr(sentence, latitude, longitude, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            value = F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text)
+            sentence = ConcatFourStrings(sentence, latitude, longitude, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            value = ObjectToDouble(Me.tbVelocity.Text)
             ' When this flag is set, the entered speed is divided by 1.852 before formatting,
             ' so 18.52 becomes 10. Otherwise it is written as entered, with a different
             ' format. This block uses rbKilometers, not the flag used by the later
@@ -133,13 +133,13 @@ Partial Public Class BaseGPS
             Else
                 sentence = Ol3q0U9otXpgLhj8piT(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             End If
-            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), BaseRadar.ReplaceText(BaseRadar.FormatValue(FmfWXI6HsytrXPqA5BP(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), BaseRadar.ReplaceText(BaseRadar.FormatValue(ValOfString(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             fields = New String(5) {}
             fields(0) = sentence
             fields(1) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             fields(2) = BaseRadar.FormatValue(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13118))
             fields(3) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(4) = BaseRadar.ReplaceText(BaseRadar.FormatValue(FmfWXI6HsytrXPqA5BP(Me.tbMagVar.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
+            fields(4) = BaseRadar.ReplaceText(BaseRadar.FormatValue(ValOfString(Me.tbMagVar.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
             fields(5) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             sentence = BaseRadar.ConcatStrings(fields)
             ' The lblEW value is appended directly, with no separator added
@@ -150,12 +150,12 @@ Partial Public Class BaseGPS
                 ' sentence ends with the appended value.
                 sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbRMCmode.Text)
             End If
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkVTG.Checked Then
-            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13134), BaseRadar.ReplaceText(BaseRadar.FormatValue(FmfWXI6HsytrXPqA5BP(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
-            value = FmfWXI6HsytrXPqA5BP(BaseRadar.ReplaceText(Me.tbMagVar.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13134), BaseRadar.ReplaceText(BaseRadar.FormatValue(ValOfString(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
+            value = ValOfString(BaseRadar.ReplaceText(Me.tbMagVar.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             ' The sign comes from the same lblEW value that the previous block
             ' appends to its sentence. Both sentences therefore change together when that
             ' control changes.
@@ -164,7 +164,7 @@ Partial Public Class BaseGPS
             End If
             ' The signed value is added to the same heading that was written just before it,
             ' so the second figure is that heading shifted by the signed amount.
-            value += FmfWXI6HsytrXPqA5BP(Me.tbCourse.Text)
+            value += ValOfString(Me.tbCourse.Text)
             ' Only one wrap is made on each side, so the result stays in range only if the sum
             ' is within one turn. 350 + 20 = 370 becomes 10, and 10 − 20 = −10 becomes 350. A
             ' sum of exactly 360 is kept as 360.
@@ -180,36 +180,36 @@ Partial Public Class BaseGPS
             ' units the entered speed is already in. 1.852 is the number of kilometres in a
             ' nautical mile, so 10 knots pairs with 18.52 km/h.
             If NCLiQO9TORO181bmK8i(MySettings.rbKilometers) Then
-                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
-                value = F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text) * 1.852
+                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(ObjectToDouble(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
+                value = ObjectToDouble(Me.tbVelocity.Text) * 1.852
                 sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
             Else
-                value = F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text) / 1.852
+                value = ObjectToDouble(Me.tbVelocity.Text) / 1.852
                 sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
-                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(F0ZARJQb3NkIFa62p6d(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
+                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(ObjectToDouble(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
             End If
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
                 sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbVTGmode.Text)
             End If
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkZDA.Checked Then
-            timeText2 = BaseRadar.FormatValue(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
-            sentence = qe3H8HQ59mTw0LwXkFr(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13190), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            timeText2 = BaseRadar.FormatValue(CurrentDateTime(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
+            sentence = ConcatFourStrings(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13190), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.FormatValue(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13208)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            wholePart = Q7c15lQ3LxMCwIO0itj(T0LOxwQEJa2HsV7dEUe(Me.udUTCOffset.Value))
+            wholePart = DecimalToInteger(TruncateDecimal(Me.udUTCOffset.Value))
             ' Only the first decimal digit of the remainder survives the multiply by 10. Its
             ' sign is dropped next, because the whole part already carries it. Multiplying by
             ' 6 turns tenths into sixtieths, so 5.5 gives 5 and 30.
-            fraction = Q7c15lQ3LxMCwIO0itj(PWTvgeQSafJ8VJqfDoo(mWYq9MgbBO7V5pmJ4Wh(Me.udUTCOffset.Value, New Decimal(wholePart)), New Decimal(10L)))
+            fraction = DecimalToInteger(MultiplyDecimals(SubtractDecimals(Me.udUTCOffset.Value, New Decimal(wholePart)), New Decimal(10L)))
             If fraction < 0 Then
                 fraction = fraction * -1
             End If
             fraction = fraction * 6
             sentence = cYGLXZl5uVi00n89GsA(sentence, wholePart.ToString(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             sentence = Ol3q0U9otXpgLhj8piT(sentence, fraction.ToString())
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkGGA.Checked Then
@@ -218,7 +218,7 @@ Partial Public Class BaseGPS
                 ' block reads mode.
                 mode = Me.cmbGGAmode.Text
             End If
-            timeText3 = BaseRadar.FormatValue(mDTas4gyBcyPBuDVVHR(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
+            timeText3 = BaseRadar.FormatValue(CurrentDateTime(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
             sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13232), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText3)
             fields = New String(4) {}
             fields(0) = sentence
@@ -243,11 +243,11 @@ Partial Public Class BaseGPS
             ' decides whether two values from MySettings, or only the single constant, end the
             ' sentence.
             If Me.optFix1.Checked Then
-                sentence = qe3H8HQ59mTw0LwXkFr(sentence, MySettings.tbDiffAge, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), MySettings.tbDiffStation)
+                sentence = ConcatFourStrings(sentence, MySettings.tbDiffAge, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), MySettings.tbDiffStation)
             Else
                 sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             End If
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkGSA.Checked Then
@@ -259,34 +259,34 @@ Partial Public Class BaseGPS
             ' made to the other.
             If DabcvYlPrfHxbSb2fRw(Me.tabSatellites.SelectedTab.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1934), False) <> 0 Then
                 count = 0
-                Ay7gtJHX3haObklplDe(builder, 0)
+                SetBuilderLength(builder, 0)
                 For index = 0 To Me.chkWAAS.Items.Count - 1
-                    checkState2 = jqN6UXHK8hFtejFjTWZ(Me.chkWAAS, index)
+                    checkState2 = GetItemCheckStateValue(Me.chkWAAS, index)
                     ' Only entries whose state is 1 are written. Entries in any other state
                     ' are skipped and do not count toward the limit.
                     If checkState2 = 1 Then
-                        VCNrUagEPgs3yFUEvcd(builder, pPKccaHe4hpHmEK82rx(Me.chkWAAS.Items, index).ToString())
-                        VCNrUagEPgs3yFUEvcd(builder, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+                        AppendToBuilder(builder, GetCheckedListItem(Me.chkWAAS.Items, index).ToString())
+                        AppendToBuilder(builder, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
                         count = count + 1
                         ' The loop stops once count exceeds the tbSats value
                         ' minus one, so at most that many checked entries are listed. With a
                         ' value of 4, the fourth checked entry is the last. A value of 0 or
                         ' less still lets the first checked entry through before the stop.
-                        If yVuqSo68YWO73RK0MTk(New Decimal(count), mWYq9MgbBO7V5pmJ4Wh(Me.tbSats.Value, Decimal.One)) > 0 Then
+                        If CompareDecimals(New Decimal(count), SubtractDecimals(Me.tbSats.Value, Decimal.One)) > 0 Then
                             Exit For
                         End If
                     End If
                 Next
             Else
                 count = 0
-                Ay7gtJHX3haObklplDe(builder, 0)
+                SetBuilderLength(builder, 0)
                 For index = 0 To Me.chkGPS.Items.Count - 1
-                    checkState = jqN6UXHK8hFtejFjTWZ(Me.chkGPS, index)
+                    checkState = GetItemCheckStateValue(Me.chkGPS, index)
                     If checkState = 1 Then
-                        VCNrUagEPgs3yFUEvcd(builder, pPKccaHe4hpHmEK82rx(Me.chkGPS.Items, index).ToString())
-                        VCNrUagEPgs3yFUEvcd(builder, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+                        AppendToBuilder(builder, GetCheckedListItem(Me.chkGPS.Items, index).ToString())
+                        AppendToBuilder(builder, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
                         count = count + 1
-                        If yVuqSo68YWO73RK0MTk(New Decimal(count), mWYq9MgbBO7V5pmJ4Wh(Me.tbSats.Value, Decimal.One)) > 0 Then
+                        If CompareDecimals(New Decimal(count), SubtractDecimals(Me.tbSats.Value, Decimal.One)) > 0 Then
                             Exit For
                         End If
                     End If
@@ -294,7 +294,7 @@ Partial Public Class BaseGPS
             End If
             ' The builder already ends with a separator after each entry, so the padding below
             ' only adds the empty slots.
-            sentence = Ol3q0U9otXpgLhj8piT(sentence, u1G7img2TLhSpmvshoO(builder))
+            sentence = Ol3q0U9otXpgLhj8piT(sentence, BuilderToString(builder))
             ' This runs 12 − count times, so the list always ends up with twelve slots. Four
             ' listed entries leave eight empty ones. When count is already 12 or more, nothing
             ' is added.
@@ -309,7 +309,7 @@ Partial Public Class BaseGPS
             fields(4) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             fields(5) = BaseRadar.ReplaceText(BaseRadar.FormatValue(Me.tbVdop.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(12452)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)
             sentence = BaseRadar.ConcatStrings(fields)
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkDTM.Checked Then
@@ -324,7 +324,7 @@ Partial Public Class BaseGPS
             sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.cmbEW, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.tbAltOffset, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             sentence = Ol3q0U9otXpgLhj8piT(sentence, MySettings.cmbRefDatumCode)
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         ' Both of the last two blocks need rbNavigate to be true as well as their own
@@ -344,26 +344,26 @@ Partial Public Class BaseGPS
             sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             ' The text of tbSteer must equal the constant exactly for the first
             ' choice. Any other text, including empty, picks the second.
-            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, J4JdCqHtTY6npU6TPCE(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
-            ' The entry before iCurrentWaypoint is read first and its fg21xHy1CF goes in ahead of
-            ' the later one. The second read replaces kXbZFIhQsI, so the fields after it come
+            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, IIfObject(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
+            ' The entry before iCurrentWaypoint is read first and its Identifier goes in ahead of
+            ' the later one. The second read replaces parsedWaypoint, so the fields after it come
             ' from the entry at iCurrentWaypoint.
-            kXbZFIhQsI = yr2MHjQInd6OTBRaOqd(Me, wgRFft9U9I5Njjs1Xli(NfbWm79ArUcNWFFHtQ1(alWaypoints, iCurrentWaypoint - 1)))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, kXbZFIhQsI.fg21xHy1CF, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            kXbZFIhQsI = yr2MHjQInd6OTBRaOqd(Me, wgRFft9U9I5Njjs1Xli(NfbWm79ArUcNWFFHtQ1(alWaypoints, iCurrentWaypoint)))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, kXbZFIhQsI.fg21xHy1CF, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            parsedWaypoint = ParseWaypointRecord(Me, wgRFft9U9I5Njjs1Xli(NfbWm79ArUcNWFFHtQ1(alWaypoints, iCurrentWaypoint - 1)))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, parsedWaypoint.Identifier, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            parsedWaypoint = ParseWaypointRecord(Me, wgRFft9U9I5Njjs1Xli(NfbWm79ArUcNWFFHtQ1(alWaypoints, iCurrentWaypoint)))
+            sentence = cYGLXZl5uVi00n89GsA(sentence, parsedWaypoint.Identifier, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             fields = New String(4) {}
             fields(0) = sentence
-            fields(1) = MidText(kXbZFIhQsI.SlT1ZCInNC, 1, 8)
+            fields(1) = MidText(parsedWaypoint.Latitude, 1, 8)
             fields(2) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(3) = kXbZFIhQsI.QBS11X1JsR
+            fields(3) = parsedWaypoint.LatHemisphere
             fields(4) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             sentence = BaseRadar.ConcatStrings(fields)
             fields = New String(4) {}
             fields(0) = sentence
-            fields(1) = MidText(kXbZFIhQsI.DcL1nL9f3q, 1, 9)
+            fields(1) = MidText(parsedWaypoint.Longitude, 1, 9)
             fields(2) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
-            fields(3) = kXbZFIhQsI.uVG1DFB9qW
+            fields(3) = parsedWaypoint.LonHemisphere
             fields(4) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             sentence = BaseRadar.ConcatStrings(fields)
             sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
@@ -371,11 +371,11 @@ Partial Public Class BaseGPS
             sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbVelocity.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             ' Values below 0.5 pick the first constant. Exactly 0.5 and anything above picks
             ' the second.
-            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(sentence, J4JdCqHtTY6npU6TPCE(FmfWXI6HsytrXPqA5BP(BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)) < 0.5, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))))
+            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(sentence, IIfObject(ValOfString(BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)) < 0.5, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))))
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
                 sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbRMBmode.Text)
             End If
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.rbNavigate.Checked AndAlso Me.chkXTE.Checked Then
@@ -393,12 +393,12 @@ Partial Public Class BaseGPS
             ' This constant is appended whatever the choice above it was.
             sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
             sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, J4JdCqHtTY6npU6TPCE(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
+            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, IIfObject(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
             sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(7222))
             If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
                 sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbXTEmode.Text)
             End If
-            NmeaTalkerModule.SendSentence(Me.Text, gpsLifestyle, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
     End Sub
 

@@ -71,9 +71,9 @@ Partial Public Class BaseGPS
         b = New CourseAndDistance(x1, x2)
         c = New CourseAndDistance(x3, x2)
 
-        ' ToBearing's result is in degrees; multiplying by PI/180 converts it to radians for
+        ' CourseDifference's result is in degrees; multiplying by PI/180 converts it to radians for
         ' Math.Sin.
-        a = CDbl(ToBearing(c.course, b.course)) * Math.PI / 180
+        a = CDbl(CourseDifference(c.course, b.course)) * Math.PI / 180
         ' Sine of the angle times the distance from x3 to x2; for example 30 degrees over 4
         ' nautical miles gives 2. A negative angle yields a negative distance.
         d = Math.Sin(a) * CDbl(c.Distance)

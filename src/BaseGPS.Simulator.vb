@@ -101,12 +101,12 @@ Partial Public Class BaseGPS
         Dim udp As dsSettings.dtUDPsettingsRow
         Dim port As IO.Ports.SerialPort
         If cmbSelectedPort.SelectedIndex = cmbSelectedPort.Items.Count - 1 Then
-            gpsLifestyle = 9999
+            portIndex = 9999
             udp = CType(CType(modGlobals.SettingsData, dsSettings).dtUDPsettings.Rows(0), dsSettings.dtUDPsettingsRow)
             lblPortParameters.Text = udp.tbIPaddress & ":" & udp.tbRemotePort
         ElseIf cmbSelectedPort.SelectedIndex >= 0 Then
-            gpsLifestyle = cmbSelectedPort.SelectedIndex
-            port = CType(CType(modGlobals.PortList, ArrayList)(gpsLifestyle), IO.Ports.SerialPort)
+            portIndex = cmbSelectedPort.SelectedIndex
+            port = CType(CType(modGlobals.PortList, ArrayList)(portIndex), IO.Ports.SerialPort)
             lblPortParameters.Text = String.Join(" ", port.PortName, port.BaudRate, port.Parity, port.DataBits, port.StopBits)
         End If
     End Sub
@@ -151,8 +151,8 @@ Partial Public Class BaseGPS
     End Function
 
     Private Function WaypointPosition(ByVal index As Integer) As CourseAndDistance.DecPos
-        Dim waypoint As WaypointRecord = yr2MHjQInd6OTBRaOqd(Me, CStr(alWaypoints(index)))
-        Return New CourseAndDistance.DecPos With {.DecLat = WaypointMinutes(waypoint.SlT1ZCInNC, waypoint.QBS11X1JsR), .DecLon = WaypointMinutes(waypoint.DcL1nL9f3q, waypoint.uVG1DFB9qW)}
+        Dim waypoint As WaypointRecord = ParseWaypointRecord(Me, CStr(alWaypoints(index)))
+        Return New CourseAndDistance.DecPos With {.DecLat = WaypointMinutes(waypoint.Latitude, waypoint.LatHemisphere), .DecLon = WaypointMinutes(waypoint.Longitude, waypoint.LonHemisphere)}
     End Function
 
     ''' <summary>
@@ -195,7 +195,7 @@ Partial Public Class BaseGPS
     ''' <summary>
     ''' The signed difference of two courses, -180 to 180.
     ''' </summary>
-    Private Shared Function ToBearing(ByVal e As Decimal, ByVal o As Decimal) As Decimal
+    Private Shared Function CourseDifference(ByVal e As Decimal, ByVal o As Decimal) As Decimal
         Return (e - o + 540) Mod 360 - 180
     End Function
 

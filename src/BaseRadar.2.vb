@@ -2,7 +2,7 @@ Partial Public Class BaseRadar
     Inherits TD.SandDock.UserTabbedDocument
 
     Private VIP_Picturehisitory As Int32
-    Private VIP_AlarmGoing As Boolean
+    Private closingNow As Boolean
 
     ''' <summary>
     ''' Runs before the dock window closes. The two settings are checked independently, so with both
@@ -10,9 +10,9 @@ Partial Public Class BaseRadar
     ''' </summary>
     Private Sub BaseRadar_Closing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles Me.Closing
         If modGlobals.SettingsData.dtGeneralSettings(0).rbSaveAlways = True Then
-            VIP_AlarmGoing = True
+            closingNow = True
             Me.timerRadar.Stop()
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
+            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
             SaveRadar()
         End If
 
@@ -29,15 +29,15 @@ Partial Public Class BaseRadar
                     e.Cancel = True
                     Exit Sub
                 Case DialogResult.Yes
-                    VIP_AlarmGoing = True
+                    closingNow = True
                     Me.timerRadar.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
                     SaveRadar()
                 ' Same as Yes, except the row is not saved.
                 Case DialogResult.No
-                    VIP_AlarmGoing = True
+                    closingNow = True
                     Me.timerRadar.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
+                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
             End Select
         End If
 

@@ -80,7 +80,7 @@ Partial Public Class BaseRadar
 
         ' This must run after the defaults above so stored values overwrite them. The loader's
         ' single Try means a conversion failure leaves every later field at its default.
-        ilize_tblTrackSourceFilter()
+        LoadTblRadarRow()
 
         My.Forms.MainForm.ProgressBarMain.Value = 0
         My.Forms.MainForm.NumericUpDownLoopCounter.Value = 0
@@ -93,7 +93,7 @@ Partial Public Class BaseRadar
     ''' Makes sure a row for RadarNumber exists, copies the controls into the first matching row,
     ''' then saves.
     ''' </summary>
-    Private Sub ilize_tblRadar()
+    Private Sub SaveTblRadarRow()
         Dim myFound As Boolean
         Dim DA As dsInstruments.dtRadarRow
 
@@ -165,7 +165,7 @@ Partial Public Class BaseRadar
     ''' There is no Exit For, so if several rows share RadarNumber, the last one's values end up in
     ''' the controls.
     ''' </summary>
-    Private Sub ilize_tblTrackSourceFilter()
+    Private Sub LoadTblRadarRow()
         Dim myTDTrack As dsInstruments.dtRadarRow
 
         Try

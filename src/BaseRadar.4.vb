@@ -10,7 +10,7 @@ Imports Rsx = GalriRo.My.Resources.Resources
 Partial Public Class BaseRadar
     Inherits UserTabbedDocument
 
-    Private m_CacheIndex As Integer
+    Private m_PortIndex As Integer
 
     Private Sub SendRadarData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
 
@@ -21,17 +21,17 @@ Partial Public Class BaseRadar
         If cmbSelectedPort.Text <> Rsx.strUDP Then
 
             ' The combo lists the ports in PortList order, so its index is the port index.
-            m_CacheIndex = CInt(sender.SelectedIndex)
+            m_PortIndex = CInt(sender.SelectedIndex)
 
             sb = New StringBuilder
 
-            sb.Append(modGlobals.PortList(m_CacheIndex).BaudRate.ToString)
+            sb.Append(modGlobals.PortList(m_PortIndex).BaudRate.ToString)
             sb.Append(Rsx.strFieldSeparator)
-            sb.Append(modGlobals.PortList(m_CacheIndex).DataBits.ToString)
+            sb.Append(modGlobals.PortList(m_PortIndex).DataBits.ToString)
             sb.Append(Rsx.strFieldSeparator)
-            sb.Append(modGlobals.PortList(m_CacheIndex).Parity.ToString)
+            sb.Append(modGlobals.PortList(m_PortIndex).Parity.ToString)
             sb.Append(Rsx.strFieldSeparator)
-            sb.Append(modGlobals.PortList(m_CacheIndex).StopBits.ToString)
+            sb.Append(modGlobals.PortList(m_PortIndex).StopBits.ToString)
 
             Me.lblPortParameters.Text = sb.ToString
 
@@ -81,9 +81,9 @@ Partial Public Class BaseRadar
         If cmbSelectedPort.Text = Rsx.strUDP Then
             ' Used in place of a cache index for the UDP settings target. The UDP branch of
             ' SendRadarData never reads it.
-            m_CacheIndex = 9999
+            m_PortIndex = 9999
         Else
-            If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_CacheIndex, Me.Text) = False Then
+            If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_PortIndex, Me.Text) = False Then
                 Exit Sub
             End If
         End If
@@ -106,7 +106,7 @@ Partial Public Class BaseRadar
     Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
         timerRadar.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_CacheIndex, Me.Text)
+        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
         cmbSelectedPort.Enabled = True
         btnStop.Enabled = False
         btnStart.Enabled = True

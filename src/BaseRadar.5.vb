@@ -78,7 +78,7 @@ Partial Public Class BaseRadar
 
             sentence = sbTll.ToString()
             ' Both messages are sent to the same port, the position message first.
-            NmeaTalkerModule.SendSentence(Me.Text, m_CacheIndex, sentence, chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, m_PortIndex, sentence, chkChecksum.Checked)
         End If
 
         ' Tracked target message
@@ -135,7 +135,7 @@ Partial Public Class BaseRadar
             sbTtm.Append(Mid(cmbType.Text, 1, 1))
 
             sentence = sbTtm.ToString()
-            NmeaTalkerModule.SendSentence(Me.Text, m_CacheIndex, sentence, chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, m_PortIndex, sentence, chkChecksum.Checked)
         End If
 
     End Sub

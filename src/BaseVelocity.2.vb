@@ -51,11 +51,11 @@ Partial Public Class BaseVelocity
     ''' </summary>
     Private Sub cmbSelectedPort_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
         If cmbSelectedPort.SelectedIndex < modGlobals.PortList.Count Then
-            m_intEventCount = cmbSelectedPort.SelectedIndex
-            Dim sp As IO.Ports.SerialPort = modGlobals.PortList(m_intEventCount)
+            m_intCurrentPort = cmbSelectedPort.SelectedIndex
+            Dim sp As IO.Ports.SerialPort = modGlobals.PortList(m_intCurrentPort)
             lblPortParameters.Text = sp.PortName & "," & sp.BaudRate & "," & sp.Parity.ToString & "," & sp.DataBits & "," & sp.StopBits.ToString
         Else
-            m_intEventCount = 9999
+            m_intCurrentPort = 9999
             lblPortParameters.Text = modGlobals.SettingsData.dtUDPsettings(0).tbIPaddress & "," & modGlobals.SettingsData.dtUDPsettings(0).tbRemotePort
         End If
     End Sub

@@ -3,7 +3,7 @@ Imports TD.SandDock
 Partial Public Class BaseVelocity
     Inherits UserTabbedDocument
 
-    Private m_intEventCount As Integer
+    Private m_intCurrentPort As Integer
     Private m_dteLastModified As DateTime
 
 #Region "Buttons"
@@ -17,7 +17,7 @@ Partial Public Class BaseVelocity
         btnStart.Enabled = False
 
         'Log the time the sending started
-        dHiLMOKcK9 = Date.Now()
+        m_dteLastTick = Date.Now()
 
         If cmbSelectedPort.Text <> "" Then
             My.Forms.frmMain.ssStatus.Text = "STRING_4546" & cmbSelectedPort.Text & "STRING_4576"
@@ -25,12 +25,12 @@ Partial Public Class BaseVelocity
             Application.DoEvents()
 
             If cmbSelectedPort.Text <> "STRING_1924" Then
-                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_intEventCount, Me.Text) = False Then
+                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_intCurrentPort, Me.Text) = False Then
                     Return
                 End If
             Else
                 ' This input skips opening the port.
-                m_intEventCount = 9999
+                m_intCurrentPort = 9999
             End If
 
             My.Forms.frmMain.ssStatus.Text = ""
@@ -65,7 +65,7 @@ Partial Public Class BaseVelocity
 
         'Stop the timer
         timerVelocity.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intEventCount, Me.Text)
+        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.Text)
         cmbSelectedPort.Enabled = True
 
         btnStop.Enabled = False

@@ -3,7 +3,7 @@ Imports System.Text
 Partial Public Class BaseVelocity
     Inherits TD.SandDock.UserTabbedDocument
     Private n6WLmrMsNx As Integer
-    Private dHiLMOKcK9 As Date
+    Private m_dteLastTick As Date
     ''' <summary>
     ''' Each tick derives speed and distance before building sentences. The speed and distance
     ''' sentences read the speed and distance boxes' values, so the control updates
@@ -36,9 +36,9 @@ Partial Public Class BaseVelocity
         Me.udWaterSpeedLong.Value = CDec(actualSpeed)
 
         ' Elapsed time keeps fractions of a second.
-        Dim elapseTimeInSeconds As Double = (Now - Me.dHiLMOKcK9).TotalSeconds
+        Dim elapseTimeInSeconds As Double = (Now - Me.m_dteLastTick).TotalSeconds
         ' The timestamp is replaced even when no distance is added below.
-        Me.dHiLMOKcK9 = Now
+        Me.m_dteLastTick = Now
 
         If elapseTimeInSeconds > 0 Then
             ' This equals speed * seconds / 3600, in distance units per hour of speed. For
@@ -87,7 +87,7 @@ Partial Public Class BaseVelocity
             sentence = courseSb.ToString()
             ' Each enabled sentence is sent on its own with the same first argument and checksum
             ' setting.
-            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intEventCount, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intCurrentPort, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkVLW.Checked Then
@@ -106,7 +106,7 @@ Partial Public Class BaseVelocity
             distanceSb.Append(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(19278))
 
             sentence = distanceSb.ToString()
-            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intEventCount, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intCurrentPort, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkVBW.Checked Then
@@ -146,7 +146,7 @@ Partial Public Class BaseVelocity
             End If
 
             sentence = speedSb.ToString()
-            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intEventCount, sentence, Me.chkChecksum.Checked)
+            NmeaTalkerModule.SendSentence(Me.Text, Me.m_intCurrentPort, sentence, Me.chkChecksum.Checked)
         End If
     End Sub
     ''' <summary>

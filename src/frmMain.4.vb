@@ -3,7 +3,7 @@ Imports TD.SandDock
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Friend Sub _FakeFindComponentsEtc()
+    Friend Sub CutActiveTextControl()
         If TypeOf SandDockManager1.ActiveTabbedDocument.ActiveControl Is RichTextBox Then
             Dim rtb As New RichTextBox
             rtb = CType(SandDockManager1.ActiveTabbedDocument.ActiveControl, RichTextBox)
@@ -30,45 +30,45 @@ Partial Public Class frmMain
     ''' <summary>
     ''' The active document's active text control, which the Edit commands act on.
     ''' </summary>
-    Private ReadOnly Property _mwRTB() As TextBoxBase
+    Private ReadOnly Property ActiveTextBox() As TextBoxBase
         Get
             Return CType(SandDockManager1.ActiveTabbedDocument.ActiveControl, TextBoxBase)
         End Get
     End Property
 
-    Private Sub _mnuBrackets_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActiveTextCut_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The clipboard is cleared before the cut.
         Clipboard.Clear()
-        _mwRTB.Cut()
+        ActiveTextBox.Cut()
     End Sub
 
-    Private Sub _mnuLink1Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActiveTextCopy_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Clipboard.Clear()
-        _mwRTB.Copy()
+        ActiveTextBox.Copy()
     End Sub
 
-    Private Sub _mnuLink2Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, PasteToolStripButton.Click
-        _mwRTB.Paste()
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, PasteToolStripButton.Click
+        ActiveTextBox.Paste()
     End Sub
 
-    Private Sub _mnuLink3Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        _mwRTB.Undo()
+    Private Sub ActiveTextUndo_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ActiveTextBox.Undo()
     End Sub
 
-    Private Sub _mnuL4Togg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
-        _mwRTB.SelectAll()
+    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
+        ActiveTextBox.SelectAll()
     End Sub
 
-    Private Sub _PanelEvFilter_ShowControlContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs) Handles SandDockManager1.ShowControlContextMenu
+    Private Sub SandDockManager1_ShowControlContextMenu(ByVal sender As Object, ByVal e As TD.SandDock.ShowControlContextMenuEventArgs) Handles SandDockManager1.ShowControlContextMenu
         _activeDockControl = e.DockControl
         cmnuWindow.Show(e.DockControl, e.Position)
     End Sub
 
-    Private Sub tsbConnect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuDock.Click
+    Private Sub cmnuDock_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuDock.Click
         Me._activeDockControl.Focus()
     End Sub
 
-    Private Sub _tsbNewScmWin_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuFloat.Click
+    Private Sub cmnuFloat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuFloat.Click
         Try
             ' Tabbed documents are opened with OnScreenActivate and the method returns; other dock
             ' controls use the plain Open. Errors are ignored.
@@ -82,7 +82,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuAutoHide.Click
+    Private Sub cmnuAutoHide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuAutoHide.Click
         Try
 
             If TypeOf _activeDockControl Is UserTabbedDocument Then
@@ -95,7 +95,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub tsbDistributionModeState_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuClose.Click
+    Private Sub cmnuClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmnuClose.Click
         _activeDockControl.Close()
     End Sub
 
@@ -106,7 +106,7 @@ Partial Public Class frmMain
 
         Dim setx As dsSettings.dtStateSettingsRow
 
-        Dim _tabCounter As TabbedDocument
+        Dim tabbedDoc As TabbedDocument
         Dim ddcAry() As DockControl
         Dim strCount As Integer                 'start the counter for strings/filenames
         Dim scCount As Integer
@@ -139,14 +139,14 @@ Partial Public Class frmMain
         strCount = -1
 
         ddcAry = SandDockManager1.GetDockControls(DockSituation.Document)
-        For Each _tabCounter In ddcAry
+        For Each tabbedDoc In ddcAry
             strCount = strCount + 1
             ' Only the first 100 document tags are kept, but strCount still counts every document.
             If strCount < 100 Then
                 ' The Tag has to be read before Close, which comes on the next line.
-                fnamesSC(strCount) = CStr(_tabCounter.Tag)              'fill the array with the names
+                fnamesSC(strCount) = CStr(tabbedDoc.Tag)              'fill the array with the names
             End If
-            _tabCounter.Close()
+            tabbedDoc.Close()
         Next
         If strCount > 99 Then strCount = 99
 
