@@ -6,7 +6,7 @@ Partial Public Class BaseGPS
     Inherits TD.SandDock.UserTabbedDocument
 
     ''' <summary>
-    ''' The default caption of a new GPS document (frmMain.2.vb).
+    ''' The default caption of a new GPS document (frmMain.InstrumentChooser.vb).
     ''' </summary>
     Friend Const DOCK_TITLE As String = "BaseGPS"
 

@@ -1,5 +1,5 @@
 ' Stand-in for the program's hidden-string store, which can't be had here.
-' Every accessor the files call gives, for id n, the opaque token "[n]" (the form BaseHeading.4.vb
+' Every accessor the files call gives, for id n, the opaque token "[n]" (the form BaseHeading.Sending.vb
 ' already uses for the same ids): the same token for the same id under every accessor. It decodes
 ' nothing and holds no text of the program.
 

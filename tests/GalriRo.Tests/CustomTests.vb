@@ -1,6 +1,6 @@
 ' The custom sentences document, opened on a made-up dtCustom row whose port is the UDP entry (the
 ' last one, after the serial ports). Its template sits in the file data folder path & caption.
-' Sending is not tested: the line break that splits the template (BaseCustom.3.vb:119), the five
+' Sending is not tested: the line break that splits the template (BaseCustom.Sending.vb:119), the five
 ' tokens (:146-172) and the UDP entry's text (:27 against :39) are hidden literals.
 Public Class CustomTests
 

@@ -1,6 +1,6 @@
 ' The heading document, opened on a made-up dtHeading row (talker native, interval 0: Start sends
 ' once), sends over UDP to 127.0.0.1. Sentence text holds the hidden "[n]" literals of
-' BaseHeading.4.vb; Format(x, "[15160]") gives "[1516" & x & "]".
+' BaseHeading.Sending.vb; Format(x, "[15160]") gives "[1516" & x & "]".
 Public Class HeadingTests
 
     Private Shared Function Open(id As String, heading As String, east As Boolean) As BaseHeading

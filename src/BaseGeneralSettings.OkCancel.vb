@@ -123,7 +123,7 @@ Partial Public Class BaseGeneralSettings
             MessageBox.Show("" & ex.Message & "")
         End Try
 #End If
-        ' The controls go into the settings row (LoadSettings, .2.vb) and the row to the settings file.
+        ' The controls go into the settings row (LoadSettings, BaseGeneralSettings.RowLoadSave.vb) and the row to the settings file.
         Me.LoadSettings()
         MainModule.SaveSettings()
 
