@@ -75,7 +75,7 @@ Partial Public Class BaseCustom
 
 	' Private Methods (6) 
 
-    Private Sub nudInterval_ValueChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles tbInterval.ValueChanged
+    Private Sub nudInterval_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbInterval.ValueChanged
 
         If tbInterval.Value > 0.0 Then
             timerCustom.Interval = CInt(tbInterval.Value * 1000)
@@ -86,11 +86,11 @@ Partial Public Class BaseCustom
 
     End Sub
 
-    Private Sub mnuActivate_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub mnuActivate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Open(TD.SandDock.WindowOpenMethod.OnScreenActivate)
     End Sub
 
-    Private Sub tmrSend_Tick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles timerCustom.Tick
+    Private Sub tmrSend_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerCustom.Tick
 
         Dim lLineCount As Long, lLen As Long
         Dim sLine As String, sNew As String
@@ -218,16 +218,16 @@ Partial Public Class BaseCustom
     End Sub
 
 #If OTHER_VERSION Then ' other version: its menu and these routines are not in this document
-    Private Sub mnuRefresh_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub mnuRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RefreshSources()
     End Sub
 
-    Private Sub mnuWindow_Click(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub mnuWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         OpenWinWindowForm()
     End Sub
 #End If
 
-    Private Sub cmbSelectedPort_SelectedIndexChanged(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
+    Private Sub cmbSelectedPort_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSelectedPort.SelectedIndexChanged
 
         Dim sbSettings As StringBuilder
         Dim rowUDP As dsSettings.dtUDPsettingsRow

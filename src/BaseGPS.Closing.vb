@@ -8,7 +8,7 @@ Partial Public Class BaseGPS
 	''' Cancel keeps the tab open. Yes and No both stop the timer and unregister the document, but
 	''' only Yes also runs Cleanup.
 	''' </summary>
-	Private Sub TabbedDocumentClosing(ByVal e As Object, ByVal o As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
+	Private Sub TabbedDocumentClosing(ByVal sender As Object, ByVal e As TD.SandDock.DockControlClosingEventArgs) Handles MyBase.Closing
 		Dim Result As System.Windows.Forms.DialogResult
 		If Me.MySettings.rbSaveAlways Then
             CleanupInited = True
@@ -22,7 +22,7 @@ Partial Public Class BaseGPS
             Result = MessageBox.Show(String.Format("", Me.TabText, ""), "", MessageBoxButtons.YesNoCancel)
 			Select Case Result
 				Case System.Windows.Forms.DialogResult.Cancel
-					o.Cancel = True
+					e.Cancel = True
                 Case System.Windows.Forms.DialogResult.Yes
                     CleanupInited = True
                     Me.PositionUpdateTimer.Stop()
@@ -40,7 +40,7 @@ Partial Public Class BaseGPS
 	End Sub
 
 #If OTHER_VERSION Then
-	Private Sub OnLoadEvent(ByVal e As Object, ByVal o As System.EventArgs)
+	Private Sub OnLoadEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Lattitude, Longitude As Decimal
 		Dim TileSelection As Globals.clsCurrentSelection
 		Dim ZoomLevel As Decimal

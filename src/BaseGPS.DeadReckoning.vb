@@ -14,7 +14,7 @@ Partial Public Class BaseGPS
     ''' shows the destination time. At DRLevel 2 it moves every matching waypoint to the current
     ''' position.
     ''' </summary>
-    Private Sub SetDRStatus(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub SetDRStatus(ByVal sender As Object, ByVal e As EventArgs)
 
         Dim strDestination As String
         Dim pos As DrawingPoint

@@ -24,72 +24,72 @@ Partial Public Class BaseGPS
         End Get
     End Property
 
-    Private Shared Function ConcatFourStrings(ByVal e As Object, ByVal o As Object, ByVal t As Object, ByVal u As Object) As Object
-        Return DirectCast(e, String) & DirectCast(o, String) & DirectCast(t, String) & DirectCast(u, String)
+    Private Shared Function ConcatFourStrings(ByVal first As Object, ByVal second As Object, ByVal third As Object, ByVal fourth As Object) As Object
+        Return DirectCast(first, String) & DirectCast(second, String) & DirectCast(third, String) & DirectCast(fourth, String)
     End Function
 
-    Private Shared Function ValOfString(ByVal e As Object) As Double
-        Return Val(DirectCast(e, String))
+    Private Shared Function ValOfString(ByVal text As Object) As Double
+        Return Val(DirectCast(text, String))
     End Function
 
-    Private Shared Function ObjectToDouble(ByVal e As Object) As Double
-        Return CDbl(e)
+    Private Shared Function ObjectToDouble(ByVal value As Object) As Double
+        Return CDbl(value)
     End Function
 
     Private Shared Function CurrentDateTime() As DateTime
         Return DateTime.Now
     End Function
 
-    Private Shared Function DecimalToInteger(ByVal e As Decimal) As Integer
-        Return CInt(e)
+    Private Shared Function DecimalToInteger(ByVal value As Decimal) As Integer
+        Return CInt(value)
     End Function
 
-    Private Shared Function TruncateDecimal(ByVal e As Decimal) As Decimal
-        Return Decimal.Truncate(e)
+    Private Shared Function TruncateDecimal(ByVal value As Decimal) As Decimal
+        Return Decimal.Truncate(value)
     End Function
 
-    Private Shared Function SubtractDecimals(ByVal e As Decimal, ByVal o As Decimal) As Decimal
-        Return Decimal.Subtract(e, o)
+    Private Shared Function SubtractDecimals(ByVal first As Decimal, ByVal second As Decimal) As Decimal
+        Return Decimal.Subtract(first, second)
     End Function
 
-    Private Shared Function MultiplyDecimals(ByVal e As Decimal, ByVal o As Decimal) As Decimal
-        Return Decimal.Multiply(e, o)
+    Private Shared Function MultiplyDecimals(ByVal first As Decimal, ByVal second As Decimal) As Decimal
+        Return Decimal.Multiply(first, second)
     End Function
 
-    Private Shared Function CompareDecimals(ByVal e As Decimal, ByVal o As Decimal) As Integer
-        Return Decimal.Compare(e, o)
+    Private Shared Function CompareDecimals(ByVal first As Decimal, ByVal second As Decimal) As Integer
+        Return Decimal.Compare(first, second)
     End Function
 
-    Private Shared Sub SetBuilderLength(ByVal e As Object, ByVal o As Integer)
-        DirectCast(e, System.Text.StringBuilder).Length = o
+    Private Shared Sub SetBuilderLength(ByVal builder As Object, ByVal length As Integer)
+        DirectCast(builder, System.Text.StringBuilder).Length = length
     End Sub
 
-    Private Shared Sub AppendToBuilder(ByVal e As Object, ByVal o As Object)
-        DirectCast(e, System.Text.StringBuilder).Append(DirectCast(o, String))
+    Private Shared Sub AppendToBuilder(ByVal builder As Object, ByVal text As Object)
+        DirectCast(builder, System.Text.StringBuilder).Append(DirectCast(text, String))
     End Sub
 
-    Private Shared Function BuilderToString(ByVal e As Object) As Object
-        Return DirectCast(e, System.Text.StringBuilder).ToString()
+    Private Shared Function BuilderToString(ByVal builder As Object) As Object
+        Return DirectCast(builder, System.Text.StringBuilder).ToString()
     End Function
 
-    Private Shared Function GetItemCheckStateValue(ByVal e As Object, ByVal o As Integer) As Integer
+    Private Shared Function GetItemCheckStateValue(ByVal list As Object, ByVal index As Integer) As Integer
         ' Unchecked gives 0, Checked 1, Indeterminate 2.
-        Return CInt(DirectCast(e, CheckedListBox).GetItemCheckState(o))
+        Return CInt(DirectCast(list, CheckedListBox).GetItemCheckState(index))
     End Function
 
-    Private Shared Function GetCheckedListItem(ByVal e As Object, ByVal o As Integer) As Object
-        Return DirectCast(e, CheckedListBox.ObjectCollection).Item(o)
+    Private Shared Function GetCheckedListItem(ByVal items As Object, ByVal index As Integer) As Object
+        Return DirectCast(items, CheckedListBox.ObjectCollection).Item(index)
     End Function
 
-    Private Shared Function IIfObject(ByVal e As Boolean, ByVal o As Object, ByVal t As Object) As Object
-        Return IIf(e, o, t)
+    Private Shared Function IIfObject(ByVal condition As Boolean, ByVal truePart As Object, ByVal falsePart As Object) As Object
+        Return IIf(condition, truePart, falsePart)
     End Function
 
     ''' <summary>
     ''' Splits a WPL line ("$..WPL,lat,N/S,lon,E/W,identifier*checksum") into its fields; a line with
     ''' fewer than six fields throws IndexOutOfRangeException.
     ''' </summary>
-    Private Shared Function ParseWaypointRecord(ByVal e As Object, ByVal o As Object) As WaypointRecord
+    Private Shared Function ParseWaypointRecord(ByVal owner As Object, ByVal o As Object) As WaypointRecord
         Dim parts As String() = DirectCast(o, String).Split(","c, "*"c)
         Return New WaypointRecord With {.Latitude = parts(1), .LatHemisphere = parts(2), .Longitude = parts(3), .LonHemisphere = parts(4), .Identifier = parts(5)}
     End Function

@@ -3,7 +3,7 @@ Imports TD.SandDock
 Partial Public Class BaseGPS
     Inherits TD.SandDock.UserTabbedDocument
 
-    Private Sub UpdateNavigationControls(ByVal e As System.Object, ByVal o As System.EventArgs) Handles rbNavigate.CheckedChanged
+    Private Sub UpdateNavigationControls(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNavigate.CheckedChanged
 
         If Me.rbAuto.Checked Then
             Me.gbSentences.Enabled = False
@@ -31,7 +31,7 @@ Partial Public Class BaseGPS
 
     End Sub
 
-    Private Sub UpdateModeControls(ByVal e As System.Object, ByVal o As System.EventArgs) Handles rbNormal.CheckedChanged, rbAuto.CheckedChanged
+    Private Sub UpdateModeControls(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNormal.CheckedChanged, rbAuto.CheckedChanged
 
         If Me.rbAuto.Checked Then
             Me.gbSentences.Enabled = False
@@ -47,7 +47,7 @@ Partial Public Class BaseGPS
 
     End Sub
 
-    Private Sub BaseGPS_Load(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
+    Private Sub BaseGPS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Set defaults
         If Me.rbAuto.Checked Then
             Me.tbCourse.Text = ""

@@ -195,8 +195,8 @@ Partial Public Class BaseGPS
     ''' <summary>
     ''' The signed difference of two courses, -180 to 180.
     ''' </summary>
-    Private Shared Function CourseDifference(ByVal e As Decimal, ByVal o As Decimal) As Decimal
-        Return (e - o + 540) Mod 360 - 180
+    Private Shared Function CourseDifference(ByVal course As Decimal, ByVal otherCourse As Decimal) As Decimal
+        Return (course - otherCourse + 540) Mod 360 - 180
     End Function
 
 End Class

@@ -11,7 +11,7 @@ Partial Public Class BaseGeneralSettings
     ''' text is left as typed and focus returns to the box; otherwise the box is rewritten as the
     ''' parsed decimal.
     ''' </summary>
-    Private Sub tbInitLatPosValidated(ByVal e As Object, ByVal o As System.EventArgs) Handles tbInitLatPos.Validated
+    Private Sub tbInitLatPosValidated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbInitLatPos.Validated
         Dim dLatPos As Decimal
         Dim sLatPos As String
         sLatPos = Replace(Me.tbInitLatPos.Text, "", "")
@@ -32,7 +32,7 @@ Partial Public Class BaseGeneralSettings
     ''' <summary>
     ''' Same rules as the latitude handler, applied to the longitude box.
     ''' </summary>
-    Private Sub tbInitLonPosValidated(ByVal e As Object, ByVal o As System.EventArgs) Handles tbInitLonPos.Validated
+    Private Sub tbInitLonPosValidated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbInitLonPos.Validated
         Dim dLonPos As Decimal
         Dim sLonPos As String
         sLonPos = Replace(Me.tbInitLonPos.Text, "", "")
@@ -49,19 +49,19 @@ Partial Public Class BaseGeneralSettings
         End If
     End Sub
 
-    Private Sub udNoOfDecimalsValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udNoOfDecimals.ValueChanged
+    Private Sub udNoOfDecimalsValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udNoOfDecimals.ValueChanged
     End Sub
 
-    Private Sub udCCMaxRudderValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udCCMaxRudder.ValueChanged
+    Private Sub udCCMaxRudderValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udCCMaxRudder.ValueChanged
     End Sub
 
-    Private Sub udCCMaxVelocityValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udCCMaxVelocity.ValueChanged
+    Private Sub udCCMaxVelocityValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udCCMaxVelocity.ValueChanged
     End Sub
 
-    Private Sub udCCMaxAltitudeValueChanged(ByVal e As Object, ByVal o As System.EventArgs) Handles udCCMaxAltitude.ValueChanged
+    Private Sub udCCMaxAltitudeValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles udCCMaxAltitude.ValueChanged
     End Sub
 
-    Private Sub OnBrowseLogFilePath(ByVal e As Object, ByVal o As System.EventArgs) Handles btnBrowseLogFilePath.Click
+    Private Sub OnBrowseLogFilePath(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBrowseLogFilePath.Click
         Dim sFileName As String
         Me.openLogFileDialog.Filter = "All Files|*.*"
         ' Opens the dialog on the current log path; a path with invalid characters makes these

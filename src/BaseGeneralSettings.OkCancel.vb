@@ -8,7 +8,7 @@ Partial Public Class BaseGeneralSettings
 
 #If OTHER_VERSION Then
     ' Another version's Load (Option1-8, Setting1-7…); this tab shows its row in ShowSettings.
-    Private Sub BaseGeneralSettings_Load(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub BaseGeneralSettings_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim selectedRow As dsSettings.dtGeneralSettingsRow
         Me.supress = False
         Me.mtxtLatitude.Mask = ""
@@ -96,11 +96,11 @@ Partial Public Class BaseGeneralSettings
         End Try
     End Sub
 
-    Private Sub cmdBrowse_Click(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub cmdBrowse_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.dlgLogFile.ShowDialog()
     End Sub
 
-    Private Sub dlgLogFile_FileOk(ByVal e As Object, ByVal o As System.ComponentModel.CancelEventArgs)
+    Private Sub dlgLogFile_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
         ' FileOk fires only when a file is confirmed, so cancelling the dialog leaves the path
         ' unchanged.
         Me.txtLogFile.Text = Me.dlgLogFile.FileName
@@ -108,7 +108,7 @@ Partial Public Class BaseGeneralSettings
 
 #End If
 
-    Private Sub cmdOK_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles btnSaveSettings.Click
+    Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveSettings.Click
 #If OTHER_VERSION Then
         Try
             ' A failure here only shows its message. Saving and applying the ranges still go
@@ -168,7 +168,7 @@ Partial Public Class BaseGeneralSettings
         Me.Close()
     End Sub
 
-    Private Sub cmdCancel_Click(ByVal e As Object, ByVal o As System.EventArgs) Handles btnCancel.Click
+    Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
     End Sub
 

@@ -12,7 +12,7 @@ Partial Public Class BaseRadar
     ''' <param name="e"></param>
     ''' <param name="o"></param>
     ''' <remarks></remarks>
-    Private Sub NewSentenceChanged(ByVal e As Object, ByVal o As EventArgs)
+    Private Sub NewSentenceChanged(ByVal sender As Object, ByVal e As EventArgs)
 
         Dim latitude As String
         Dim longitude As String
@@ -146,7 +146,7 @@ Partial Public Class BaseRadar
     ''' <param name="e"></param>
     ''' <param name="o"></param>
     ''' <remarks></remarks>
-    Private Sub optP_CheckedChanged(ByVal e As Object, ByVal o As EventArgs) Handles optP.CheckedChanged
+    Private Sub optP_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles optP.CheckedChanged
 
         If optP.Checked Then
             strP.Enabled = True

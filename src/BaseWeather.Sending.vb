@@ -10,7 +10,7 @@ Partial Public Class BaseWeather
     ''' and sends each checked sentence in this order: direction, wind, relative, temperature,
     ''' true wind. Each sentence gets its own talker prefix and the same checksum choice.
     ''' </summary>
-    Private Sub SendWindSentences(ByVal e As Object, ByVal o As System.EventArgs) Handles timerWeather.Tick
+    Private Sub SendWindSentences(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerWeather.Tick
         Dim dirDelta, speedKmh As Double
         Dim side As String
         Dim headingOffset, speedVariation, dirVariation As Double

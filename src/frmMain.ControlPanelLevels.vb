@@ -8,11 +8,11 @@ Imports SandDock
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub nudLevelA_ValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub nudLevelA_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' CInt rounds half to even, so a box value of 2.5 moves the slider to 2 and 3.5 moves it
         ' to 4. A result outside the slider's range throws here, before the global is written.
-        trkLevelA.Value = CInt(CallByName(e, StringTable.GetText(71628), CallType.Get))
-        Globals.LevelA = CDec(CallByName(e, StringTable.GetText(71642), CallType.Get))
+        trkLevelA.Value = CInt(CallByName(sender, StringTable.GetText(71628), CallType.Get))
+        Globals.LevelA = CDec(CallByName(sender, StringTable.GetText(71642), CallType.Get))
 
         ' With no open panel, only the slider and the global are updated.
         If CommandView.CommandPanel IsNot Nothing Then
@@ -24,7 +24,7 @@ Partial Public Class frmMain
                     If parentControl IsNot Nothing Then
                         Dim targetControl As Control = parentControl.Controls(StringTable.GetText(4210))
                         If targetControl IsNot Nothing Then
-                            targetControl.Text = CStr(CType(e, NumericUpDown).Value)
+                            targetControl.Text = CStr(CType(sender, NumericUpDown).Value)
                         End If
                     End If
                 Catch
@@ -34,7 +34,7 @@ Partial Public Class frmMain
                 Try
                     ' The value text gets one string swapped for another before it is copied. The
                     ' CStr branches copy it unchanged.
-                    CommandView.CommandPanel.Controls(StringTable.GetText(4210)).Text = Replace(CType(e, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
+                    CommandView.CommandPanel.Controls(StringTable.GetText(4210)).Text = Replace(CType(sender, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
                 Catch
                 End Try
             End If
@@ -42,7 +42,7 @@ Partial Public Class frmMain
                 Try
                     ' A missing control anywhere in this chain yields Nothing, and the next lookup
                     ' throws into the Catch.
-                    CommandView.CommandPanel.Controls(StringTable.GetText(190)).Controls(StringTable.GetText(3802)).Controls(StringTable.GetText(15696)).Text = Replace(CType(e, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
+                    CommandView.CommandPanel.Controls(StringTable.GetText(190)).Controls(StringTable.GetText(3802)).Controls(StringTable.GetText(15696)).Text = Replace(CType(sender, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
                 Catch
                 End Try
             End If
@@ -52,7 +52,7 @@ Partial Public Class frmMain
                     If parentControl IsNot Nothing Then
                         Dim targetControl As Control = parentControl.Controls(StringTable.GetText(24706))
                         If targetControl IsNot Nothing Then
-                            targetControl.Text = CStr(CType(e, NumericUpDown).Value)
+                            targetControl.Text = CStr(CType(sender, NumericUpDown).Value)
                         End If
                     End If
                 Catch
@@ -64,7 +64,7 @@ Partial Public Class frmMain
                     If parentControl IsNot Nothing Then
                         Dim targetControl As Control = parentControl.Controls(StringTable.GetText(24706))
                         If targetControl IsNot Nothing Then
-                            targetControl.Text = CStr(CType(e, NumericUpDown).Value)
+                            targetControl.Text = CStr(CType(sender, NumericUpDown).Value)
                         End If
                     End If
                 Catch
@@ -78,7 +78,7 @@ Partial Public Class frmMain
                     If parentControl IsNot Nothing Then
                         Dim targetControl As Control = parentControl.Controls(StringTable.GetText(24706))
                         If targetControl IsNot Nothing Then
-                            targetControl.Text = CStr(CType(e, NumericUpDown).Value)
+                            targetControl.Text = CStr(CType(sender, NumericUpDown).Value)
                         End If
                     End If
                 Catch
@@ -90,7 +90,7 @@ Partial Public Class frmMain
                     If parentControl IsNot Nothing Then
                         Dim targetControl As Control = parentControl.Controls(StringTable.GetText(18434))
                         If targetControl IsNot Nothing Then
-                            targetControl.Text = CStr(CType(e, NumericUpDown).Value)
+                            targetControl.Text = CStr(CType(sender, NumericUpDown).Value)
                         End If
                     End If
                 Catch
@@ -103,13 +103,13 @@ Partial Public Class frmMain
     ''' Scroll fires only on user moves. Writing the box raises its ValueChanged, which sets the
     ''' slider to the value it already holds, so the two handlers do not loop.
     ''' </summary>
-    Private Sub trkLevelA_Scroll(ByVal e As Object, ByVal o As System.EventArgs)
-        nudLevelA.Value = CDec(CallByName(e, StringTable.GetText(71628), CallType.Get))
+    Private Sub trkLevelA_Scroll(ByVal sender As Object, ByVal e As System.EventArgs)
+        nudLevelA.Value = CDec(CallByName(sender, StringTable.GetText(71628), CallType.Get))
     End Sub
 
-    Private Sub chkLevelBReset_CheckedChanged(ByVal e As Object, ByVal o As System.EventArgs)
+    Private Sub chkLevelBReset_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Only checking resets the values. Unchecking leaves them as they are.
-        If CBool(CallByName(e, StringTable.GetText(71656), CallType.Get)) Then
+        If CBool(CallByName(sender, StringTable.GetText(71656), CallType.Get)) Then
             trkLevelB.Value = 0
             ' This raises the box's ValueChanged only when the value was not already zero, which
             ' also enables pnlLevelB.
@@ -117,35 +117,35 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub nudLevelB_ValueChanged(ByVal e As Object, ByVal o As System.EventArgs)
-        Globals.LevelB = CDec(CallByName(e, StringTable.GetText(71642), CallType.Get))
+    Private Sub nudLevelB_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Globals.LevelB = CDec(CallByName(sender, StringTable.GetText(71642), CallType.Get))
 
         ' pnlLevelB stays enabled only while the value is exactly zero.
-        If CallByName(e, StringTable.GetText(71628), CallType.Get) = 0 Then
+        If CallByName(sender, StringTable.GetText(71628), CallType.Get) = 0 Then
             pnlLevelB.Enabled = True
         Else
             pnlLevelB.Enabled = False
         End If
         ' The global and panel state are set before the slider, so a value the slider rejects
         ' leaves them already updated.
-        trkLevelB.Value = CInt(CallByName(e, StringTable.GetText(71628), CallType.Get))
+        trkLevelB.Value = CInt(CallByName(sender, StringTable.GetText(71628), CallType.Get))
 
         If CommandView.CommandPanel IsNot Nothing Then
             If CommandView.CommandPanel.Tag = StringTable.GetText(2032) Then
                 Try
-                    CommandView.CommandPanel.Controls(StringTable.GetText(4234)).Text = Replace(CType(e, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
+                    CommandView.CommandPanel.Controls(StringTable.GetText(4234)).Text = Replace(CType(sender, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
                 Catch
                 End Try
             End If
             If CommandView.CommandPanel.Tag = StringTable.GetText(2014) Then
                 Try
-                    CommandView.CommandPanel.Controls(StringTable.GetText(4234)).Text = Replace(CType(e, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
+                    CommandView.CommandPanel.Controls(StringTable.GetText(4234)).Text = Replace(CType(sender, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
                 Catch
                 End Try
             End If
             If CommandView.CommandPanel.Tag = StringTable.GetText(1934) Then
                 Try
-                    CommandView.CommandPanel.Controls(StringTable.GetText(4234)).Text = Replace(CType(e, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
+                    CommandView.CommandPanel.Controls(StringTable.GetText(4234)).Text = Replace(CType(sender, NumericUpDown).Value.ToString, StringTable.GetText(1804), StringTable.GetText(4684))
                 Catch
                 End Try
             End If
@@ -155,7 +155,7 @@ Partial Public Class frmMain
                     If parentControl IsNot Nothing Then
                         Dim targetControl As Control = parentControl.Controls(StringTable.GetText(24748))
                         If targetControl IsNot Nothing Then
-                            targetControl.Text = CStr(CType(e, NumericUpDown).Value)
+                            targetControl.Text = CStr(CType(sender, NumericUpDown).Value)
                         End If
                     End If
                 Catch
