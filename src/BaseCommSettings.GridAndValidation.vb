@@ -39,7 +39,7 @@ Partial Class BaseCommSettings
 
         Next
 
-        q2uN3W3Hu6()
+        RebuildCommSettings()
     End Sub
 #End Region
 #Region "Validation and Buttons"

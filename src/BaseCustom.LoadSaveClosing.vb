@@ -23,7 +23,7 @@ Partial Public Class BaseCustom
         If CBool(drGeneralSettings.rbSaveAlways) Then
             bClosingAccepted = True
             timerCustom.Stop()
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
+            CommDrivers.UnregisterFromPort(m_iCurrentPort, Me.Text)
             SaveCustom()
         End If
 
@@ -33,12 +33,12 @@ Partial Public Class BaseCustom
                 Case DialogResult.Yes
                     bClosingAccepted = True
                     timerCustom.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
+                    CommDrivers.UnregisterFromPort(m_iCurrentPort, Me.Text)
                     SaveCustom()
                 Case DialogResult.No
                     bClosingAccepted = True
                     timerCustom.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
+                    CommDrivers.UnregisterFromPort(m_iCurrentPort, Me.Text)
                 Case DialogResult.Cancel
                     ' Exits before the Start button is disabled, so a cancelled close leaves it
                     ' enabled.
@@ -126,7 +126,7 @@ Partial Public Class BaseCustom
         End Try
 
         ' Runs even if the row update threw, because that error is caught.
-        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+        CommDrivers.WriteInstrumentsFile()
     End Sub
 
     Private Sub LoadCustom()

@@ -40,7 +40,7 @@ Partial Public Class BaseCustom
                 m_iCurrentPort = 9999
             Else
                 ' If the port fails to open, the method returns before the timer starts.
-                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_iCurrentPort, Me.Text) = False Then
+                If CommDrivers.RegisterWithPort(m_iCurrentPort, Me.Text) = False Then
                     Exit Sub
                 End If
             End If
@@ -66,7 +66,7 @@ Partial Public Class BaseCustom
     Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
         timerCustom.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_iCurrentPort, Me.Text)
+        CommDrivers.UnregisterFromPort(m_iCurrentPort, Me.Text)
         btnStop.Enabled = False
         btnStart.Enabled = True
         GroupBox3.Enabled = True

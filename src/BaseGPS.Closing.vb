@@ -14,7 +14,7 @@ Partial Public Class BaseGPS
             CleanupInited = True
             Me.PositionUpdateTimer.Stop()
             Me.timerGPS.Stop()
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
+            CommDrivers.UnregisterFromPort(portIndex, Me.Text)
             Me.Cleanup()
         End If
 		If Me.MySettings.rbSaveAsk Then
@@ -27,13 +27,13 @@ Partial Public Class BaseGPS
                     CleanupInited = True
                     Me.PositionUpdateTimer.Stop()
                     Me.timerGPS.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
+                    CommDrivers.UnregisterFromPort(portIndex, Me.Text)
                     Me.Cleanup()
 				Case System.Windows.Forms.DialogResult.No
                     CleanupInited = True
                     Me.PositionUpdateTimer.Stop()
                     Me.timerGPS.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
+                    CommDrivers.UnregisterFromPort(portIndex, Me.Text)
             End Select
 		End If
 

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The runtime helpers of animateLogTimer_Tick that have no twin in CallHelpers,
-''' FwREUtTVsZbfTKCdyF or BaseRadar.Helpers.vb, one line each.
+''' CommDrivers or BaseRadar.Helpers.vb, one line each.
 ''' </summary>
 Partial Public Class BaseGPS
     Inherits TD.SandDock.UserTabbedDocument

@@ -35,7 +35,7 @@ Partial Public Class BaseGPS
         mode = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(9966)
         ' An empty setting falls back to 5 decimals. The minutes text below is cut to decimals
         ' + 3 characters, so the default takes 8.
-        If DabcvYlPrfHxbSb2fRw(MySettings.udNoOfDecimalsLatLon, String.Empty, False) <> 0 Then
+        If CompareStrings(MySettings.udNoOfDecimalsLatLon, String.Empty, False) <> 0 Then
             decimals = CInt(ObjectToInteger(ValOfString(MySettings.udNoOfDecimalsLatLon)))
         Else
             decimals = 5
@@ -85,20 +85,20 @@ Partial Public Class BaseGPS
             ' matched if one is changed.
             fields(4) = BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006))
             sentence = BaseRadar.ConcatStrings(fields)
-            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), MidText(CurrentDateTime().Millisecond.ToString(), 1, 2))
+            sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), MidText(CurrentDateTime().Millisecond.ToString(), 1, 2))
             ' When this flag is set, each sentence uses its own selection. Otherwise every
             ' sentence takes the common cmbStatus value. The test passes when the
             ' comparison returns 0 for either of the two constants, and the same pattern
             ' repeats in the blocks below.
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
+            If ObjectToBoolean(MySettings.rbVersion230) Then
                 selection = Me.cmbGLLmode.Text
-                If DabcvYlPrfHxbSb2fRw(selection, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse DabcvYlPrfHxbSb2fRw(selection, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
-                    sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13022), Me.cmbGLLmode.Text)
+                If CompareStrings(selection, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse CompareStrings(selection, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
+                    sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13022), Me.cmbGLLmode.Text)
                 Else
-                    sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13032), Me.cmbGLLmode.Text)
+                    sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13032), Me.cmbGLLmode.Text)
                 End If
             Else
-                sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbStatus.Text)
+                sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbStatus.Text)
             End If
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
@@ -108,15 +108,15 @@ Partial Public Class BaseGPS
             ' reading, taken when its block runs.
             timeText = BaseRadar.FormatValue(CurrentDateTime(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
             sentence = ConcatFourStrings(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13052), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
+            If ObjectToBoolean(MySettings.rbVersion230) Then
                 selection2 = Me.cmbRMCmode.Text
-                If DabcvYlPrfHxbSb2fRw(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse DabcvYlPrfHxbSb2fRw(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
-                    sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728))
+                If CompareStrings(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse CompareStrings(selection2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
+                    sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728))
                 Else
-                    sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))
+                    sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))
                 End If
             Else
-                sentence = Ol3q0U9otXpgLhj8piT(sentence, Me.cmbStatus.Text)
+                sentence = ConcatTwoStrings(sentence, Me.cmbStatus.Text)
             End If
             sentence = ConcatFourStrings(sentence, latitude, longitude, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             value = ObjectToDouble(Me.tbVelocity.Text)
@@ -124,16 +124,16 @@ Partial Public Class BaseGPS
             ' so 18.52 becomes 10. Otherwise it is written as entered, with a different
             ' format. This block uses rbKilometers, not the flag used by the later
             ' speed pair.
-            If NCLiQO9TORO181bmK8i(MySettings.rbKilometers) Then
+            If ObjectToBoolean(MySettings.rbKilometers) Then
                 value /= 1.852
                 ' Every formatted number passes through the same substitution of one constant
                 ' for another. Keep it on any new numeric field so that all fields share one
                 ' form.
-                sentence = Ol3q0U9otXpgLhj8piT(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+                sentence = ConcatTwoStrings(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             Else
-                sentence = Ol3q0U9otXpgLhj8piT(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+                sentence = ConcatTwoStrings(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             End If
-            sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), BaseRadar.ReplaceText(BaseRadar.FormatValue(ValOfString(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
+            sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), BaseRadar.ReplaceText(BaseRadar.FormatValue(ValOfString(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             fields = New String(5) {}
             fields(0) = sentence
             fields(1) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
@@ -144,22 +144,22 @@ Partial Public Class BaseGPS
             sentence = BaseRadar.ConcatStrings(fields)
             ' The lblEW value is appended directly, with no separator added
             ' before it here.
-            sentence = Ol3q0U9otXpgLhj8piT(sentence, Me.lblEW.Text)
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
+            sentence = ConcatTwoStrings(sentence, Me.lblEW.Text)
+            If ObjectToBoolean(MySettings.rbVersion230) Then
                 ' The per-sentence selection is added only when the flag is set. Otherwise the
                 ' sentence ends with the appended value.
-                sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbRMCmode.Text)
+                sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbRMCmode.Text)
             End If
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkVTG.Checked Then
-            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13134), BaseRadar.ReplaceText(BaseRadar.FormatValue(ValOfString(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
+            sentence = ConcatThreeStrings(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13134), BaseRadar.ReplaceText(BaseRadar.FormatValue(ValOfString(Me.tbCourse.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13152))
             value = ValOfString(BaseRadar.ReplaceText(Me.tbMagVar.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary))
             ' The sign comes from the same lblEW value that the previous block
             ' appends to its sentence. Both sentences therefore change together when that
             ' control changes.
-            If DabcvYlPrfHxbSb2fRw(UpperCase(Me.lblEW.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(7116), False) = 0 Then
+            If CompareStrings(UpperCase(Me.lblEW.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(7116), False) = 0 Then
                 value *= -1
             End If
             ' The signed value is added to the same heading that was written just before it,
@@ -174,22 +174,22 @@ Partial Public Class BaseGPS
             If value < 0 Then
                 value += 360
             End If
-            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162))
+            sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13162))
             ' In both branches the first speed field gets the value divided by 1.852 and the
             ' second gets the value multiplied by 1.852. The flag only says which of the two
             ' units the entered speed is already in. 1.852 is the number of kilometres in a
             ' nautical mile, so 10 knots pairs with 18.52 km/h.
-            If NCLiQO9TORO181bmK8i(MySettings.rbKilometers) Then
-                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(ObjectToDouble(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
+            If ObjectToBoolean(MySettings.rbKilometers) Then
+                sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(ObjectToDouble(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13088)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
                 value = ObjectToDouble(Me.tbVelocity.Text) * 1.852
-                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
+                sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
             Else
                 value = ObjectToDouble(Me.tbVelocity.Text) / 1.852
-                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
-                sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(ObjectToDouble(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
+                sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13104)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13172))
+                sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(BaseRadar.FormatValue(ObjectToDouble(Me.tbVelocity.Text), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13070)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13182))
             End If
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
-                sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbVTGmode.Text)
+            If ObjectToBoolean(MySettings.rbVersion230) Then
+                sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbVTGmode.Text)
             End If
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
@@ -197,7 +197,7 @@ Partial Public Class BaseGPS
         If Me.chkZDA.Checked Then
             timeText2 = BaseRadar.FormatValue(CurrentDateTime(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
             sentence = ConcatFourStrings(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13190), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText2, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.FormatValue(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13208)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, BaseRadar.FormatValue(Me.DateTimePicker2.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13208)), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             wholePart = DecimalToInteger(TruncateDecimal(Me.udUTCOffset.Value))
             ' Only the first decimal digit of the remainder survives the multiply by 10. Its
             ' sign is dropped next, because the whole part already carries it. Multiplying by
@@ -207,19 +207,19 @@ Partial Public Class BaseGPS
                 fraction = fraction * -1
             End If
             fraction = fraction * 6
-            sentence = cYGLXZl5uVi00n89GsA(sentence, wholePart.ToString(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = Ol3q0U9otXpgLhj8piT(sentence, fraction.ToString())
+            sentence = ConcatThreeStrings(sentence, wholePart.ToString(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatTwoStrings(sentence, fraction.ToString())
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.chkGGA.Checked Then
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
+            If ObjectToBoolean(MySettings.rbVersion230) Then
                 ' This overrides the mode chosen above, and only for this sentence. No later
                 ' block reads mode.
                 mode = Me.cmbGGAmode.Text
             End If
             timeText3 = BaseRadar.FormatValue(CurrentDateTime(), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13042))
-            sentence = cYGLXZl5uVi00n89GsA(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13232), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText3)
+            sentence = ConcatThreeStrings(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13232), BaseRadar.FormatValue(Me.DateTimePicker1.Value, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13006)), timeText3)
             fields = New String(4) {}
             fields(0) = sentence
             fields(1) = latitude
@@ -245,7 +245,7 @@ Partial Public Class BaseGPS
             If Me.optFix1.Checked Then
                 sentence = ConcatFourStrings(sentence, MySettings.tbDiffAge, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), MySettings.tbDiffStation)
             Else
-                sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+                sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             End If
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
@@ -257,7 +257,7 @@ Partial Public Class BaseGPS
             ' This comparison decides which of the two lists supplies the entries. Both
             ' branches follow the same counting and stopping rules, so a change to one must be
             ' made to the other.
-            If DabcvYlPrfHxbSb2fRw(Me.tabSatellites.SelectedTab.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1934), False) <> 0 Then
+            If CompareStrings(Me.tabSatellites.SelectedTab.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1934), False) <> 0 Then
                 count = 0
                 SetBuilderLength(builder, 0)
                 For index = 0 To Me.chkWAAS.Items.Count - 1
@@ -294,12 +294,12 @@ Partial Public Class BaseGPS
             End If
             ' The builder already ends with a separator after each entry, so the padding below
             ' only adds the empty slots.
-            sentence = Ol3q0U9otXpgLhj8piT(sentence, BuilderToString(builder))
+            sentence = ConcatTwoStrings(sentence, BuilderToString(builder))
             ' This runs 12 − count times, so the list always ends up with twelve slots. Four
             ' listed entries leave eight empty ones. When count is already 12 or more, nothing
             ' is added.
             For index = count To 11
-                sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+                sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             Next
             fields = New String(5) {}
             fields(0) = sentence
@@ -316,14 +316,14 @@ Partial Public Class BaseGPS
             sentence = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13310)
             ' Each value from MySettings is followed by the separator. The last one is
             ' appended without a separator, so it ends the sentence.
-            sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.cmbLocalDatumCode, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.tbSubdivision, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.tbLatOffset, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.cmbNS, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.tbLonOffset, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.cmbEW, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, MySettings.tbAltOffset, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = Ol3q0U9otXpgLhj8piT(sentence, MySettings.cmbRefDatumCode)
+            sentence = ConcatThreeStrings(sentence, MySettings.cmbLocalDatumCode, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, MySettings.tbSubdivision, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, MySettings.tbLatOffset, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, MySettings.cmbNS, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, MySettings.tbLonOffset, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, MySettings.cmbEW, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, MySettings.tbAltOffset, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatTwoStrings(sentence, MySettings.cmbRefDatumCode)
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
@@ -331,27 +331,27 @@ Partial Public Class BaseGPS
         ' switch.
         If Me.rbNavigate.Checked AndAlso Me.chkRMB.Checked Then
             sentence = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13328)
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
+            If ObjectToBoolean(MySettings.rbVersion230) Then
                 selection3 = Me.cmbRMBmode.Text
-                If DabcvYlPrfHxbSb2fRw(selection3, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse DabcvYlPrfHxbSb2fRw(selection3, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
-                    sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
+                If CompareStrings(selection3, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse CompareStrings(selection3, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
+                    sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
                 Else
-                    sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13354))
+                    sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13354))
                 End If
             Else
-                sentence = cYGLXZl5uVi00n89GsA(sentence, Me.cmbStatus.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+                sentence = ConcatThreeStrings(sentence, Me.cmbStatus.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             End If
-            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             ' The text of tbSteer must equal the constant exactly for the first
             ' choice. Any other text, including empty, picks the second.
-            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, IIfObject(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
+            sentence = ObjectToString(ConcatObjects(ConcatObjects(sentence, IIfObject(CompareStrings(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
             ' The entry before iCurrentWaypoint is read first and its Identifier goes in ahead of
             ' the later one. The second read replaces parsedWaypoint, so the fields after it come
             ' from the entry at iCurrentWaypoint.
-            parsedWaypoint = ParseWaypointRecord(Me, wgRFft9U9I5Njjs1Xli(NfbWm79ArUcNWFFHtQ1(alWaypoints, iCurrentWaypoint - 1)))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, parsedWaypoint.Identifier, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            parsedWaypoint = ParseWaypointRecord(Me, wgRFft9U9I5Njjs1Xli(NfbWm79ArUcNWFFHtQ1(alWaypoints, iCurrentWaypoint)))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, parsedWaypoint.Identifier, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            parsedWaypoint = ParseWaypointRecord(Me, ObjectToString(GetListItem(alWaypoints, iCurrentWaypoint - 1)))
+            sentence = ConcatThreeStrings(sentence, parsedWaypoint.Identifier, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            parsedWaypoint = ParseWaypointRecord(Me, ObjectToString(GetListItem(alWaypoints, iCurrentWaypoint)))
+            sentence = ConcatThreeStrings(sentence, parsedWaypoint.Identifier, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             fields = New String(4) {}
             fields(0) = sentence
             fields(1) = MidText(parsedWaypoint.Latitude, 1, 8)
@@ -366,37 +366,37 @@ Partial Public Class BaseGPS
             fields(3) = parsedWaypoint.LonHemisphere
             fields(4) = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)
             sentence = BaseRadar.ConcatStrings(fields)
-            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, Me.tbBearing.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbVelocity.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, Me.tbBearing.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(Me.tbVelocity.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             ' Values below 0.5 pick the first constant. Exactly 0.5 and anything above picks
             ' the second.
-            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(sentence, IIfObject(ValOfString(BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)) < 0.5, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))))
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
-                sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbRMBmode.Text)
+            sentence = ObjectToString(ConcatObjects(sentence, IIfObject(ValOfString(BaseRadar.ReplaceText(Me.tbDist.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary)) < 0.5, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4800))))
+            If ObjectToBoolean(MySettings.rbVersion230) Then
+                sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbRMBmode.Text)
             End If
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If
 
         If Me.rbNavigate.Checked AndAlso Me.chkXTE.Checked Then
             sentence = EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13372)
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
+            If ObjectToBoolean(MySettings.rbVersion230) Then
                 selection4 = Me.cmbXTEmode.Text
-                If DabcvYlPrfHxbSb2fRw(selection4, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse DabcvYlPrfHxbSb2fRw(selection4, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
-                    sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
+                If CompareStrings(selection4, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4728), False) = 0 OrElse CompareStrings(selection4, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4830), False) = 0 Then
+                    sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
                 Else
-                    sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13354))
+                    sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13354))
                 End If
             Else
-                sentence = cYGLXZl5uVi00n89GsA(sentence, Me.cmbStatus.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+                sentence = ConcatThreeStrings(sentence, Me.cmbStatus.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
             End If
             ' This constant is appended whatever the choice above it was.
-            sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
-            sentence = cYGLXZl5uVi00n89GsA(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
-            sentence = wgRFft9U9I5Njjs1Xli(ConcatObjects(ConcatObjects(sentence, IIfObject(DabcvYlPrfHxbSb2fRw(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
-            sentence = Ol3q0U9otXpgLhj8piT(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(7222))
-            If NCLiQO9TORO181bmK8i(MySettings.rbVersion230) Then
-                sentence = cYGLXZl5uVi00n89GsA(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbXTEmode.Text)
+            sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13346))
+            sentence = ConcatThreeStrings(sentence, BaseRadar.ReplaceText(Me.tbXTE.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4684), 1, -1, CompareMethod.Binary), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804))
+            sentence = ObjectToString(ConcatObjects(ConcatObjects(sentence, IIfObject(CompareStrings(Me.tbSteer.Text, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(13362), False) = 0, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4734), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(4776))), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804)))
+            sentence = ConcatTwoStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(7222))
+            If ObjectToBoolean(MySettings.rbVersion230) Then
+                sentence = ConcatThreeStrings(sentence, EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1804), Me.cmbXTEmode.Text)
             End If
             NmeaTalkerModule.SendSentence(Me.Text, portIndex, sentence, Me.chkChecksum.Checked)
         End If

@@ -46,7 +46,7 @@ Partial Public Class BaseGPS
             target = ColumnControl(column.ColumnName)
             If target Is Nothing OrElse row.IsNull(column) Then Continue For
             If TypeOf target Is CheckedListBox Then
-                Dim flags As Boolean() = m2hI1ZYJZ6(CStr(row(column)), New Boolean(target.Items.Count - 1) {})
+                Dim flags As Boolean() = StringToFlags(CStr(row(column)), New Boolean(target.Items.Count - 1) {})
                 For index As Integer = 0 To flags.Length - 1
                     target.SetItemChecked(index, flags(index))
                 Next
@@ -91,7 +91,7 @@ Partial Public Class BaseGPS
                 row(column) = source.Text
             End If
         Next
-        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+        CommDrivers.WriteInstrumentsFile()
     End Sub
 
     ''' <summary>

@@ -193,7 +193,7 @@ Partial Public Class BaseGPS
             Application.DoEvents()
 
             If cmbSelectedPort.Text <> "(text 1924)" Then
-                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(portIndex, Me.Text) = False Then
+                If CommDrivers.RegisterWithPort(portIndex, Me.Text) = False Then
                     Return
                 End If
             Else

@@ -21,7 +21,7 @@ Partial Public Class BaseGPS
         cmbSelectedPort.Enabled = True
         PositionUpdateTimer.Stop()
         timerGPS.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
+        CommDrivers.UnregisterFromPort(portIndex, Me.Text)
     End Sub
 
 #If OTHER_VERSION Then

@@ -19,7 +19,7 @@ Partial Public Class BaseHeading
             DoNotAccessSerial = True
             timerHeading.Stop()
             SaveDocumentText(channelIndex, Me.Text)
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(channelIndex, Me.Text)
+            CommDrivers.UnregisterFromPort(channelIndex, Me.Text)
         End If
         If CBool(GeneralSettings.rbSaveAsk) Then
             ' Cancel sets e.Cancel and leaves before anything else, so the document stays open;
@@ -33,7 +33,7 @@ Partial Public Class BaseHeading
                     DoNotAccessSerial = True
                     timerHeading.Stop()
                     SaveDocumentText(channelIndex, Me.Text)
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(channelIndex, Me.Text)
+                    CommDrivers.UnregisterFromPort(channelIndex, Me.Text)
                 Case Windows.Forms.DialogResult.No
                     DoNotAccessSerial = True
                     timerHeading.Stop()

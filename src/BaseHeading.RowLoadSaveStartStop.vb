@@ -54,7 +54,7 @@ Partial Public Class BaseHeading
                 row(col) = ctl.Checked
             End If
         Next
-        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+        CommDrivers.WriteInstrumentsFile()
     End Sub
 
     ''' <summary>
@@ -63,7 +63,7 @@ Partial Public Class BaseHeading
     ''' </summary>
     Private Sub StartOutput()
         If Me.cmbSelectedPort.SelectedIndex < 0 Then Exit Sub
-        If channelIndex <> 9999 Then FwREUtTVsZbfTKCdyF.gVKN8MpwDq(channelIndex, Me.Text)
+        If channelIndex <> 9999 Then CommDrivers.RegisterWithPort(channelIndex, Me.Text)
         If Me.tbInterval.Value = 0 Then
             OutputTimer_Tick(Me, EventArgs.Empty)
         Else
@@ -74,7 +74,7 @@ Partial Public Class BaseHeading
 
     Private Sub btnStop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStop.Click
         timerHeading.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(channelIndex, Me.Text)
+        CommDrivers.UnregisterFromPort(channelIndex, Me.Text)
         Me.btnStart.Enabled = True
         Me.cmbAvailableGPS.Enabled = True
     End Sub

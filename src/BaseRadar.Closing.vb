@@ -12,7 +12,7 @@ Partial Public Class BaseRadar
         If modGlobals.SettingsData.dtGeneralSettings(0).rbSaveAlways = True Then
             closingNow = True
             Me.timerRadar.Stop()
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
+            CommDrivers.UnregisterFromPort(m_PortIndex, Me.Text)
             SaveRadar()
         End If
 
@@ -31,13 +31,13 @@ Partial Public Class BaseRadar
                 Case DialogResult.Yes
                     closingNow = True
                     Me.timerRadar.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
+                    CommDrivers.UnregisterFromPort(m_PortIndex, Me.Text)
                     SaveRadar()
                 ' Same as Yes, except the row is not saved.
                 Case DialogResult.No
                     closingNow = True
                     Me.timerRadar.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
+                    CommDrivers.UnregisterFromPort(m_PortIndex, Me.Text)
             End Select
         End If
 

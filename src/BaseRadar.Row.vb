@@ -76,7 +76,7 @@ Partial Public Class BaseRadar
             End If
         Next
         row.optRA = optNative.Checked
-        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+        CommDrivers.WriteInstrumentsFile()
     End Sub
 
 End Class

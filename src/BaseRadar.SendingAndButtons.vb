@@ -83,7 +83,7 @@ Partial Public Class BaseRadar
             ' SendRadarData never reads it.
             m_PortIndex = 9999
         Else
-            If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_PortIndex, Me.Text) = False Then
+            If CommDrivers.RegisterWithPort(m_PortIndex, Me.Text) = False Then
                 Exit Sub
             End If
         End If
@@ -106,7 +106,7 @@ Partial Public Class BaseRadar
     Public Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
 
         timerRadar.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_PortIndex, Me.Text)
+        CommDrivers.UnregisterFromPort(m_PortIndex, Me.Text)
         cmbSelectedPort.Enabled = True
         btnStop.Enabled = False
         btnStart.Enabled = True

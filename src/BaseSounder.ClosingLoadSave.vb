@@ -37,7 +37,7 @@ Partial Public Class BaseSounder
         If CBool(m_drSettings.rbSaveAlways) Then
             m_blnAllowClose = True
             timerSounder.Stop()
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.TabText)
+            CommDrivers.UnregisterFromPort(m_intCurrentPort, Me.TabText)
 
             ' Save this sounder's settings.
             SaveSounder()
@@ -58,7 +58,7 @@ Partial Public Class BaseSounder
                     timerSounder.Stop()
 
                     ' Unregister this tab from its port.
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.TabText)
+                    CommDrivers.UnregisterFromPort(m_intCurrentPort, Me.TabText)
 
                     ' Save this sounder's settings.
                     SaveSounder()
@@ -70,7 +70,7 @@ Partial Public Class BaseSounder
                     timerSounder.Stop()
 
                     ' Unregister this tab from its port.
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.TabText)
+                    CommDrivers.UnregisterFromPort(m_intCurrentPort, Me.TabText)
             End Select
         End If
 
@@ -211,7 +211,7 @@ Partial Public Class BaseSounder
 
         ' Reached even if a field assignment above throws, so values written before the failure
         ' are still saved.
-        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+        CommDrivers.WriteInstrumentsFile()
     End Sub
 
 

@@ -288,7 +288,7 @@ Partial Public Class BaseSounder
 
 		If Me.m_intCurrentPort <> 9999 Then
 
-			If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(Me.m_intCurrentPort, Me.Text) = False Then Exit Sub
+			If CommDrivers.RegisterWithPort(Me.m_intCurrentPort, Me.Text) = False Then Exit Sub
 
 		End If
 
@@ -312,7 +312,7 @@ Partial Public Class BaseSounder
 	Private Sub btnStop_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStop.Click
 
 		Me.timerSounder.Stop()
-		FwREUtTVsZbfTKCdyF.wt7NJhZOuB(Me.m_intCurrentPort, Me.Text)
+		CommDrivers.UnregisterFromPort(Me.m_intCurrentPort, Me.Text)
 		Me.btnStart.Enabled = True
 		Me.btnStop.Enabled = False
 		Me.cmbSelectedPort.Enabled = True

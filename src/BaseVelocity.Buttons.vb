@@ -25,7 +25,7 @@ Partial Public Class BaseVelocity
             Application.DoEvents()
 
             If cmbSelectedPort.Text <> "STRING_1924" Then
-                If FwREUtTVsZbfTKCdyF.gVKN8MpwDq(m_intCurrentPort, Me.Text) = False Then
+                If CommDrivers.RegisterWithPort(m_intCurrentPort, Me.Text) = False Then
                     Return
                 End If
             Else
@@ -65,7 +65,7 @@ Partial Public Class BaseVelocity
 
         'Stop the timer
         timerVelocity.Stop()
-        FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.Text)
+        CommDrivers.UnregisterFromPort(m_intCurrentPort, Me.Text)
         cmbSelectedPort.Enabled = True
 
         btnStop.Enabled = False

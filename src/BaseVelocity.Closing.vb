@@ -14,7 +14,7 @@ Partial Public Class BaseVelocity
             timerVelocity.Stop()
             ' The entry is removed by Me.Text, so it must match the text the document was
             ' registered under.
-            FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.Text)
+            CommDrivers.UnregisterFromPort(m_intCurrentPort, Me.Text)
             OnSaveDoc(Me)
         End If
         If CBool(modGlobals.SettingsData.dtGeneralSettings(0).rbSaveAsk) Then
@@ -24,14 +24,14 @@ Partial Public Class BaseVelocity
                     'Save Your Data to a File or so
                     m_Closed = True
                     timerVelocity.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.Text)
+                    CommDrivers.UnregisterFromPort(m_intCurrentPort, Me.Text)
                     OnSaveDoc(Me)
                 ' No unregisters the document and stops its updates, but OnSaveDoc is not called,
                 ' so unsaved changes are lost.
                 Case DialogResult.No
                     m_Closed = True
                     timerVelocity.Stop()
-                    FwREUtTVsZbfTKCdyF.wt7NJhZOuB(m_intCurrentPort, Me.Text)
+                    CommDrivers.UnregisterFromPort(m_intCurrentPort, Me.Text)
                 ' Cancelling leaves the document open and registered, and the timer keeps running,
                 ' because none of the cleanup steps run.
                 Case DialogResult.Cancel

@@ -91,7 +91,7 @@ Partial Public Class BaseVelocity
                 row.cmbSternSpeedGroundValid = doc.cmbSternSpeedGroundValid.Text
             End If
         Next
-        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+        CommDrivers.WriteInstrumentsFile()
     End Sub
 
 End Class

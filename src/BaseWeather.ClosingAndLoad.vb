@@ -17,7 +17,7 @@ Partial Public Class BaseWeather
 		If CBool(Comm.rbSaveAlways) Then
 			closingNow = True
 			Me.timerWeather.Stop()
-			FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
+			CommDrivers.UnregisterFromPort(portIndex, Me.Text)
 			Me.SaveSettings()
 		End If
 		If CBool(Comm.rbSaveAsk) Then
@@ -30,11 +30,11 @@ Partial Public Class BaseWeather
 				Case DialogResult.No
 					closingNow = True
 					Me.timerWeather.Stop()
-					FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
+					CommDrivers.UnregisterFromPort(portIndex, Me.Text)
 				Case DialogResult.Yes
 					closingNow = True
 					Me.timerWeather.Stop()
-					FwREUtTVsZbfTKCdyF.wt7NJhZOuB(portIndex, Me.Text)
+					CommDrivers.UnregisterFromPort(portIndex, Me.Text)
 					Me.SaveSettings()
 			End Select
 		End If

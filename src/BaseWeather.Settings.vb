@@ -69,7 +69,7 @@ Partial Public Class BaseWeather
                 Exit For
             End If
         Next
-        FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+        CommDrivers.WriteInstrumentsFile()
     End Sub
 
 End Class

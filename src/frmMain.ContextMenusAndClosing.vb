@@ -151,7 +151,7 @@ Partial Public Class frmMain
         If strCount > 99 Then strCount = 99
 
         Application.DoEvents()
-        zYDNAiXPpO()
+        WriteInstrumentsFile()
 
         tmpSB = New System.Text.StringBuilder
         For scCount = 0 To strCount

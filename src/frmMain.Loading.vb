@@ -30,7 +30,7 @@ Partial Public Class frmMain
 
         ssStatus.Text = "<string 7>"
         LoadSettings()
-        N67N00gTrs()
+        ReadInstrumentsFile()
         ssStatus.Text = ""
 
         ' GeneralSettings must hold at least one row after LoadGeneralSettings, or Rows(0) throws.
@@ -90,7 +90,7 @@ Partial Public Class frmMain
         End Try
 
         ' The send engine starts last.
-        BoiIKLxuI5()
+        CreateSendWorker()
 
     End Sub
 

@@ -44,7 +44,7 @@ Partial Module NmeaTalkerModule
             If CBool(CallByName(PortList(istrIndex), "", CallType.Get)) Then
                 ' When this returns False the sentence is dropped, but it still counts toward the
                 ' limit.
-                If gVKN8MpwDq(istrIndex, micId) = False Then Exit Sub
+                If RegisterWithPort(istrIndex, micId) = False Then Exit Sub
             End If
 
             objSerialPort = CType(PortList(istrIndex), IO.Ports.SerialPort)
@@ -58,13 +58,13 @@ Partial Module NmeaTalkerModule
             ' This counts characters queued, not characters confirmed written to the port.
             lngCharactersSent = lngCharactersSent + Len(istrTextMessage)
 
-            If worker Is Nothing Then BoiIKLxuI5()
+            If worker Is Nothing Then CreateSendWorker()
             If Not worker.IsBusy Then
                 ' IsBackground has to be set before Start, so the worker does not keep the process
                 ' alive at exit.
                 GalriRo.My.Forms.frmMain.statusBytesText.Text = ""
                 GalriRo.My.Forms.frmMain.statusSendBufferText.Text = ""
-                X2dII0t9K6()
+                StartSendWorker()
             End If
         Else
             Try
@@ -104,7 +104,7 @@ Partial Module NmeaTalkerModule
         frm = GalriRo.My.Forms.frmMain
         With frm
             ' Invoke runs WriteToTrace on the form's UI thread and waits for it to finish.
-            .Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), New Object() {strTrace, NnOcV09r3dwf0Nchtn9()})
+            .Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), New Object() {strTrace, ColorBlue()})
         End With
 
     End Sub
@@ -144,7 +144,7 @@ Partial Module NmeaTalkerModule
             drSettingsRow = CType(SettingsData.dtGeneralSettings.Rows(0), GalriRo.dsSettings.dtGeneralSettingsRow)
             ' An empty path is replaced by the default and stored back into the settings row.
             If drSettingsRow.tbLogFilePath = "" Or drSettingsRow.tbLogFilePath Is Nothing Then
-                drSettingsRow.tbLogFilePath = CStr(T9KetHlOM9i1YBnZcJS(DefaultFolderSource) & "")
+                drSettingsRow.tbLogFilePath = CStr(GetSpecialFolderPath(DefaultFolderSource) & "")
             End If
 
             Try

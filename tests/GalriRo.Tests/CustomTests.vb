@@ -36,7 +36,7 @@ Public Class CustomTests
 
     ' Save always: the controls go to the row and the template to its file; save never: both stay.
     ' Closing unregisters port index 0 (only Start sets 9999), and with serial ports listed that
-    ' fails on the hidden CallByName member in wt7NJhZOuB, so the ports are set aside meanwhile.
+    ' fails on the hidden CallByName member in UnregisterFromPort, so the ports are set aside meanwhile.
     <Theory>
     <InlineData(True)>
     <InlineData(False)>

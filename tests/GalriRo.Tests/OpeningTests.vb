@@ -7,9 +7,9 @@ Public Class OpeningTests
                Dim store As dsInstruments = CType(InstrumentsData, dsInstruments)
                store.dtHeading.AdddtHeadingRow("HDGkept", "kept heading", "42", "0", "0", True, False, True, False,
                    False, False, True, False, "", True, True, True, "1", 9999, False, False, False)
-               FwREUtTVsZbfTKCdyF.zYDNAiXPpO()
+               CommDrivers.WriteInstrumentsFile()
                store.Clear()
-               FwREUtTVsZbfTKCdyF.N67N00gTrs()
+               CommDrivers.ReadInstrumentsFile()
                Dim back As DataRow = store.dtHeading.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("ID")) = "HDGkept")
                Assert.Equal("kept heading", back("tbTag"))
                Assert.True(CType(ItemList, ArrayList).Contains("HDGkept"))

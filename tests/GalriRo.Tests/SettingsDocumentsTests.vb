@@ -56,7 +56,7 @@ Public Class SettingsDocumentsTests
                      Dim doc As BaseCommSettings = Open(Of BaseCommSettings)()
                      doc.dgvCommSettings.Rows(1).Cells("BaudRate").Value = "38400"
                      doc.dgvCommSettings.Rows(1).Cells("Parity").Value = "2"
-                     ' The rebuild of the rows after applying (q2uN3W3Hu6) stops at a hidden column name.
+                     ' The rebuild of the rows after applying (RebuildCommSettings) stops at a hidden column name.
                      Assert.IsType(Of ArgumentException)(Record.Exception(Sub() doc.btnOK.PerformClick()))
                      Dim port As SerialPort = CType(ports(1), SerialPort)
                      Assert.Equal({"38400", "Even", "4800", "None"}, {CStr(port.BaudRate), port.Parity.ToString(), CStr(CType(ports(0), SerialPort).BaudRate), CType(ports(0), SerialPort).Parity.ToString()})

@@ -10,17 +10,17 @@ Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.CompilerServices
 
 Namespace Global.eU3mJmDIOjkJ7KSDjm
-    Partial Module FwREUtTVsZbfTKCdyF
+    Partial Module CommDrivers
         ''' <summary>
         ''' Creates the send worker and attaches its DoWork, ProgressChanged and RunWorkerCompleted
         ''' handlers. This must run before the worker is started or used.
         ''' </summary>
-        Public Sub BoiIKLxuI5()
+        Public Sub CreateSendWorker()
             worker = New System.ComponentModel.BackgroundWorker
-            HwMDCNqUqIObxNXUPD5(worker, True)
-            vdU2sqqLGuJE11RHw2K(worker, New System.ComponentModel.DoWorkEventHandler(AddressOf SendWorker_DoWork))
-            a3rSLbqCsifnmAO8Dhy(worker, New System.ComponentModel.ProgressChangedEventHandler(AddressOf SendWorker_ProgressChanged))
-            OXQ5KLqITGYfRS4xJc5(worker, New System.ComponentModel.RunWorkerCompletedEventHandler(AddressOf SendWorker_RunWorkerCompleted))
+            SetWorkerReportsProgress(worker, True)
+            AddDoWorkHandler(worker, New System.ComponentModel.DoWorkEventHandler(AddressOf SendWorker_DoWork))
+            AddProgressChangedHandler(worker, New System.ComponentModel.ProgressChangedEventHandler(AddressOf SendWorker_ProgressChanged))
+            AddRunWorkerCompletedHandler(worker, New System.ComponentModel.RunWorkerCompletedEventHandler(AddressOf SendWorker_RunWorkerCompleted))
             SetWorkerSupportsCancellation(worker, True)
         End Sub
 
@@ -32,7 +32,7 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
 
             Dim item As New QueuedSentence
 
-            KPkt2Iq68dZWZEVd2nn(e, True)
+            SetDoWorkResult(e, True)
 
             ' The head item stays in the list while it is being written and is removed only after
             ' the Try block, so the loop ends when the list is empty.
@@ -45,14 +45,14 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
                     ' WriteTimeout is in milliseconds, so a write stalled for more than one second
                     ' raises an exception instead of blocking the worker indefinitely.
                     port.WriteTimeout = 1000
-                    TN5Mw2qZtDVu50cRGcx(port, sentence)
+                    WriteToPort(port, sentence)
 
                     ' The character total is reduced only after a successful write. For example,
                     ' 60 pending characters minus a 20-character sentence leaves 40.
                     lngCharactersSent -= sentence.Length
                     ' The count passed here still includes the sentence just written, because it
                     ' is removed from the list only after this block.
-                    WUDSZ0qgtIXs4XP4vFf(worker, DirectCast(MessageList, ArrayList).Count)
+                    ReportWorkerProgress(worker, DirectCast(MessageList, ArrayList).Count)
 
                 Catch exc As Exception
                     ' On any failure the whole queue is dropped rather than retried, so the loop
@@ -74,24 +74,24 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
 
                 ' This guard is needed because the error path may already have emptied the list.
                 If DirectCast(MessageList, ArrayList).Count > 0 Then
-                    nBMJgJqQEJxDnXyb8ip(MessageList, 0)
+                    RemoveListItemAt(MessageList, 0)
                 End If
             Loop
 
             ' A final report of zero follows once the queue is drained or cleared.
-            WUDSZ0qgtIXs4XP4vFf(worker, 0)
+            ReportWorkerProgress(worker, 0)
 
         End Sub
 
         Private Sub SendWorker_ProgressChanged(ByVal sender As Object, ByVal e As Object)
 
-            Dim progress As Integer = tyix9aqHigEF0jCWiZH(e)
+            Dim progress As Integer = GetProgressPercentage(e)
 
             ' Both status items are updated on each report. The second one shows the characters
             ' still to send, not the argument.
             SetItemText(GetBytesStatus(GetMainForm(GetForms())), IntegerToString(progress))
 
-            SetItemText(GetSendBufferStatus(GetMainForm(GetForms())), cjr3W4qhdKvvgWaEgNi(lngCharactersSent))
+            SetItemText(GetSendBufferStatus(GetMainForm(GetForms())), LongToString(lngCharactersSent))
 
         End Sub
 
@@ -103,116 +103,116 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
         ''' Any exception from the call is caught and reported through two fixed messages instead of
         ''' propagating to the caller.
         ''' </summary>
-        Public Sub X2dII0t9K6()
+        Public Sub StartSendWorker()
 
             Try
                 RunWorkerAsync(worker)
             Catch ex As System.Exception
 
-                FhoLCmqAwGHeuEx9FvF(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23128), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23212))
+                ShowMessageWithCaption(EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23128), EkhaPjxnrwHw1AiFpD.e3aLCBooWkky1N2Qq5.hG7HNrQGqT(23212))
 
             End Try
 
         End Sub
 
 
-        Friend Sub HwMDCNqUqIObxNXUPD5(ByVal e As Object, ByVal o As Boolean)
+        Friend Sub SetWorkerReportsProgress(ByVal e As Object, ByVal o As Boolean)
             DirectCast(e, BackgroundWorker).WorkerReportsProgress = o
         End Sub
 
-        Friend Sub vdU2sqqLGuJE11RHw2K(ByVal e As Object, ByVal o As DoWorkEventHandler)
+        Friend Sub AddDoWorkHandler(ByVal e As Object, ByVal o As DoWorkEventHandler)
             AddHandler DirectCast(e, BackgroundWorker).DoWork, o
         End Sub
 
-        Friend Sub a3rSLbqCsifnmAO8Dhy(ByVal e As Object, ByVal o As ProgressChangedEventHandler)
+        Friend Sub AddProgressChangedHandler(ByVal e As Object, ByVal o As ProgressChangedEventHandler)
             AddHandler DirectCast(e, BackgroundWorker).ProgressChanged, o
         End Sub
 
-        Friend Sub OXQ5KLqITGYfRS4xJc5(ByVal e As Object, ByVal o As RunWorkerCompletedEventHandler)
+        Friend Sub AddRunWorkerCompletedHandler(ByVal e As Object, ByVal o As RunWorkerCompletedEventHandler)
             AddHandler DirectCast(e, BackgroundWorker).RunWorkerCompleted, o
         End Sub
 
-        Friend Sub KPkt2Iq68dZWZEVd2nn(ByVal e As Object, ByVal o As Object)
+        Friend Sub SetDoWorkResult(ByVal e As Object, ByVal o As Object)
             DirectCast(e, DoWorkEventArgs).Result = o
         End Sub
 
-        Friend Sub TN5Mw2qZtDVu50cRGcx(ByVal e As Object, ByVal o As Object)
+        Friend Sub WriteToPort(ByVal e As Object, ByVal o As Object)
             DirectCast(e, IO.Ports.SerialPort).Write(DirectCast(o, String))
         End Sub
 
-        Friend Sub WUDSZ0qgtIXs4XP4vFf(ByVal e As Object, ByVal o As Integer)
+        Friend Sub ReportWorkerProgress(ByVal e As Object, ByVal o As Integer)
             DirectCast(e, BackgroundWorker).ReportProgress(o)
         End Sub
 
-        Friend Sub nBMJgJqQEJxDnXyb8ip(ByVal e As Object, ByVal o As Integer)
+        Friend Sub RemoveListItemAt(ByVal e As Object, ByVal o As Integer)
             DirectCast(e, ArrayList).RemoveAt(o)
         End Sub
 
-        Friend Function tyix9aqHigEF0jCWiZH(ByVal e As Object) As Integer
+        Friend Function GetProgressPercentage(ByVal e As Object) As Integer
             Return DirectCast(e, ProgressChangedEventArgs).ProgressPercentage
         End Function
 
-        Friend Function cjr3W4qhdKvvgWaEgNi(ByVal e As Long) As Object
+        Friend Function LongToString(ByVal e As Long) As Object
             Return CStr(e)
         End Function
 
-        Friend Sub FhoLCmqAwGHeuEx9FvF(ByVal e As Object, ByVal o As Object)
+        Friend Sub ShowMessageWithCaption(ByVal e As Object, ByVal o As Object)
             MessageBox.Show(DirectCast(e, String), DirectCast(o, String))
         End Sub
 
-        Friend Function HLNqb9likoleO53ZRnn(ByVal e As Object) As Object
+        Friend Function GetSettingsTables(ByVal e As Object) As Object
             Return DirectCast(e, GalriRo.dsSettings).Tables
         End Function
 
-        Friend Function HNTs7XlA7IQlXUMcLhf(ByVal e As Object, ByVal o As Object) As Object
+        Friend Function GetTableByName(ByVal e As Object, ByVal o As Object) As Object
             Return DirectCast(e, System.Data.DataTableCollection).Item(DirectCast(o, String))
         End Function
 
-        Friend Function TTuNvyldO7yRROyQET1(ByVal e As Object) As Object
+        Friend Function GetInstrumentsTables(ByVal e As Object) As Object
             Return DirectCast(e, GalriRo.dsInstruments).Tables
         End Function
 
-        Friend Function T9KetHlOM9i1YBnZcJS(ByVal e As System.Environment.SpecialFolder) As Object
+        Friend Function GetSpecialFolderPath(ByVal e As System.Environment.SpecialFolder) As Object
             Return Environment.GetFolderPath(e)
         End Function
 
-        Friend Function NNHfbml8pefG6FEECMN() As Boolean
+        Friend Function AlwaysTrue() As Boolean
             Return True
         End Function
 
-        Friend Function M2CQxDlSKTR1i3Sr539() As Boolean
+        Friend Function AlwaysFalse() As Boolean
             Return False
         End Function
 
-        Friend Sub AEWPrvlM7hayNCkuXr6(ByVal e As Object, ByVal o As Object)
+        Friend Sub RemoveDataReceivedHandler(ByVal e As Object, ByVal o As Object)
             RemoveHandler DirectCast(e, IO.Ports.SerialPort).DataReceived, DirectCast(o, IO.Ports.SerialDataReceivedEventHandler)
         End Sub
 
-        Friend Sub UoNpaMlGCj0YWZSjqZD(ByVal e As Object, ByVal o As Object)
+        Friend Sub RemoveErrorReceivedHandler(ByVal e As Object, ByVal o As Object)
             RemoveHandler DirectCast(e, IO.Ports.SerialPort).ErrorReceived, DirectCast(o, IO.Ports.SerialErrorReceivedEventHandler)
         End Sub
 
-        Friend Sub M6LM35ljuJvW8WU66oj(ByVal e As Object, ByVal o As Object)
+        Friend Sub AddDataReceivedHandler(ByVal e As Object, ByVal o As Object)
             AddHandler DirectCast(e, IO.Ports.SerialPort).DataReceived, DirectCast(o, IO.Ports.SerialDataReceivedEventHandler)
         End Sub
 
-        Friend Sub qdyUObl3ev42i521QN6(ByVal e As Object, ByVal o As Object)
+        Friend Sub AddErrorReceivedHandler(ByVal e As Object, ByVal o As Object)
             AddHandler DirectCast(e, IO.Ports.SerialPort).ErrorReceived, DirectCast(o, IO.Ports.SerialErrorReceivedEventHandler)
         End Sub
 
-        Friend Sub E2sCdZl0S6gu9AGH2X9()
+        Friend Sub ProcessPendingEvents()
             Application.DoEvents()
         End Sub
 
-        Friend Sub Cs5UIElpGnqMmhAAasY(ByVal e As Object)
+        Friend Sub ClearList(ByVal e As Object)
             DirectCast(e, ArrayList).Clear()
         End Sub
 
-        Friend Sub yhsCPUlu8Mee2SCe5Hv(ByVal e As Object)
+        Friend Sub ClearHashtable(ByVal e As Object)
             DirectCast(e, Hashtable).Clear()
         End Sub
 
-        Friend Function j3ffIGloWKwU3uGD8AN() As Object
+        Friend Function GetSerialPortNames() As Object
             ' The returned array can be empty when no ports exist, and its order is not
             ' guaranteed.
             Return IO.Ports.SerialPort.GetPortNames
@@ -230,60 +230,60 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
         End Function
 #End If
 
-        Friend Sub u637sTlRetrYQSyc0dv(ByVal e As Object, ByVal o As Integer)
+        Friend Sub SetReadTimeout(ByVal e As Object, ByVal o As Integer)
             ' ReadTimeout is in milliseconds.
             DirectCast(e, IO.Ports.SerialPort).ReadTimeout = o
         End Sub
 
-        Friend Function ScpVMBlBDANOrVXSyu8(ByVal e As Object, ByVal o As Object) As Integer
+        Friend Function AddToList(ByVal e As Object, ByVal o As Object) As Integer
             ' ArrayList.Add returns the index at which the item was placed.
             Return DirectCast(e, ArrayList).Add(o)
         End Function
 
-        Friend Function aJKFuulw6LA7NQ9VIyo(ByVal e As Object) As Object
+        Friend Function ReadPortName(ByVal e As Object) As Object
             Return DirectCast(e, IO.Ports.SerialPort).PortName
         End Function
 
-        Friend Sub BnWQd1lF6dLFo3cX6jw(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+        Friend Sub AddToHashtable(ByVal e As Object, ByVal o As Object, ByVal t As Object)
             ' Hashtable.Add throws on a duplicate key. The Item setter below overwrites instead.
             DirectCast(e, Hashtable).Add(o, t)
         End Sub
 
-        Friend Function d3L6fKly0ORLsi6Gp4J(ByVal e As Object) As System.IO.Ports.SerialError
+        Friend Function GetSerialErrorType(ByVal e As Object) As System.IO.Ports.SerialError
             Return DirectCast(e, IO.Ports.SerialErrorReceivedEventArgs).EventType
         End Function
 
-        Friend Function zJrvullxu6ljPw1q2Fl(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Boolean
+        Friend Function ConditionalObjectsEqual(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Boolean
             ' When t is True, strings are compared as text, ignoring case. A Nothing operand
             ' compares as the empty or default value.
             Return Operators.ConditionalCompareObjectEqual(e, o, t)
         End Function
 
-        Friend Function xigZiql7MpkbUJ9cBb6(ByVal e As Object) As Object
+        Friend Function GetListEnumerator(ByVal e As Object) As Object
             Return DirectCast(e, ArrayList).GetEnumerator
         End Function
 
-        Friend Function rSDaIilVSZprMR77i2E(ByVal e As Object) As Object
+        Friend Function EnumeratorCurrent(ByVal e As Object) As Object
             Return DirectCast(e, IEnumerator).Current
         End Function
 
-        Friend Function DabcvYlPrfHxbSb2fRw(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Integer
+        Friend Function CompareStrings(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Integer
             ' The result is zero when the strings are equal. Passing t as True makes the
             ' comparison case-insensitive.
             Return Operators.CompareString(DirectCast(e, String), DirectCast(o, String), t)
         End Function
 
-        Friend Function X5W4EcllQ2OfUG3hN9Y(ByVal e As Object) As Object
+        Friend Function ReadLineFromPort(ByVal e As Object) As Object
             ' ReadLine blocks until the port's NewLine sequence arrives or ReadTimeout expires,
             ' which raises a TimeoutException.
             Return DirectCast(e, IO.Ports.SerialPort).ReadLine
         End Function
 
-        Friend Function H6RcHcl9WQp4SaHs20m(ByVal e As Object) As Integer
+        Friend Function TextLength(ByVal e As Object) As Integer
             Return DirectCast(e, String).Length
         End Function
 
-        Friend Function cYGLXZl5uVi00n89GsA(ByVal e As Object, ByVal o As Object, ByVal t As Object) As Object
+        Friend Function ConcatThreeStrings(ByVal e As Object, ByVal o As Object, ByVal t As Object) As Object
             Return DirectCast(e, String) & DirectCast(o, String) & DirectCast(t, String)
         End Function
 
@@ -293,30 +293,30 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
         End Function
 #End If
 
-        Friend Function DmE3xPlqvrAnIgmjHBv(ByVal e As Object) As Object
+        Friend Function GetOpenForms(ByVal e As Object) As Object
             Return DirectCast(e, Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).OpenForms
         End Function
 
-        Friend Function Pwjd6WlsuKilQ7pnjFF(ByVal e As Object, ByVal o As Object) As Object
+        Friend Function GetOpenFormByName(ByVal e As Object, ByVal o As Object) As Object
             ' The result is Nothing when no open form has that name.
             Return DirectCast(e, FormCollection).Item(DirectCast(o, String))
         End Function
 
-        Friend Function SnU67MlEwVc1xp9m4jS() As System.Drawing.Color
+        Friend Function ColorRed() As System.Drawing.Color
             Return Drawing.Color.Red
         End Function
 
-        Friend Function dDW3gllv6h1xGoOFeXF(ByVal e As Object, ByVal o As Object, ByVal t As Object) As Object
+        Friend Function InvokeOnControl(ByVal e As Object, ByVal o As Object, ByVal t As Object) As Object
             ' Invoke runs the delegate on the control's thread and waits for it to finish. It
             ' throws if the control's handle has not been created.
             Return DirectCast(e, Control).Invoke(DirectCast(o, [Delegate]), DirectCast(t, Object()))
         End Function
 
-        Friend Function x25bddlNi2TKdrYv17f(ByVal e As Object) As Object
+        Friend Function GetLogFileButton(ByVal e As Object) As Object
             Return DirectCast(e, GalriRo.frmMain).LogFileToolStripButton
         End Function
 
-        Friend Function wcdbuml2wBxIJKb2Cp3(ByVal e As Object) As Boolean
+        Friend Function IsButtonChecked(ByVal e As Object) As Boolean
             Return DirectCast(e, ToolStripButton).Checked
         End Function
 
@@ -326,186 +326,186 @@ Namespace Global.eU3mJmDIOjkJ7KSDjm
         End Sub
 #End If
 
-        Friend Function AwsP4ulzhBLD4q8C9fb(ByVal e As Object) As Boolean
+        Friend Function EnumeratorMoveNext(ByVal e As Object) As Boolean
             Return DirectCast(e, IEnumerator).MoveNext
         End Function
 
-        Friend Sub T8bMSy9XKJsv60bXApV(ByVal e As Object)
+        Friend Sub DisposeObject(ByVal e As Object)
             DirectCast(e, IDisposable).Dispose()
         End Sub
 
-        Friend Sub Yc60SN94kEbloQqXe56(ByVal e As Object)
+        Friend Sub SetProjectError(ByVal e As Object)
             ' The exception is recorded as the current Err value for VB error handling.
             ProjectData.SetProjectError(DirectCast(e, Exception))
         End Sub
 
-        Friend Function fyd5Pk9K4kuCXoSuqet(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Object
+        Friend Function ObjectsEqual(ByVal e As Object, ByVal o As Object, ByVal t As Boolean) As Object
             Return Operators.CompareObjectEqual(e, o, t)
         End Function
 
-        Friend Function iZNbT79eJdDrnaQyKlf(ByVal e As Object) As Object
+        Friend Function NotObject(ByVal e As Object) As Object
             ' This Not is late-bound: it is logical for Boolean values and bitwise for integer
             ' values.
             Return Not e
         End Function
 
-        Friend Function NCLiQO9TORO181bmK8i(ByVal e As Object) As Boolean
+        Friend Function ObjectToBoolean(ByVal e As Object) As Boolean
             Return CBool(e)
         End Function
 
-        Friend Function gGB5nS9mOedtvZnCtsX(ByVal e As Object) As Object
+        Friend Function GetExceptionMessage(ByVal e As Object) As Object
             Return DirectCast(e, Exception).Message
         End Function
 
-        Friend Function NnOcV09r3dwf0Nchtn9() As System.Drawing.Color
+        Friend Function ColorBlue() As System.Drawing.Color
             Return Drawing.Color.Blue
         End Function
 
-        Friend Sub iUhHEr9Yqsu2qi6pRei()
+        Friend Sub ClearProjectError()
             ProjectData.ClearProjectError()
         End Sub
 
-        Friend Function fYpJoO9JYLKC70C0Ok9(ByVal e As Object) As Object
+        Friend Function GetTableRows(ByVal e As Object) As Object
             Return DirectCast(e, DataTable).Rows
         End Function
 
-        Friend Function jfjJhE9fsWZgcgTdSfY(ByVal e As Object) As Object
+        Friend Function GetRowsEnumerator(ByVal e As Object) As Object
             Return DirectCast(e, DataRowCollection).GetEnumerator
         End Function
 
-        Friend Function mYUwPj9nSfjaSPopXwo(ByVal e As Object, ByVal o As Object) As Object
+        Friend Function GetRowItem(ByVal e As Object, ByVal o As Object) As Object
             Return DirectCast(e, DataRow).Item(DirectCast(o, String))
         End Function
 
-        Friend Function ggn7il9aMJ3CpKEvmFw(ByVal e As Object) As Object
+        Friend Function SameObject(ByVal e As Object) As Object
             Return e
         End Function
 
-        Friend Sub EGZgiN9tbEEAICyiffu(ByVal e As Object)
+        Friend Sub ClearRows(ByVal e As Object)
             DirectCast(e, DataRowCollection).Clear()
         End Sub
 
-        Friend Function epwpQ09kLHPlI5MGfrD(ByVal e As Object, ByVal o As Object) As Boolean
+        Friend Function HashtableContains(ByVal e As Object, ByVal o As Object) As Boolean
             ' Only keys are checked, not values.
             Return DirectCast(e, Hashtable).Contains(o)
         End Function
 
-        Friend Function LeYogp9DrF8b7GJrSBt(ByVal e As Object, ByVal o As Object) As Object
+        Friend Function GetHashtableItem(ByVal e As Object, ByVal o As Object) As Object
             ' A missing key returns Nothing rather than throwing.
             Return DirectCast(e, Hashtable).Item(o)
         End Function
 
-        Friend Function wgRFft9U9I5Njjs1Xli(ByVal e As Object) As Object
+        Friend Function ObjectToString(ByVal e As Object) As Object
             Return CStr(e)
         End Function
 
-        Friend Function AVaotw9L56yvd5vtFim(ByVal e As Object) As Integer
+        Friend Function ReadBaudRate(ByVal e As Object) As Integer
             Return DirectCast(e, IO.Ports.SerialPort).BaudRate
         End Function
 
-        Friend Function saIAZJ9CiYe7NbeCJdY(ByVal e As Object) As Integer
+        Friend Function ReadDataBits(ByVal e As Object) As Integer
             Return DirectCast(e, IO.Ports.SerialPort).DataBits
         End Function
 
-        Friend Function adcuTh9IDqwNiSKr5hO(ByVal e As Object) As System.IO.Ports.Parity
+        Friend Function ReadParity(ByVal e As Object) As System.IO.Ports.Parity
             Return DirectCast(e, IO.Ports.SerialPort).Parity
         End Function
 
-        Friend Function kFwIXH96eBcdmPmFYep(ByVal e As Object) As System.IO.Ports.StopBits
+        Friend Function ReadStopBits(ByVal e As Object) As System.IO.Ports.StopBits
             Return DirectCast(e, IO.Ports.SerialPort).StopBits
         End Function
 
-        Friend Function JQBI439ZwNlbMLGJKRQ(ByVal e As Object, ByVal o As Object) As Object
+        Friend Function AddRowValues(ByVal e As Object, ByVal o As Object) As Object
             Return DirectCast(e, DataRowCollection).Add(DirectCast(o, Object()))
         End Function
 
-        Friend Function tqroGF9gP1VA4w2cIWZ(ByVal e As Object) As System.Windows.Forms.DialogResult
+        Friend Function ShowMessage(ByVal e As Object) As System.Windows.Forms.DialogResult
             Return MessageBox.Show(DirectCast(e, String))
         End Function
 
-        Friend Sub kjqAUk9QXoE8HV19AI9()
-            X2dII0t9K6()
+        Friend Sub WakeSendWorker()
+            StartSendWorker()
         End Sub
 
-        Friend Function jIvWA99HLqWmXOSABT1(ByVal e As Object) As Boolean
+        Friend Function IsPortOpen(ByVal e As Object) As Boolean
             Return DirectCast(e, IO.Ports.SerialPort).IsOpen
         End Function
 
-        Friend Sub jKe1HW98pWjPO4eyq5g(ByVal e As Object, ByVal o As Integer)
+        Friend Sub SetWriteTimeout(ByVal e As Object, ByVal o As Integer)
             DirectCast(e, IO.Ports.SerialPort).WriteTimeout = o
         End Sub
 
-        Friend Sub W5UK319S83dOTPMvsLK(ByVal e As Object)
+        Friend Sub DiscardPortInBuffer(ByVal e As Object)
             DirectCast(e, IO.Ports.SerialPort).DiscardInBuffer()
         End Sub
 
-        Friend Sub q7u7KV9h5HOIusutn56(ByVal e As Object)
+        Friend Sub DiscardPortOutBuffer(ByVal e As Object)
             DirectCast(e, IO.Ports.SerialPort).DiscardOutBuffer()
         End Sub
 
-        Friend Sub W0LXcP9iEntLI3GC7pU(ByVal e As Object)
+        Friend Sub ClosePort(ByVal e As Object)
             DirectCast(e, IO.Ports.SerialPort).Close()
         End Sub
 
-        Friend Function NfbWm79ArUcNWFFHtQ1(ByVal e As Object, ByVal o As Integer) As Object
+        Friend Function GetListItem(ByVal e As Object, ByVal o As Integer) As Object
             ' This throws ArgumentOutOfRangeException when o is negative or not below Count.
             Return DirectCast(e, ArrayList).Item(o)
         End Function
 
-        Friend Function i3OyDe9duFkb6E7XJFl(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Object) As Object
+        Friend Function LateGetMember(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Object) As Object
             ' Members are resolved by name at run time, so a misspelled name fails only when
             ' called.
             Return NewLateBinding.LateGet(e, o, DirectCast(t, String), DirectCast(u, Object()), DirectCast(v, String()), DirectCast(w, System.Type()), DirectCast(x, Boolean()))
         End Function
 
-        Friend Sub YQOBIA9Oc9CByIMUXMP(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Boolean, ByVal y As Boolean)
+        Friend Sub LateSetMember(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Boolean, ByVal y As Boolean)
             NewLateBinding.LateSetComplex(e, o, DirectCast(t, String), DirectCast(u, Object()), DirectCast(v, String()), DirectCast(w, System.Type()), x, y)
         End Sub
 
-        Friend Function UR65Ln9MrG7E2qObIUP(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Object, ByVal y As Boolean) As Object
+        Friend Function LateCallMember(ByVal e As Object, ByVal o As System.Type, ByVal t As Object, ByVal u As Object, ByVal v As Object, ByVal w As Object, ByVal x As Object, ByVal y As Boolean) As Object
             Return NewLateBinding.LateCall(e, o, DirectCast(t, String), DirectCast(u, Object()), DirectCast(v, String()), DirectCast(w, System.Type()), DirectCast(x, Boolean()), y)
         End Function
 
-        Friend Sub qkZ5C59GMdibf50s6X2(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+        Friend Sub SetHashtableItem(ByVal e As Object, ByVal o As Object, ByVal t As Object)
             ' The setter adds the key if it is absent and replaces the value if it is present.
             DirectCast(e, Hashtable).Item(o) = t
         End Sub
 
-        Friend Function NLn9BB9jmwDSqBT1SCb(ByVal e As Object) As Integer
+        Friend Function ListCount(ByVal e As Object) As Integer
             Return DirectCast(e, ArrayList).Count
         End Function
 
-        Friend Sub EILuYj93OdCptTMSmGZ(ByVal e As Object, ByVal o As Object)
+        Friend Sub RemoveFromList(ByVal e As Object, ByVal o As Object)
             ' Only the first matching item is removed. Nothing happens when the item is absent.
             DirectCast(e, ArrayList).Remove(o)
         End Sub
 
-        Friend Function Xr3a2p90nxnXvwpqjge(ByVal e As Object, ByVal o As Integer) As Object
+        Friend Function GetRowAt(ByVal e As Object, ByVal o As Integer) As Object
             Return DirectCast(e, DataRowCollection).Item(o)
         End Function
 
-        Friend Sub asRwlr9pNyK9093KLDR(ByVal e As Object, ByVal o As Object, ByVal t As Object)
+        Friend Sub SetRowItem(ByVal e As Object, ByVal o As Object, ByVal t As Object)
             DirectCast(e, DataRow).Item(DirectCast(o, String)) = t
         End Sub
 
-        Friend Function txkEOI9uHBDSMlpPchT(ByVal e As Object) As Object
+        Friend Function GetFullName(ByVal e As Object) As Object
             Return DirectCast(e, FileSystemInfo).FullName
         End Function
 
-        Friend Function Ol3q0U9otXpgLhj8piT(ByVal e As Object, ByVal o As Object) As Object
+        Friend Function ConcatTwoStrings(ByVal e As Object, ByVal o As Object) As Object
             Return DirectCast(e, String) & DirectCast(o, String)
         End Function
 
-        Friend Sub mF1bqR917hKMq2nHVsV(ByVal e As Object, ByVal o As Object, ByVal t As System.Data.XmlWriteMode)
+        Friend Sub WriteDataSetXml(ByVal e As Object, ByVal o As Object, ByVal t As System.Data.XmlWriteMode)
             ' The write mode decides whether the schema is written along with the data.
             DirectCast(e, DataSet).WriteXml(DirectCast(o, String), t)
         End Sub
 
-        Friend Function oiYMTK9chJF6NlNaiKG(ByVal e As Object, ByVal o As Object, ByVal t As System.Data.XmlReadMode) As System.Data.XmlReadMode
+        Friend Function ReadDataSetXml(ByVal e As Object, ByVal o As Object, ByVal t As System.Data.XmlReadMode) As System.Data.XmlReadMode
             Return DirectCast(e, DataSet).ReadXml(DirectCast(o, String), t)
         End Function
 
-        Friend Function COTkNN9RK7YiWRVxZGA(ByVal e As Object) As Object
+        Friend Function GetGpsRowID(ByVal e As Object) As Object
             Return DirectCast(e, GalriRo.dsInstruments.dtGPSRow).ID
         End Function
 

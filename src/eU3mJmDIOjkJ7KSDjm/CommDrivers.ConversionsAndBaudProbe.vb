@@ -7,36 +7,36 @@ Imports System.Text
 Imports System.IO.Ports
 
 Namespace Global.eU3mJmDIOjkJ7KSDjm
-Partial Module FwREUtTVsZbfTKCdyF
+Partial Module CommDrivers
 
 #Region "Fields"
 
-	Friend DA5IJso9Ry As Boolean
+	Friend SexagesimalOutOfRange As Boolean
 
 #End Region
 
 #Region "Methods"
 
 	''' <summary>
-	''' Beyond ±10800 only the sign is returned and DA5IJso9Ry is set, so callers must check the
+	''' Beyond ±10800 only the sign is returned and SexagesimalOutOfRange is set, so callers must check the
 	''' flag before treating the result as minutes and seconds.
 	''' </summary>
-	Public Function MC3I99O0hv(ByVal value As Decimal) As String
+	Public Function DecToSexagesimal(ByVal value As Decimal) As String
 
 		Dim result As String
 		Dim minutes As Decimal
 		Dim seconds As Decimal
 		Dim sign As String
 
-		DA5IJso9Ry = False
+		SexagesimalOutOfRange = False
 
 		If value > 10800 Then
 			result = "+"
-			DA5IJso9Ry = True
+			SexagesimalOutOfRange = True
 			Return result
 		ElseIf value < -10800 Then
 			result = "-"
-			DA5IJso9Ry = True
+			SexagesimalOutOfRange = True
 			Return result
 		End If
 
@@ -65,7 +65,7 @@ Partial Module FwREUtTVsZbfTKCdyF
 
 	End Function 'DecToSexagesimal
 
-	Public Function TBDIZAud08(ByVal bytes As Object) As String
+	Public Function BArrayToString(ByVal bytes As Object) As String
 
 		Dim result As New StringBuilder
 
@@ -89,7 +89,7 @@ Partial Module FwREUtTVsZbfTKCdyF
 
 	End Function 'BArrayToString
 
-	Public Function m2hI1ZYJZ6(ByVal text, ByVal flags)
+	Public Function StringToFlags(ByVal text, ByVal flags)
 
 		Dim flag As Boolean
 		Dim index As Integer
@@ -117,7 +117,7 @@ Partial Module FwREUtTVsZbfTKCdyF
 
 	End Function
 
-	Public Function NWrInT7Aoq(ByVal latitude As Decimal, ByVal longitude As Decimal, ByVal maxDistance As Decimal) As modGlobals.LocationCoordinate
+	Public Function RandomPositionNear(ByVal latitude As Decimal, ByVal longitude As Decimal, ByVal maxDistance As Decimal) As modGlobals.LocationCoordinate
 
 		Dim course As Decimal
 		Dim result As modGlobals.LocationCoordinate
@@ -237,7 +237,7 @@ Partial Module FwREUtTVsZbfTKCdyF
 
 	End Function
 
-	Private Sub smeIDU3QUX(ByVal portIndex As Integer)
+	Private Sub ProbeBaudRate(ByVal portIndex As Integer)
 
 		Dim command2 As String
 		Dim command3 As String

@@ -2,7 +2,7 @@ Imports GalriRo
 Imports EkhaPjxnrwHw1AiFpD
 
 Namespace Global.eU3mJmDIOjkJ7KSDjm
-Partial Module FwREUtTVsZbfTKCdyF
+Partial Module CommDrivers
 Public WL1Is3ekLo As Object
 
 
@@ -19,11 +19,11 @@ Public WL1Is3ekLo As Object
     Friend lSVIhFNewW As Object
     Friend QkYI4o9amd As Object
     Friend FXfIcQBgpk As Object
-    Private CZMIdM8293 As Boolean
+    Private driversStopped As Boolean
     Friend A35IADOPuZ As Object
     Friend N5vI0vKDyB As Object
 
-    Public Sub q2uN3W3Hu6()
+    Public Sub RebuildCommSettings()
         ' Labels are copied out before the rows are cleared. Rows whose label is DBNull are
         ' skipped, so their ports get an empty label.
         Dim portAliases As New Hashtable
@@ -39,7 +39,7 @@ Public WL1Is3ekLo As Object
         Dim portAlias As String
 
         ' One row is added per port, in the order of PortList. This keeps row index equal to
-        ' port index, which wt7NJhZOuB relies on when it writes SettingsData.dtCommSettings.Rows(portIndex).
+        ' port index, which UnregisterFromPort relies on when it writes SettingsData.dtCommSettings.Rows(portIndex).
         For Each port As IO.Ports.SerialPort In PortList
             portAlias = String.Empty
             If portAliases.Contains(port.PortName) Then portAlias = CStr(portAliases(port.PortName))
@@ -47,24 +47,24 @@ Public WL1Is3ekLo As Object
         Next
     End Sub
 
-    Private Sub xERNd7fR6P()
-        ' Nothing in this module sets CZMIdM8293 back to False, so this body runs at most once.
-        If CZMIdM8293 Then Exit Sub
-        CZMIdM8293 = True
-        tqroGF9gP1VA4w2cIWZ(djgIMBnvYj)
+    Private Sub StopCommDrivers()
+        ' Nothing in this module sets driversStopped back to False, so this body runs at most once.
+        If driversStopped Then Exit Sub
+        driversStopped = True
+        ShowMessage(djgIMBnvYj)
         IsClosing = True
-        kjqAUk9QXoE8HV19AI9()
-        E2sCdZl0S6gu9AGH2X9()
+        WakeSendWorker()
+        ProcessPendingEvents()
         ' The Try wraps the whole loop, so an exception on one port also skips every port after
         ' it.
         Try
             For Each port As IO.Ports.SerialPort In PortList
                 If port.IsOpen Then
-                    u637sTlRetrYQSyc0dv(port, 0)
-                    jKe1HW98pWjPO4eyq5g(port, 0)
-                    W5UK319S83dOTPMvsLK(port)
-                    q7u7KV9h5HOIusutn56(port)
-                    W0LXcP9iEntLI3GC7pU(port)
+                    SetReadTimeout(port, 0)
+                    SetWriteTimeout(port, 0)
+                    DiscardPortInBuffer(port)
+                    DiscardPortOutBuffer(port)
+                    ClosePort(port)
                 End If
             Next
         Catch ex As Exception
@@ -72,7 +72,7 @@ Public WL1Is3ekLo As Object
         End Try
     End Sub
 
-    Public Function gVKN8MpwDq(ByVal portIndex As Integer, ByVal message As Object) As Object
+    Public Function RegisterWithPort(ByVal portIndex As Integer, ByVal message As Object) As Object
         Dim pending As ArrayList
         Dim queued As String
 
@@ -84,7 +84,7 @@ Public WL1Is3ekLo As Object
                 CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21404), CallType.Method)
                 CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21416), CallType.Method)
             Catch ex As Exception
-                tqroGF9gP1VA4w2cIWZ(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21452))
+                ShowMessage(e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21452))
                 Return False
             End Try
         End If
@@ -103,7 +103,7 @@ Public WL1Is3ekLo As Object
 
         Return True
     End Function
-    Public Sub wt7NJhZOuB(ByVal portIndex As Integer, ByVal message As Object)
+    Public Sub UnregisterFromPort(ByVal portIndex As Integer, ByVal message As Object)
         Dim pending As ArrayList
         ' A portIndex of 9999 makes this call do nothing.
         If portIndex <> 9999 Then
@@ -115,7 +115,7 @@ Public WL1Is3ekLo As Object
             PortBuffers(CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1110), CallType.Get)) = pending
             Try
                 ' Only the removal of the last message triggers this. The row's column is then set
-                ' to the same value that q2uN3W3Hu6 gives new rows.
+                ' to the same value that RebuildCommSettings gives new rows.
                 If pending.Count = 0 Then
                     If CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(1788), CallType.Get) Then
                         CallByName(PortList(portIndex), e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21580), CallType.Method)
@@ -128,12 +128,12 @@ Public WL1Is3ekLo As Object
         End If
     End Sub
 
-    Public Sub zYDNAiXPpO()
+    Public Sub WriteInstrumentsFile()
         ' The schema is written so that ReadXml with ReadSchema can rebuild the tables. Both
         ' methods must build the same path.
         InstrumentsData.WriteXml(CStr(AppDataFolder.ToString + e3aLCBooWkky1N2Qq5.hG7HNrQGqT(21594)), XmlWriteMode.WriteSchema)
     End Sub
-    Public Sub N67N00gTrs()
+    Public Sub ReadInstrumentsFile()
         Try
             ' Any failure, such as an unreadable file, is swallowed, and names from the later
             ' tables are not added.
