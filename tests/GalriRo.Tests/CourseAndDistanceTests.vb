@@ -38,13 +38,7 @@ Public Class CourseAndDistanceTests
     <Fact>
     Public Sub CourseKeepsItsHundredthsWhereTheCultureWritesADecimalComma()
         ' Half a degree east for one north: atan(0.5° / 1.00003° of Mercator latitude) = 26.56°.
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Try
-            Assert.Equal(26.56D, New CourseAndDistance(Pos(0, 0), Pos(60, 30)).Course)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        Assert.Equal(26.56D, TestSupport.InCulture("de-DE", Function() New CourseAndDistance(Pos(0, 0), Pos(60, 30)).Course))
     End Sub
 
 End Class

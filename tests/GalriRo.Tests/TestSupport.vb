@@ -39,6 +39,17 @@ Friend Module TestSupport
         Return CType(MainForm().Invoke(func), T)
     End Function
 
+    ''' <summary>Runs func under the named culture on the test thread (Invoke carries it to the UI thread), then restores it.</summary>
+    Friend Function InCulture(Of T)(ByVal name As String, ByVal func As Func(Of T)) As T
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            Return func()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Function
+
     ''' <summary>The first open form of type T (that matches, where a match is given), waiting up to 5 s; else Nothing.</summary>
     Friend Function WaitForForm(Of T As Form)(Optional ByVal match As Func(Of T, Boolean) = Nothing) As T
         For tries As Integer = 1 To 50

@@ -46,14 +46,7 @@ Public Class VelocityTests
         sent = OneTick(Open("vel-vhw-km", 20, False, True, True))
         Assert.Equal("[13508][19230][151690][13152][151687][13162][151611][13172][151620][13182]", sent(0))
         ' Where the culture writes a decimal comma the speed keeps its tenths: 10.5 kn is sent as 11.
-        ' The document's controls are filled under the test thread's culture, which Invoke carries over.
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Try
-            sent = OneTick(Open("vel-vhw-comma", 10.5D, True, False, True))
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        sent = TestSupport.InCulture("de-DE", Function() OneTick(Open("vel-vhw-comma", 10.5D, True, False, True)))
         Assert.Equal("[13508][19230][151690][13152][151693][13162][151611][13172][151619][13182]", sent(0))
     End Sub
 
