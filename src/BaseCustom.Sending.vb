@@ -132,8 +132,8 @@ Partial Public Class BaseCustom
 
             'replacing the tokens of the line
             Do
-                ' Each pass searches from the start of the line again, so a field value that
-                ' contains a semicolon is also read as a tag.
+                ' Each pass searches from the start of the line again; semicolons already passed,
+                ' and those in inserted field values, stand as vbNullChar until the line is done.
                 lPos = InStr(1, sLine, ";")
 
                 If lPos <> 0 Then
@@ -146,19 +146,19 @@ Partial Public Class BaseCustom
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbAlt.Text
+                            sNew = sNew & Replace(tbAlt.Text, ";", vbNullChar)
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbCourse.Text
+                            sNew = sNew & Replace(tbCourse.Text, ";", vbNullChar)
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbVelocity.Text
+                            sNew = sNew & Replace(tbVelocity.Text, ";", vbNullChar)
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
@@ -172,14 +172,14 @@ Partial Public Class BaseCustom
 
                         Case ""
                             sNew = Mid(sLine, 1, CInt(lPos - 1))
-                            sNew = sNew & tbRudder.Text
+                            sNew = sNew & Replace(tbRudder.Text, ";", vbNullChar)
                             sNew = sNew & Mid(sLine, CInt(lPos + 5))
                             sLine = sNew
 
                         Case Else
                             ' An unrecognised semicolon is overwritten so the next search moves
                             ' past it; otherwise this loop would never end.
-                            Mid(sLine, CInt(lPos), 1) = "\r"
+                            Mid(sLine, CInt(lPos), 1) = vbNullChar
 
                     End Select
 
@@ -187,7 +187,7 @@ Partial Public Class BaseCustom
 
             Loop While lPos <> 0
 
-            sLine = Replace(sLine, "\r", ";")
+            sLine = Replace(sLine, vbNullChar, ";")
 
             If chkBurstMode.Checked Then
                 NmeaTalkerModule.SendSentence(Me.Text, m_iCurrentPort, sLine, chkChecksum.Checked)
