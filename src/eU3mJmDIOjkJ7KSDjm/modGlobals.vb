@@ -12,7 +12,7 @@ Partial Module modGlobals
     Public IsClosing As Object = False
     Friend PortList As Object = New ArrayList()
     Friend PortBuffers As Object = New Hashtable()
-    Private WithEvents _CurrentPort As SerialPort
+    Private _CurrentPort As SerialPort
     Friend ChoiceList As Object = New String() {"", "", "", "", ""}
     Friend ShortChoiceList As Object = New String() {"", "", "", ""}
     Friend SettingsData As Object = New dsSettings()
@@ -59,10 +59,10 @@ Partial Module modGlobals
         PortList.Clear()
         PortBuffers.Clear()
         For Each name As String In SerialPort.GetPortNames()
-            ' Assigning the WithEvents field moves its handlers to the new port, so after the loop
-            ' only the last port listed raises the events below. With no ports, the field keeps
-            ' its previous value.
+            ' Each port gets its own handlers, so every port listed raises the events below.
             _CurrentPort = New SerialPort(name)
+            AddHandler _CurrentPort.DataReceived, AddressOf SerialPort_DataReceived
+            AddHandler _CurrentPort.ErrorReceived, AddressOf SerialPort_ErrorReceived
             _CurrentPort.ReadTimeout = -1
             PortList.Add(_CurrentPort)
             Dim buffer As New ArrayList()
@@ -71,7 +71,7 @@ Partial Module modGlobals
         Next
     End Sub
 
-    Public Sub SerialPort_ErrorReceived(ByVal sender As Object, ByVal e As Object) Handles _CurrentPort.ErrorReceived
+    Public Sub SerialPort_ErrorReceived(ByVal sender As Object, ByVal e As Object)
         ' This method will be called when there is an error on the serial Port.
         Select Case CType(e, SerialErrorReceivedEventArgs).EventType
             Case SerialError.Frame
@@ -94,16 +94,15 @@ Partial Module modGlobals
 
     ' ********************************************************************************************************
 
-    Public Sub SerialPort_DataReceived(ByVal sender As Object, ByVal e As Object) Handles _CurrentPort.DataReceived
+    Public Sub SerialPort_DataReceived(ByVal sender As Object, ByVal e As Object)
 
         ' DataReceived runs on a secondary thread, so the flag is checked before touching the
         ' form.
         If IsClosing = True Then Exit Sub ' safety check
 
         Try
-            ' The port name comes from the WithEvents field, not from sender, so any data is read
-            ' from the last port set up.
-            Dim portName As String = _CurrentPort.PortName
+            ' The port name comes from sender, the port that raised the event.
+            Dim portName As String = sender.PortName
             For Each com As SerialPort In PortList
                 If com.PortName = portName Then
                     Dim sStr As String
@@ -120,7 +119,7 @@ Partial Module modGlobals
                             ' below.
                             frm.Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), message, Color.Black)
                             If frm.LogFileToolStripButton.Checked Then
-                                WriteWordsFile(sStr, "", _CurrentPort.PortName)
+                                WriteWordsFile(sStr, "", portName)
                             End If
                         End If
                         Exit For
@@ -131,7 +130,7 @@ Partial Module modGlobals
         Catch ex As IO.IOException
 
             If Not IsClosing = True Then
-                Dim message As String = _CurrentPort.PortName & "" & ex.Message
+                Dim message As String = sender.PortName & "" & ex.Message
                 Dim frm As frmMain = CType(GalriRo.My.Application.OpenForms.Item(""), frmMain)
                 frm.Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), message, Color.Red)
             End If
@@ -141,7 +140,7 @@ Partial Module modGlobals
             ' Other errors, including a failed Invoke, are also shown in red, but only while the
             ' app is not closing.
             If Not IsClosing = True Then
-                Dim message As String = _CurrentPort.PortName & "" & ex.Message
+                Dim message As String = sender.PortName & "" & ex.Message
                 Dim frm As frmMain = CType(GalriRo.My.Application.OpenForms.Item(""), frmMain)
                 frm.Invoke(New WriteToTraceDelegate(AddressOf frm.WriteToTrace), message, Color.Red)
             End If
