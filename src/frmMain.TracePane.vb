@@ -43,8 +43,7 @@ Partial Public Class frmMain
         Dim w As Control
         ' This is outside any Try, so a value beyond the track bar's range throws to the caller.
         Me.IntervalTrackBar.Value = CInt(sender.Value)
-        ' The interval comes from Tag, not Value. A Tag of Nothing gives 0.
-        SharedSettings.SendInterval = CDec(sender.Tag)
+        SharedSettings.SendInterval = CDec(sender.Value)
         If Me.SentenceTabControl.SelectedTab IsNot Nothing Then
             If Me.SentenceTabControl.SelectedTab.Name = "HeartBeat" Then
                 Try
