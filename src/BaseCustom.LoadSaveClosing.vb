@@ -123,9 +123,10 @@ Partial Public Class BaseCustom
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
-        ' Runs even if the row update threw, because that error is caught.
+        ' Runs even if the row update threw, because that error is caught and shown.
         CommDrivers.WriteInstrumentsFile()
     End Sub
 

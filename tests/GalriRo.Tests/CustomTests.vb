@@ -64,4 +64,19 @@ Public Class CustomTests
         End If
     End Sub
 
+    ' A template file that can't be written (here a folder stands at its path) is reported, not dropped.
+    <Fact>
+    Public Sub ClosingShowsWhyTheTemplateCouldNotBeSaved()
+        TestSupport.Registered()
+        Dim ports As ArrayList = CType(PortList, ArrayList).Clone()
+        PortList.Clear()
+        IO.Directory.CreateDirectory(AppDataFolder.FullName & "CUSTlocked")
+        Dim doc = Open("CUSTlocked")
+        MainForm().BeginInvoke(New Action(Sub() CloseSaving(doc, True)))
+        Dim message As Form = TestSupport.WaitForForm(Of Form)(Function(x) x.Modal)
+        If message IsNot Nothing Then TestSupport.Ui(Sub() message.Close())
+        TestSupport.Ui(Sub() PortList.AddRange(ports))
+        Assert.NotNull(message)
+    End Sub
+
 End Class
